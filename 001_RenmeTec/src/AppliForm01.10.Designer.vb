@@ -1,0 +1,57 @@
+Partial Public Class AppliForm01
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label168 As System.Windows.Forms.Label
+    Friend WithEvents Label169 As System.Windows.Forms.Label
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents Label158 As System.Windows.Forms.Label
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents Label157 As System.Windows.Forms.Label
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents Label174 As System.Windows.Forms.Label
+    Friend WithEvents Label175 As System.Windows.Forms.Label
+    Friend WithEvents Label176 As System.Windows.Forms.Label
+    Friend WithEvents Label177 As System.Windows.Forms.Label
+    Friend WithEvents Label178 As System.Windows.Forms.Label
+    Friend WithEvents Label179 As System.Windows.Forms.Label
+    Friend WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents Label181 As System.Windows.Forms.Label
+    Friend WithEvents Label182 As System.Windows.Forms.Label
+    Friend WithEvents Label183 As System.Windows.Forms.Label
+    Friend WithEvents Label184 As System.Windows.Forms.Label
+    Friend WithEvents Label185 As System.Windows.Forms.Label
+    Friend WithEvents Label186 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2179 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2178 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2177 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2176 As System.Windows.Forms.ComboBox
+    Friend WithEvents Mask2175 As GrapeCity.Win.Input.Mask
+    Friend WithEvents TextBox2174 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2173 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2172 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2171 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2170 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2169 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2168 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2167 As System.Windows.Forms.ComboBox
+    Friend WithEvents Mask2166 As GrapeCity.Win.Input.Mask
+    Friend WithEvents TextBox2165 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2164 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2163 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox2162 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2161 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2160 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2159 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox2158 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2157 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2156 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2155 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2154 As System.Windows.Forms.ComboBox
+    Friend WithEvents Mask2153 As GrapeCity.Win.Input.Mask
+    Friend WithEvents TextBox2152 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2151 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2150 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox2149 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2148 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Public Class AppliForm01
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Mask2105 As GrapeCity.Win.Input.Mask
+    Friend WithEvents TextBox2104 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2103 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2102 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2101 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2100 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2099 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2098 As System.Windows.Forms.ComboBox
+    Friend WithEvents Mask2097 As GrapeCity.Win.Input.Mask
+    Friend WithEvents TextBox2096 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2095 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2094 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2093 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2092 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2091 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2090 As System.Windows.Forms.ComboBox
+    Friend WithEvents Mask2089 As GrapeCity.Win.Input.Mask
+    Friend WithEvents TextBox2088 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2087 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox2004 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2003 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2002 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2001 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox2086 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2085 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2084 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2083 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2082 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2081 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2080 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2079 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2078 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2077 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2076 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2074 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2071 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2072 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2073 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2075 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelKozo1 As System.Windows.Forms.Label
+    Friend WithEvents LabelKozo2 As System.Windows.Forms.Label
+    Friend WithEvents LabelKozo3 As System.Windows.Forms.Label
+    Friend WithEvents LabelKozo4 As System.Windows.Forms.Label
+    Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
+End Class

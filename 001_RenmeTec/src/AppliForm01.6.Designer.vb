@@ -1,0 +1,54 @@
+Partial Class AppliForm01
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBox5017 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox5014 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox5011 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox5008 As System.Windows.Forms.ComboBox
+    Friend WithEvents ListBox4101 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox4103 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox4102 As System.Windows.Forms.ListBox
+    Friend WithEvents Button4004 As System.Windows.Forms.Button
+    Friend WithEvents Button4003 As System.Windows.Forms.Button
+    Friend WithEvents Button4002 As System.Windows.Forms.Button
+    Friend WithEvents Button4001 As System.Windows.Forms.Button
+    Friend WithEvents Number4027 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4026 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4058 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4054 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4050 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4046 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4042 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4038 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4057 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4056 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4053 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4052 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4049 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4048 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4045 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4044 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4041 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4040 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4037 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4036 As GrapeCity.Win.Input.Number
+    Friend WithEvents TextBox4034 As System.Windows.Forms.TextBox
+    Friend WithEvents Label4030 As System.Windows.Forms.Label
+    Friend WithEvents Label4012 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox4020 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox4029 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4055 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4051 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4047 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4043 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4039 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4035 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4033 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox4032 As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox4031 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4030 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox4025 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4024 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4023 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4022 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,49 @@
+Partial Class AppliForm01
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBox3003 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox3001 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox3081 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox3088 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox3087 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3086 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3085 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3084 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3083 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3051 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3050 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3049 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3045 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3048 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3047 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3046 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox3042 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3015 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox3013 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3012 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3011 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3010 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3009 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3008 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3007 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3006 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox3004 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3002 As System.Windows.Forms.TextBox
+    Friend WithEvents Label3000fire4 As System.Windows.Forms.Label
+    Friend WithEvents Label3000fire4name As System.Windows.Forms.Label
+    Friend WithEvents ListBox2201 As System.Windows.Forms.ListBox
+    Friend WithEvents Mask2066 As GrapeCity.Win.Input.Mask
+    Friend WithEvents TextBox2068 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2064 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2061 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2060 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2065 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2063 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox2059 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox2062 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2070 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2058 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2069 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2067 As System.Windows.Forms.ComboBox
+    Friend WithEvents Mask2053 As GrapeCity.Win.Input.Mask
+End Class

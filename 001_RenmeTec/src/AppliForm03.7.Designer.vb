@@ -1,0 +1,737 @@
+Partial Public Class AppliForm03
+    Inherits System.Windows.Forms.Form
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart6()
+        '
+        'PictureBox7
+        '
+        Me.PictureBox7.Name = "PictureBox7"
+        Me.PictureBox7.Size = New System.Drawing.Size(588, 1)
+        Me.PictureBox7.TabIndex = 2377
+        Me.PictureBox7.TabStop = False
+        '
+        'Label81
+        '
+        Me.Label81.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label81.Location = New System.Drawing.Point(400, 1520)
+        Me.Label81.Name = "Label81"
+        Me.Label81.Size = New System.Drawing.Size(16, 20)
+        Me.Label81.TabIndex = 0
+        Me.Label81.Text = "日"
+        Me.Label81.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label82
+        '
+        Me.Label82.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label82.Location = New System.Drawing.Point(354, 1520)
+        Me.Label82.Name = "Label82"
+        Me.Label82.Size = New System.Drawing.Size(16, 20)
+        Me.Label82.TabIndex = 0
+        Me.Label82.Text = "月"
+        Me.Label82.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label83
+        '
+        Me.Label83.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label83.Location = New System.Drawing.Point(308, 1520)
+        Me.Label83.Name = "Label83"
+        Me.Label83.Size = New System.Drawing.Size(16, 20)
+        Me.Label83.TabIndex = 0
+        Me.Label83.Text = "年"
+        Me.Label83.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label84
+        '
+        Me.Label84.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label84.Location = New System.Drawing.Point(32, 1520)
+        Me.Label84.Name = "Label84"
+        Me.Label84.Size = New System.Drawing.Size(152, 20)
+        Me.Label84.TabIndex = 0
+        Me.Label84.Text = "【8.工事完了予定年月日】"
+        Me.Label84.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'PictureBox8
+        '
+        Me.PictureBox8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox8.Location = New System.Drawing.Point(32, 1512)
+        Me.PictureBox8.Name = "PictureBox8"
+        Me.PictureBox8.Size = New System.Drawing.Size(588, 1)
+        Me.PictureBox8.TabIndex = 2376
+        Me.PictureBox8.TabStop = False
+        '
+        'Label85
+        '
+        Me.Label85.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label85.Location = New System.Drawing.Point(400, 1488)
+        Me.Label85.Name = "Label85"
+        Me.Label85.Size = New System.Drawing.Size(16, 20)
+        Me.Label85.TabIndex = 0
+        Me.Label85.Text = "日"
+        Me.Label85.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label86
+        '
+        Me.Label86.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label86.Location = New System.Drawing.Point(354, 1488)
+        Me.Label86.Name = "Label86"
+        Me.Label86.Size = New System.Drawing.Size(16, 20)
+        Me.Label86.TabIndex = 0
+        Me.Label86.Text = "月"
+        Me.Label86.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label87
+        '
+        Me.Label87.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label87.Location = New System.Drawing.Point(308, 1488)
+        Me.Label87.Name = "Label87"
+        Me.Label87.Size = New System.Drawing.Size(16, 20)
+        Me.Label87.TabIndex = 0
+        Me.Label87.Text = "年"
+        Me.Label87.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label88
+        '
+        Me.Label88.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label88.Location = New System.Drawing.Point(32, 1488)
+        Me.Label88.Name = "Label88"
+        Me.Label88.Size = New System.Drawing.Size(152, 20)
+        Me.Label88.TabIndex = 0
+        Me.Label88.Text = "【7.工事着手予定年月日】"
+        Me.Label88.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'PictureBox9
+        '
+        Me.PictureBox9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox9.Location = New System.Drawing.Point(32, 1652)
+        Me.PictureBox9.Name = "PictureBox9"
+        Me.PictureBox9.Size = New System.Drawing.Size(588, 1)
+        Me.PictureBox9.TabIndex = 2375
+        Me.PictureBox9.TabStop = False
+        '
+        'PictureBox10
+        '
+        Me.PictureBox10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox10.Location = New System.Drawing.Point(32, 1480)
+        Me.PictureBox10.Name = "PictureBox10"
+        Me.PictureBox10.Size = New System.Drawing.Size(588, 1)
+        Me.PictureBox10.TabIndex = 2374
+        Me.PictureBox10.TabStop = False
+        '
+        'PictureBox5
+        '
+        Me.PictureBox5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox5.Location = New System.Drawing.Point(32, 1424)
+        Me.PictureBox5.Name = "PictureBox5"
+        Me.PictureBox5.Size = New System.Drawing.Size(588, 1)
+        Me.PictureBox5.TabIndex = 2326
+        Me.PictureBox5.TabStop = False
+        '
+        'Label2000_1idx
+        '
+        Me.Label2000_1idx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67_1, "HousingID"))
+        Me.Label2000_1idx.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label2000_1idx.ForeColor = System.Drawing.Color.PapayaWhip
+        Me.Label2000_1idx.Location = New System.Drawing.Point(64, 8)
+        Me.Label2000_1idx.Name = "Label2000_1idx"
+        Me.Label2000_1idx.Size = New System.Drawing.Size(24, 13)
+        Me.Label2000_1idx.TabIndex = 0
+        Me.Label2000_1idx.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label2000idx
+        '
+        Me.Label2000idx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "HousingID"))
+        Me.Label2000idx.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label2000idx.ForeColor = System.Drawing.Color.PapayaWhip
+        Me.Label2000idx.Location = New System.Drawing.Point(32, 8)
+        Me.Label2000idx.Name = "Label2000idx"
+        Me.Label2000idx.Size = New System.Drawing.Size(24, 13)
+        Me.Label2000idx.TabIndex = 0
+        Me.Label2000idx.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'DataView67
+        '
+        Me.DataView67.Table = Me.dsShinseikun.Table67
+        '
+        'Button2306
+        '
+        Me.Button2306.BackColor = System.Drawing.Color.Silver
+        Me.Button2306.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button2306.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Button2306.Location = New System.Drawing.Point(208, 964)
+        Me.Button2306.Name = "Button2306"
+        Me.Button2306.Size = New System.Drawing.Size(40, 20)
+        Me.Button2306.TabIndex = 2306
+        Me.Button2306.TabStop = False
+        Me.Button2306.Text = "選択"
+        '
+        'Button2305
+        '
+        Me.Button2305.BackColor = System.Drawing.Color.Silver
+        Me.Button2305.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button2305.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Button2305.Location = New System.Drawing.Point(208, 768)
+        Me.Button2305.Name = "Button2305"
+        Me.Button2305.Size = New System.Drawing.Size(40, 20)
+        Me.Button2305.TabIndex = 2305
+        Me.Button2305.TabStop = False
+        Me.Button2305.Text = "選択"
+        '
+        'Label54
+        '
+        Me.Label54.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label54.Location = New System.Drawing.Point(48, 768)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(112, 20)
+        Me.Label54.TabIndex = 0
+        Me.Label54.Text = "(その他の設計者２) "
+        Me.Label54.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label53
+        '
+        Me.Label53.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label53.Location = New System.Drawing.Point(48, 964)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(112, 20)
+        Me.Label53.TabIndex = 0
+        Me.Label53.Text = "(その他の設計者３) "
+        Me.Label53.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Button2304
+        '
+        Me.Button2304.BackColor = System.Drawing.Color.Silver
+        Me.Button2304.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button2304.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Button2304.Location = New System.Drawing.Point(208, 572)
+        Me.Button2304.Name = "Button2304"
+        Me.Button2304.Size = New System.Drawing.Size(40, 20)
+        Me.Button2304.TabIndex = 2304
+        Me.Button2304.TabStop = False
+        Me.Button2304.Text = "選択"
+        '
+        'Mask2066
+        '
+        Me.Mask2066.BackColor = System.Drawing.Color.LightCyan
+        Me.Mask2066.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.Mask2066.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer4Mail"))
+        Me.Mask2066.Format = New GrapeCity.Win.Input.MaskFormat("\D{3}-\D{4}", "", "")
+        Me.Mask2066.ImeMode = System.Windows.Forms.ImeMode.Off
+        Me.Mask2066.Location = New System.Drawing.Point(208, 1068)
+        Me.Mask2066.Name = "Mask2066"
+        Me.Mask2066.PromptChar = CType(" ", Char)
+        Me.Mask2066.Size = New System.Drawing.Size(72, 20)
+        Me.Mask2066.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.Default, False, GrapeCity.Win.Input.Visibility.NotShown, System.Windows.Forms.FlatStyle.System)
+        Me.Mask2066.TabIndex = 2066
+        Me.Mask2066.Value = ""
+        '
+        'TextBox2068
+        '
+        Me.TextBox2068.BackColor = System.Drawing.Color.LightCyan
+        Me.TextBox2068.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.TextBox2068.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer4Address2"))
+        Me.TextBox2068.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBox2068.ImeMode = System.Windows.Forms.ImeMode.On
+        Me.TextBox2068.Location = New System.Drawing.Point(304, 1088)
+        Me.TextBox2068.MaxLength = 50
+        Me.TextBox2068.Name = "TextBox2068"
+        Me.TextBox2068.Size = New System.Drawing.Size(312, 20)
+        Me.TextBox2068.TabIndex = 2068
+        Me.TextBox2068.Text = ""
+        '
+        'Label35
+        '
+        Me.Label35.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label35.Location = New System.Drawing.Point(596, 1028)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Size = New System.Drawing.Size(16, 20)
+        Me.Label35.TabIndex = 0
+        Me.Label35.Text = "号"
+        Me.Label35.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'TextBox2064
+        '
+        Me.TextBox2064.BackColor = System.Drawing.Color.LightCyan
+        Me.TextBox2064.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.TextBox2064.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer4Num2"))
+        Me.TextBox2064.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBox2064.ImeMode = System.Windows.Forms.ImeMode.Off
+        Me.TextBox2064.Location = New System.Drawing.Point(512, 1028)
+        Me.TextBox2064.MaxLength = 10
+        Me.TextBox2064.Name = "TextBox2064"
+        Me.TextBox2064.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox2064.TabIndex = 2064
+        Me.TextBox2064.Text = ""
+        '
+        'Label36
+        '
+        Me.Label36.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label36.Location = New System.Drawing.Point(440, 1028)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(72, 20)
+        Me.Label36.TabIndex = 0
+        Me.Label36.Text = "知事登録第"
+        Me.Label36.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label37
+        '
+        Me.Label37.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label37.Location = New System.Drawing.Point(268, 1028)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Size = New System.Drawing.Size(88, 20)
+        Me.Label37.TabIndex = 0
+        Me.Label37.Text = "建築士事務所"
+        Me.Label37.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'TextBox2061
+        '
+        Me.TextBox2061.BackColor = System.Drawing.Color.LightCyan
+        Me.TextBox2061.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.TextBox2061.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer4Name"))
+        Me.TextBox2061.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBox2061.ImeMode = System.Windows.Forms.ImeMode.On
+        Me.TextBox2061.Location = New System.Drawing.Point(208, 1008)
+        Me.TextBox2061.MaxLength = 10
+        Me.TextBox2061.Name = "TextBox2061"
+        Me.TextBox2061.Size = New System.Drawing.Size(104, 20)
+        Me.TextBox2061.TabIndex = 2061
+        Me.TextBox2061.Text = ""
+        '
+        'TextBox2060
+        '
+        Me.TextBox2060.BackColor = System.Drawing.Color.LightCyan
+        Me.TextBox2060.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.TextBox2060.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer4Num1"))
+        Me.TextBox2060.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBox2060.ImeMode = System.Windows.Forms.ImeMode.Off
+        Me.TextBox2060.Location = New System.Drawing.Point(512, 988)
+        Me.TextBox2060.MaxLength = 10
+        Me.TextBox2060.Name = "TextBox2060"
+        Me.TextBox2060.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox2060.TabIndex = 2060
+        Me.TextBox2060.Text = ""
+        '
+        'Label38
+        '
+        Me.Label38.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label38.Location = New System.Drawing.Point(466, 988)
+        Me.Label38.Name = "Label38"
+        Me.Label38.Size = New System.Drawing.Size(48, 20)
+        Me.Label38.TabIndex = 0
+        Me.Label38.Text = "登録第"
+        Me.Label38.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label39
+        '
+        Me.Label39.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label39.Location = New System.Drawing.Point(268, 988)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(48, 20)
+        Me.Label39.TabIndex = 0
+        Me.Label39.Text = "建築士"
+        Me.Label39.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'PictureBox4
+        '
+        Me.PictureBox4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox4.Location = New System.Drawing.Point(32, 1152)
+        Me.PictureBox4.Name = "PictureBox4"
+        Me.PictureBox4.Size = New System.Drawing.Size(588, 1)
+        Me.PictureBox4.TabIndex = 395
+        Me.PictureBox4.TabStop = False
+        '
+        'Label40
+        '
+        Me.Label40.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label40.Location = New System.Drawing.Point(56, 1028)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(128, 20)
+        Me.Label40.TabIndex = 0
+        Me.Label40.Text = "【ﾊ.建築士事務所名】"
+        Me.Label40.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label41
+        '
+        Me.Label41.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label41.Location = New System.Drawing.Point(56, 1108)
+        Me.Label41.Name = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(88, 20)
+        Me.Label41.TabIndex = 0
+        Me.Label41.Text = "【ﾍ.電話番号】"
+        Me.Label41.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label42
+        '
+        Me.Label42.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label42.Location = New System.Drawing.Point(56, 1088)
+        Me.Label42.Name = "Label42"
+        Me.Label42.Size = New System.Drawing.Size(72, 20)
+        Me.Label42.TabIndex = 0
+        Me.Label42.Text = "【ﾎ.所在地】"
+        Me.Label42.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label43
+        '
+        Me.Label43.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label43.Location = New System.Drawing.Point(56, 1068)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(88, 20)
+        Me.Label43.TabIndex = 0
+        Me.Label43.Text = "【ﾆ.郵便番号】"
+        Me.Label43.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label44
+        '
+        Me.Label44.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label44.Location = New System.Drawing.Point(56, 1008)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(80, 20)
+        Me.Label44.TabIndex = 0
+        Me.Label44.Text = "【ﾛ.氏　　名】"
+        Me.Label44.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label45
+        '
+        Me.Label45.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label45.Location = New System.Drawing.Point(56, 988)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(80, 20)
+        Me.Label45.TabIndex = 0
+        Me.Label45.Text = "【ｲ.資　　格】"
+        Me.Label45.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'TextBox2065
+        '
+        Me.TextBox2065.BackColor = System.Drawing.Color.LightCyan
+        Me.TextBox2065.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.TextBox2065.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer4OfficeName"))
+        Me.TextBox2065.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBox2065.ImeMode = System.Windows.Forms.ImeMode.On
+        Me.TextBox2065.Location = New System.Drawing.Point(208, 1048)
+        Me.TextBox2065.MaxLength = 30
+        Me.TextBox2065.Name = "TextBox2065"
+        Me.TextBox2065.Size = New System.Drawing.Size(408, 20)
+        Me.TextBox2065.TabIndex = 2065
+        Me.TextBox2065.Text = ""
+        '
+        'ComboBox2063
+        '
+        Me.ComboBox2063.BackColor = System.Drawing.Color.PaleGreen
+        Me.ComboBox2063.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ComboBox2063.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer4Regist2"))
+        Me.ComboBox2063.ImeMode = System.Windows.Forms.ImeMode.On
+        Me.ComboBox2063.Location = New System.Drawing.Point(360, 1028)
+        Me.ComboBox2063.MaxLength = 4
+        Me.ComboBox2063.Name = "ComboBox2063"
+        Me.ComboBox2063.Size = New System.Drawing.Size(80, 21)
+        Me.ComboBox2063.TabIndex = 2063
+        '
+        'ComboBox2059
+        '
+        Me.ComboBox2059.BackColor = System.Drawing.Color.PaleGreen
+        Me.ComboBox2059.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ComboBox2059.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer4Regist1"))
+        Me.ComboBox2059.ImeMode = System.Windows.Forms.ImeMode.On
+        Me.ComboBox2059.Location = New System.Drawing.Point(360, 988)
+        Me.ComboBox2059.MaxLength = 6
+        Me.ComboBox2059.Name = "ComboBox2059"
+        Me.ComboBox2059.Size = New System.Drawing.Size(104, 21)
+        Me.ComboBox2059.TabIndex = 2059
+        '
+        'Label46
+        '
+        Me.Label46.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label46.Location = New System.Drawing.Point(596, 988)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(16, 20)
+        Me.Label46.TabIndex = 0
+        Me.Label46.Text = "号"
+        Me.Label46.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'ComboBox2062
+        '
+        Me.ComboBox2062.BackColor = System.Drawing.Color.PaleGreen
+        Me.ComboBox2062.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ComboBox2062.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer4Office"))
+        Me.ComboBox2062.ImeMode = System.Windows.Forms.ImeMode.On
+        Me.ComboBox2062.Location = New System.Drawing.Point(208, 1028)
+        Me.ComboBox2062.MaxLength = 2
+        Me.ComboBox2062.Name = "ComboBox2062"
+        Me.ComboBox2062.Size = New System.Drawing.Size(56, 21)
+        Me.ComboBox2062.TabIndex = 2062
+        '
+        'TextBox2070
+        '
+        Me.TextBox2070.BackColor = System.Drawing.Color.LightCyan
+        Me.TextBox2070.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.TextBox2070.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer4Books"))
+        Me.TextBox2070.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBox2070.ImeMode = System.Windows.Forms.ImeMode.On
+        Me.TextBox2070.Location = New System.Drawing.Point(208, 1128)
+        Me.TextBox2070.MaxLength = 40
+        Me.TextBox2070.Name = "TextBox2070"
+        Me.TextBox2070.Size = New System.Drawing.Size(376, 20)
+        Me.TextBox2070.TabIndex = 2070
+        Me.TextBox2070.Text = ""
+        '
+        'Label47
+        '
+        Me.Label47.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label47.Location = New System.Drawing.Point(56, 1128)
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(128, 20)
+        Me.Label47.TabIndex = 0
+        Me.Label47.Text = "【ﾄ.作成した設計図書】"
+        Me.Label47.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'ComboBox2058
+        '
+        Me.ComboBox2058.BackColor = System.Drawing.Color.PaleGreen
+        Me.ComboBox2058.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ComboBox2058.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer4Quolification"))
+        Me.ComboBox2058.ImeMode = System.Windows.Forms.ImeMode.On
+        Me.ComboBox2058.Location = New System.Drawing.Point(208, 988)
+        Me.ComboBox2058.MaxLength = 2
+        Me.ComboBox2058.Name = "ComboBox2058"
+        Me.ComboBox2058.Size = New System.Drawing.Size(56, 21)
+        Me.ComboBox2058.TabIndex = 2058
+        '
+        'TextBox2069
+        '
+        Me.TextBox2069.BackColor = System.Drawing.Color.LightCyan
+        Me.TextBox2069.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.TextBox2069.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer4Tel"))
+        Me.TextBox2069.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBox2069.ImeMode = System.Windows.Forms.ImeMode.Off
+        Me.TextBox2069.Location = New System.Drawing.Point(208, 1108)
+        Me.TextBox2069.MaxLength = 15
+        Me.TextBox2069.Name = "TextBox2069"
+        Me.TextBox2069.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox2069.TabIndex = 2069
+        Me.TextBox2069.Text = ""
+        '
+        'ComboBox2067
+        '
+        Me.ComboBox2067.BackColor = System.Drawing.Color.PaleGreen
+        Me.ComboBox2067.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ComboBox2067.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer4Address1"))
+        Me.ComboBox2067.ImeMode = System.Windows.Forms.ImeMode.On
+        Me.ComboBox2067.Location = New System.Drawing.Point(208, 1088)
+        Me.ComboBox2067.MaxLength = 4
+        Me.ComboBox2067.Name = "ComboBox2067"
+        Me.ComboBox2067.Size = New System.Drawing.Size(80, 21)
+        Me.ComboBox2067.TabIndex = 2067
+        '
+        'Mask2053
+        '
+        Me.Mask2053.BackColor = System.Drawing.Color.LightCyan
+        Me.Mask2053.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.Mask2053.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer3Mail"))
+        Me.Mask2053.Format = New GrapeCity.Win.Input.MaskFormat("\D{3}-\D{4}", "", "")
+        Me.Mask2053.ImeMode = System.Windows.Forms.ImeMode.Off
+        Me.Mask2053.Location = New System.Drawing.Point(208, 872)
+        Me.Mask2053.Name = "Mask2053"
+        Me.Mask2053.PromptChar = CType(" ", Char)
+        Me.Mask2053.Size = New System.Drawing.Size(72, 20)
+        Me.Mask2053.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.Default, False, GrapeCity.Win.Input.Visibility.NotShown, System.Windows.Forms.FlatStyle.System)
+        Me.Mask2053.TabIndex = 2053
+        Me.Mask2053.Value = ""
+        '
+        'TextBox2055
+        '
+        Me.TextBox2055.BackColor = System.Drawing.Color.LightCyan
+        Me.TextBox2055.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.TextBox2055.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer3Address2"))
+        Me.TextBox2055.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBox2055.ImeMode = System.Windows.Forms.ImeMode.On
+        Me.TextBox2055.Location = New System.Drawing.Point(304, 892)
+        Me.TextBox2055.MaxLength = 50
+        Me.TextBox2055.Name = "TextBox2055"
+        Me.TextBox2055.Size = New System.Drawing.Size(312, 20)
+        Me.TextBox2055.TabIndex = 2055
+        Me.TextBox2055.Text = ""
+        '
+        'Label22
+        '
+        Me.Label22.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label22.Location = New System.Drawing.Point(596, 832)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(16, 20)
+        Me.Label22.TabIndex = 0
+        Me.Label22.Text = "号"
+        Me.Label22.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'TextBox2051
+        '
+        Me.TextBox2051.BackColor = System.Drawing.Color.LightCyan
+        Me.TextBox2051.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.TextBox2051.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer3Num2"))
+        Me.TextBox2051.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBox2051.ImeMode = System.Windows.Forms.ImeMode.Off
+        Me.TextBox2051.Location = New System.Drawing.Point(512, 832)
+        Me.TextBox2051.MaxLength = 10
+        Me.TextBox2051.Name = "TextBox2051"
+        Me.TextBox2051.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox2051.TabIndex = 2051
+        Me.TextBox2051.Text = ""
+        '
+        'Label23
+        '
+        Me.Label23.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label23.Location = New System.Drawing.Point(440, 832)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(72, 20)
+        Me.Label23.TabIndex = 0
+        Me.Label23.Text = "知事登録第"
+        Me.Label23.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label24
+        '
+        Me.Label24.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label24.Location = New System.Drawing.Point(268, 832)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(88, 20)
+        Me.Label24.TabIndex = 0
+        Me.Label24.Text = "建築士事務所"
+        Me.Label24.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'TextBox2048
+        '
+        Me.TextBox2048.BackColor = System.Drawing.Color.LightCyan
+        Me.TextBox2048.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.TextBox2048.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer3Name"))
+        Me.TextBox2048.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBox2048.ImeMode = System.Windows.Forms.ImeMode.On
+        Me.TextBox2048.Location = New System.Drawing.Point(208, 812)
+        Me.TextBox2048.MaxLength = 10
+        Me.TextBox2048.Name = "TextBox2048"
+        Me.TextBox2048.Size = New System.Drawing.Size(104, 20)
+        Me.TextBox2048.TabIndex = 2048
+        Me.TextBox2048.Text = ""
+        '
+        'TextBox2047
+        '
+        Me.TextBox2047.BackColor = System.Drawing.Color.LightCyan
+        Me.TextBox2047.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.TextBox2047.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer3Num1"))
+        Me.TextBox2047.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBox2047.ImeMode = System.Windows.Forms.ImeMode.Off
+        Me.TextBox2047.Location = New System.Drawing.Point(512, 792)
+        Me.TextBox2047.MaxLength = 10
+        Me.TextBox2047.Name = "TextBox2047"
+        Me.TextBox2047.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox2047.TabIndex = 2047
+        Me.TextBox2047.Text = ""
+        '
+        'Label25
+        '
+        Me.Label25.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label25.Location = New System.Drawing.Point(466, 792)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(48, 20)
+        Me.Label25.TabIndex = 0
+        Me.Label25.Text = "登録第"
+        Me.Label25.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label26
+        '
+        Me.Label26.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label26.Location = New System.Drawing.Point(268, 792)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(48, 20)
+        Me.Label26.TabIndex = 0
+        Me.Label26.Text = "建築士"
+        Me.Label26.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'PictureBox3
+        '
+        Me.PictureBox3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox3.Location = New System.Drawing.Point(32, 956)
+        Me.PictureBox3.Name = "PictureBox3"
+        Me.PictureBox3.Size = New System.Drawing.Size(588, 1)
+        Me.PictureBox3.TabIndex = 368
+        Me.PictureBox3.TabStop = False
+        '
+        'Label27
+        '
+        Me.Label27.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label27.Location = New System.Drawing.Point(56, 832)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(128, 20)
+        Me.Label27.TabIndex = 0
+        Me.Label27.Text = "【ﾊ.建築士事務所名】"
+        Me.Label27.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label28
+        '
+        Me.Label28.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label28.Location = New System.Drawing.Point(56, 912)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(88, 20)
+        Me.Label28.TabIndex = 0
+        Me.Label28.Text = "【ﾍ.電話番号】"
+        Me.Label28.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label29
+        '
+        Me.Label29.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label29.Location = New System.Drawing.Point(56, 892)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(72, 20)
+        Me.Label29.TabIndex = 0
+        Me.Label29.Text = "【ﾎ.所在地】"
+        Me.Label29.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label30
+        '
+        Me.Label30.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label30.Location = New System.Drawing.Point(56, 872)
+        Me.Label30.Name = "Label30"
+        Me.Label30.Size = New System.Drawing.Size(88, 20)
+        Me.Label30.TabIndex = 0
+        Me.Label30.Text = "【ﾆ.郵便番号】"
+        Me.Label30.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label31
+        '
+        Me.Label31.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label31.Location = New System.Drawing.Point(56, 812)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(80, 20)
+        Me.Label31.TabIndex = 0
+        Me.Label31.Text = "【ﾛ.氏　　名】"
+        Me.Label31.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label32
+        '
+        Me.Label32.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label32.Location = New System.Drawing.Point(56, 792)
+        Me.Label32.Name = "Label32"
+        Me.Label32.Size = New System.Drawing.Size(80, 20)
+        Me.Label32.TabIndex = 0
+        Me.Label32.Text = "【ｲ.資　　格】"
+        Me.Label32.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'TextBox2052
+        '
+        Me.TextBox2052.BackColor = System.Drawing.Color.LightCyan
+        Me.TextBox2052.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.TextBox2052.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView67, "Designer3OfficeName"))
+        Me.TextBox2052.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBox2052.ImeMode = System.Windows.Forms.ImeMode.On
+        Me.TextBox2052.Location = New System.Drawing.Point(208, 852)
+        Me.TextBox2052.MaxLength = 30
+        Me.TextBox2052.Name = "TextBox2052"
+        Me.TextBox2052.Size = New System.Drawing.Size(408, 20)
+        Me.TextBox2052.TabIndex = 2052
+        Me.TextBox2052.Text = ""
+        '
+        'ComboBox2050
+        '
+        Me.ComboBox2050.BackColor = System.Drawing.Color.PaleGreen
+        Me.ComboBox2050.Cursor = System.Windows.Forms.Cursors.Default
+
+    End Sub
+
+End Class

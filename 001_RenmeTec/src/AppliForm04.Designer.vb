@@ -1,0 +1,66 @@
+Partial Class AppliForm04
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents odaShinseikun12 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents odaShinseikun12_1 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Public WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents Label2000_1idx As System.Windows.Forms.Label
+    Friend WithEvents Label2000idx As System.Windows.Forms.Label
+    Friend WithEvents Button2306 As System.Windows.Forms.Button
+    Friend WithEvents Button2305 As System.Windows.Forms.Button
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Button2304 As System.Windows.Forms.Button
+    Friend WithEvents Mask2066 As GrapeCity.Win.Input.Mask
+    Friend WithEvents TextBox2068 As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2064 As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2061 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2060 As System.Windows.Forms.TextBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2065 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2063 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox2059 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox2062 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2070 As System.Windows.Forms.TextBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox2058 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2069 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2067 As System.Windows.Forms.ComboBox
+    Friend WithEvents Mask2053 As GrapeCity.Win.Input.Mask
+    Friend WithEvents TextBox2055 As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2051 As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2048 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2047 As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2052 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2050 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox2046 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox2049 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2057 As System.Windows.Forms.TextBox
+
+End Class

@@ -1,0 +1,50 @@
+Partial Public Class AppliForm05
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox1004 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1003 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1002 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1005 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1001 As System.Windows.Forms.TextBox
+    Friend WithEvents Button1002 As System.Windows.Forms.Button
+    Friend WithEvents ListBox1101 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox2261 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox2271 As System.Windows.Forms.ListBox
+    Friend WithEvents MonthCalendar1001 As System.Windows.Forms.MonthCalendar
+    Friend WithEvents TextBox2092 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox2091 As System.Windows.Forms.CheckBox
+    Friend WithEvents MonthCalendar2001 As System.Windows.Forms.MonthCalendar
+    Friend WithEvents Label1000idx As System.Windows.Forms.Label
+    Friend WithEvents odaShinseikun13 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents odaShinseikun14 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents odaShinseikun14_1 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents Label847 As System.Windows.Forms.Label
+    Friend WithEvents Label846 As System.Windows.Forms.Label
+    Friend WithEvents Label856 As System.Windows.Forms.Label
+    Friend WithEvents Label893 As System.Windows.Forms.Label
+    Friend WithEvents Label891 As System.Windows.Forms.Label
+    Friend WithEvents Label886 As System.Windows.Forms.Label
+    Friend WithEvents Label892 As System.Windows.Forms.Label
+    Friend WithEvents Label894 As System.Windows.Forms.Label
+    Friend WithEvents Label890 As System.Windows.Forms.Label
+    Friend WithEvents Label889 As System.Windows.Forms.Label
+    Friend WithEvents Label888 As System.Windows.Forms.Label
+    Friend WithEvents Label887 As System.Windows.Forms.Label
+    Friend WithEvents Label851 As System.Windows.Forms.Label
+    Friend WithEvents Label849 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2114 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2113 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2112 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2109 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2108 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2107 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2105 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2104 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2103 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2102 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2101 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2100 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2115 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2110 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2111 As System.Windows.Forms.ComboBox
+End Class

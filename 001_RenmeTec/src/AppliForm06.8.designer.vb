@@ -1,0 +1,55 @@
+Partial Class AppliForm06
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBox3106 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox3105 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3104 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3103 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3102 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox3101 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox3100 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3099 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3098 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3097 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox3096 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox3095 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3094 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3093 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3092 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3091 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3090 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3089 As System.Windows.Forms.TextBox
+    Friend WithEvents OleDbSelectCommand10 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand10 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand10 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand10 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label201 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2082 As System.Windows.Forms.TextBox
+    Friend WithEvents Label202 As System.Windows.Forms.Label
+    Friend WithEvents Label203 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2081 As System.Windows.Forms.TextBox
+    Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox2004 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents Label207 As System.Windows.Forms.Label
+    Friend WithEvents Label208 As System.Windows.Forms.Label
+    Friend WithEvents Label209 As System.Windows.Forms.Label
+    Friend WithEvents Label210 As System.Windows.Forms.Label
+    Friend WithEvents Label211 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox2003 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox2074 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox2002 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2001 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label212 As System.Windows.Forms.Label
+    Friend WithEvents Label213 As System.Windows.Forms.Label
+    Friend WithEvents Label214 As System.Windows.Forms.Label
+    Friend WithEvents Label215 As System.Windows.Forms.Label
+    Friend WithEvents Label216 As System.Windows.Forms.Label
+    Friend WithEvents Label217 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,51 @@
+Partial Public Class AppliForm06
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label218 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2073 As System.Windows.Forms.TextBox
+    Friend WithEvents Label219 As System.Windows.Forms.Label
+    Friend WithEvents Label220 As System.Windows.Forms.Label
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents Label222 As System.Windows.Forms.Label
+    Friend WithEvents Label223 As System.Windows.Forms.Label
+    Friend WithEvents Label224 As System.Windows.Forms.Label
+    Friend WithEvents Label225 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2179 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2178 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2177 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2176 As System.Windows.Forms.ComboBox
+    Friend WithEvents Mask2175 As GrapeCity.Win.Input.Mask
+    Friend WithEvents TextBox2174 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2173 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2172 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2171 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2170 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2169 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2168 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2167 As System.Windows.Forms.ComboBox
+    Friend WithEvents Mask2166 As GrapeCity.Win.Input.Mask
+    Friend WithEvents TextBox2165 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2164 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2163 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox2162 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2161 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2160 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2159 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox2158 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2157 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2156 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2155 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2154 As System.Windows.Forms.ComboBox
+    Friend WithEvents Mask2153 As GrapeCity.Win.Input.Mask
+    Friend WithEvents TextBox2152 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2151 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2150 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox2149 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2148 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2147 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2146 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox2145 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2144 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2143 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2142 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class AppliForm08
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox452 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox451 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox450 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox448 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox447 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox446 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox445 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox444 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox443 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox455 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox449 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents TextBox442 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox441 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox440 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox439 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox438 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox437 As System.Windows.Forms.TextBox
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Number319 As GrapeCity.Win.Input.Number
+    Friend WithEvents ComboBox320 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox321 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox322 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox323 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox324 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox325 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox326 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox327 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox328 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox329 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox330 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox331 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox332 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox333 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox334 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox335 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox336 As System.Windows.Forms.TextBox
+    Friend WithEvents odaShinseikun41 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents odaShinseikun42 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents odaShinseikun42_1 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents odaShinseikun42_2 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents odaShinseikun43 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents odaShinseikun44 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents odaShinseikun44_1 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents odaShinseikun44_2 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents odaShinseikun34_2 As System.Data.OleDb.OleDbDataAdapter
+End Class

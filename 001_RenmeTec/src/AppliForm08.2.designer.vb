@@ -1,0 +1,54 @@
+Partial Class AppliForm08
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox433 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox432 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox431 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox430 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox429 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox428 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox427 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox426 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox425 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox424 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox423 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox422 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox421 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox420 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox419 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox418 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox417 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox416 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox415 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox414 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox412 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox411 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox410 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox409 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox408 As System.Windows.Forms.TextBox
+    Friend WithEvents Label408 As System.Windows.Forms.Label
+    Friend WithEvents Label407 As System.Windows.Forms.Label
+    Friend WithEvents Label406 As System.Windows.Forms.Label
+    Friend WithEvents Label405 As System.Windows.Forms.Label
+    Friend WithEvents Label404 As System.Windows.Forms.Label
+    Friend WithEvents Label403 As System.Windows.Forms.Label
+    Friend WithEvents Label409 As System.Windows.Forms.Label
+    Friend WithEvents TextBox406 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox405 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox404 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox403 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox402 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox413 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox407 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox401 As System.Windows.Forms.TextBox
+    Friend WithEvents Label402 As System.Windows.Forms.Label
+    Friend WithEvents Label401 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox367 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox366 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox365 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox361 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox364 As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,330 @@
+Partial Public Class AppliForm08
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart31()
+		Me.OleDbSelectCommand2.Connection = Me.ocnShinseikun
+		Me.OleDbUpdateCommand2.CommandText = "UPDATE Table2 SET HousingID = ?, OwnerKana = ?, OwnerName = ?, OwnerMail = ?, O" & _
+			"wnerAddress1 = ?, OwnerAddress2 = ?, OwnerTel = ?, RepreQuolification = ?, Repre" & _
+			"Regist1 = ?, RepreNum1 = ?, RepreName = ?, RepreOffice = ?, RepreRegist2 = ?, Re" & _
+			"preNum2 = ?, RepreOfficeName = ?, RepreMail = ?, RepreAddress1 = ?, RepreAddress" & _
+			"2 = ?, RepreTel = ?, Designer1Quolification = ?, Designer1Regist1 = ?, Designer" & _
+			"1Num1 = ?, Designer1Name = ?, Designer1Office = ?, Designer1Regist2 = ?, Designer" & _
+			"1Num2 = ?, Designer1OfficeName = ?, Designer1Mail = ?, Designer1Address1 = ?, Des" & _
+			"igner1Address2 = ?, Designer1Tel = ?, Designer1Books = ?, Designer2Quolification " & _
+			"= ?, Designer2Regist1 = ?, Designer2Num1 = ?, Designer2Name = ?, Designer2Office" & _
+			" = ?, Designer2Regist2 = ?, Designer2Num2 = ?, Designer2OfficeName = ?, Designer" & _
+			"2Mail = ?, Designer2Address1 = ?, Designer2Address2 = ?, Designer2Tel = ?, Desig" & _
+			"ner2Books = ?, Designer3Quolification = ?, Designer3Regist1 = ?, Designer3Num1 =" & _
+			" ?, Designer3Name = ?, Designer3Office = ?, Designer3Regist2 = ?, Designer3Num2 " & _
+			"= ?, Designer3OfficeName = ?, Designer3Mail = ?, Designer3Address1 = ?, Designer" & _
+			"3Address2 = ?, Designer3Tel = ?, Designer3Books = ?, Designer4Quolification = ?, " & _
+			"Designer4Regist1 = ?, Designer4Num1 = ?, Designer4Name = ?, Designer4Office = ?," & _
+			" Designer4Regist2 = ?, Designer4Num2 = ?, Designer4OfficeName = ?, Designer4Mail" & _
+			" = ?, Designer4Address1 = ?, Designer4Address2 = ?, Designer4Tel = ?, Designer4B" & _
+			"ooks = ?, Designer5sw = ?, Designer5Name = ?, Designer5Quolification = ?, Designe" & _
+			"r6sw = ?, Designer6Name = ?, Designer6Quolification = ?, Designer7sw = ?, Designe" & _
+			"r7Name1 = ?, Designer7Quolification1 = ?, Designer7Name2 = ?, Designer7Quolificat" & _
+			"ion2 = ?, Designer7Name3 = ?, Designer7Quolification3 = ?, Designer8sw = ?, Design" & _
+			"er8Name1 = ?, Designer8Quolification1 = ?, Designer8Name2 = ?, Designer8Quolifica" & _
+			"tion2 = ?, Designer8Name3 = ?, Designer8Quolification3 = ? WHERE (ID = ?) AND (De" & _
+			"signer1Address1 = ? OR ? IS NULL AND Designer1Address1 IS NULL) AND (Designer1Ad" & _
+			"dress2 = ? OR ? IS NULL AND Designer1Address2 IS NULL) AND (Designer1Books = ? O" & _
+			"R ? IS NULL AND Designer1Books IS NULL) AND (Designer1Mail = ? OR ? IS NULL AND " & _
+			"Designer1Mail IS NULL) AND (Designer1Name = ? OR ? IS NULL AND Designer1Name IS " & _
+			"NULL) AND (Designer1Num1 = ? OR ? IS NULL AND Designer1Num1 IS NULL) AND (Designe" & _
+			"r1Num2 = ? OR ? IS NULL AND Designer1Num2 IS NULL) AND (Designer1Office = ? OR ?" & _
+			" IS NULL AND Designer1Office IS NULL) AND (Designer1OfficeName = ? OR ? IS NULL A" & _
+			"ND Designer1OfficeName IS NULL) AND (Designer1Quolification = ? OR ? IS NULL AND " & _
+			"Designer1Quolification IS NULL) AND (Designer1Regist1 = ? OR ? IS NULL AND Design" & _
+			"er1Regist1 IS NULL) AND (Designer1Regist2 = ? OR ? IS NULL AND Designer1Regist2 " & _
+			"IS NULL) AND (Designer1Tel = ? OR ? IS NULL AND Designer1Tel IS NULL) AND (Design" & _
+			"er2Address1 = ? OR ? IS NULL AND Designer2Address1 IS NULL) AND (Designer2Address" & _
+			"2 = ? OR ? IS NULL AND Designer2Address2 IS NULL) AND (Designer2Books = ? OR ? IS" & _
+			" NULL AND Designer2Books IS NULL) AND (Designer2Mail = ? OR ? IS NULL AND Designe" & _
+			"r2Mail IS NULL) AND (Designer2Name = ? OR ? IS NULL AND Designer2Name IS NULL) AN" & _
+			"D (Designer2Num1 = ? OR ? IS NULL AND Designer2Num1 IS NULL) AND (Designer2Num2 =" & _
+			" ? OR ? IS NULL AND Designer2Num2 IS NULL) AND (Designer2Office = ? OR ? IS NULL " & _
+			"AND Designer2Office IS NULL) AND (Designer2OfficeName = ? OR ? IS NULL AND Design" & _
+			"er2OfficeName IS NULL) AND (Designer2Quolification = ? OR ? IS NULL AND Designer2" & _
+			"Quolification IS NULL) AND (Designer2Regist1 = ? OR ? IS NULL AND Designer2Regist" & _
+			"1 IS NULL) AND (Designer2Regist2 = ? OR ? IS NULL AND Designer2Regist2 IS NULL) A" & _
+			"ND (Designer2Tel = ? OR ? IS NULL AND Designer2Tel IS NULL) AND (Designer3Address" & _
+			"1 = ? OR ? IS NULL AND Designer3Address1 IS NULL) AND (Designer3Address2 = ? OR ?" & _
+			" IS NULL AND Designer3Address2 IS NULL) AND (Designer3Books = ? OR ? IS NULL AND " & _
+			"Designer3Books IS NULL) AND (Designer3Mail = ? OR ? IS NULL AND Designer3Mail IS " & _
+			"NULL) AND (Designer3Name = ? OR ? IS NULL AND Designer3Name IS NULL) AND (Designe" & _
+			"r3Num1 = ? OR ? IS NULL AND Designer3Num1 IS NULL) AND (Designer3Num2 = ? OR ? IS" & _
+			" NULL AND Designer3Num2 IS NULL) AND (Designer3Office = ? OR ? IS NULL AND Design" & _
+			"er3Office IS NULL) AND (Designer3OfficeName = ? OR ? IS NULL AND Designer3OfficeN" & _
+			"ame IS NULL) AND (Designer3Quolification = ? OR ? IS NULL AND Designer3Quolificat" & _
+			"ion IS NULL) AND (Designer3Regist1 = ? OR ? IS NULL AND Designer3Regist1 IS NULL)" & _
+			" AND (Designer3Regist2 = ? OR ? IS NULL AND Designer3Regist2 IS NULL) AND (Design" & _
+			"er3Tel = ? OR ? IS NULL AND Designer3Tel IS NULL) AND (Designer4Address1 = ? OR ?" & _
+			" IS NULL AND Designer4Address1 IS NULL) AND (Designer4Address2 = ? OR ? IS NULL A" & _
+			"ND Designer4Address2 IS NULL) AND (Designer4Books = ? OR ? IS NULL AND Designer4B" & _
+			"ooks IS NULL) AND (Designer4Mail = ? OR ? IS NULL AND Designer4Mail IS NULL) AND " & _
+			"(Designer4Name = ? OR ? IS NULL AND Designer4Name IS NULL) AND (Designer4Num1 = ?" & _
+			" OR ? IS NULL AND Designer4Num1 IS NULL) AND (Designer4Num2 = ? OR ? IS NULL AND " & _
+			"Designer4Num2 IS NULL) AND (Designer4Office = ? OR ? IS NULL AND Designer4Office " & _
+			"IS NULL) AND (Designer4OfficeName = ? OR ? IS NULL AND Designer4OfficeName IS NUL" & _
+			"L) AND (Designer4Quolification = ? OR ? IS NULL AND Designer4Quolification IS NULL" & _
+			") AND (Designer4Regist1 = ? OR ? IS NULL AND Designer4Regist1 IS NULL) AND (Desig" & _
+			"ner4Regist2 = ? OR ? IS NULL AND Designer4Regist2 IS NULL) AND (Designer4Tel = ? " & _
+			"OR ? IS NULL AND Designer4Tel IS NULL) AND (Designer5Name = ? OR ? IS NULL AND De" & _
+			"signer5Name IS NULL) AND (Designer5Quolification = ? OR ? IS NULL AND Designer5Qu" & _
+			"olification IS NULL) AND (Designer5sw = ? OR ? IS NULL AND Designer5sw IS NULL) A" & _
+			"ND (Designer6Name = ? OR ? IS NULL AND Designer6Name IS NULL) AND (Designer6Quoli" & _
+			"fication = ? OR ? IS NULL AND Designer6Quolification IS NULL) AND (Designer6sw = " & _
+			"? OR ? IS NULL AND Designer6sw IS NULL) AND (Designer7Name1 = ? OR ? IS NULL AND " & _
+			"Designer7Name1 IS NULL) AND (Designer7Name2 = ? OR ? IS NULL AND Designer7Name2 I" & _
+			"S NULL) AND (Designer7Name3 = ? OR ? IS NULL AND Designer7Name3 IS NULL) AND (Des" & _
+			"igner7Quolification1 = ? OR ? IS NULL AND Designer7Quolification1 IS NULL) AND (D" & _
+			"esigner7Quolification2 = ? OR ? IS NULL AND Designer7Quolification2 IS NULL) AND " & _
+			"(Designer7Quolification3 = ? OR ? IS NULL AND Designer7Quolification3 IS NULL) AND" & _
+			" (Designer7sw = ? OR ? IS NULL AND Designer7sw IS NULL) AND (Designer8Name1 = ? O" & _
+			"R ? IS NULL AND Designer8Name1 IS NULL) AND (Designer8Name2 = ? OR ? IS NULL AND " & _
+			"Designer8Name2 IS NULL) AND (Designer8Name3 = ? OR ? IS NULL AND Designer8Name3 I" & _
+			"S NULL) AND (Designer8Quolification1 = ? OR ? IS NULL AND Designer8Quolification1 " & _
+			"IS NULL) AND (Designer8Quolification2 = ? OR ? IS NULL AND Designer8Quolification" & _
+			"2 IS NULL) AND (Designer8Quolification3 = ? OR ? IS NULL AND Designer8Quolificati" & _
+			"on3 IS NULL) AND (Designer8sw = ? OR ? IS NULL AND Designer8sw IS NULL) AND (Hous" & _
+			"ingID = ? OR ? IS NULL AND HousingID IS NULL) AND (OwnerAddress1 = ? OR ? IS NULL" & _
+			" AND OwnerAddress1 IS NULL) AND (OwnerAddress2 = ? OR ? IS NULL AND OwnerAddress2" & _
+			" IS NULL) AND (OwnerKana = ? OR ? IS NULL AND OwnerKana IS NULL) AND (OwnerMail =" & _
+			" ? OR ? IS NULL AND OwnerMail IS NULL) AND (OwnerName = ? OR ? IS NULL AND OwnerN" & _
+			"ame IS NULL) AND (OwnerTel = ? OR ? IS NULL AND OwnerTel IS NULL) AND (RepreAddre" & _
+			"ss1 = ? OR ? IS NULL AND RepreAddress1 IS NULL) AND (RepreAddress2 = ? OR ? IS NU" & _
+			"LL AND RepreAddress2 IS NULL) AND (RepreMail = ? OR ? IS NULL AND RepreMail IS NU" & _
+			"LL) AND (RepreName = ? OR ? IS NULL AND RepreName IS NULL) AND (RepreNum1 = ? OR " & _
+			"? IS NULL AND RepreNum1 IS NULL) AND (RepreNum2 = ? OR ? IS NULL AND RepreNum2 IS" & _
+			" NULL) AND (RepreOffice = ? OR ? IS NULL AND RepreOffice IS NULL) AND (RepreOffic" & _
+			"eName = ? OR ? IS NULL AND RepreOfficeName IS NULL) AND (RepreQuolification = ? O" & _
+			"R ? IS NULL AND RepreQuolification IS NULL) AND (RepreRegist1 = ? OR ? IS NULL AN" & _
+			"D RepreRegist1 IS NULL) AND (RepreRegist2 = ? OR ? IS NULL AND RepreRegist2 IS NU" & _
+			"LL) AND (RepreTel = ? OR ? IS NULL AND RepreTel IS NULL)"
+		Me.OleDbUpdateCommand2.Connection = Me.ocnShinseikun
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("HousingID", System.Data.OleDb.OleDbType.[Integer], 0, "HousingID"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("OwnerKana", System.Data.OleDb.OleDbType.VarWChar, 64, "OwnerKana"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("OwnerName", System.Data.OleDb.OleDbType.VarWChar, 64, "OwnerName"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("OwnerMail", System.Data.OleDb.OleDbType.VarWChar, 8, "OwnerMail"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("OwnerAddress1", System.Data.OleDb.OleDbType.VarWChar, 8, "OwnerAddress1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("OwnerAddress2", System.Data.OleDb.OleDbType.VarWChar, 100, "OwnerAddress2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("OwnerTel", System.Data.OleDb.OleDbType.VarWChar, 15, "OwnerTel"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("RepreQuolification", System.Data.OleDb.OleDbType.VarWChar, 4, "RepreQuolification"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("RepreRegist1", System.Data.OleDb.OleDbType.VarWChar, 12, "RepreRegist1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("RepreNum1", System.Data.OleDb.OleDbType.VarWChar, 10, "RepreNum1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("RepreName", System.Data.OleDb.OleDbType.VarWChar, 20, "RepreName"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("RepreOffice", System.Data.OleDb.OleDbType.VarWChar, 4, "RepreOffice"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("RepreRegist2", System.Data.OleDb.OleDbType.VarWChar, 8, "RepreRegist2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("RepreNum2", System.Data.OleDb.OleDbType.VarWChar, 10, "RepreNum2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("RepreOfficeName", System.Data.OleDb.OleDbType.VarWChar, 30, "RepreOfficeName"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("RepreMail", System.Data.OleDb.OleDbType.VarWChar, 8, "RepreMail"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("RepreAddress1", System.Data.OleDb.OleDbType.VarWChar, 8, "RepreAddress1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("RepreAddress2", System.Data.OleDb.OleDbType.VarWChar, 100, "RepreAddress2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("RepreTel", System.Data.OleDb.OleDbType.VarWChar, 15, "RepreTel"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer1Quolification", System.Data.OleDb.OleDbType.VarWChar, 4, "Designer1Quolification"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer1Regist1", System.Data.OleDb.OleDbType.VarWChar, 12, "Designer1Regist1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer1Num1", System.Data.OleDb.OleDbType.VarWChar, 10, "Designer1Num1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer1Name", System.Data.OleDb.OleDbType.VarWChar, 20, "Designer1Name"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer1Office", System.Data.OleDb.OleDbType.VarWChar, 4, "Designer1Office"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer1Regist2", System.Data.OleDb.OleDbType.VarWChar, 8, "Designer1Regist2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer1Num2", System.Data.OleDb.OleDbType.VarWChar, 10, "Designer1Num2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer1OfficeName", System.Data.OleDb.OleDbType.VarWChar, 30, "Designer1OfficeName"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer1Mail", System.Data.OleDb.OleDbType.VarWChar, 8, "Designer1Mail"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer1Address1", System.Data.OleDb.OleDbType.VarWChar, 8, "Designer1Address1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer1Address2", System.Data.OleDb.OleDbType.VarWChar, 100, "Designer1Address2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer1Tel", System.Data.OleDb.OleDbType.VarWChar, 15, "Designer1Tel"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer1Books", System.Data.OleDb.OleDbType.VarWChar, 80, "Designer1Books"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer2Quolification", System.Data.OleDb.OleDbType.VarWChar, 4, "Designer2Quolification"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer2Regist1", System.Data.OleDb.OleDbType.VarWChar, 12, "Designer2Regist1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer2Num1", System.Data.OleDb.OleDbType.VarWChar, 10, "Designer2Num1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer2Name", System.Data.OleDb.OleDbType.VarWChar, 20, "Designer2Name"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer2Office", System.Data.OleDb.OleDbType.VarWChar, 4, "Designer2Office"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Designer2Regist2", System.Data.OleDb.OleDbType.VarWChar, 8, "Designer2Regist2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer2Num2", OleDb.OleDbType.VarWChar, 10, "Designer2Num2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer2OfficeName", OleDb.OleDbType.VarWChar, 30, "Designer2OfficeName"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer2Mail", OleDb.OleDbType.VarWChar, 8, "Designer2Mail"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer2Address1", OleDb.OleDbType.VarWChar, 8, "Designer2Address1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer2Address2", OleDb.OleDbType.VarWChar, 100, "Designer2Address2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer2Tel", OleDb.OleDbType.VarWChar, 15, "Designer2Tel"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer2Books", OleDb.OleDbType.VarWChar, 80, "Designer2Books"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer3Quolification", OleDb.OleDbType.VarWChar, 4, "Designer3Quolification"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer3Regist1", OleDb.OleDbType.VarWChar, 12, "Designer3Regist1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer3Num1", OleDb.OleDbType.VarWChar, 10, "Designer3Num1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer3Name", OleDb.OleDbType.VarWChar, 20, "Designer3Name"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer3Office", OleDb.OleDbType.VarWChar, 4, "Designer3Office"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer3Regist2", OleDb.OleDbType.VarWChar, 8, "Designer3Regist2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer3Num2", OleDb.OleDbType.VarWChar, 10, "Designer3Num2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer3OfficeName", OleDb.OleDbType.VarWChar, 30, "Designer3OfficeName"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer3Mail", OleDb.OleDbType.VarWChar, 8, "Designer3Mail"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer3Address1", OleDb.OleDbType.VarWChar, 8, "Designer3Address1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer3Address2", OleDb.OleDbType.VarWChar, 100, "Designer3Address2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer3Tel", OleDb.OleDbType.VarWChar, 15, "Designer3Tel"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer3Books", OleDb.OleDbType.VarWChar, 80, "Designer3Books"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer4Quolification", OleDb.OleDbType.VarWChar, 4, "Designer4Quolification"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer4Regist1", OleDb.OleDbType.VarWChar, 12, "Designer4Regist1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer4Num1", OleDb.OleDbType.VarWChar, 10, "Designer4Num1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer4Name", OleDb.OleDbType.VarWChar, 20, "Designer4Name"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer4Office", OleDb.OleDbType.VarWChar, 4, "Designer4Office"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer4Regist2", OleDb.OleDbType.VarWChar, 8, "Designer4Regist2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer4Num2", OleDb.OleDbType.VarWChar, 10, "Designer4Num2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer4OfficeName", OleDb.OleDbType.VarWChar, 30, "Designer4OfficeName"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer4Mail", OleDb.OleDbType.VarWChar, 8, "Designer4Mail"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer4Address1", OleDb.OleDbType.VarWChar, 8, "Designer4Address1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer4Address2", OleDb.OleDbType.VarWChar, 100, "Designer4Address2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer4Tel", OleDb.OleDbType.VarWChar, 15, "Designer4Tel"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer4Books", OleDb.OleDbType.VarWChar, 80, "Designer4Books"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer5sw", OleDb.OleDbType.SmallInt, 0, "Designer5sw"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer5Name", OleDb.OleDbType.VarWChar, 64, "Designer5Name"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer5Quolification", OleDb.OleDbType.VarWChar, 10, "Designer5Quolification"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer6sw", OleDb.OleDbType.SmallInt, 0, "Designer6sw"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer6Name", OleDb.OleDbType.VarWChar, 64, "Designer6Name"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer6Quolification", OleDb.OleDbType.VarWChar, 10, "Designer6Quolification"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer7sw", OleDb.OleDbType.SmallInt, 0, "Designer7sw"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer7Name1", OleDb.OleDbType.VarWChar, 64, "Designer7Name1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer7Quolification1", OleDb.OleDbType.VarWChar, 10, "Designer7Quolification1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer7Name2", OleDb.OleDbType.VarWChar, 64, "Designer7Name2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer7Quolification2", OleDb.OleDbType.VarWChar, 10, "Designer7Quolification2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer7Name3", OleDb.OleDbType.VarWChar, 64, "Designer7Name3"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer7Quolification3", OleDb.OleDbType.VarWChar, 10, "Designer7Quolification3"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer8sw", OleDb.OleDbType.SmallInt, 0, "Designer8sw"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer8Name1", OleDb.OleDbType.VarWChar, 64, "Designer8Name1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer8Quolification1", OleDb.OleDbType.VarWChar, 10, "Designer8Quolification1"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer8Name2", OleDb.OleDbType.VarWChar, 64, "Designer8Name2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer8Quolification2", OleDb.OleDbType.VarWChar, 10, "Designer8Quolification2"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer8Name3", OleDb.OleDbType.VarWChar, 64, "Designer8Name3"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Designer8Quolification3", OleDb.OleDbType.VarWChar, 10, "Designer8Quolification3"))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_ID", OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Address1", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Address1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Address11", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Address1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Address2", OleDb.OleDbType.VarWChar, 100, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Address2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Address21", OleDb.OleDbType.VarWChar, 100, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Address2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Books", OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Books", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Books1", OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Books", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Mail", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Mail", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Mail1", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Mail", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Name", OleDb.OleDbType.VarWChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Name", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Name1", OleDb.OleDbType.VarWChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Name", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Num1", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Num1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Num11", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Num1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Num2", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Num2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Num21", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Num2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Office", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Office", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Office1", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Office", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1OfficeName", OleDb.OleDbType.VarWChar, 30, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1OfficeName", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1OfficeName1", OleDb.OleDbType.VarWChar, 30, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1OfficeName", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Quolification", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Quolification", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Quolification1", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Quolification", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Regist1", OleDb.OleDbType.VarWChar, 12, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Regist1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Regist11", OleDb.OleDbType.VarWChar, 12, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Regist1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Regist2", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Regist2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Regist21", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Regist2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Tel", OleDb.OleDbType.VarWChar, 15, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Tel", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer1Tel1", OleDb.OleDbType.VarWChar, 15, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer1Tel", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Address1", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Address1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Address11", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Address1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Address2", OleDb.OleDbType.VarWChar, 100, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Address2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Address21", OleDb.OleDbType.VarWChar, 100, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Address2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Books", OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Books", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Books1", OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Books", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Mail", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Mail", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Mail1", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Mail", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Name", OleDb.OleDbType.VarWChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Name", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Name1", OleDb.OleDbType.VarWChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Name", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Num1", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Num1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Num11", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Num1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Num2", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Num2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Num21", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Num2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Office", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Office", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Office1", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Office", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2OfficeName", OleDb.OleDbType.VarWChar, 30, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2OfficeName", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2OfficeName1", OleDb.OleDbType.VarWChar, 30, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2OfficeName", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Quolification", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Quolification", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Quolification1", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Quolification", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Regist1", OleDb.OleDbType.VarWChar, 12, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Regist1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Regist11", OleDb.OleDbType.VarWChar, 12, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Regist1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Regist2", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Regist2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Regist21", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Regist2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Tel", OleDb.OleDbType.VarWChar, 15, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Tel", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer2Tel1", OleDb.OleDbType.VarWChar, 15, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer2Tel", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Address1", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Address1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Address11", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Address1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Address2", OleDb.OleDbType.VarWChar, 100, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Address2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Address21", OleDb.OleDbType.VarWChar, 100, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Address2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Books", OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Books", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Books1", OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Books", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Mail", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Mail", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Mail1", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Mail", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Name", OleDb.OleDbType.VarWChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Name", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Name1", OleDb.OleDbType.VarWChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Name", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Num1", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Num1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Num11", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Num1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Num2", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Num2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Num21", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Num2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Office", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Office", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Office1", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Office", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3OfficeName", OleDb.OleDbType.VarWChar, 30, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3OfficeName", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3OfficeName1", OleDb.OleDbType.VarWChar, 30, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3OfficeName", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Quolification", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Quolification", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Quolification1", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Quolification", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Regist1", OleDb.OleDbType.VarWChar, 12, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Regist1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Regist11", OleDb.OleDbType.VarWChar, 12, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Regist1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Regist2", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Regist2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Regist21", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Regist2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Tel", OleDb.OleDbType.VarWChar, 15, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Tel", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer3Tel1", OleDb.OleDbType.VarWChar, 15, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer3Tel", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Address1", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Address1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Address11", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Address1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Address2", OleDb.OleDbType.VarWChar, 100, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Address2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Address21", OleDb.OleDbType.VarWChar, 100, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Address2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Books", OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Books", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Books1", OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Books", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Mail", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Mail", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Mail1", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Mail", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Name", OleDb.OleDbType.VarWChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Name", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Name1", OleDb.OleDbType.VarWChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Name", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Num1", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Num1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Num11", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Num1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Num2", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Num2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Num21", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Num2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Office", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Office", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Office1", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Office", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4OfficeName", OleDb.OleDbType.VarWChar, 30, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4OfficeName", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4OfficeName1", OleDb.OleDbType.VarWChar, 30, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4OfficeName", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Quolification", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Quolification", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Quolification1", OleDb.OleDbType.VarWChar, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Quolification", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Regist1", OleDb.OleDbType.VarWChar, 12, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Regist1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Regist11", OleDb.OleDbType.VarWChar, 12, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Regist1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Regist2", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Regist2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Regist21", OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Regist2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Tel", OleDb.OleDbType.VarWChar, 15, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Tel", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer4Tel1", OleDb.OleDbType.VarWChar, 15, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer4Tel", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer5Name", OleDb.OleDbType.VarWChar, 64, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer5Name", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer5Name1", OleDb.OleDbType.VarWChar, 64, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer5Name", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer5Quolification", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer5Quolification", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer5Quolification1", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer5Quolification", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer5sw", OleDb.OleDbType.SmallInt, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer5sw", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer5sw1", OleDb.OleDbType.SmallInt, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer5sw", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer6Name", OleDb.OleDbType.VarWChar, 64, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer6Name", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer6Name1", OleDb.OleDbType.VarWChar, 64, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer6Name", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer6Quolification", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer6Quolification", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer6Quolification1", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer6Quolification", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer6sw", OleDb.OleDbType.SmallInt, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer6sw", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer6sw1", OleDb.OleDbType.SmallInt, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer6sw", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer7Name1", OleDb.OleDbType.VarWChar, 64, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer7Name1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer7Name11", OleDb.OleDbType.VarWChar, 64, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer7Name1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer7Name2", OleDb.OleDbType.VarWChar, 64, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer7Name2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer7Name21", OleDb.OleDbType.VarWChar, 64, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer7Name2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer7Name3", OleDb.OleDbType.VarWChar, 64, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer7Name3", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer7Name31", OleDb.OleDbType.VarWChar, 64, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer7Name3", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer7Quolification1", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer7Quolification1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer7Quolification11", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer7Quolification1", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer7Quolification2", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer7Quolification2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer7Quolification21", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer7Quolification2", System.Data.DataRowVersion.Original, Nothing))
+		Me.OleDbUpdateCommand2.Parameters.Add(New OleDb.OleDbParameter("Original_Designer7Quolification3", OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Designer7Quolification3", System.Data.DataRowVersion.Original, Nothing))
+
+	End Sub
+
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class AppliForm08
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBox2067 As System.Windows.Forms.ComboBox
+    Friend WithEvents Mask2053 As GrapeCity.Win.Input.Mask
+    Friend WithEvents TextBox2055 As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2051 As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2048 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2047 As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2052 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2050 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox2046 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox2049 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2057 As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox2045 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2056 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2054 As System.Windows.Forms.ComboBox
+    Friend WithEvents Mask2040 As GrapeCity.Win.Input.Mask
+    Friend WithEvents TextBox2031 As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Mask2159 As GrapeCity.Win.Input.Mask
+    Friend WithEvents Mask2027 As GrapeCity.Win.Input.Mask
+    Friend WithEvents Mask2015 As GrapeCity.Win.Input.Mask
+    Friend WithEvents Mask2003 As GrapeCity.Win.Input.Mask
+    Friend WithEvents Edit2001 As GrapeCity.Win.Input.Edit
+    Friend WithEvents ListBox2231 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox2241 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox2211 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox2201 As System.Windows.Forms.ListBox
+    Friend WithEvents Button2316 As System.Windows.Forms.Button
+    Friend WithEvents TextBox2162 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2158 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2030 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2026 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2022 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2018 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2014 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2010 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2006 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2156 As System.Windows.Forms.ComboBox
+End Class

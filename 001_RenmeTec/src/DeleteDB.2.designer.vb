@@ -1,0 +1,4 @@
+Partial Class DeleteDB
+	Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,7 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.Data.OleDb
+Partial Public Class DeleteDB
+	Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,412 @@
+Option Strict On
+Option Explicit On
+
+Imports System.Data
+Imports System.Data.OleDb
+
+Partial Public Class AppliForm14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox125 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox124 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox123 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox122 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox121 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox120 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox119 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox118 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox117 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox116 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox115 As System.Windows.Forms.ComboBox
+    Friend WithEvents Mask114 As GrapeCity.Win.Input.Mask
+    Friend WithEvents Edit112 As GrapeCity.Win.Input.Edit
+    Friend WithEvents OleDbSelectCommand10 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand10 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand10 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand10 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand6 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand6 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand6 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand6 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand9 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand9 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand9 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand9 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents odaShinsei9 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents Button001 As System.Windows.Forms.Button
+    Friend WithEvents TextBox001 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox002 As System.Windows.Forms.TextBox
+    Friend WithEvents Button002 As System.Windows.Forms.Button
+    Friend WithEvents Button003 As System.Windows.Forms.Button
+    Friend WithEvents Button004 As System.Windows.Forms.Button
+    Friend WithEvents odaShinsei10 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents DataView2 As System.Data.DataView
+    Friend WithEvents DataView3 As System.Data.DataView
+    Friend WithEvents odaShinseikun4 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents Panel30 As System.Windows.Forms.Panel
+    Friend WithEvents DataView4 As System.Data.DataView
+    Friend WithEvents ComboBox220 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox219 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox218 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox217 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox203 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox201 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox206 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox204 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox202 As System.Windows.Forms.TextBox
+    Friend WithEvents Label287 As System.Windows.Forms.Label
+    Friend WithEvents Label285 As System.Windows.Forms.Label
+    Friend WithEvents Label292 As System.Windows.Forms.Label
+    Friend WithEvents Label290 As System.Windows.Forms.Label
+    Friend WithEvents Label261 As System.Windows.Forms.Label
+    Friend WithEvents Label245 As System.Windows.Forms.Label
+    Friend WithEvents Label243 As System.Windows.Forms.Label
+    Friend WithEvents Label2992 As System.Windows.Forms.Label
+    Friend WithEvents Label2991 As System.Windows.Forms.Label
+    Friend WithEvents Label2990 As System.Windows.Forms.Label
+    Friend WithEvents Label299 As System.Windows.Forms.Label
+    Friend WithEvents Label298 As System.Windows.Forms.Label
+    Friend WithEvents Label297 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox216 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label296 As System.Windows.Forms.Label
+    Friend WithEvents Label295 As System.Windows.Forms.Label
+    Friend WithEvents Label294 As System.Windows.Forms.Label
+    Friend WithEvents Label293 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox215 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox214 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox213 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label291 As System.Windows.Forms.Label
+    Friend WithEvents Label288 As System.Windows.Forms.Label
+    Friend WithEvents Label289 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox212 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label286 As System.Windows.Forms.Label
+    Friend WithEvents Label284 As System.Windows.Forms.Label
+    Friend WithEvents Label272 As System.Windows.Forms.Label
+    Friend WithEvents Label283 As System.Windows.Forms.Label
+    Friend WithEvents Label282 As System.Windows.Forms.Label
+    Friend WithEvents Label281 As System.Windows.Forms.Label
+    Friend WithEvents Label280 As System.Windows.Forms.Label
+    Friend WithEvents Label279 As System.Windows.Forms.Label
+    Friend WithEvents Label278 As System.Windows.Forms.Label
+    Friend WithEvents Label277 As System.Windows.Forms.Label
+    Friend WithEvents Label276 As System.Windows.Forms.Label
+    Friend WithEvents Label275 As System.Windows.Forms.Label
+    Friend WithEvents Label274 As System.Windows.Forms.Label
+    Friend WithEvents Label273 As System.Windows.Forms.Label
+    Friend WithEvents Label271 As System.Windows.Forms.Label
+    Friend WithEvents Label270 As System.Windows.Forms.Label
+    Friend WithEvents Label269 As System.Windows.Forms.Label
+    Friend WithEvents Label268 As System.Windows.Forms.Label
+    Friend WithEvents Label267 As System.Windows.Forms.Label
+    Friend WithEvents Label266 As System.Windows.Forms.Label
+    Friend WithEvents Label265 As System.Windows.Forms.Label
+    Friend WithEvents Label264 As System.Windows.Forms.Label
+    Friend WithEvents Label263 As System.Windows.Forms.Label
+    Friend WithEvents Label262 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox211 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label260 As System.Windows.Forms.Label
+    Friend WithEvents Label259 As System.Windows.Forms.Label
+    Friend WithEvents Label258 As System.Windows.Forms.Label
+    Friend WithEvents Label257 As System.Windows.Forms.Label
+    Friend WithEvents Label256 As System.Windows.Forms.Label
+    Friend WithEvents Label255 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox210 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label254 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox209 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label253 As System.Windows.Forms.Label
+    Friend WithEvents Label252 As System.Windows.Forms.Label
+    Friend WithEvents Label251 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox208 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label250 As System.Windows.Forms.Label
+    Friend WithEvents Label249 As System.Windows.Forms.Label
+    Friend WithEvents Label247 As System.Windows.Forms.Label
+    Friend WithEvents Label248 As System.Windows.Forms.Label
+    Friend WithEvents Label246 As System.Windows.Forms.Label
+    Friend WithEvents Label244 As System.Windows.Forms.Label
+    Friend WithEvents Label242 As System.Windows.Forms.Label
+    Friend WithEvents Label241 As System.Windows.Forms.Label
+    Friend WithEvents Label240 As System.Windows.Forms.Label
+    Friend WithEvents Label239 As System.Windows.Forms.Label
+    Friend WithEvents Label238 As System.Windows.Forms.Label
+    Friend WithEvents Label237 As System.Windows.Forms.Label
+    Friend WithEvents Label235 As System.Windows.Forms.Label
+    Friend WithEvents Label234 As System.Windows.Forms.Label
+    Friend WithEvents Label233 As System.Windows.Forms.Label
+    Friend WithEvents Label231 As System.Windows.Forms.Label
+    Friend WithEvents Label230 As System.Windows.Forms.Label
+    Friend WithEvents Label229 As System.Windows.Forms.Label
+    Friend WithEvents Label228 As System.Windows.Forms.Label
+    Friend WithEvents Label227 As System.Windows.Forms.Label
+    Friend WithEvents Label226 As System.Windows.Forms.Label
+    Friend WithEvents Label225 As System.Windows.Forms.Label
+    Friend WithEvents Label224 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox207 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox206 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox205 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox204 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox203 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button202 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox202 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button201 As System.Windows.Forms.Button
+    Friend WithEvents TextBox320 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox316 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox312 As System.Windows.Forms.TextBox
+    Friend WithEvents Label300idx As System.Windows.Forms.Label
+    Friend WithEvents ComboBox304 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox303 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox301 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox333 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox329 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox325 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox413 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox412 As System.Windows.Forms.TextBox
+    Friend WithEvents Button301 As System.Windows.Forms.Button
+    Friend WithEvents TextBox337 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox354 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox350 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox346 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox342 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox371 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox367 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox363 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox359 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox388 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox384 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox380 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox376 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox408 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox404 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox400 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox396 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox392 As System.Windows.Forms.TextBox
+    Friend WithEvents Label341 As System.Windows.Forms.Label
+    Friend WithEvents Label340 As System.Windows.Forms.Label
+    Friend WithEvents Label339 As System.Windows.Forms.Label
+    Friend WithEvents Label344 As System.Windows.Forms.Label
+    Friend WithEvents Label343 As System.Windows.Forms.Label
+    Friend WithEvents Label342 As System.Windows.Forms.Label
+    Friend WithEvents Label335 As System.Windows.Forms.Label
+    Friend WithEvents Label334 As System.Windows.Forms.Label
+    Friend WithEvents Label333 As System.Windows.Forms.Label
+    Friend WithEvents Label338 As System.Windows.Forms.Label
+    Friend WithEvents Label337 As System.Windows.Forms.Label
+    Friend WithEvents Label336 As System.Windows.Forms.Label
+    Friend WithEvents Label329 As System.Windows.Forms.Label
+    Friend WithEvents Label328 As System.Windows.Forms.Label
+    Friend WithEvents Label327 As System.Windows.Forms.Label
+    Friend WithEvents Label332 As System.Windows.Forms.Label
+    Friend WithEvents Label331 As System.Windows.Forms.Label
+    Friend WithEvents Label330 As System.Windows.Forms.Label
+    Friend WithEvents Label445 As System.Windows.Forms.Label
+    Friend WithEvents Label480 As System.Windows.Forms.Label
+    Friend WithEvents Label479 As System.Windows.Forms.Label
+    Friend WithEvents Label326 As System.Windows.Forms.Label
+    Friend WithEvents Label325 As System.Windows.Forms.Label
+    Friend WithEvents Label324 As System.Windows.Forms.Label
+    Friend WithEvents Label366 As System.Windows.Forms.Label
+    Friend WithEvents Label365 As System.Windows.Forms.Label
+    Friend WithEvents Label364 As System.Windows.Forms.Label
+    Friend WithEvents Label369 As System.Windows.Forms.Label
+    Friend WithEvents Label368 As System.Windows.Forms.Label
+    Friend WithEvents Label367 As System.Windows.Forms.Label
+    Friend WithEvents Label360 As System.Windows.Forms.Label
+    Friend WithEvents Label359 As System.Windows.Forms.Label
+    Friend WithEvents Label358 As System.Windows.Forms.Label
+    Friend WithEvents Label363 As System.Windows.Forms.Label
+    Friend WithEvents Label362 As System.Windows.Forms.Label
+    Friend WithEvents Label303 As System.Windows.Forms.Label
+    Friend WithEvents Label361 As System.Windows.Forms.Label
+    Friend WithEvents Label302 As System.Windows.Forms.Label
+    Friend WithEvents Label354 As System.Windows.Forms.Label
+    Friend WithEvents Label301 As System.Windows.Forms.Label
+    Friend WithEvents Label353 As System.Windows.Forms.Label
+    Friend WithEvents Label316 As System.Windows.Forms.Label
+    Friend WithEvents Label352 As System.Windows.Forms.Label
+    Friend WithEvents Label315 As System.Windows.Forms.Label
+    Friend WithEvents Label357 As System.Windows.Forms.Label
+    Friend WithEvents Label318 As System.Windows.Forms.Label
+    Friend WithEvents Label356 As System.Windows.Forms.Label
+    Friend WithEvents Label321 As System.Windows.Forms.Label
+    Friend WithEvents Label355 As System.Windows.Forms.Label
+    Friend WithEvents Label320 As System.Windows.Forms.Label
+    Friend WithEvents Label348 As System.Windows.Forms.Label
+    Friend WithEvents Label319 As System.Windows.Forms.Label
+    Friend WithEvents Label347 As System.Windows.Forms.Label
+    Friend WithEvents Label317 As System.Windows.Forms.Label
+    Friend WithEvents Label345 As System.Windows.Forms.Label
+    Friend WithEvents Label322 As System.Windows.Forms.Label
+    Friend WithEvents Label346 As System.Windows.Forms.Label
+    Friend WithEvents Label323 As System.Windows.Forms.Label
+    Friend WithEvents Label351 As System.Windows.Forms.Label
+    Friend WithEvents Label314 As System.Windows.Forms.Label
+    Friend WithEvents Label350 As System.Windows.Forms.Label
+    Friend WithEvents Label313 As System.Windows.Forms.Label
+    Friend WithEvents Label349 As System.Windows.Forms.Label
+    Friend WithEvents Label310 As System.Windows.Forms.Label
+    Friend WithEvents Label391 As System.Windows.Forms.Label
+    Friend WithEvents Label390 As System.Windows.Forms.Label
+    Friend WithEvents Label308 As System.Windows.Forms.Label
+    Friend WithEvents Label389 As System.Windows.Forms.Label
+    Friend WithEvents Label307 As System.Windows.Forms.Label
+    Friend WithEvents Label394 As System.Windows.Forms.Label
+    Friend WithEvents Label312 As System.Windows.Forms.Label
+    Friend WithEvents Label393 As System.Windows.Forms.Label
+    Friend WithEvents Label392 As System.Windows.Forms.Label
+    Friend WithEvents Label311 As System.Windows.Forms.Label
+    Friend WithEvents Label385 As System.Windows.Forms.Label
+    Friend WithEvents Label306 As System.Windows.Forms.Label
+    Friend WithEvents Label384 As System.Windows.Forms.Label
+    Friend WithEvents Label305 As System.Windows.Forms.Label
+    Friend WithEvents Label383 As System.Windows.Forms.Label
+    Friend WithEvents Label304 As System.Windows.Forms.Label
+    Friend WithEvents Label388 As System.Windows.Forms.Label
+    Friend WithEvents Label387 As System.Windows.Forms.Label
+    Friend WithEvents Label386 As System.Windows.Forms.Label
+    Friend WithEvents Label379 As System.Windows.Forms.Label
+    Friend WithEvents Label378 As System.Windows.Forms.Label
+    Friend WithEvents Label377 As System.Windows.Forms.Label
+    Friend WithEvents Label382 As System.Windows.Forms.Label
+    Friend WithEvents Label381 As System.Windows.Forms.Label
+    Friend WithEvents Label380 As System.Windows.Forms.Label
+    Friend WithEvents Label373 As System.Windows.Forms.Label
+    Friend WithEvents Label372 As System.Windows.Forms.Label
+    Friend WithEvents Label370 As System.Windows.Forms.Label
+    Friend WithEvents Label371 As System.Windows.Forms.Label
+    Friend WithEvents Label376 As System.Windows.Forms.Label
+    Friend WithEvents Label375 As System.Windows.Forms.Label
+    Friend WithEvents Label374 As System.Windows.Forms.Label
+    Friend WithEvents Label416 As System.Windows.Forms.Label
+    Friend WithEvents Label415 As System.Windows.Forms.Label
+    Friend WithEvents Label414 As System.Windows.Forms.Label
+    Friend WithEvents Label419 As System.Windows.Forms.Label
+    Friend WithEvents Label200idx As System.Windows.Forms.Label
+    Friend WithEvents Label418 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox201 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label417 As System.Windows.Forms.Label
+    Friend WithEvents Label203 As System.Windows.Forms.Label
+    Friend WithEvents Label410 As System.Windows.Forms.Label
+    Friend WithEvents Label202 As System.Windows.Forms.Label
+    Friend WithEvents Label409 As System.Windows.Forms.Label
+    Friend WithEvents Label201 As System.Windows.Forms.Label
+    Friend WithEvents Label408 As System.Windows.Forms.Label
+    Friend WithEvents Label216 As System.Windows.Forms.Label
+    Friend WithEvents Label413 As System.Windows.Forms.Label
+    Friend WithEvents Label215 As System.Windows.Forms.Label
+    Friend WithEvents Label412 As System.Windows.Forms.Label
+    Friend WithEvents Label218 As System.Windows.Forms.Label
+    Friend WithEvents Label411 As System.Windows.Forms.Label
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents Label404 As System.Windows.Forms.Label
+    Friend WithEvents Label220 As System.Windows.Forms.Label
+    Friend WithEvents Label403 As System.Windows.Forms.Label
+    Friend WithEvents Label219 As System.Windows.Forms.Label
+    Friend WithEvents Label402 As System.Windows.Forms.Label
+    Friend WithEvents Label217 As System.Windows.Forms.Label
+    Friend WithEvents Label407 As System.Windows.Forms.Label
+    Friend WithEvents Label222 As System.Windows.Forms.Label
+    Friend WithEvents Label406 As System.Windows.Forms.Label
+    Friend WithEvents Label223 As System.Windows.Forms.Label
+    Friend WithEvents Label405 As System.Windows.Forms.Label
+    Friend WithEvents Label214 As System.Windows.Forms.Label
+    Friend WithEvents Label398 As System.Windows.Forms.Label
+    Friend WithEvents Label213 As System.Windows.Forms.Label
+    Friend WithEvents Label397 As System.Windows.Forms.Label
+    Friend WithEvents Label210 As System.Windows.Forms.Label
+    Friend WithEvents Label395 As System.Windows.Forms.Label
+    Friend WithEvents Label209 As System.Windows.Forms.Label
+    Friend WithEvents Label396 As System.Windows.Forms.Label
+    Friend WithEvents Label208 As System.Windows.Forms.Label
+    Friend WithEvents Label401 As System.Windows.Forms.Label
+    Friend WithEvents Label207 As System.Windows.Forms.Label
+    Friend WithEvents Label400 As System.Windows.Forms.Label
+    Friend WithEvents Label212 As System.Windows.Forms.Label
+    Friend WithEvents Label399 As System.Windows.Forms.Label
+    Friend WithEvents Label211 As System.Windows.Forms.Label
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents Label441 As System.Windows.Forms.Label
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents OleDbDeleteCommand5 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand5 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand5 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand5 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents TextBox111 As System.Windows.Forms.TextBox
+    Friend WithEvents OleDbDeleteCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand4 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand4 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand4 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand4 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents odaShinsei As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents PictureBox102 As System.Windows.Forms.PictureBox
+    Friend WithEvents odaShinsei1 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents Label100idx As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents ocnShinseikun As System.Data.OleDb.OleDbConnection
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents Label001 As System.Windows.Forms.Label
+    Friend WithEvents Panel0 As System.Windows.Forms.Panel
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents odaShinsei4 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents ocnShinsei As System.Data.OleDb.OleDbConnection
+    Friend WithEvents Button102 As System.Windows.Forms.Button
+    Friend WithEvents TextBox101 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox101 As System.Windows.Forms.PictureBox
+    ''' <summary>
+    ''' PrintDocument raises PrintPage once per page and keeps going while e.HasMorePages is set to
+    ''' True. Anything that must carry over from one page to the next has to be kept outside the
+    ''' handler's locals.
+    ''' </summary>
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    ''' <summary>
+    ''' The field is named like its own type. Inside this class PrintDialog means this instance, so
+    ''' the class has to be written as System.Windows.Forms.PrintDialog.
+    ''' </summary>
+    Friend WithEvents PrintDialog As System.Windows.Forms.PrintDialog
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents Label440 As System.Windows.Forms.Label
+    Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents Label439 As System.Windows.Forms.Label
+    Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents TextBox113 As System.Windows.Forms.TextBox
+
+    ''' <summary>
+    ''' Disposing an IContainer disposes every component that was added to it. A component created
+    ''' outside it is not covered by that Dispose.
+    ''' </summary>
+    Private components As System.ComponentModel.IContainer
+    ''' <summary>
+    ''' LayerEnabled and RidgeEnabled start as False and are per form instance, because they are not
+    ''' Shared.
+    ''' </summary>
+    Private LayerEnabled As Boolean
+    Private RidgeEnabled As Boolean
+    ''' <summary>
+    ''' Fire4Flag starts at 0 until assigned. Each form instance has its own value, because the
+    ''' field is not Shared.
+    ''' </summary>
+    Private Fire4Flag As Int32
+    ''' <summary>
+    ''' PanelMax starts at 0 until assigned. Integer and Int32 are the same type, so it mixes with
+    ''' DispFlag and Fire4Flag without conversion even under Option Strict.
+    ''' </summary>
+    Private PanelMax As Integer
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class AppliForm15
+    Inherits System.Windows.Forms.Form
+
+End Class

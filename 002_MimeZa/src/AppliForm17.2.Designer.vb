@@ -1,0 +1,52 @@
+Partial Class AppliForm17
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox3022 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3021 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3037 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3039 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3038 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3034 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3036 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3035 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3031 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3033 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3032 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3044 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3041 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3043 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3042 As System.Windows.Forms.CheckBox
+    Friend WithEvents odaShinsei3 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents odaShinsei As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents ListBox1103 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox1102 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox3001 As System.Windows.Forms.ListBox
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents DataView2 As System.Data.DataView
+    Friend WithEvents DataView3 As System.Data.DataView
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents dsShinsei As dsShinsei
+    Friend WithEvents dsShinseikun As dsShinseikun
+    Friend WithEvents ContextMenu2 As System.Windows.Forms.ContextMenu
+    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents Button105 As System.Windows.Forms.Button
+    Friend WithEvents Button106 As System.Windows.Forms.Button
+    Friend WithEvents odaShinsei1 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents ListBox1105 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox2001 As System.Windows.Forms.ListBox
+    Friend WithEvents MonthCalendar1 As System.Windows.Forms.MonthCalendar
+    Friend WithEvents MonthCalendar2 As System.Windows.Forms.MonthCalendar
+    Friend WithEvents TextBox103 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox102 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox101 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox209 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox208 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox207 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox212 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox211 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox210 As System.Windows.Forms.TextBox
+    Friend WithEvents OleDbSelectCommand12 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand12 As System.Data.OleDb.OleDbCommand
+End Class

@@ -1,0 +1,4 @@
+Partial Class AppliForm18
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,52 @@
+Partial Public Class AppliForm20
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox225 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox232 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox223 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox219 As System.Windows.Forms.TextBox
+    Friend WithEvents Label200item As System.Windows.Forms.Label
+    Friend WithEvents dsShinsei As dsShinsei
+    Friend WithEvents dsShinseikun As dsShinseikun
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents odaShinseikun53 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents odaShinseikun54 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents PictureBox101 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1106 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1105 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1104 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1103 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1102 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1101 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label100item As System.Windows.Forms.Label
+    Friend WithEvents ContextMenu2 As System.Windows.Forms.ContextMenu
+    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents ListBox1203 As System.Windows.Forms.ListBox
+    Friend WithEvents MonthCalendar1 As System.Windows.Forms.MonthCalendar
+    Friend WithEvents MonthCalendar2 As System.Windows.Forms.MonthCalendar
+    Friend WithEvents TextBox104 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox103 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox102 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox222 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox221 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox220 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox235 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox234 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox233 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox238 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox237 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox236 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox241 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox240 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox239 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox244 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox243 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox242 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,4 @@
+Partial Class PrintForm14
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,221 @@
+Imports System.Data.OleDb
+
+Partial Public Class PrintForm14
+    Inherits System.Windows.Forms.Form
+
+#Region "Windows フォーム デザイナで生成されたコード "
+
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart7()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(PrintForm14))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea5202", System.Data.OleDb.OleDbType.VarWChar, 10, "FloorArea5202"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea5203", System.Data.OleDb.OleDbType.VarWChar, 18, "FloorArea5203"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea5204", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea5204"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea5205", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea5205"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea5302", System.Data.OleDb.OleDbType.VarWChar, 10, "FloorArea5302"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea5303", System.Data.OleDb.OleDbType.VarWChar, 18, "FloorArea5303"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea5304", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea5304"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea5305", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea5305"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea5402", System.Data.OleDb.OleDbType.VarWChar, 10, "FloorArea5402"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea5403", System.Data.OleDb.OleDbType.VarWChar, 18, "FloorArea5403"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea5404", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea5404"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea5405", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea5405"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6101", System.Data.OleDb.OleDbType.VarWChar, 10, "FloorArea6101"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6102", System.Data.OleDb.OleDbType.VarWChar, 18, "FloorArea6102"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6103", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea6103"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6104", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea6104"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6201", System.Data.OleDb.OleDbType.VarWChar, 10, "FloorArea6201"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6202", System.Data.OleDb.OleDbType.VarWChar, 18, "FloorArea6202"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6203", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea6203"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6204", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea6204"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6301", System.Data.OleDb.OleDbType.VarWChar, 10, "FloorArea6301"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6302", System.Data.OleDb.OleDbType.VarWChar, 18, "FloorArea6302"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6303", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea6303"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6304", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea6304"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6401", System.Data.OleDb.OleDbType.VarWChar, 10, "FloorArea6401"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6402", System.Data.OleDb.OleDbType.VarWChar, 18, "FloorArea6402"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6403", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea6403"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6404", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea6404"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6501", System.Data.OleDb.OleDbType.VarWChar, 10, "FloorArea6501"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6502", System.Data.OleDb.OleDbType.VarWChar, 18, "FloorArea6502"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6503", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea6503"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea6504", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea6504"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Other", System.Data.OleDb.OleDbType.VarWChar, 80, "Other"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Note", System.Data.OleDb.OleDbType.VarWChar, 80, "Note"))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4101", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4101", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea41011", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4101", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4102", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4102", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea41021", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4102", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4103", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4103", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea41031", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4103", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4104", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4104", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea41041", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4104", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4105", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4105", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea41051", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4105", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4202", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4202", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea42021", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4202", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4203", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4203", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea42031", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4203", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4204", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4204", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea42041", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4204", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4205", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4205", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea42051", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4205", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4302", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4302", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea43021", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4302", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4303", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4303", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea43031", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4303", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4304", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4304", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea43041", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4304", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4305", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4305", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea43051", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4305", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4402", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4402", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea44021", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4402", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4403", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4403", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea44031", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4403", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4404", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4404", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea44041", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4404", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea4405", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4405", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea44051", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea4405", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5101", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5101", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea51011", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5101", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5102", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5102", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea51021", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5102", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5103", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5103", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea51031", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5103", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5104", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5104", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea51041", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5104", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5105", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5105", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea51051", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5105", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5202", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5202", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea52021", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5202", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5203", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5203", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea52031", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5203", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5204", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5204", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea52041", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5204", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5205", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5205", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea52051", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5205", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5302", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5302", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea53021", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5302", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5303", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5303", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea53031", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5303", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5304", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5304", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea53041", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5304", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5305", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5305", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea53051", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5305", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5402", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5402", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea54021", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5402", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5403", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5403", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea54031", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5403", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5404", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5404", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea54041", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5404", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea5405", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5405", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea54051", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea5405", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6101", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6101", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea61011", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6101", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6102", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6102", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea61021", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6102", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6103", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6103", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea61031", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6103", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6104", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6104", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea61041", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6104", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6201", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6201", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea62011", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6201", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6202", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6202", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea62021", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6202", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6203", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6203", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea62031", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6203", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6204", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6204", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea62041", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6204", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6301", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6301", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea63011", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6301", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6302", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6302", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea63021", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6302", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6303", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6303", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea63031", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6303", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6304", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6304", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea63041", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6304", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6401", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6401", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea64011", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6401", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6402", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6402", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea64021", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6402", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6403", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6403", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea64031", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6403", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6404", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6404", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea64041", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6404", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6501", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6501", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea65011", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6501", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6502", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6502", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea65021", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6502", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6503", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6503", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea65031", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6503", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea6504", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6504", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea65041", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea6504", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_HousingID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "HousingID", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_HousingID1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "HousingID", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Note", System.Data.OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Note", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Note1", System.Data.OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Note", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Number", System.Data.OleDb.OleDbType.SmallInt, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Number", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Number1", System.Data.OleDb.OleDbType.SmallInt, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Number", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Other", System.Data.OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Other", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand4.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Other1", System.Data.OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Other", System.Data.DataRowVersion.Original, Nothing))
+        '
+        'dataView71
+        '
+        Me.DataView71.Table = Me.dsShinseikun.Table71
+        '
+        'dataView72
+        '
+        Me.DataView72.Table = Me.dsShinseikun.Table72
+        '
+        'dataView73
+        '
+        Me.DataView73.Table = Me.dsShinseikun.Table73
+        '
+        'dataView73_1
+        '
+        Me.DataView73_1.Table = Me.dsShinseikun._Table73_1
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.Button11)
+        Me.GroupBox1.Controls.Add(Me.Button12)
+        Me.GroupBox1.Controls.Add(Me.Button13)
+        Me.GroupBox1.Controls.Add(Me.Button14)
+        Me.GroupBox1.Controls.Add(Me.Button15)
+        Me.GroupBox1.Controls.Add(Me.Button16)
+        Me.GroupBox1.Location = New System.Drawing.Point(4, -5)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(166, 34)
+        Me.GroupBox1.TabIndex = 11
+        Me.GroupBox1.TabStop = False
+        '
+        'PrintForm14
+        '
+        Me.AutoScale = False
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 12)
+        Me.ClientSize = New System.Drawing.Size(400, 573)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.PrintPreviewControl1)
+        Me.DockPadding.Top = 29
+        Me.HelpProvider1.SetHelpNavigator(Me, System.Windows.Forms.HelpNavigator.Topic)
+        Me.HelpProvider1.SetHelpString(Me, "Kenshin.chm")
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MinimizeBox = False
+        Me.Name = "PrintForm14"
+        Me.HelpProvider1.SetShowHelp(Me, True)
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        CType(Me.dsShinseikun, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataView71, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataView72, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataView73, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataView73_1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+#End Region
+
+End Class
