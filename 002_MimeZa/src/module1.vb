@@ -1,4 +1,4 @@
-Module Module1
+Public Module Module1
 
     ''' <summary>
     ''' One row of the housing name list. In a new value of any Structure here, string fields start
