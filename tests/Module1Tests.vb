@@ -1,22 +1,12 @@
 Imports MimeZa
 
-' Module1's globals are shared by every test: run one test at a time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Public Class Module1Tests
     Implements IDisposable
 
-    Private ReadOnly oldDir As String = Environment.CurrentDirectory
-    Private ReadOnly work As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
-
-    Public Sub New()
-        Directory.CreateDirectory(Path.Combine(work, "data"))
-        Environment.CurrentDirectory = work
-    End Sub
+    Private ReadOnly work As New WorkFolder
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Environment.CurrentDirectory = oldDir
-        Directory.Delete(work, True)
+        work.Dispose()
     End Sub
 
     <Fact>
