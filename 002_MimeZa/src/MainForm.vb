@@ -82,7 +82,7 @@ Public Class MainForm
     ''' Each case ends the process once its dialog closes; a mode outside 9 to 23 leaves this
     ''' borderless zero-size form running.
     ''' </summary>
-    Private Sub GotoAppliForm()
+    Protected Overridable Sub GotoAppliForm()
         Select Case ApplicationMode
             Case 9 '古物品出品書
                 Dim m As New AppliForm09
@@ -190,7 +190,7 @@ Public Class MainForm
             Next
         End If
         ' DocumentsItem is zero-based, so mode 9 reads element 8.
-        ApplicationName = DocumentsItem(ApplicationMode - 1)
+        If ApplicationMode <> HOUSING_DELETE Then ApplicationName = DocumentsItem(ApplicationMode - 1)
         CurrentPrinterName = ""
         If Len(args(5)) <> 0 Then
             Dim st As String

@@ -3335,6 +3335,11 @@ Public Module Module1
 
 
     Public RunMode As Integer
+    ''' <summary>RunMode values: KENSYU (-1) disables the print-dialog buttons, HONBAN (1) enables them.</summary>
+    Public Enum E_RunMode
+        KENSYU = -1
+        HONBAN = 1
+    End Enum
     Public CurrentPositionX As Integer
     Public CurrentPositionY As Integer
     Public ApplicationMode As Integer
