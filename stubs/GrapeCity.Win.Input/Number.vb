@@ -73,9 +73,7 @@ Public Class Number
             Return _displayFormat
         End Get
         Set(value As NumberFormat)
-            If _displayFormat IsNot Nothing Then RemoveHandler _displayFormat.Changed, AddressOf FormatChanged
-            _displayFormat = value
-            AddHandler _displayFormat.Changed, AddressOf FormatChanged
+            _displayFormat = Follow(_displayFormat, value)
             Render()
         End Set
     End Property
@@ -86,12 +84,17 @@ Public Class Number
             Return _format
         End Get
         Set(value As NumberFormat)
-            If _format IsNot Nothing Then RemoveHandler _format.Changed, AddressOf FormatChanged
-            _format = value
-            AddHandler _format.Changed, AddressOf FormatChanged
+            _format = Follow(_format, value)
             Render()
         End Set
     End Property
+
+    ''' <summary>Re-renders when the Digit of the new format changes, no longer for the old one.</summary>
+    Private Function Follow(old As NumberFormat, value As NumberFormat) As NumberFormat
+        If old IsNot Nothing Then RemoveHandler old.Changed, AddressOf FormatChanged
+        AddHandler value.Changed, AddressOf FormatChanged
+        Return value
+    End Function
 
     Private Sub FormatChanged(sender As Object, e As EventArgs)
         Render()
