@@ -12,7 +12,7 @@ Partial Public Class AppliForm01
         Me.Panel10 = New System.Windows.Forms.Panel
         Me.TextBox1008 = New System.Windows.Forms.TextBox
         Me.DataView1 = New System.Data.DataView
-        Me.dsShinseikun = New RenmeTec.dsShinseikun
+        Me.dsShinseikun = New MimeZa.dsShinseikun
         Me.TextBox1006 = New System.Windows.Forms.TextBox
         Me.Button1001 = New System.Windows.Forms.Button
         Me.TextBox1004 = New System.Windows.Forms.TextBox
@@ -22,7 +22,7 @@ Partial Public Class AppliForm01
         Me.ListBox1101 = New System.Windows.Forms.ListBox
         Me.ContextMenu2 = New System.Windows.Forms.ContextMenu
         Me.MenuItem1 = New System.Windows.Forms.MenuItem
-        Me.dsShinsei = New RenmeTec.dsShinsei
+        Me.dsShinsei = New MimeZa.dsShinsei
         Me.Label114 = New System.Windows.Forms.Label
         Me.Label109 = New System.Windows.Forms.Label
         Me.Label108 = New System.Windows.Forms.Label

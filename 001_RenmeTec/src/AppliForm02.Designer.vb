@@ -10,7 +10,7 @@ Partial Public Class AppliForm02
 	Friend WithEvents OleDbInsertCommand17 As System.Data.OleDb.OleDbCommand
 	Friend WithEvents OleDbUpdateCommand17 As System.Data.OleDb.OleDbCommand
 	Friend WithEvents OleDbDeleteCommand17 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents dsMail As RenmeTec.dsMail
+    Friend WithEvents dsMail As MimeZa.dsMail
     Friend WithEvents ocnMail As System.Data.OleDb.OleDbConnection
     Friend WithEvents odaMail As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents OleDbCommand1 As System.Data.OleDb.OleDbCommand

@@ -75,7 +75,7 @@ Partial Public Class AppliForm02
     ''' dsShinsei means this field. The type has to be written in full as EasyAppli.dsShinsei, as it
     ''' is here, or the declaration and any New of the type will not resolve.
     ''' </summary>
-    Friend WithEvents dsShinsei As RenmeTec.dsShinsei
+    Friend WithEvents dsShinsei As MimeZa.dsShinsei
     ''' <summary>
     ''' This field hides the type name inside the class, so a bare PrintDialog refers to this
     ''' instance. Creating another dialog of this kind needs System.Windows.Forms.PrintDialog
@@ -86,7 +86,7 @@ Partial Public Class AppliForm02
     ''' The same name rule applies here: a bare dsShinseikun is the field, and
     ''' EasyAppli.dsShinseikun is the type.
     ''' </summary>
-    Friend WithEvents dsShinseikun As RenmeTec.dsShinseikun
+    Friend WithEvents dsShinseikun As MimeZa.dsShinseikun
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
     ''' <summary>
     ''' ContextMenu and MenuItem are the older menu classes, not ContextMenuStrip and

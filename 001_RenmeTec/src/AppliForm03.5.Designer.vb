@@ -13,7 +13,7 @@ Partial Public Class AppliForm03
         Me.Panel10 = New System.Windows.Forms.Panel
         Me.TextBox1006 = New System.Windows.Forms.TextBox
         Me.DataView66 = New System.Data.DataView
-        Me.dsShinseikun = New RenmeTec.dsShinseikun
+        Me.dsShinseikun = New MimeZa.dsShinseikun
         Me.Button1001 = New System.Windows.Forms.Button
         Me.TextBox1004 = New System.Windows.Forms.TextBox
         Me.TextBox1003 = New System.Windows.Forms.TextBox
@@ -22,7 +22,7 @@ Partial Public Class AppliForm03
         Me.ListBox1101 = New System.Windows.Forms.ListBox
         Me.ContextMenu2 = New System.Windows.Forms.ContextMenu
         Me.MenuItem1 = New System.Windows.Forms.MenuItem
-        Me.dsShinsei = New RenmeTec.dsShinsei
+        Me.dsShinsei = New MimeZa.dsShinsei
         Me.TextBox1005 = New System.Windows.Forms.TextBox
         Me.TextBox1001 = New System.Windows.Forms.TextBox
         Me.Label102 = New System.Windows.Forms.Label
@@ -122,7 +122,7 @@ Partial Public Class AppliForm03
         Me.DataView1 = New System.Data.DataView
         Me.DataView2 = New System.Data.DataView
         Me.DataView3 = New System.Data.DataView
-        Me.dsMail = New RenmeTec.dsMail
+        Me.dsMail = New MimeZa.dsMail
         Me.ocnMail = New System.Data.OleDb.OleDbConnection
         Me.odaMail = New System.Data.OleDb.OleDbDataAdapter
         Me.OleDbCommand1 = New System.Data.OleDb.OleDbCommand

@@ -267,7 +267,7 @@ Partial Public Class AppliForm04
     Friend WithEvents PictureBox201 As System.Windows.Forms.PictureBox
     Friend WithEvents Label58 As System.Windows.Forms.Label
     Friend WithEvents Label225 As System.Windows.Forms.Label
-    Friend WithEvents dsMail As RenmeTec.dsMail
+    Friend WithEvents dsMail As MimeZa.dsMail
     Friend WithEvents Button2312 As System.Windows.Forms.Button
     Friend WithEvents Label230 As System.Windows.Forms.Label
     Friend WithEvents ocnMail As System.Data.OleDb.OleDbConnection

@@ -55,8 +55,8 @@ Partial Class AppliForm05
     Friend WithEvents DataView1 As System.Data.DataView
     Friend WithEvents DataView2 As System.Data.DataView
     Friend WithEvents DataView3 As System.Data.DataView
-    Friend WithEvents dsShinsei As RenmeTec.dsShinsei
-    Friend WithEvents dsShinseikun As RenmeTec.dsShinseikun
+    Friend WithEvents dsShinsei As MimeZa.dsShinsei
+    Friend WithEvents dsShinseikun As MimeZa.dsShinseikun
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Label303 As System.Windows.Forms.Label
     Friend WithEvents Label302 As System.Windows.Forms.Label
@@ -85,7 +85,7 @@ Partial Class AppliForm05
     Friend WithEvents OleDbUpdateCommand17 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand17 As System.Data.OleDb.OleDbCommand
     Friend WithEvents ocnMail As System.Data.OleDb.OleDbConnection
-    Friend WithEvents dsMail As RenmeTec.dsMail
+    Friend WithEvents dsMail As MimeZa.dsMail
     Friend WithEvents odaMail As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents OleDbCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbCommand2 As System.Data.OleDb.OleDbCommand

@@ -215,7 +215,7 @@ Partial Public Class AppliForm06
     Friend WithEvents OleDbCommand2 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents odaMail As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents dsMail As RenmeTec.dsMail
+    Friend WithEvents dsMail As MimeZa.dsMail
     Friend WithEvents ocnMail As System.Data.OleDb.OleDbConnection
     Friend WithEvents OleDbDeleteCommand15 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand15 As System.Data.OleDb.OleDbCommand
@@ -231,8 +231,8 @@ Partial Public Class AppliForm06
     Friend WithEvents OleDbSelectCommand13 As System.Data.OleDb.OleDbCommand
     Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
     Friend WithEvents ContextMenu2 As System.Windows.Forms.ContextMenu
-    Friend WithEvents dsShinseikun As RenmeTec.dsShinseikun
-    Friend WithEvents dsShinsei As RenmeTec.dsShinsei
+    Friend WithEvents dsShinseikun As MimeZa.dsShinseikun
+    Friend WithEvents dsShinsei As MimeZa.dsShinsei
     Friend WithEvents Label430 As System.Windows.Forms.Label
     Friend WithEvents Label429 As System.Windows.Forms.Label
     Friend WithEvents Button3 As System.Windows.Forms.Button

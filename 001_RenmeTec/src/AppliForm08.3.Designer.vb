@@ -9,8 +9,8 @@ Partial Class AppliForm08
     Friend WithEvents ComboBox1000 As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBox312 As System.Windows.Forms.ComboBox
     Friend WithEvents Label117 As System.Windows.Forms.Label
-    Friend WithEvents dsShinsei As RenmeTec.dsShinsei
-    Friend WithEvents dsShinseikun As RenmeTec.dsShinseikun
+    Friend WithEvents dsShinsei As MimeZa.dsShinsei
+    Friend WithEvents dsShinseikun As MimeZa.dsShinseikun
     Friend WithEvents PictureBox411 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox413 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox419 As System.Windows.Forms.PictureBox

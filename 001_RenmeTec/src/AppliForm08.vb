@@ -161,7 +161,7 @@ Partial Public Class AppliForm08
     Friend WithEvents OleDbUpdateCommand17 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand17 As System.Data.OleDb.OleDbCommand
     Friend WithEvents ocnMail As System.Data.OleDb.OleDbConnection
-    Friend WithEvents dsMail As RenmeTec.dsMail
+    Friend WithEvents dsMail As MimeZa.dsMail
     Friend WithEvents odaMail As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents OleDbCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbCommand2 As System.Data.OleDb.OleDbCommand

@@ -8,7 +8,7 @@ Partial Public Class DeleteDB
     ' コード エディタを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.dsShinseikun = New RenmeTec.dsShinseikun()
+        Me.dsShinseikun = New MimeZa.dsShinseikun()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()

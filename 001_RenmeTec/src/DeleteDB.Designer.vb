@@ -17,7 +17,7 @@ Partial Class DeleteDB
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Friend WithEvents dsShinseikun As RenmeTec.dsShinseikun
+    Friend WithEvents dsShinseikun As MimeZa.dsShinseikun
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label

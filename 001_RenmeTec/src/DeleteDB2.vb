@@ -69,7 +69,7 @@ Partial Public Class DeleteDB2
     ''' nothing is removed from the database. The field and the typed data set class have the same
     ''' name, and the namespace prefix marks the class.
     ''' </summary>
-    Friend WithEvents dsShinseikun As RenmeTec.dsShinseikun
+    Friend WithEvents dsShinseikun As MimeZa.dsShinseikun
     Friend WithEvents OleDbInsertCommand14 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbSelectCommand6 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand9 As System.Data.OleDb.OleDbCommand

@@ -18,7 +18,7 @@ Partial Public Class PrintForm03
 	Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
 	Private WithEvents PrintPreviewControl1 As System.Windows.Forms.PrintPreviewControl
 	Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider
-	Friend WithEvents dsShinseikun As RenmeTec.dsShinseikun
+	Friend WithEvents dsShinseikun As MimeZa.dsShinseikun
 	Friend WithEvents odaShinseikun67 As System.Data.OleDb.OleDbDataAdapter
 	Friend WithEvents odaShinseikun67_1 As System.Data.OleDb.OleDbDataAdapter
 	Friend WithEvents odaShinseikun66 As System.Data.OleDb.OleDbDataAdapter

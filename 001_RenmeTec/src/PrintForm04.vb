@@ -34,7 +34,7 @@ Partial Public Class PrintForm04
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Private WithEvents PrintPreviewControl1 As System.Windows.Forms.PrintPreviewControl
     Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider
-    Friend WithEvents dsShinseikun As RenmeTec.dsShinseikun
+    Friend WithEvents dsShinseikun As MimeZa.dsShinseikun
     Friend WithEvents DataView11 As System.Data.DataView
     Friend WithEvents DataView12 As System.Data.DataView
     Friend WithEvents DataView12_1 As System.Data.DataView

@@ -12,7 +12,7 @@ Partial Public Class PrintForm06
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Private WithEvents PrintPreviewControl1 As System.Windows.Forms.PrintPreviewControl
     Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider
-    Friend WithEvents dsShinseikun As RenmeTec.dsShinseikun
+    Friend WithEvents dsShinseikun As MimeZa.dsShinseikun
     Friend WithEvents DataView21 As DataView
     Friend WithEvents DataView21_1 As DataView
     Friend WithEvents DataView21_2 As DataView
