@@ -2141,8 +2141,7 @@ CREATE TABLE IF NOT EXISTS "Table56" (
   "UsePeriodmonth2" NVARCHAR(2),                             -- VarWChar(2)
   "UsePeriodDay2" NVARCHAR(2),                               -- VarWChar(2)
   "Reason" NVARCHAR(60),                                     -- VarWChar(60)
-  "Note" NVARCHAR(80),                                       -- VarWChar(80)
-  "_Item" SMALLINT                                           -- typed DS Short only (no SQL parameter)
+  "Note" NVARCHAR(80)                                        -- VarWChar(80)
 );
 CREATE INDEX IF NOT EXISTS "IX_Table56_HousingID" ON "Table56" ("HousingID", "Item");
 
