@@ -188,7 +188,7 @@ Partial Public Class AppliForm20
         '
         Me.TextBox213.BackColor = System.Drawing.Color.LightCyan
         Me.TextBox213.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me.TextBox213.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView54, "RepreAddress1"))
+        Me.TextBox213.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView54, "RepreNum2"))
         Me.TextBox213.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, CType((System.Drawing.FontStyle.Regular), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.TextBox213.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.TextBox213.Location = New System.Drawing.Point(512, 240)
