@@ -56,4 +56,46 @@ Public MustInherit Class MimeZaFormTest
         CType(Ctl(f, name), Button).PerformClick()
         Application.DoEvents()
     End Sub
+
+    ''' <summary>
+    ''' Clicks a print button and answers what opens modally: the print dialog with OK, the preview
+    ''' (a PrintForm) by drawing it, noting its page box ("1/2") and closing it with its close
+    ''' button. Returns the page box ("" when none showed) and whether the PDF queue got a job.
+    ''' </summary>
+    Protected Function Print(ByVal f As Form, ByVal button As String, Optional ByRef printed As Boolean = False) As String
+        Dim pages As String = ""
+        Dim before As Integer = Jobs()
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms
+                                   If Not d.Modal OrElse Not d.Visible Then Continue For
+                                   If d.GetType().Name = "DialogForm" Then
+                                       d.DialogResult = DialogResult.OK
+                                   ElseIf d.GetType().Name.StartsWith("PrintForm") Then
+                                       Ctl(d, "PrintPreviewControl1").Refresh()
+                                       pages = Ctl(d, "TextBox1").Text
+                                       Click(d, "Button16")
+                                   Else
+                                       Continue For
+                                   End If
+                                   Exit For
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            Click(f, button)
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+        printed = Jobs() > before
+        Return pages
+    End Function
+
+    Private Function Jobs() As Integer
+        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("lpstat", "-W all -o PDF") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim n = p.StandardOutput.ReadToEnd().Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries).Length
+        p.WaitForExit()
+        Return n
+    End Function
 End Class

@@ -65,4 +65,8 @@ Partial Public Class AppliForm22
     ''' </summary>
     Dim Msg(8) As String
 
+    'データ件数・印刷スイッチの比較値
+    Private Const DbZero As Integer = 0
+    Private Const DbOne As Integer = 1
+
 End Class
