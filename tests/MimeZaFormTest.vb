@@ -71,7 +71,7 @@ Public MustInherit Class MimeZaFormTest
                                    If Not d.Modal OrElse Not d.Visible Then Continue For
                                    If d.GetType().Name = "DialogForm" Then
                                        d.DialogResult = DialogResult.OK
-                                   ElseIf d.GetType().Name.StartsWith("PrintForm") Then
+                                   ElseIf PrintSwitch = 0 AndAlso d.GetType().Name.StartsWith("PrintForm") Then
                                        Ctl(d, "PrintPreviewControl1").Refresh()
                                        pages = Ctl(d, "TextBox1").Text
                                        Click(d, "Button16")
