@@ -166,7 +166,7 @@ Public Class SetPrinter
             'デフォルト値
             LeftMargin = 0
             TopMargin = 0
-            PrintFontName = 1
+            PrintFontName = "ＭＳ 明朝"
             PrintFontSize = 10
             PrintFontBold = 1
             ' The controls are updated after the module values, so their change handlers write

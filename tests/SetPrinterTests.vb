@@ -1,0 +1,43 @@
+Imports MimeZa.Module1
+Imports RenmeTec
+
+Public Class SetPrinterTests
+    Implements IDisposable
+
+    Private ReadOnly work As New WorkFolder
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        work.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ChangedMarginsAndFontAreSavedAndReadOnTheNextStart()
+        SysLoad()
+        Dim f As New SetPrinter
+        f.Show()
+        Application.DoEvents()
+        f.Number1.Value = 12
+        f.Combo4.Text = "12"
+        f.Combo5.SelectedIndex = 1
+        f.Button2.PerformClick()
+
+        LeftMargin = 0 : PrintFontSize = 0 : PrintFontBold = 0
+        SysLoad()
+        Assert.Equal(12.0F, LeftMargin)
+        Assert.Equal(12, PrintFontSize)
+        Assert.Equal(2, PrintFontBold)
+    End Sub
+
+    <Fact>
+    Public Sub TheDefaultButtonPutsBackTheDefaultFont()
+        SysLoad()
+        PrintFontName = "Other"
+        Dim f As New SetPrinter
+        f.Show()
+        Application.DoEvents()
+        Dialogs.Answer(Sub() f.Button4.PerformClick(), DialogResult.OK)
+        Assert.Equal("ＭＳ 明朝", f.Edit3.Text)
+        Assert.Equal(0.0F, LeftMargin)
+        f.Close()
+    End Sub
+End Class
