@@ -18,7 +18,7 @@ Partial Public Class PrintForm04
     ''' sheet, 2 = second-face sheet). Column 1 selects the second-face variant (1 or 2) and is only
     ''' read when column 0 is 2.
     ''' </summary>
-    Private PageAttr(,) As Integer
+    Private PageAttr(2, 1) As Integer
 
     Private xmax As Single
     Private posx As Single
