@@ -519,7 +519,7 @@ EndSub:
             Button004.Visible = False
         End If
         ToolTip1.SetToolTip(Button1, Msg(0))
-        ToolTip1.SetToolTip(Button2, Msg(2))
+        ToolTip1.SetToolTip(Button2, Msg(3))
         ToolTip1.SetToolTip(Button3, Msg(5))
 
         Button1.Visible = True

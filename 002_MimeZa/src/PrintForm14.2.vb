@@ -292,32 +292,32 @@ Partial Public Class PrintForm14
 
         ' The office-use frame spans 157.5 to 244 mm down. Its four columns are split at 1, 37,
         ' 73, 109 and 146 mm across, giving boxes 36 or 37 mm wide.
-        e.Graphics.DrawLine(myPen, posx + 1.0, posy + 157.5, posx + 146.0, posy + 157.5)
-        e.Graphics.DrawLine(myPen, posx + 1.0, posy + 177.5, posx + 146.0, posy + 177.5)
-        e.Graphics.DrawLine(myPen, posx + 1.0, posy + 185.0, posx + 146.0, posy + 185.0)
-        e.Graphics.DrawLine(myPen, posx + 1.0, posy + 207.5, posx + 146.0, posy + 207.5)
-        e.Graphics.DrawLine(myPen, posx + 1.0, posy + 221.5, posx + 146.0, posy + 221.5)
-        e.Graphics.DrawLine(myPen, posx + 1.0, posy + 244.0, posx + 146.0, posy + 244.0)
+        e.Graphics.DrawLine(myPen, posx + 1.0F, posy + 157.5F, posx + 146.0F, posy + 157.5F)
+        e.Graphics.DrawLine(myPen, posx + 1.0F, posy + 177.5F, posx + 146.0F, posy + 177.5F)
+        e.Graphics.DrawLine(myPen, posx + 1.0F, posy + 185.0F, posx + 146.0F, posy + 185.0F)
+        e.Graphics.DrawLine(myPen, posx + 1.0F, posy + 207.5F, posx + 146.0F, posy + 207.5F)
+        e.Graphics.DrawLine(myPen, posx + 1.0F, posy + 221.5F, posx + 146.0F, posy + 221.5F)
+        e.Graphics.DrawLine(myPen, posx + 1.0F, posy + 244.0F, posx + 146.0F, posy + 244.0F)
 
         ' Row lines at 192.5 and 200 mm are drawn only in the first and fourth columns. The two
         ' middle columns stay open as single boxes.
-        e.Graphics.DrawLine(myPen, posx + 1.0, posy + 192.5, posx + 37.0, posy + 192.5)
-        e.Graphics.DrawLine(myPen, posx + 109.0, posy + 192.5, posx + 146.0, posy + 192.5)
-        e.Graphics.DrawLine(myPen, posx + 1.0, posy + 200.0, posx + 37.0, posy + 200.0)
-        e.Graphics.DrawLine(myPen, posx + 109.0, posy + 200.0, posx + 146.0, posy + 200.0)
+        e.Graphics.DrawLine(myPen, posx + 1.0F, posy + 192.5F, posx + 37.0F, posy + 192.5F)
+        e.Graphics.DrawLine(myPen, posx + 109.0F, posy + 192.5F, posx + 146.0F, posy + 192.5F)
+        e.Graphics.DrawLine(myPen, posx + 1.0F, posy + 200.0F, posx + 37.0F, posy + 200.0F)
+        e.Graphics.DrawLine(myPen, posx + 109.0F, posy + 200.0F, posx + 146.0F, posy + 200.0F)
 
         ' Row lines at 229 and 236.5 mm cover the first two columns and the fourth. Only the third
         ' column is left open.
-        e.Graphics.DrawLine(myPen, posx + 1.0, posy + 229.0, posx + 73.0, posy + 229.0)
-        e.Graphics.DrawLine(myPen, posx + 109.0, posy + 229.0, posx + 146.0, posy + 229.0)
-        e.Graphics.DrawLine(myPen, posx + 1.0, posy + 236.5, posx + 73.0, posy + 236.5)
-        e.Graphics.DrawLine(myPen, posx + 109.0, posy + 236.5, posx + 146.0, posy + 236.5)
+        e.Graphics.DrawLine(myPen, posx + 1.0F, posy + 229.0F, posx + 73.0F, posy + 229.0F)
+        e.Graphics.DrawLine(myPen, posx + 109.0F, posy + 229.0F, posx + 146.0F, posy + 229.0F)
+        e.Graphics.DrawLine(myPen, posx + 1.0F, posy + 236.5F, posx + 73.0F, posy + 236.5F)
+        e.Graphics.DrawLine(myPen, posx + 109.0F, posy + 236.5F, posx + 146.0F, posy + 236.5F)
 
-        e.Graphics.DrawLine(myPen, posx + 1.0, posy + 157.5, posx + 1.0, posy + 244.0)                  '縦線
-        e.Graphics.DrawLine(myPen, posx + 146.0, posy + 157.5, posx + 146.0, posy + 244.0)              '縦線
-        e.Graphics.DrawLine(myPen, posx + 37.0, posy + 177.5, posx + 37.0, posy + 244.0)                '縦線
-        e.Graphics.DrawLine(myPen, posx + 73.0, posy + 177.5, posx + 73.0, posy + 244.0)                '縦線
-        e.Graphics.DrawLine(myPen, posx + 109.0, posy + 177.5, posx + 109.0, posy + 244.0)              '縦線
+        e.Graphics.DrawLine(myPen, posx + 1.0F, posy + 157.5F, posx + 1.0F, posy + 244.0F)                  '縦線
+        e.Graphics.DrawLine(myPen, posx + 146.0F, posy + 157.5F, posx + 146.0F, posy + 244.0F)              '縦線
+        e.Graphics.DrawLine(myPen, posx + 37.0F, posy + 177.5F, posx + 37.0F, posy + 244.0F)                '縦線
+        e.Graphics.DrawLine(myPen, posx + 73.0F, posy + 177.5F, posx + 73.0F, posy + 244.0F)                '縦線
+        e.Graphics.DrawLine(myPen, posx + 109.0F, posy + 177.5F, posx + 109.0F, posy + 244.0F)              '縦線
 
         DrawStr(e, "第四十三号様式（第十条の四関係）（Ａ４）", posx, posy, 9, 1)
         str = "許可申請書（建築物）"
