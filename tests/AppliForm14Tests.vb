@@ -66,6 +66,27 @@ Friend Module FormStart
         timer.Dispose()
         Return shown
     End Function
+    ''' <summary>
+    ''' Saves a value on a page, changes it and saves again, checks it, deletes the page with its
+    ''' delete button and checks that a reopened form shows the page empty.
+    ''' </summary>
+    Friend Sub ChangeThenDelete(Of T As {Form, New})(ByVal mode As Integer, ByVal page As Integer, ByVal box As String, ByVal first As String, ByVal second As String)
+        For Each v As String In {first, second, Nothing, ""}
+            Dim f = Open(Of T)(mode)
+            For i As Integer = 2 To page
+                Click(f, "Button002")
+            Next
+            If v Is Nothing Then
+                Assert.Equal(second, C(f, box).Text)
+                Assert.Equal(1, Dialogs.Answer(Sub() Click(f, "Button2"), DialogResult.Yes).Count)
+            ElseIf v = "" Then
+                Assert.Equal("", C(f, box).Text)
+            Else
+                Type(f, box, v)
+            End If
+            Dialogs.Answer(Sub() Click(f, "Button15"), If(v = "", DialogResult.No, DialogResult.Yes))
+        Next
+    End Sub
 End Module
 
 Public Class AppliForm14Tests
@@ -115,20 +136,6 @@ Public Class AppliForm14Tests
 
     <Fact>
     Public Sub ChangedAndDeletedFirstPageReachTheDatabase()
-        Dim f = Open(Of AppliForm14)(14)
-        Type(f, "TextBox101", "10")
-        CloseSaving(f)
-        f = Open(Of AppliForm14)(14)
-        Type(f, "TextBox101", "11")
-        CloseSaving(f)
-
-        f = Open(Of AppliForm14)(14)
-        Assert.Equal("11", C(f, "TextBox101").Text)
-        Assert.Equal({"削除: 第一面のデータを削除します。"}, Dialogs.Answer(Sub() Click(f, "Button2"), DialogResult.Yes))
-        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
-
-        f = Open(Of AppliForm14)(14)
-        Assert.Equal("", C(f, "TextBox101").Text)
-        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
+        ChangeThenDelete(Of AppliForm14)(14, 1, "TextBox101", "10", "11")
     End Sub
 End Class

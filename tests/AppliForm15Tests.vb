@@ -1,0 +1,48 @@
+Imports MimeZa
+
+Public Class AppliForm15Tests
+    Implements IDisposable
+
+    Private ReadOnly work As New WorkFolder
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Module1.PrintSwitch = 0
+        work.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub EnteredPagesSaveReopenAndPrint()
+        Dim f = Open(Of AppliForm15)(15)
+        Type(f, "TextBox101", "1")
+        Type(f, "Edit108", "山田花子")
+        Click(f, "Button002")
+        Type(f, "TextBox202", "二丁目2番")
+        Type(f, "TextBox228", "催事のため")
+        Assert.Contains("閉じる: 編集結果が保存されていません。保存しますか？", CloseSaving(f))
+
+        f = Open(Of AppliForm15)(15)
+        Assert.Equal("1", C(f, "TextBox101").Text)
+        Assert.Equal("山田花子", C(f, "Edit108").Text)
+        Click(f, "Button002")
+        Assert.Equal("二丁目2番", C(f, "TextBox202").Text)
+        Assert.Equal("催事のため", C(f, "TextBox228").Text)
+
+        Assert.Equal("1/2", Preview(Of PrintForm15)(Sub() Click(f, "Button11")))
+        Assert.Equal("1", Module1.Layer74.Law20)
+        Assert.Equal("山田花子", Module1.Layer74.ApplicantName)
+        Assert.Equal("二丁目2番", Module1.Layer75.Address0102)
+        Assert.Equal("催事のため", Module1.Layer75.Reason)
+        CloseSaving(f)
+
+        Module1.PrintSwitch = 1
+        Dim p As New PrintForm15
+        p.Show()
+        Application.DoEvents()
+        Assert.True(p.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub ChangedAndDeletedFirstPageReachTheDatabase()
+        ChangeThenDelete(Of AppliForm15)(15, 1, "TextBox101", "1", "2")
+    End Sub
+End Class
