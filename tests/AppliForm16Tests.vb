@@ -1,0 +1,49 @@
+Imports MimeZa
+
+Public Class AppliForm16Tests
+    Implements IDisposable
+
+    Private ReadOnly work As New WorkFolder
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Module1.PrintSwitch = 0
+        work.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub EnteredPagesSaveReopenAndPrint()
+        Dim f = Open(Of AppliForm16)(16)
+        Type(f, "TextBox101", "88")
+        Type(f, "TextBox108", "工作太郎")
+        Click(f, "Button002")
+        Type(f, "Edit201", "工作次郎")
+        Type(f, "TextBox243", "広告塔")
+        Assert.Contains("閉じる: 編集結果が保存されていません。保存しますか？", CloseSaving(f))
+
+        f = Open(Of AppliForm16)(16)
+        Assert.Equal("88", C(f, "TextBox101").Text)
+        Assert.Equal("工作太郎", C(f, "TextBox108").Text)
+        Click(f, "Button002")
+        Assert.Equal("工作次郎", C(f, "Edit201").Text)
+        Assert.Equal("広告塔", C(f, "TextBox243").Text)
+
+        Assert.Equal("1/2", Preview(Of PrintForm16)(Sub() Click(f, "Button11")))
+        Assert.Equal("88", Module1.Layer76.Law10)
+        Assert.Equal("工作太郎", Module1.Layer76.Applicant)
+        Assert.Equal("工作次郎", Module1.Layer77.ApplicantName)
+        Assert.Equal("広告塔", Module1.Layer77.Note)
+        CloseSaving(f)
+
+        Module1.PrintSwitch = 1
+        Dim p As New PrintForm16
+        p.Show()
+        Application.DoEvents()
+        Assert.True(p.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub ChangedAndDeletedPagesReachTheDatabase()
+        ChangeThenDelete(Of AppliForm16)(16, 1, "TextBox101", "88", "87")
+        ChangeThenDelete(Of AppliForm16)(16, 2, "TextBox243", "広告塔", "看板")
+    End Sub
+End Class
