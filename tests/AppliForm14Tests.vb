@@ -104,6 +104,8 @@ Public Class AppliForm14Tests
         Dim f = Open(Of AppliForm14)(14)
         Type(f, "TextBox101", "10")
         Type(f, "Edit112", "山田太郎")
+        Type(f, "Mask114", "100-0005")
+        Assert.Equal("千代田区丸の内", C(f, "TextBox116").Text)
         Click(f, "Button002")
         Type(f, "TextBox202", "一丁目1番")
         Click(f, "Button002")

@@ -15,6 +15,8 @@ Public Class AppliForm15Tests
         Dim f = Open(Of AppliForm15)(15)
         Type(f, "TextBox101", "1")
         Type(f, "Edit108", "山田花子")
+        Type(f, "Mask110", "100-0005")
+        Assert.Equal("千代田区丸の内", C(f, "TextBox112").Text)
         Click(f, "Button002")
         Type(f, "TextBox202", "二丁目2番")
         Type(f, "TextBox228", "催事のため")

@@ -17,6 +17,8 @@ Public Class AppliForm16Tests
         Type(f, "TextBox108", "工作太郎")
         Click(f, "Button002")
         Type(f, "Edit201", "工作次郎")
+        Type(f, "Mask203", "100-0005")
+        Assert.Equal("千代田区丸の内", C(f, "TextBox205").Text)
         Type(f, "TextBox243", "広告塔")
         Assert.Contains("閉じる: 編集結果が保存されていません。保存しますか？", CloseSaving(f))
 
