@@ -110,6 +110,8 @@ Public Class AppliForm14Tests
         Type(f, "TextBox202", "一丁目1番")
         Click(f, "Button002")
         Type(f, "ComboBox303", "鉄骨造")
+        Click(f, "Button004")
+        Type(f, "ComboBox303", "木造")
         Type(f, "TextBox412", "備考")
         Assert.Contains("閉じる: 編集結果が保存されていません。保存しますか？", CloseSaving(f))
 
@@ -120,12 +122,15 @@ Public Class AppliForm14Tests
         Assert.Equal("一丁目1番", C(f, "TextBox202").Text)
         Click(f, "Button002")
         Assert.Equal("鉄骨造", C(f, "ComboBox303").Text)
+        Click(f, "Button004")
+        Assert.Equal("2棟", C(f, "TextBox002").Text)
+        Assert.Equal("木造", C(f, "ComboBox303").Text)
         Assert.Equal("備考", C(f, "TextBox412").Text)
 
-        Assert.Equal("1/3", Preview(Of PrintForm14)(Sub() Click(f, "Button11")))
+        Assert.Equal("1/4", Preview(Of PrintForm14)(Sub() Click(f, "Button11")))
         Assert.Equal("山田太郎", Module1.Layer71.ApplicantName)
         Assert.Equal("一丁目1番", Module1.Layer72.Address0102)
-        Assert.Equal("鉄骨造", Module1.Layer73.Structure1)
+        Assert.Equal("木造", Module1.Layer73.Structure1)
         Assert.Equal("備考", Module1.Layer73_1.Other)
         CloseSaving(f)
 
