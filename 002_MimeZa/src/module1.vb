@@ -3636,6 +3636,30 @@ L0:
     ''' PrintFontName. styl 2 gives bold. styl 1 and any other value give regular, because ft keeps
     ''' its default of FontStyle.Regular when no case matches.
     ''' </summary>
+    ''' <summary>
+    ''' DrawString at (x0, y0) in page units. Mono's libgdiplus reads the point of DrawString in
+    ''' device units whatever the PageUnit, but moves text with the transform, so the text is drawn
+    ''' at the origin of a page moved to (x0, y0); .NET draws it at the same place.
+    ''' </summary>
+    Private Sub DrawStringAt(ByVal g As Graphics, ByVal str As String, ByVal f As Font, ByVal b As Brush, ByVal x0 As Single, ByVal y0 As Single)
+        g.TranslateTransform(x0, y0)
+        g.DrawString(str, f, b, 0, 0)
+        g.TranslateTransform(-x0, -y0)
+    End Sub
+
+    ''' <summary>
+    ''' MeasureString in millimetres, the page unit of every PrintForm. libgdiplus measures in device
+    ''' units whatever the PageUnit, so the size is measured in pixels and turned into millimetres,
+    ''' which gives the same on .NET.
+    ''' </summary>
+    Public Function MeasureStringInPage(ByVal g As Graphics, ByVal str As String, ByVal f As Font) As SizeF
+        Dim unit As GraphicsUnit = g.PageUnit
+        g.PageUnit = GraphicsUnit.Pixel
+        Dim size As SizeF = g.MeasureString(str, f)
+        g.PageUnit = unit
+        Return New SizeF(size.Width * 25.4F / g.DpiX, size.Height * 25.4F / g.DpiY)
+    End Function
+
     Public Sub DrawStr(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal str As String, ByVal x0 As Single, ByVal y0 As Single, ByVal n As Integer, ByVal styl As Integer)
 
         Dim BlackBrush As New SolidBrush(Color.Black)
@@ -3651,7 +3675,7 @@ L0:
         ' The font size n is in points, whatever unit the page uses for positions.
         Font_obj = New Font(PrintFontName, n, ft)
 
-        e.Graphics.DrawString(str, Font_obj, BlackBrush, x0, y0)
+        DrawStringAt(e.Graphics, str, Font_obj, BlackBrush, x0, y0)
     End Sub
 
 
@@ -3675,10 +3699,10 @@ L0:
                 ft = FontStyle.Bold
         End Select
         Font_obj = New Font(PrintFontName, n, ft)
-        破線Size = e.Graphics.MeasureString(str, Font_obj)
+        破線Size = MeasureStringInPage(e.Graphics, str, Font_obj)
         ' MeasureString includes a little layout padding around the text, so the centring is
         ' approximate rather than exact to the glyphs.
-        e.Graphics.DrawString(str, Font_obj, BlackBrush, x0 + w / 2 - 破線Size.Width / 2, y0)
+        DrawStringAt(e.Graphics, str, Font_obj, BlackBrush, x0 + w / 2 - 破線Size.Width / 2, y0)
     End Sub
 
     ''' <summary>
@@ -3700,8 +3724,8 @@ L0:
                 ft = FontStyle.Bold
         End Select
         Font_obj = New Font(PrintFontName, n, ft)
-        破線Size = e.Graphics.MeasureString(str, Font_obj)
-        e.Graphics.DrawString(str, Font_obj, BlackBrush, x0 - 破線Size.Width, y0)
+        破線Size = MeasureStringInPage(e.Graphics, str, Font_obj)
+        DrawStringAt(e.Graphics, str, Font_obj, BlackBrush, x0 - 破線Size.Width, y0)
     End Sub
 
     ''' <summary>
@@ -3740,7 +3764,7 @@ L0:
             st = Mid(str, i * dv + 1, dv)
             ' The 2.85 line step is fixed and does not change with the font size n.
             i_y = y0 + i * 2.85
-            e.Graphics.DrawString(st, Font_obj, BlackBrush, x0, i_y)
+            DrawStringAt(e.Graphics, st, Font_obj, BlackBrush, x0, i_y)
         Next
     End Sub
 
