@@ -279,7 +279,6 @@ Partial Public Class PrintForm04
         '
         'PrintForm04
         '
-        Me.AutoScale = False
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 12)
         Me.ClientSize = New System.Drawing.Size(400, 573)
         Me.Controls.Add(Me.GroupBox1)

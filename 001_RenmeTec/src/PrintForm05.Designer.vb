@@ -285,7 +285,6 @@ Partial Public Class PrintForm05
         '
         'PrintForm05
         '
-        Me.AutoScale = False
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 12)
         Me.ClientSize = New System.Drawing.Size(400, 573)
         Me.Controls.Add(Me.GroupBox1)
