@@ -1,8 +1,8 @@
 ' Stand-in for what .NET's Binding does and Mono's does not: on .NET, EndCurrentEdit writes each
 ' bound control's value back to the data source; under Mono only a control that loses the focus
 ' does. This Binding writes a Text that code puts into a control (not one being typed into) back to
-' the data source at once, when it differs from the source's value, so that showing a row changes
-' nothing and a value set by code is saved as on .NET.
+' the data source at once, when it differs from the source's value and its form is shown, so that
+' showing a row changes nothing and a value set by code is saved as on .NET.
 Imports System.ComponentModel
 Imports System.Windows.Forms
 
@@ -25,8 +25,10 @@ Public Class WriteBackBinding
     End Sub
 
     Private Sub ControlTextChanged(ByVal sender As Object, ByVal e As EventArgs)
+        ' While its form is hidden (its Load still running) a binding is not yet live on .NET.
         Dim cm As BindingManagerBase = BindingManagerBase
-        If _watched.Focused OrElse Not IsBinding OrElse cm Is Nothing OrElse cm.Position < 0 OrElse cm.Position >= cm.Count Then Return
+        Dim form As Form = _watched.FindForm()
+        If form Is Nothing OrElse Not form.Visible OrElse _watched.Focused OrElse Not IsBinding OrElse cm Is Nothing OrElse cm.Position < 0 OrElse cm.Position >= cm.Count Then Return
         Dim source As PropertyDescriptor = cm.GetItemProperties().Find(BindingMemberInfo.BindingField, True)
         If source Is Nothing Then Return
         Dim value As Object = source.GetValue(cm.Current)
