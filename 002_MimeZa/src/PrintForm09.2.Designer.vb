@@ -97,7 +97,7 @@ Partial Public Class PrintForm09
                                              ", FloorArea1003, Roof, Wall, Eaves, FloorHeight, RestRoom, Other, [Note]) VALUES " & _
                                              "(?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?," & _
                                              " ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, " & _
-                                             "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+                                             "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
         Me.OleDbInsertCommand5.Connection = Me.ocnShinseikun
         Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("HousingID", System.Data.OleDb.OleDbType.Integer, 0, "HousingID"))
         Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Number", System.Data.OleDb.OleDbType.SmallInt, 0, "Number"))

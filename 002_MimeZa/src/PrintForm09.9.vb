@@ -85,7 +85,7 @@ Partial Public Class PrintForm09
                 ' one line. There is no third line, so a 70-character value puts 40 on the second
                 ' row. Len of Nothing is 0, so a missing value takes the single-line branch.
                 If Len(Layer2.Designer1Books) > 30 Then
-                    strTmp = Left(Layer2.Designer1Books, 30)
+                    strTmp = Strings.Left(Layer2.Designer1Books, 30)
                     DrawStr(e, strTmp, posx + 60.0!, posy + 125.4!, PrintFontSize, PrintFontBold)
                     strTmp = Mid(Layer2.Designer1Books, 31)
                     DrawStr(e, strTmp, posx + 60.0!, posy + 129.4!, PrintFontSize, PrintFontBold)
@@ -114,7 +114,7 @@ Partial Public Class PrintForm09
                 DrawStr(e, Layer2.Designer2Tel, X, Y, PrintFontSize, PrintFontBold)
                 ' Same 30-character split as Designer1Books, on rows 170.1 and 174.1.
                 If Len(Layer2.Designer2Books) > 30 Then
-                    strTmp = Left(Layer2.Designer2Books, 30)
+                    strTmp = Strings.Left(Layer2.Designer2Books, 30)
                     DrawStr(e, strTmp, posx + 60.0!, posy + 170.1!, PrintFontSize, PrintFontBold)
                     strTmp = Mid(Layer2.Designer2Books, 31)
                     DrawStr(e, strTmp, posx + 60.0!, posy + 174.1!, PrintFontSize, PrintFontBold)
@@ -143,7 +143,7 @@ Partial Public Class PrintForm09
                 DrawStr(e, Layer2.Designer3Tel, X, Y, PrintFontSize, PrintFontBold)
                 ' Same 30-character split, on rows 210.4 and 214.4.
                 If Len(Layer2.Designer3Books) > 30 Then
-                    strTmp = Left(Layer2.Designer3Books, 30)
+                    strTmp = Strings.Left(Layer2.Designer3Books, 30)
                     DrawStr(e, strTmp, posx + 60.0!, posy + 210.4!, PrintFontSize, PrintFontBold)
                     strTmp = Mid(Layer2.Designer3Books, 31)
                     DrawStr(e, strTmp, posx + 60.0!, posy + 214.4!, PrintFontSize, PrintFontBold)
@@ -172,7 +172,7 @@ Partial Public Class PrintForm09
                 DrawStr(e, Layer2.Designer4Tel, X, Y, PrintFontSize, PrintFontBold)
                 ' Same 30-character split, on rows 250.7 and 254.7.
                 If Len(Layer2.Designer4Books) > 30 Then
-                    strTmp = Left(Layer2.Designer4Books, 30)
+                    strTmp = Strings.Left(Layer2.Designer4Books, 30)
                     DrawStr(e, strTmp, posx + 60.0!, posy + 250.7!, PrintFontSize, PrintFontBold)
                     strTmp = Mid(Layer2.Designer4Books, 31)
                     DrawStr(e, strTmp, posx + 60.0!, posy + 254.7!, PrintFontSize, PrintFontBold)

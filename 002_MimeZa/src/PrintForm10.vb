@@ -20,7 +20,7 @@ Partial Public Class PrintForm10
     ''' the Table65 set) and column 1 picks the sub-page within layer 2 (1 = Table65, 2 =
     ''' Table65-1).
     ''' </summary>
-    Dim PageAttr(,) As Integer
+    Dim PageAttr(2, 1) As Integer
     Dim num As Integer
     Dim xmax As Single
     Dim posx As Single
@@ -265,20 +265,20 @@ Partial Public Class PrintForm10
         DrawKeisen(e, posx, posy + 126, 3, xmax)
         ' Outer box of the office-use area runs from 159.5 to 217.5. The row at 181.5 splits the
         ' fee area from the reception area, and the row at 190.5 ends the header row of that area.
-        e.Graphics.DrawLine(kei, posx, posy + 159.5, posx + length, posy + 159.5)
-        e.Graphics.DrawLine(kei, posx, posy + 181.5, posx + length, posy + 181.5)
-        e.Graphics.DrawLine(kei, posx, posy + 190.5, posx + length, posy + 190.5)
-        e.Graphics.DrawLine(kei, posx, posy + 217.5, posx + length, posy + 217.5)
-        e.Graphics.DrawLine(kei, posx, posy + 159.5, posx, posy + 217.5)
-        e.Graphics.DrawLine(kei, posx + length, posy + 159.5, posx + length, posy + 217.5)
+        e.Graphics.DrawLine(kei, posx, posy + 159.5!, posx + length, posy + 159.5!)
+        e.Graphics.DrawLine(kei, posx, posy + 181.5!, posx + length, posy + 181.5!)
+        e.Graphics.DrawLine(kei, posx, posy + 190.5!, posx + length, posy + 190.5!)
+        e.Graphics.DrawLine(kei, posx, posy + 217.5!, posx + length, posy + 217.5!)
+        e.Graphics.DrawLine(kei, posx, posy + 159.5!, posx, posy + 217.5!)
+        e.Graphics.DrawLine(kei, posx + length, posy + 159.5!, posx + length, posy + 217.5!)
         ' Draws rows at 199.5 and 208.5 (lineheight 9) only in the left column (up to 37) and the
         ' right column (from 105.5). The middle column between them stays one undivided box.
         For i = 0 To 1
-            e.Graphics.DrawLine(kei, posx, posy + lineheight * i + 199.5, posx + 37, posy + lineheight * i + 199.5)
-            e.Graphics.DrawLine(kei, posx + 105.5, posy + lineheight * i + 199.5, posx + length, posy + lineheight * i + 199.5)
+            e.Graphics.DrawLine(kei, posx, posy + lineheight * i + 199.5!, posx + 37, posy + lineheight * i + 199.5!)
+            e.Graphics.DrawLine(kei, posx + 105.5!, posy + lineheight * i + 199.5!, posx + length, posy + lineheight * i + 199.5!)
         Next
-        e.Graphics.DrawLine(kei, posx + 37, posy + 181.5, posx + 37, posy + 217.5)
-        e.Graphics.DrawLine(kei, posx + 105.5, posy + 181.5, posx + 105.5, posy + 217.5)
+        e.Graphics.DrawLine(kei, posx + 37, posy + 181.5!, posx + 37, posy + 217.5!)
+        e.Graphics.DrawLine(kei, posx + 105.5!, posy + 181.5!, posx + 105.5!, posy + 217.5!)
         DrawStr(e, "第九号様式（第二条、第二条の二、第三条の三関係）（昇降機用）（Ａ４）", posx, posy, 9, 1)
         strBuf = "計画変更確認申請書（昇降機）"
         DrawPositionStr(e, strBuf, posx, posy + 33, 156, 16, 1)
