@@ -160,6 +160,7 @@ Partial Public Class PrintForm09
             odaShinseikun5.Dispose()
             'クエリーコマンドを閉じる
             Me.Close()
+            Exit Sub
         End If
 
         Me.Visible = True
