@@ -83,6 +83,7 @@ Partial Public Class PrintForm10
             odaShinseikun65.Dispose()
             odaShinseikun65_1.Dispose()
             Close()
+            Exit Sub
         End If
         Me.Visible = True
         page = 0
