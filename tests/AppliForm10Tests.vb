@@ -6,18 +6,15 @@ Public Class AppliForm10Tests
 
     Private ReadOnly work As New WorkFolder
 
-    Public Sub New()
-        PlanChange.Start(10)
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         PlanChange.CloseAll()
+        PrintSwitch = 0
         work.Dispose()
     End Sub
 
     <Fact(Skip:="stubs/WinFormsBinding writes the pick that the list's SelectedIndexChanged puts into TextBox106 while Load fills ShareTBL5 (form hidden) into the stored row; passes when WriteBackBinding skips controls that are not Visible")>
     Public Sub TakesSavesReopensPreviewsAndPrintsTheApplication()
-        Dim f = PlanChange.Open(New AppliForm10)
+        Dim f = Open(Of AppliForm10)(10)
         Assert.Equal("", f.TextBox101.Text)
         f.TextBox101.Text = "建築主事" : f.TextBox102.Text = "456" : f.TextBox106.Text = "山田　太郎"
         f.TextBox108.Text = "第７８９号" : f.ComboBox112.Text = "大阪府知事" : f.TextBox113.Text = "かごの変更"
@@ -25,12 +22,12 @@ Public Class AppliForm10Tests
         Dim seen = Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.Yes)
         Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, seen)
 
-        f = PlanChange.Open(New AppliForm10)
+        f = Open(Of AppliForm10)(10)
         Assert.Equal({"建築主事", "456", "山田　太郎", "第７８９号", "大阪府知事", "かごの変更"},
                      {f.TextBox101.Text, f.TextBox102.Text, f.TextBox106.Text, f.TextBox108.Text, f.ComboBox112.Text, f.TextBox113.Text})
 
         Layer19.Numb = ""
-        Assert.Equal("1/1", PlanChange.Preview(f.Button11))
+        Assert.Equal("1/1", Preview(Of PrintForm10)(Sub() PlanChange.Press(f.Button11)))
         Assert.Equal("456", Layer19.Numb)
         Assert.Equal("大阪府知事", Layer19.BonderName)
 
@@ -41,13 +38,13 @@ Public Class AppliForm10Tests
 
     <Fact>
     Public Sub ReferenceAndListFillTheApplicantAndDeletePageEmptiesTheSheet()
-        Dim f = PlanChange.Open(New AppliForm10)
+        Dim f = Open(Of AppliForm10)(10)
         Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.No)
         PlanChange.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant, Applicant2) VALUES (1, '主事Ａ', '申請者Ａ', '申請者Ａ２')")
         PlanChange.Sql("Shinseikun", "INSERT INTO Table65 (HousingID, OwnerName) VALUES (1, '設置者Ａ')")
         PlanChange.Sql("Shinseikun", "INSERT INTO [Table65-1] (HousingID, ConstName) VALUES (1, '施工者Ａ')")
 
-        f = PlanChange.Open(New AppliForm10)
+        f = Open(Of AppliForm10)(10)
         Dialogs.Answer(Sub() PlanChange.Press(f.Button4), DialogResult.OK)
         Assert.Equal({"主事Ａ", "申請者Ａ", "申請者Ａ２"}, {f.TextBox101.Text, f.TextBox106.Text, f.TextBox107.Text})
 
@@ -56,12 +53,12 @@ Public Class AppliForm10Tests
         Assert.Equal(PlanChange.Sql("ShinSei", "SELECT Name, Name2 FROM ShareTBL5 ORDER BY Name LIMIT 1 OFFSET 1"), {f.TextBox106.Text, f.TextBox107.Text})
         Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.Yes)
 
-        f = PlanChange.Open(New AppliForm10)
+        f = Open(Of AppliForm10)(10)
         Assert.Equal("主事Ａ", f.TextBox101.Text)
         Dialogs.Answer(Sub() PlanChange.Press(f.Button1), DialogResult.Yes)
         Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.No)
         ' The first page is gone; the elevator sheets of the base application (Table65, 65-1) remain.
-        Assert.Equal("1/2", PlanChange.Preview(PlanChange.Open(New AppliForm10).Button11))
+        Assert.Equal("1/2", Preview(Of PrintForm10)(Sub() PlanChange.Press(Open(Of AppliForm10)(10).Button11)))
         Assert.Equal("設置者Ａ", Layer65.OwnerName)
     End Sub
 End Class
