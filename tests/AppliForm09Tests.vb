@@ -1,0 +1,156 @@
+Imports MimeZa
+
+' AppliForm09 (計画変更確認申請書・建築物, mode 9) and its PrintForm09, opened as MainForm opens them.
+Public Class AppliForm09Tests
+    Implements IDisposable
+
+    Private ReadOnly work As New WorkFolder
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        PlanChange.CloseAll()
+        PrintSwitch = 0
+        work.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub TakesSavesReopensPreviewsAndPrintsTheApplication()
+        Dim f = Open(Of AppliForm09)(9)
+        Assert.Equal("", f.TextBox101.Text)
+        f.TextBox101.Text = "建築主事" : f.TextBox102.Text = "27" : f.TextBox105.Text = "山田　太郎"
+        f.TextBox109.Text = "第１２３号" : f.ComboBox113.Text = "東京都知事" : f.TextBox114.Text = "階数の変更"
+
+        Dim seen = Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.Yes)
+        Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, seen)
+
+        f = Open(Of AppliForm09)(9)
+        Assert.Equal({"建築主事", "27", "山田　太郎", "第１２３号", "東京都知事", "階数の変更"},
+                     {f.TextBox101.Text, f.TextBox102.Text, f.TextBox105.Text, f.TextBox109.Text, f.ComboBox113.Text, f.TextBox114.Text})
+
+        Layer16.Director = ""
+        Assert.Equal("1/1", Preview(Of PrintForm09)(Sub() PlanChange.Press(f.Button11)))
+        Assert.Equal("建築主事", Layer16.Director)
+        Assert.Equal("東京都知事", Layer16.BonderName)
+
+        Layer16.Director = ""
+        Assert.True(PlanChange.Print(f.Button12))
+        Assert.Equal("建築主事", Layer16.Director)
+    End Sub
+
+    <Fact>
+    Public Sub DeletePageRemovesTheStoredSheetAndNoLeavesItUnsaved()
+        Dim f = Open(Of AppliForm09)(9)
+        f.TextBox101.Text = "建築主事"
+        Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.Yes)
+
+        f = Open(Of AppliForm09)(9)
+        Dialogs.Answer(Sub() PlanChange.Press(f.Button1), DialogResult.Yes)
+        Assert.Equal("", f.TextBox101.Text)
+        f.TextBox101.Text = "別の主事"
+        Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.No)
+
+        f = Open(Of AppliForm09)(9)
+        Assert.Equal("", f.TextBox101.Text)
+        ' Nothing stored for this housing: the PrintForm has no page and closes at once.
+        Assert.True(String.IsNullOrEmpty(Preview(Of PrintForm09)(Sub() PlanChange.Press(f.Button11))))
+    End Sub
+
+    <Fact>
+    Public Sub ReferenceCopiesTheBaseApplicationAndTheListPicksANameRow()
+        Dim f = Open(Of AppliForm09)(9)
+        Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.No)
+        PlanChange.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant, Designer2) VALUES (1, '主事Ａ', '申請者Ａ', '設計者Ｂ')")
+        PlanChange.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director) VALUES (2, '他の物件')")
+
+        f = Open(Of AppliForm09)(9)
+        Dialogs.Answer(Sub() PlanChange.Press(f.Button4), DialogResult.OK)
+        Assert.Equal({"主事Ａ", "申請者Ａ", "", "", "設計者Ｂ"}, {f.TextBox101.Text, f.TextBox105.Text, f.TextBox106.Text, f.TextBox107.Text, f.TextBox108.Text})
+
+        ' The designer list (Button103) writes the picked ShareTBL5 row into the designer lines.
+        PlanChange.Press(f.Button103)
+        Assert.True(f.ListBox1101.Visible)
+        f.ListBox1101.SelectedIndex = 2
+        Dim row = PlanChange.Sql("ShinSei", "SELECT Name, Name2 FROM ShareTBL5 ORDER BY Name LIMIT 1 OFFSET 2")
+        Assert.Equal(row, {f.TextBox107.Text, f.TextBox108.Text})
+        Assert.False(f.ListBox1101.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub RunModeMinusOneDisablesPrintingOnOtherDocuments()
+        Open(Of AppliForm09)(9).Close()
+        RunMode = -1
+        Dim f As New AppliForm09
+        f.Show()
+        Assert.False(f.Button12.Enabled)
+        Assert.True(f.Button11.Enabled)
+    End Sub
+End Class
+
+''' <summary>
+''' Drives the plan-change forms (modes 9 and 10) through their own buttons beside FormStart: a mouse
+''' click, the print path through the print dialog, and SQL on the stand-in's SQLite files.
+''' </summary>
+Public NotInheritable Class PlanChange
+    Public Shared Sub CloseAll()
+        Dim open As New List(Of Form)
+        For Each f As Form In Application.OpenForms
+            open.Add(f)
+        Next
+        For Each f As Form In open
+            f.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>A click as the mouse gives it: the button takes the focus (the edited box hands its value on), then clicks.</summary>
+    Public Shared Sub Press(ByVal button As Button)
+        button.Focus()
+        button.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a print button and answers the print dialog with OK; the PrintForm then prints to
+    ''' CurrentPrinterName and closes. True when the print queue got a new job.
+    ''' </summary>
+    Public Shared Function Print(ByVal button As Button) As Boolean
+        Dim before As Integer = Jobs()
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms
+                                   If d.Modal AndAlso d.Visible AndAlso d.GetType().Name = "DialogForm" Then
+                                       d.DialogResult = DialogResult.OK
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Press(button)
+        t.Dispose()
+        Return Jobs() > before
+    End Function
+
+    Private Shared Function Jobs() As Integer
+        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("lpstat", "-W all -o PDF") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim lines = p.StandardOutput.ReadToEnd().Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries).Length
+        p.WaitForExit()
+        Return lines
+    End Function
+
+    ''' <summary>Runs SQL on data\{db}.mdb (SQLite under the OleDb stand-in); returns the first row.</summary>
+    Public Shared Function Sql(ByVal db As String, ByVal command As String) As String()
+        Using c = Common.DbProviderFactories.GetFactory("Mono.Data.Sqlite").CreateConnection()
+            c.ConnectionString = "Data Source=" & Path.Combine("data", db & ".mdb")
+            c.Open()
+            Using cmd = c.CreateCommand()
+                cmd.CommandText = command
+                Using r = cmd.ExecuteReader()
+                    If Not r.Read() Then Return New String() {}
+                    Dim row(r.FieldCount - 1) As String
+                    For i As Integer = 0 To row.Length - 1
+                        row(i) = Convert.ToString(r.GetValue(i))
+                    Next
+                    Return row
+                End Using
+            End Using
+        End Using
+    End Function
+End Class
