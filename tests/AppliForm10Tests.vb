@@ -12,7 +12,7 @@ Public Class AppliForm10Tests
         work.Dispose()
     End Sub
 
-    <Fact(Skip:="stubs/WinFormsBinding writes the pick that the list's SelectedIndexChanged puts into TextBox106 while Load fills ShareTBL5 (form hidden) into the stored row; passes when WriteBackBinding skips controls that are not Visible")>
+    <Fact>
     Public Sub TakesSavesReopensPreviewsAndPrintsTheApplication()
         Dim f = Open(Of AppliForm10)(10)
         Assert.Equal("", f.TextBox101.Text)
