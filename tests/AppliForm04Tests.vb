@@ -93,7 +93,7 @@ Public Class AppliForm04Tests
     End Sub
 
     <Fact>
-    Public Sub ReferenceCalendarAndPostalCodeFillTheirFields()
+    Public Sub ReferenceListCalendarAndPostalCodeFillTheirFields()
         Dim f = Open(Of AppliForm04)(4)
         Dim r As DataRow = f.dsShinseikun.Table1.NewRow()
         r("HousingID") = 1 : r("Director") = "建築主事" : r("Applicant") = "山田　太郎"
@@ -101,6 +101,12 @@ Public Class AppliForm04Tests
         Dialogs.Answer(Sub() Click(f, "Button4"), DialogResult.OK)
         Assert.Equal("建築主事", f.TextBox1001.Text)
         Assert.Equal("山田　太郎", f.TextBox1005.Text)
+
+        Click(f, "Button1002")
+        f.ListBox1101.SelectedIndex = 0
+        Assert.Equal("佐藤建築設計事務所", f.TextBox1005.Text)
+        Assert.Equal("一級建築士　佐藤　一郎", f.TextBox1006.Text)
+        Assert.False(f.ListBox1101.Visible)
 
         Click(f, "Button1001")
         Dim d As New Date(2018, 3, 5)
