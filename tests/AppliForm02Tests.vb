@@ -1,4 +1,5 @@
 Imports MimeZa
+Imports RenmeTec
 
 ' AppliForm02 (確認申請書・昇降機, mode 2) opened as RenmeTec's start opens it, and its PrintForm02.
 Public Class AppliForm02Tests
@@ -7,43 +8,39 @@ Public Class AppliForm02Tests
     Private ReadOnly work As New WorkFolder
 
     Public Sub New()
-        RunMode = 1 : ApplicationMode = KAKUNIN_SHOKOKI : SelectIndex = 7 : MaxRidgeNum = 1
+        RunMode = 1 : ApplicationMode = KAKUNIN_SHOKOKI : MaxRidgeNum = 1
         CurrentHousingName = "テスト１" : ApplicationName = DocumentsItem(ApplicationMode - 1)
         CurrentPrinterName = "PDF"
         SysLoad()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        RunMode = 1 : SelectIndex = 0
+        RunMode = 1 : SelectIndex = 0 : PrintSwitch = 0
         work.Dispose()
     End Sub
 
-    Private Shared Function Open() As Form
-        Dim f As New RenmeTec.AppliForm02
+    Private Shared Function Open(ByVal housing As Integer) As AppliForm02
+        SelectIndex = housing
+        Dim f As New AppliForm02
         f.Show()
         Application.DoEvents()
         Return f
     End Function
 
-    Private Shared Function C(ByVal f As Form, ByVal name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
-    ''' <summary>Types into a field and leaves it, as the user does before the next field.</summary>
-    Private Shared Sub Type(ByVal f As Form, ByVal name As String, ByVal text As String)
-        Dim box As Control = C(f, name)
+    ''' <summary>Types into a field and leaves it for the next one, as the user does.</summary>
+    Friend Shared Sub Type(ByVal f As Form, ByVal box As Control, ByVal text As String)
         box.Focus()
         box.Text = text
         f.SelectNextControl(box, True, True, True, True)
         Application.DoEvents()
     End Sub
 
-    Private Shared Sub Press(ByVal f As Form, ByVal name As String)
-        CType(C(f, name), Button).PerformClick()
+    Friend Shared Sub Press(ByVal b As Button)
+        b.PerformClick()
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Runs action; each time a form of the given type opens, handler gets it.</summary>
+    ''' <summary>Runs action; each form of the named class that shows meanwhile is handed to handler.</summary>
     Friend Shared Sub WhenOpen(ByVal typeName As String, ByVal handler As Action(Of Form), ByVal action As Action)
         Dim seen As New List(Of Form)
         Dim t As New Timer With {.Interval = 300}
@@ -62,36 +59,102 @@ Public Class AppliForm02Tests
         End Try
     End Sub
 
+    Private Shared Sub CloseAnswering(ByVal f As AppliForm02, ByVal answer As DialogResult)
+        Dialogs.Answer(Sub() Press(f.Button15), answer)
+    End Sub
+
     <Fact>
     Public Sub OpensEmptyTakesBothPagesSavesReopensAndPrints()
-        Dim f As Form = Open()
-        Assert.Equal("", C(f, "TextBox1001").Text)
-        Type(f, "TextBox1001", "建築主事　甲")
-        Type(f, "TextBox1005", "申請　太郎")
-        Press(f, "Button002")
-        Assert.Equal("第二面", C(f, "TextBox001").Text)
-        Type(f, "Edit2001", "設置　花子")
-        Type(f, "TextBox2107", "備考あり")
-        Dim asked = Dialogs.Answer(Sub() Press(f, "Button15"), DialogResult.Yes)
-        Assert.Single(asked)
+        Dim f As AppliForm02 = Open(7)
+        Assert.Equal("", f.TextBox1001.Text)
+        Type(f, f.TextBox1001, "建築主事　甲")
+        Press(f.Button002)
+        Assert.Equal("第二面", f.TextBox001.Text)
+        Type(f, f.Edit2001, "設置　花子")
+        Type(f, f.TextBox2107, "備考あり")
+        Assert.Single(Dialogs.Answer(Sub() Press(f.Button15), DialogResult.Yes))
 
-        f = Open()
-        Assert.Equal("建築主事　甲", C(f, "TextBox1001").Text)
-        Press(f, "Button002")
-        Assert.Equal("設置　花子", C(f, "Edit2001").Text)
-        Assert.Equal("備考あり", C(f, "TextBox2107").Text)
+        f = Open(7)
+        Assert.Equal("建築主事　甲", f.TextBox1001.Text)
+        Press(f.Button002)
+        Assert.Equal("設置　花子", f.Edit2001.Text)
+        Assert.Equal("備考あり", f.TextBox2107.Text)
 
         Dim pages As String = ""
         WhenOpen("PrintForm02", Sub(p)
-                                    pages = C(p, "TextBox1").Text
-                                    CType(C(p, "Button16"), Button).PerformClick()
-                                End Sub, Sub() Press(f, "Button11"))
+                                    pages = CType(p, PrintForm02).TextBox1.Text
+                                    CType(p, PrintForm02).Button16.PerformClick()
+                                End Sub, Sub() Press(f.Button11))
         Assert.Equal("1/3", pages)
         Assert.Equal("建築主事　甲", Layer64.Director)
 
         Layer65_1.Note = ""
-        WhenOpen("DialogForm", Sub(d) d.DialogResult = DialogResult.OK, Sub() Press(f, "Button12"))
+        WhenOpen("DialogForm", Sub(d) d.DialogResult = DialogResult.OK, Sub() Press(f.Button12))
         Assert.Equal("備考あり", Layer65_1.Note)
-        Dialogs.Answer(Sub() Press(f, "Button15"), DialogResult.No)
+        CloseAnswering(f, DialogResult.No)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteEmptiesOnlyThisHousingsPageAndNoKeepsTheStoredData()
+        Dim f As AppliForm02 = Open(8)
+        Type(f, f.TextBox1001, "他の物件")
+        CloseAnswering(f, DialogResult.Yes)
+        f = Open(7)
+        Type(f, f.TextBox1001, "消す物件")
+        Press(f.Button002)
+        Type(f, f.Edit2001, "消す設置者")
+        CloseAnswering(f, DialogResult.Yes)
+
+        f = Open(7)
+        Dialogs.Answer(Sub() Press(f.Button1), DialogResult.Yes)
+        Assert.Equal("", f.TextBox1001.Text)
+        Type(f, f.TextBox1005, "保存しない")
+        Press(f.Button002)
+        Dialogs.Answer(Sub() Press(f.Button1), DialogResult.Yes)
+        Assert.Equal("", f.Edit2001.Text)
+        CloseAnswering(f, DialogResult.No)
+
+        f = Open(7)
+        Assert.Equal("", f.TextBox1001.Text & f.TextBox1005.Text)
+        Press(f.Button002)
+        Assert.Equal("", f.Edit2001.Text)
+        CloseAnswering(f, DialogResult.No)
+        f = Open(8)
+        Assert.Equal("他の物件", f.TextBox1001.Text)
+        CloseAnswering(f, DialogResult.No)
+    End Sub
+
+    <Fact>
+    Public Sub ReferencePickListAndPostalCodeFillTheFields()
+        Dim f As AppliForm02 = Open(7)
+        Dim r As DataRow = f.dsShinseikun.Table1.NewRow()
+        r("HousingID") = 7 : r("Director") = "建築主事　乙" : r("Applicant") = "建築　一郎"
+        f.dsShinseikun.Table1.Rows.Add(r)
+        Dialogs.Answer(Sub() Press(f.Button4), DialogResult.OK)
+        Assert.Equal("建築主事　乙", f.TextBox1001.Text)
+        Assert.Equal("建築　一郎", f.TextBox1005.Text)
+
+        Press(f.Button002)
+        Press(f.Button2301)
+        f.ListBox2201.SelectedIndex = 1
+        Assert.Equal("鈴木　花子", f.Edit2001.Text)
+        Assert.Equal("神奈川県", f.ComboBox2004.Text)
+        Type(f, f.Mask2015, "1600023")
+        Assert.Equal("東京都", f.ComboBox2016.Text)
+        Assert.Equal("新宿区西新宿", f.TextBox2017.Text)
+        CloseAnswering(f, DialogResult.No)
+    End Sub
+
+    <Fact>
+    Public Sub InputModeBlocksPrintingAndAHousingWithoutDataHasNoPreview()
+        RunMode = -1
+        Dim f As AppliForm02 = Open(9)
+        Assert.False(f.Button12.Enabled)
+        CloseAnswering(f, DialogResult.No)
+
+        Dim p As New PrintForm02
+        p.Show()
+        Application.DoEvents()
+        Assert.True(p.IsDisposed)
     End Sub
 End Class

@@ -604,7 +604,7 @@ skip:
 
         Select Case ii
 
-            Case 1101
+            Case 1102
                 ListBox1101.Visible = False
 
             Case 2201
