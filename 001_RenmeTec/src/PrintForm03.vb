@@ -354,24 +354,24 @@ Partial Public Class PrintForm03
 		'y?[WO?Lwp(y?[W0?)
 
 		'?j
-		e.Graphics.DrawLine(myPen, posx, posy + 118.5, posx + 142.5, posy + 118.5)
-		e.Graphics.DrawLine(myPen, posx, posy + 140.5, posx + 142.5, posy + 140.5)
-		e.Graphics.DrawLine(myPen, posx, posy + 149.5, posx + 142.5, posy + 149.5)
-		e.Graphics.DrawLine(myPen, posx, posy + 176.5, posx + 142.5, posy + 176.5)
+		e.Graphics.DrawLine(myPen, posx, posy + 118.5F, posx + 142.5F, posy + 118.5F)
+		e.Graphics.DrawLine(myPen, posx, posy + 140.5F, posx + 142.5F, posy + 140.5F)
+		e.Graphics.DrawLine(myPen, posx, posy + 149.5F, posx + 142.5F, posy + 149.5F)
+		e.Graphics.DrawLine(myPen, posx, posy + 176.5F, posx + 142.5F, posy + 176.5F)
 
 		'c?
-		e.Graphics.DrawLine(myPen, posx, posy + 118.5, posx, posy + 176.5)
-		e.Graphics.DrawLine(myPen, posx + 142.5, posy + 118.5, posx + 142.5, posy + 176.5)
+		e.Graphics.DrawLine(myPen, posx, posy + 118.5F, posx, posy + 176.5F)
+		e.Graphics.DrawLine(myPen, posx + 142.5F, posy + 118.5F, posx + 142.5F, posy + 176.5F)
 
 		' i = 0 and 1 give the rules at 158.5 and 167.5 mm (158.5 + 9 × 1). They split the left
 		' box (0 to 37) and the right box (105.5 to 142.5) into rows for date, number and stamp.
 		For i = 0 To 1
-			e.Graphics.DrawLine(myPen, posx, posy + 158.5 + 9 * i, posx + 37, posy + 158.5 + 9 * i)
-			e.Graphics.DrawLine(myPen, posx + 105.5, posy + 158.5 + 9 * i, posx + 142.5, posy + 158.5 + 9 * i)
+			e.Graphics.DrawLine(myPen, posx, posy + 158.5F + 9 * i, posx + 37, posy + 158.5F + 9 * i)
+			e.Graphics.DrawLine(myPen, posx + 105.5F, posy + 158.5F + 9 * i, posx + 142.5F, posy + 158.5F + 9 * i)
 		Next
 
-		e.Graphics.DrawLine(myPen, posx + 37, posy + 140.5, posx + 37, posy + 176.5)
-		e.Graphics.DrawLine(myPen, posx + 105.5, posy + 140.5, posx + 105.5, posy + 176.5)
+		e.Graphics.DrawLine(myPen, posx + 37, posy + 140.5F, posx + 37, posy + 176.5F)
+		e.Graphics.DrawLine(myPen, posx + 105.5F, posy + 140.5F, posx + 105.5F, posy + 176.5F)
 
 
 		'y?[WO?Lwp?(y?[W0?)
