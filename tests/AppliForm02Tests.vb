@@ -19,12 +19,17 @@ Public Class AppliForm02Tests
         work.Dispose()
     End Sub
 
-    Private Shared Function Open(ByVal housing As Integer) As AppliForm02
+    ''' <summary>A new form of type T for the housing, shown and loaded.</summary>
+    Friend Shared Function Open(Of T As {Form, New})(ByVal housing As Integer) As T
         SelectIndex = housing
-        Dim f As New AppliForm02
+        Dim f As New T
         f.Show()
         Application.DoEvents()
         Return f
+    End Function
+
+    Private Shared Function Open(ByVal housing As Integer) As AppliForm02
+        Return Open(Of AppliForm02)(housing)
     End Function
 
     ''' <summary>Types into a field and leaves it for the next one, as the user does.</summary>

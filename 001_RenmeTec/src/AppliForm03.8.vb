@@ -578,7 +578,7 @@ On_Error:
         Dim ctlNo As Integer
         ctlNo = sender.tabindex
         Select Case ctlNo
-            Case 1101
+            Case 1102
                 ListBox1101.Visible = False
             Case 2201
                 ListBox2201.Visible = False

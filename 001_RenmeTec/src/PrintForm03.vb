@@ -7,7 +7,7 @@ Partial Public Class PrintForm03
 	Private pageMax As Integer      'y?[W?
 	Private LayerNum As Integer     'y?[W?C???uo^?
 	Private page2 As Integer        '???y?[W
-	Private PageAttr(,) As Integer  '?v?????[m
+	Private PageAttr(2, 1) As Integer  '?v?????[m
 
 	Private xmax As Single          '?`xW
 	Private posx, posy As Single    '???[
@@ -119,6 +119,7 @@ Partial Public Class PrintForm03
 			odaShinseikun67.Dispose()
 			odaShinseikun67_1.Dispose()
 			Me.Close()
+			Exit Sub
 		End If
 
 		Me.Visible = True
