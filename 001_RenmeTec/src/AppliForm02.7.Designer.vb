@@ -453,8 +453,8 @@ Partial Public Class AppliForm02
         '
         Me.ListBox2271.ContextMenu = Me.ContextMenu2
         Me.ListBox2271.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ListBox2271.DataSource = Me.dsShinsei.ShareTBL9
-        Me.ListBox2271.DisplayMember = "Process"
+        Me.ListBox2271.DataSource = Me.dsShinsei
+        Me.ListBox2271.DisplayMember = "ShareTBL9.Process"
         Me.ListBox2271.Location = New System.Drawing.Point(640, 1652)
         Me.ListBox2271.Name = "ListBox2271"
         Me.ListBox2271.Size = New System.Drawing.Size(264, 121)

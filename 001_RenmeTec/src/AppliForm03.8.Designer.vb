@@ -231,8 +231,8 @@ Partial Public Class AppliForm03
         '
         Me.ListBox2241.ContextMenu = Me.ContextMenu2
         Me.ListBox2241.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ListBox2241.DataSource = Me.dsShinsei.ShareTBL4
-        Me.ListBox2241.DisplayMember = "Name"
+        Me.ListBox2241.DataSource = Me.dsShinsei
+        Me.ListBox2241.DisplayMember = "ShareTBL4.Name"
         Me.ListBox2241.Location = New System.Drawing.Point(640, 1164)
         Me.ListBox2241.Name = "ListBox2241"
         Me.ListBox2241.Size = New System.Drawing.Size(136, 134)
@@ -244,8 +244,8 @@ Partial Public Class AppliForm03
         '
         Me.ListBox2211.ContextMenu = Me.ContextMenu2
         Me.ListBox2211.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ListBox2211.DataSource = Me.dsShinsei.ShareTBL2
-        Me.ListBox2211.DisplayMember = "Name"
+        Me.ListBox2211.DataSource = Me.dsShinsei
+        Me.ListBox2211.DisplayMember = "ShareTBL2.Name"
         Me.ListBox2211.Location = New System.Drawing.Point(640, 348)
         Me.ListBox2211.Name = "ListBox2211"
         Me.ListBox2211.Size = New System.Drawing.Size(136, 134)
@@ -257,8 +257,8 @@ Partial Public Class AppliForm03
         '
         Me.ListBox2201.ContextMenu = Me.ContextMenu2
         Me.ListBox2201.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ListBox2201.DataSource = Me.dsShinsei.ShareTBL1
-        Me.ListBox2201.DisplayMember = "Name"
+        Me.ListBox2201.DataSource = Me.dsShinsei
+        Me.ListBox2201.DisplayMember = "ShareTBL1.Name"
         Me.ListBox2201.Location = New System.Drawing.Point(640, 46)
         Me.ListBox2201.Name = "ListBox2201"
         Me.ListBox2201.Size = New System.Drawing.Size(320, 134)
