@@ -1,0 +1,122 @@
+Imports MimeZa
+Imports RenmeTec
+
+' AppliForm02 (確認申請書・昇降機, mode 2) opened as RenmeTec's start opens it, and its PrintForm02.
+Public Class AppliForm02Tests
+    Implements IDisposable
+
+    Private ReadOnly work As New WorkFolder
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RunMode = 1 : PrintSwitch = 0
+        work.Dispose()
+    End Sub
+
+    ''' <summary>A new form of type T for another housing than FormStart.Open's first one.</summary>
+    Friend Shared Function OpenFor(Of T As {Form, New})(ByVal housing As Integer) As T
+        SelectIndex = housing
+        Dim f As New T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Friend Shared Sub CloseAnswering(ByVal f As Form, ByVal answer As DialogResult)
+        Dialogs.Answer(Sub() Click(f, "Button15"), answer)
+    End Sub
+
+    <Fact>
+    Public Sub OpensEmptyTakesBothPagesSavesReopensAndPrints()
+        Dim f = Open(Of AppliForm02)(KAKUNIN_SHOKOKI)
+        Assert.Equal("", C(f, "TextBox1001").Text)
+        Type(f, "TextBox1001", "建築主事　甲")
+        Click(f, "Button002")
+        Assert.Equal("第二面", C(f, "TextBox001").Text)
+        Type(f, "Edit2001", "設置　花子")
+        Type(f, "TextBox2107", "備考あり")
+        Assert.Single(CloseSaving(f))
+
+        f = Open(Of AppliForm02)(KAKUNIN_SHOKOKI)
+        Assert.Equal("建築主事　甲", C(f, "TextBox1001").Text)
+        Click(f, "Button002")
+        Assert.Equal("設置　花子", C(f, "Edit2001").Text)
+        Assert.Equal("備考あり", C(f, "TextBox2107").Text)
+        Assert.Equal("1/3", Preview(Of PrintForm02)(Sub() Click(f, "Button11")))
+        Assert.Equal("建築主事　甲", Layer64.Director)
+        CloseAnswering(f, DialogResult.No)
+
+        Layer65_1.Note = ""
+        PrintSwitch = 1
+        Dim p As New PrintForm02
+        p.Show()
+        Application.DoEvents()
+        Assert.True(p.IsDisposed)
+        Assert.Equal("備考あり", Layer65_1.Note)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteEmptiesOnlyThisHousingsPageAndNoKeepsTheStoredData()
+        Dim f = Open(Of AppliForm02)(KAKUNIN_SHOKOKI)
+        Type(f, "TextBox1001", "消す物件")
+        Click(f, "Button002")
+        Type(f, "Edit2001", "消す設置者")
+        CloseSaving(f)
+        f = OpenFor(Of AppliForm02)(8)
+        Type(f, "TextBox1001", "他の物件")
+        CloseSaving(f)
+
+        f = OpenFor(Of AppliForm02)(1)
+        Dialogs.Answer(Sub() Click(f, "Button1"), DialogResult.Yes)
+        Assert.Equal("", C(f, "TextBox1001").Text)
+        Type(f, "TextBox1005", "保存しない")
+        Click(f, "Button002")
+        Dialogs.Answer(Sub() Click(f, "Button1"), DialogResult.Yes)
+        Assert.Equal("", C(f, "Edit2001").Text)
+        CloseAnswering(f, DialogResult.No)
+
+        f = OpenFor(Of AppliForm02)(1)
+        Assert.Equal("", C(f, "TextBox1001").Text & C(f, "TextBox1005").Text)
+        Click(f, "Button002")
+        Assert.Equal("", C(f, "Edit2001").Text)
+        CloseAnswering(f, DialogResult.No)
+        f = OpenFor(Of AppliForm02)(8)
+        Assert.Equal("他の物件", C(f, "TextBox1001").Text)
+        CloseAnswering(f, DialogResult.No)
+    End Sub
+
+    <Fact>
+    Public Sub ReferencePickListAndPostalCodeFillTheFields()
+        Dim f = Open(Of AppliForm02)(KAKUNIN_SHOKOKI)
+        Dim r As DataRow = f.dsShinseikun.Table1.NewRow()
+        r("HousingID") = 1 : r("Director") = "建築主事　乙" : r("Applicant") = "建築　一郎"
+        f.dsShinseikun.Table1.Rows.Add(r)
+        Dialogs.Answer(Sub() Click(f, "Button4"), DialogResult.OK)
+        Assert.Equal("建築主事　乙", C(f, "TextBox1001").Text)
+        Assert.Equal("建築　一郎", C(f, "TextBox1005").Text)
+
+        Click(f, "Button002")
+        Click(f, "Button2301")
+        f.ListBox2201.SelectedIndex = 1
+        Assert.Equal("鈴木　花子", C(f, "Edit2001").Text)
+        Assert.Equal("神奈川県", C(f, "ComboBox2004").Text)
+        Type(f, "Mask2015", "1600023")
+        Assert.Equal("東京都", C(f, "ComboBox2016").Text)
+        Assert.Equal("新宿区西新宿", C(f, "TextBox2017").Text)
+        CloseAnswering(f, DialogResult.No)
+    End Sub
+
+    <Fact>
+    Public Sub InputModeBlocksPrintingAndAHousingWithoutDataHasNoPreview()
+        Dim f = Open(Of AppliForm02)(KAKUNIN_SHOKOKI)
+        CloseAnswering(f, DialogResult.No)
+        RunMode = -1
+        f = OpenFor(Of AppliForm02)(1)
+        Assert.False(f.Button12.Enabled)
+        CloseAnswering(f, DialogResult.No)
+
+        Dim p As New PrintForm02
+        p.Show()
+        Application.DoEvents()
+        Assert.True(p.IsDisposed)
+    End Sub
+End Class
