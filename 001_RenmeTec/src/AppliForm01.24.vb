@@ -200,7 +200,7 @@ err_htn:
         ElseIf PanelNum = 4 Then
             Msgs = "第" & RidgeNum & "棟のデータを削除します。"
         Else
-            Msgs = "第" & RidgeNum & "棟" & FloorNum & "階のデータを削除します。"
+            Msgs = "第" & RidgeNum & "棟" & CurrentFloorNum & "階のデータを削除します。"
         End If
         Dim vFilter As String
         Dim I, J, Msgcode As Integer
@@ -332,7 +332,7 @@ err_htn:
             Case 5
                 Msgcode = MsgBox(Msgs, MsgBoxStyle.Question + MsgBoxStyle.YesNo, "削除")
                 If Msgcode = MsgBoxResult.Yes Then
-                    vFilter = "HousingID = " & SelectIndex & " And Numb = " & RidgeNum & " And Floor = " & FloorNum
+                    vFilter = "HousingID = " & SelectIndex & " And Numb = " & RidgeNum & " And Floor = " & CurrentFloorNum
                     DataView5.RowFilter = vFilter
                     J = DataView5.Count
                     If J > 0 Then

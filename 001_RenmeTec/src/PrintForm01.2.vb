@@ -214,7 +214,7 @@ Partial Public Class PrintForm01
     ''' the same name, and a null column leaves it empty. With no row, every field is empty.
     ''' </summary>
     Private Function PushTable(Of T As Structure)(ByVal dv As DataView) As T
-        Dim layer As Object = New T
+        Dim layer As ValueType = New T
         Dim f As System.Reflection.FieldInfo
         If dv.Count > 0 Then
             For Each f In GetType(T).GetFields()
