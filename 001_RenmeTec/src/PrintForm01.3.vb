@@ -224,7 +224,7 @@ Partial Public Class PrintForm01
     End Sub
 
     ''' <summary>
-    ''' Draws a 面 as rows 4.4 mm apart under its title: r(i)(0) is the item and r(i)(1) the entered
+    ''' Draws a 面 as rows 4.8 mm apart under its title: r(i)(0) is the item and r(i)(1) the entered
     ''' value. An item 【n.…】 opens a section under a rule, an item in parentheses a block; the
     ''' value of an item longer than 16 characters goes on the next row.
     ''' </summary>
@@ -234,18 +234,18 @@ Partial Public Class PrintForm01
         DrawPositionStr(e, title, posx, posy, xmax, 9, 1)
         For Each row In r
             If row(0) Like "【#*" Then
-                DrawKeisen(e, posx, y - 0.5F, 1, xmax)
+                DrawKeisen(e, posx, y - 0.3F, 1, xmax)
                 DrawStr(e, row(0), posx, y, 9, 1)
             ElseIf row(0) Like "(*" Then
                 DrawStr(e, row(0), posx + 3.5F, y, 9, 1)
             Else
                 DrawStr(e, row(0), posx + 7, y, 9, 1)
             End If
-            If Len(row(0)) > 16 And row(1) <> "" Then y = y + 4.4F
+            If Len(row(0)) > 16 And row(1) <> "" Then y = y + 4.8F
             If row(1) <> "" Then DrawStr(e, row(1), posx + 60, y, PrintFontSize, PrintFontBold)
-            y = y + 4.4F
+            y = y + 4.8F
         Next
-        DrawKeisen(e, posx, y - 0.5F, 1, xmax)
+        DrawKeisen(e, posx, y - 0.3F, 1, xmax)
     End Sub
 
     '建築士の欄（代理者、設計者、工事監理者）
