@@ -24,6 +24,16 @@ Public Class WriteBackBinding
         End If
     End Sub
 
+    ''' <summary>
+    ''' An empty box means no value. Mono parses an empty text for a number column even when nobody
+    ''' typed in the box, and keeps the focus there when that fails; .NET leaves an untouched box
+    ''' alone.
+    ''' </summary>
+    Protected Overrides Sub OnParse(ByVal cevent As ConvertEventArgs)
+        If "".Equals(cevent.Value) AndAlso cevent.DesiredType IsNot GetType(String) Then cevent.Value = DBNull.Value
+        MyBase.OnParse(cevent)
+    End Sub
+
     Private Sub ControlTextChanged(ByVal sender As Object, ByVal e As EventArgs)
         ' While its form is hidden (its Load still running) a binding is not yet live on .NET.
         Dim cm As BindingManagerBase = BindingManagerBase
