@@ -4,7 +4,7 @@ Imports MimeZa
 Friend Module FormStart
     Friend Function Open(Of T As {Form, New})(ByVal mode As Integer) As T
         Module1.RunMode = 1 : Module1.ApplicationMode = mode : Module1.SelectIndex = 1 : Module1.MaxRidgeNum = 2
-        Module1.CurrentHousingName = "テスト１" : Module1.ApplicationName = Module1.DocumentsItem(mode - 1)
+        Module1.CurrentHousingName = "テスト１" : If mode <> Module1.HOUSING_DELETE Then Module1.ApplicationName = Module1.DocumentsItem(mode - 1)
         Module1.CurrentPrinterName = "PDF"
         Module1.SysLoad()
         For i As Integer = 0 To 3

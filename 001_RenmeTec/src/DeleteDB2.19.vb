@@ -1,6 +1,15 @@
 Partial Public Class DeleteDB2
 	Inherits System.Windows.Forms.Form
 	
+	Private Sub DeleteDB2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+		'データ削除プロシージャー呼出し
+		DeleteDataBase()
+
+		Me.Close()
+
+	End Sub
+
 	''' <summary>
 	''' Deletes every row whose HousingID equals SelectIndex from each application-form table, then
 	''' writes those deletions back through the matching adapter. The first step loads all tables
