@@ -25,9 +25,9 @@ Partial Public Class AppliForm06
     Friend WithEvents Furigana As New GrapeCity.Win.Input.ImeHandler
 
     ''' <summary>
-    ''' VB array bounds are inclusive, so (1) gives two entries, indexes 0 and 1.
+    ''' VB array bounds are inclusive, so (2) gives three entries, indexes 0 to 2, one a page.
     ''' </summary>
-    Dim PanelName(1) As String                  '共通パネル調整数保持用
+    Dim PanelName(2) As String                  '共通パネル調整数保持用
     ''' <summary>
     ''' 27 flags, indexes 0 to 26.
     ''' </summary>

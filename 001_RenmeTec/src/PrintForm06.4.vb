@@ -38,7 +38,7 @@ Partial Public Class PrintForm06
     ''' 2 is attached sheet 1 and 3 is attached sheet 2. Column 1 is the page within that layer.
     ''' Rows from pageMax onward are never read.
     ''' </summary>
-    Dim PageAttr(,) As Integer                    ' 帳票ページ数
+    Dim PageAttr(5, 1) As Integer                 ' 帳票ページ数
     ''' <summary>
     ''' Index into PageAttr of the next page to draw. It keeps its value between PrintPage calls.
     ''' </summary>
