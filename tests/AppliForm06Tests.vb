@@ -7,7 +7,7 @@ Public Class AppliForm06Tests
     Private ReadOnly work As New WorkFolder
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Module1.PrintSwitch = 0
+        Module1.RunMode = 1 : Module1.PrintSwitch = 0
         work.Dispose()
     End Sub
 
@@ -17,7 +17,7 @@ Public Class AppliForm06Tests
         Using b As New Drawing.Bitmap(4, 4)
             b.Save(picture, Drawing.Imaging.ImageFormat.Png)
         End Using
-        Dim f = Open(Of AppliForm06)(6)
+        Dim f = Open(Of AppliForm06)(KENCHIKU_GAIYO)
         Assert.Equal("建築計画概要書", f.Text)
         Type(f, "Edit2001", "山田太郎")
         Type(f, "Mask2003", "100-0005")
@@ -29,15 +29,15 @@ Public Class AppliForm06Tests
         C(f, "Label4001").Text = picture
         Assert.Contains("閉じる: 編集結果が保存されていません。保存しますか？", CloseSaving(f))
 
-        f = Open(Of AppliForm06)(6)
+        f = Open(Of AppliForm06)(KENCHIKU_GAIYO)
         Assert.Equal("山田太郎", C(f, "Edit2001").Text)
         Assert.Equal("千代田区丸の内", C(f, "TextBox2005").Text)
         Click(f, "Button002")
         Assert.Equal("一丁目1番", C(f, "TextBox3002").Text)
-        Assert.Equal(120.5, CDbl(CType(C(f, "Number3018"), GrapeCity.Win.Input.Number).Value))
+        Assert.Equal(120.5, CDbl(f.Number3018.Value))
         Click(f, "Button002")
         Assert.Equal(picture, C(f, "Label4001").Text)
-        Assert.NotNull(CType(C(f, "PictureBox4001"), PictureBox).Image)
+        Assert.NotNull(f.PictureBox4001.Image)
 
         Assert.Equal("1/6", Preview(Of PrintForm06)(Sub() Click(f, "Button11")))
         Assert.Equal("山田太郎", Module1.Layer21.OwnerName)
@@ -55,20 +55,20 @@ Public Class AppliForm06Tests
     ''' <summary>Page three, the last of three, is deleted from the database with its delete button.</summary>
     <Fact>
     Public Sub ThirdPageIsDeleted()
-        Dim f = Open(Of AppliForm06)(6)
+        Dim f = Open(Of AppliForm06)(KENCHIKU_GAIYO)
         Click(f, "Button002")
         Click(f, "Button002")
         C(f, "Label4002").Text = "plan.png"
         CloseSaving(f)
 
-        f = Open(Of AppliForm06)(6)
+        f = Open(Of AppliForm06)(KENCHIKU_GAIYO)
         Click(f, "Button002")
         Click(f, "Button002")
         Assert.Equal("plan.png", C(f, "Label4002").Text)
         Assert.Equal({"削除: 第三面のデータを削除します。"}, Dialogs.Answer(Sub() Click(f, "Button3"), DialogResult.Yes))
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
 
-        f = Open(Of AppliForm06)(6)
+        f = Open(Of AppliForm06)(KENCHIKU_GAIYO)
         Click(f, "Button002")
         Click(f, "Button002")
         Assert.Equal("", C(f, "Label4002").Text)
@@ -77,13 +77,14 @@ Public Class AppliForm06Tests
 
     ''' <summary>
     ''' The first page takes the owner from the owner list (ShareTBL1) and, through 参照, from the
-    ''' stored building application (Table2) of the same housing.
+    ''' stored building application (Table2) of the same housing; in the simple mode (RunMode -1)
+    ''' printing through the print dialog is off.
     ''' </summary>
     <Fact>
     Public Sub FirstPageFillsFromListAndBuildingApplication()
-        Dim f = Open(Of AppliForm06)(6)
+        Dim f = Open(Of AppliForm06)(KENCHIKU_GAIYO)
         Click(f, "Button2301")
-        CType(C(f, "ListBox2201"), ListBox).SelectedIndex = 1
+        f.ListBox2201.SelectedIndex = 1
         Assert.Equal("鈴木　花子", C(f, "Edit2001").Text)
         Assert.Equal("横浜市中区山下町10番地", C(f, "TextBox2005").Text)
 
@@ -94,9 +95,17 @@ Public Class AppliForm06Tests
         f.odaShinseikun2.Update(f.dsShinseikun, "Table2")
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
 
-        f = Open(Of AppliForm06)(6)
+        f = Open(Of AppliForm06)(KENCHIKU_GAIYO)
         Dialogs.Answer(Sub() Click(f, "Button1"), DialogResult.OK)
         Assert.Equal("佐藤花子", C(f, "Edit2001").Text)
+        Assert.True(f.Button12.Enabled)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
+
+        Module1.RunMode = -1
+        f = New AppliForm06
+        f.Show()
+        Application.DoEvents()
+        Assert.False(f.Button12.Enabled)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
     End Sub
 End Class

@@ -1335,7 +1335,7 @@ Partial Public Class AppliForm06
         Me.Button11.Size = New System.Drawing.Size(23, 22)
         Me.Button11.TabIndex = 11
         Me.Button11.TabStop = False
-        Me.ToolTip1.SetToolTip(Me.Button11, "第一面の印刷プレビュー")
+        Me.ToolTip1.SetToolTip(Me.Button11, "申請書の印刷プレビュー")
         '
         'Button12
         '
@@ -1345,7 +1345,7 @@ Partial Public Class AppliForm06
         Me.Button12.Size = New System.Drawing.Size(23, 22)
         Me.Button12.TabIndex = 12
         Me.Button12.TabStop = False
-        Me.ToolTip1.SetToolTip(Me.Button12, "全面の印刷")
+        Me.ToolTip1.SetToolTip(Me.Button12, "申請書の印刷")
         '
         'Button13
         '
