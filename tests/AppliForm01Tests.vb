@@ -1,0 +1,131 @@
+Imports MimeZa
+Imports RenmeTec
+
+' AppliForm01 (確認申請書・建築物, mode 1) and its PrintForm01, opened as RenmeTec's start opens them.
+Public Class AppliForm01Tests
+    Implements IDisposable
+
+    Private ReadOnly work As New WorkFolder
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+            f.Dispose()
+        Next
+        RunMode = 1 : PrintSwitch = 0
+        Array.Clear(MaxFloorNum, 0, MaxFloorNum.Length)
+        work.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub TakesSavesReopensPreviewsAndPrintsItsFivePages()
+        Dim f = Open(Of AppliForm01)(1)
+        Assert.Equal("", f.TextBox1001.Text)
+        Type(f, "TextBox1001", "建築主事")
+        Click(f, "Button002") : Type(f, "Edit2001", "山田　太郎")
+        Click(f, "Button002") : Type(f, "TextBox3002", "一丁目１番")
+        Click(f, "Button002") : Type(f, "ComboBox4003", "一戸建ての住宅")
+        Click(f, "Button002") : Type(f, "TextBox5005", "2.8") : Type(f, "TextBox5025", "階の備考")
+        Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, CloseSaving(f))
+
+        f = Open(Of AppliForm01)(1)
+        Dim shown As New List(Of String) From {f.TextBox1001.Text}
+        Click(f, "Button002") : shown.Add(f.Edit2001.Text)
+        Click(f, "Button002") : shown.Add(f.TextBox3002.Text)
+        Click(f, "Button002") : shown.Add(f.ComboBox4003.Text)
+        Click(f, "Button002") : shown.AddRange({f.TextBox5005.Text, f.TextBox5025.Text})
+        Assert.Equal({"建築主事", "山田　太郎", "一丁目１番", "一戸建ての住宅", "2.8", "階の備考"}, shown)
+
+        ' 第一面, four sheets of 第二面, two of 第三面, the building's 第四面 and its floor's 第五面.
+        Layer1.Director = "" : Layer5.Other = ""
+        Assert.Equal("1/9", Preview(Of PrintForm01)(Sub() Click(f, "Button11")))
+        Assert.Equal({"建築主事", "山田　太郎", "一丁目１番", "一戸建ての住宅", "階の備考"}, {Layer1.Director, Layer2.OwnerName, Layer3.Address0102, Layer4.UseName1, Layer5.Other})
+        Layer5.Other = ""
+        Assert.True(PrintThroughDialog(f))
+        Assert.Equal("階の備考", Layer5.Other)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteOnPageFiveRemovesTheFloorShownAndKeepsTheOthers()
+        Dim f = Open(Of AppliForm01)(1)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
+        MaxFloorNum(0, 0) = 1 : MaxFloorNum(0, 1) = 1
+        f = New AppliForm01 : f.Show()
+        For i As Integer = 1 To 4 : Click(f, "Button002") : Next
+        Assert.Equal("-1階", f.TextBox003.Text)
+        Type(f, "TextBox5005", "3.1")
+        Click(f, "Button006") : Type(f, "TextBox5005", "2.9")
+        Assert.Equal("1階", f.TextBox003.Text)
+        Click(f, "Button005")
+        Assert.Equal("削除: 第1棟-1階のデータを削除します。", Dialogs.Answer(Sub() Click(f, "Button2"), DialogResult.Yes)(0))
+        Assert.Equal("", f.TextBox5005.Text)
+        CloseSaving(f)
+
+        f = New AppliForm01 : f.Show()
+        For i As Integer = 1 To 4 : Click(f, "Button002") : Next
+        Assert.Equal("", f.TextBox5005.Text)
+        Click(f, "Button006")
+        Assert.Equal("2.9", f.TextBox5005.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesThePageAndNoAtCloseKeepsTheStoredValues()
+        Dim f = Open(Of AppliForm01)(1)
+        Type(f, "TextBox1001", "建築主事")
+        CloseSaving(f)
+
+        f = Open(Of AppliForm01)(1)
+        Dialogs.Answer(Sub() Click(f, "Button3"), DialogResult.Yes)
+        Assert.Equal("", f.TextBox1001.Text)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
+        Assert.Equal("建築主事", Open(Of AppliForm01)(1).TextBox1001.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PostalCodeFillsAnEmptyAddressOnly()
+        Dim f = Open(Of AppliForm01)(1)
+        Click(f, "Button002")
+        Type(f, "Mask2003", "160-0023")
+        Assert.Equal({"東京都", "新宿区西新宿"}, {f.ComboBox2004.Text, f.TextBox2005.Text})
+        Type(f, "TextBox2017", "手書きの住所")
+        Type(f, "Mask2015", "100-0001")
+        Assert.Equal({"", "手書きの住所"}, {f.ComboBox2016.Text, f.TextBox2017.Text})
+    End Sub
+
+    <Fact>
+    Public Sub RunModeMinusOneDisablesPrintingThroughTheDialog()
+        Dim f = Open(Of AppliForm01)(1)
+        Type(f, "TextBox1001", "建築主事")
+        CloseSaving(f)
+        RunMode = -1
+        f = New AppliForm01 : f.Show()
+        Assert.False(f.Button12.Enabled)
+        Dim p As New PrintForm01
+        p.Show()
+        Assert.False(p.Button11.Enabled)
+    End Sub
+
+    ''' <summary>
+    ''' Clicks the print button, answers the print dialog with OK; PrintForm01 then prints on
+    ''' CurrentPrinterName and closes. True when the PDF queue got a new job.
+    ''' </summary>
+    Private Function PrintThroughDialog(ByVal f As AppliForm01) As Boolean
+        Dim before As Integer = Jobs()
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                   If d.Modal AndAlso d.Visible AndAlso d.GetType().Name = "DialogForm" Then d.DialogResult = DialogResult.OK
+                               Next
+                           End Sub
+        t.Start()
+        Click(f, "Button12")
+        t.Dispose()
+        Return Jobs() > before
+    End Function
+
+    Private Function Jobs() As Integer
+        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("lpstat", "-W all -o PDF") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim n = p.StandardOutput.ReadToEnd().Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries).Length
+        p.WaitForExit()
+        Return n
+    End Function
+End Class

@@ -1,0 +1,123 @@
+Imports MimeZa
+Imports RenmeTec
+
+''' <summary>Printing through a form's print button (PrintSwitch 1), shared by the RenmeTec form tests.</summary>
+Friend Module DirectPrint
+    ''' <summary>
+    ''' Clicks the print button: the print dialog is answered with OK and the print form must print
+    ''' and close itself (it is closed after 20 s otherwise). True when it closed by itself and a
+    ''' new job reached the PDF queue's folder ($HOME/PDF).
+    ''' </summary>
+    Friend Function PrintsToPdf(ByVal f As Form, ByVal button As String) As Boolean
+        Dim pdf As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim before As Integer = If(Directory.Exists(pdf), Directory.GetFiles(pdf).Length, 0)
+        Dim closed As Boolean = True
+        Dim clock = Diagnostics.Stopwatch.StartNew()
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each w As Form In Application.OpenForms
+                                   If Not w.Modal OrElse Not w.Visible Then Continue For
+                                   If w.GetType().Assembly Is GetType(Form).Assembly Then
+                                       w.DialogResult = DialogResult.OK
+                                   ElseIf clock.ElapsedMilliseconds > 20000 Then
+                                       closed = False
+                                       w.Close()
+                                   End If
+                                   Exit For
+                               Next
+                           End Sub
+        t.Start()
+        Click(f, button)
+        t.Dispose()
+        For i As Integer = 1 To 100
+            If Directory.Exists(pdf) AndAlso Directory.GetFiles(pdf).Length > before Then Return closed
+            Threading.Thread.Sleep(200)
+        Next
+        Return False
+    End Function
+End Module
+
+Public Class AppliForm04Tests
+    Implements IDisposable
+
+    Private ReadOnly work As New WorkFolder
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        work.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub EnteredPagesAreSavedOnCloseReopenedPreviewedAndPrinted()
+        Dim f = Open(Of AppliForm04)(4)
+        Assert.Equal("", f.TextBox1001.Text)
+        Type(f, "TextBox1001", "大阪市長")
+        Click(f, "Button002")
+        Assert.Equal("", f.Edit2001.Text)
+        Type(f, "Edit2001", "山田　太郎")
+        Type(f, "TextBox2094", "30")
+        Assert.Single(CloseSaving(f))
+
+        f = Open(Of AppliForm04)(4)
+        Assert.Equal("大阪市長", f.TextBox1001.Text)
+        Click(f, "Button002")
+        Assert.Equal("山田　太郎", f.Edit2001.Text)
+        Assert.Equal("30", f.TextBox2094.Text)
+
+        Module1.Layer11.Director = "" : Module1.Layer12.OwnerName = "" : Module1.Layer12_1.StartDateYear = ""
+        Assert.Equal("1/3", Preview(Of PrintForm04)(Sub() Click(f, "Button11")))
+        Assert.Equal("大阪市長", Module1.Layer11.Director)
+        Assert.Equal("山田　太郎", Module1.Layer12.OwnerName)
+        Assert.Equal("30", Module1.Layer12_1.StartDateYear)
+        Assert.True(PrintsToPdf(f, "Button12"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DeleteEmptiesThePageOfThisHousingOnly()
+        Dim f = Open(Of AppliForm04)(4)
+        Dim r As DataRow = f.dsShinseikun.Table11.NewRow()
+        r("HousingID") = 2 : r("Director") = "主事2"
+        f.dsShinseikun.Table11.Rows.Add(r)
+        Type(f, "TextBox1001", "主事1")
+        CloseSaving(f)
+
+        f = Open(Of AppliForm04)(4)
+        Assert.Equal("主事1", f.TextBox1001.Text)
+        Assert.Single(Dialogs.Answer(Sub() Click(f, "Button1"), DialogResult.Yes))
+        Assert.Equal("", f.TextBox1001.Text)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
+        f = Open(Of AppliForm04)(4)
+        Assert.Equal("", f.TextBox1001.Text)
+        Assert.Equal("主事2", f.dsShinseikun.Table11.Select("HousingID = 2")(0)("Director"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ReferenceListCalendarAndPostalCodeFillTheirFields()
+        Dim f = Open(Of AppliForm04)(4)
+        Dim r As DataRow = f.dsShinseikun.Table1.NewRow()
+        r("HousingID") = 1 : r("Director") = "建築主事" : r("Applicant") = "山田　太郎"
+        f.dsShinseikun.Table1.Rows.Add(r)
+        Dialogs.Answer(Sub() Click(f, "Button4"), DialogResult.OK)
+        Assert.Equal("建築主事", f.TextBox1001.Text)
+        Assert.Equal("山田　太郎", f.TextBox1005.Text)
+
+        Click(f, "Button1002")
+        f.ListBox1101.SelectedIndex = 0
+        Assert.Equal("佐藤建築設計事務所", f.TextBox1005.Text)
+        Assert.Equal("一級建築士　佐藤　一郎", f.TextBox1006.Text)
+        Assert.False(f.ListBox1101.Visible)
+
+        Click(f, "Button1001")
+        Dim d As New Date(2018, 3, 5)
+        GetType(MonthCalendar).GetMethod("OnDateSelected", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(f.MonthCalendar1001, {New DateRangeEventArgs(d, d)})
+        Assert.Equal({"30", "3", "5"}, {f.TextBox1002.Text, f.TextBox1003.Text, f.TextBox1004.Text})
+
+        Click(f, "Button002")
+        Type(f, "Mask2003", "160-0023")
+        Assert.Equal("東京都", f.ComboBox2004.Text)
+        Assert.Equal("新宿区西新宿", f.TextBox2005.Text)
+        f.Close()
+    End Sub
+End Class
