@@ -69,26 +69,4 @@ Err_:
         End If
     End Sub
 
-    '****************************************************************
-    '   チェックボックスで書き換えた隠しラベルの値を表示中の委任状に書き込む
-    '   （ラベルは入力を確定しないので、バインドだけでは値が委任状データに戻らない）
-    '****************************************************************
-    Private Sub HiddenLabels_TextChanged(sender As Object, e As EventArgs) _
-        Handles Label115.TextChanged, Label116.TextChanged, Label117.TextChanged, Label118.TextChanged, _
-            Label119.TextChanged, Label120.TextChanged, Label121.TextChanged, Label128.TextChanged
-        Dim row As DataRowView
-        Dim field As String
-        Dim txt As String
-
-        If BindingContext(DataView90).Count = 0 Then Exit Sub
-        row = CType(BindingContext(DataView90).Current, DataRowView)
-        field = CType(sender, Control).DataBindings("Text").BindingMemberInfo.BindingField
-        txt = CType(sender, Control).Text
-        If IsDBNull(row(field)) And txt <> "" Then
-            row(field) = txt
-        ElseIf Not IsDBNull(row(field)) AndAlso CStr(row(field)) <> txt Then
-            If txt = "" Then row(field) = DBNull.Value Else row(field) = txt
-        End If
-    End Sub
-
 End Class
