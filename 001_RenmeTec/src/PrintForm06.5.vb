@@ -192,7 +192,7 @@ Partial Public Class PrintForm06
         ' The width is measured with ＭＳ 明朝 at size 14. If DrawStr draws the title in another face
         ' or size, the subtitle will overlap the title or leave a gap after it.
         dottedFont = New Font("ＭＳ 明朝", 14, FontStyle.Regular)
-        sizee = MeasureStringInPage(e.Graphics, strr, dottedFont)
+        sizee = MeasureStringInPage(strr, dottedFont)
         ' The subtitle goes right after the measured title width plus a gap of 2. MeasureString
         ' returns its size in the Graphics page unit, so this sum lines up only if the posx
         ' offsets use that same unit.

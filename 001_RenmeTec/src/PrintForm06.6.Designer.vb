@@ -89,7 +89,7 @@ Partial Public Class PrintForm06
         DrawStr(e, flg, posx + 48.5F, posy, 14, 1)
         '大タイトルの幅を求める
         title_fon = New Font("ＭＳ 明朝", 14)
-        title_size = MeasureStringInPage(e.Graphics, flg, title_fon)
+        title_size = MeasureStringInPage(flg, title_fon)
 
         '小タイトル
         tmp = posx + title_size.Width + 48.5F + 2

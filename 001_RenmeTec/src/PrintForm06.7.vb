@@ -463,16 +463,17 @@ Partial Public Class PrintForm06
         LoxLD = New Point(CInt(POSX) _
                          , CInt(POSY + 116.5!))
 
-        ' DrawImage with three points takes them as upper-left, upper-right, lower-left, so this
-        ' order must be kept; swapping them mirrors or skews the picture. The image is stretched
-        ' to xmax wide and 103 high (116.5 - 13.5), whatever its own aspect ratio.
+        ' The three points are upper-left, upper-right, lower-left. The image is stretched to the
+        ' rectangle they span, xmax wide and 103 high (116.5 - 13.5), whatever its own aspect
+        ' ratio; it is drawn into that rectangle, as libgdiplus does not scale a picture drawn on
+        ' three points in millimetres.
         rcdLoxs1 = {Lox1, Lox2, LoxLD}
 
         ' An empty path leaves the upper image area blank.
         If Layer23.Picture1 <> "" Then
 
             pic1 = Image.FromFile(Layer23.Picture1)
-            e.Graphics.DrawImage(pic1, rcdLoxs1)
+            e.Graphics.DrawImage(pic1, New Rectangle(Lox1.X, Lox1.Y, Lox2.X - Lox1.X, LoxLD.Y - Lox1.Y))
 
         End If
 
@@ -497,7 +498,7 @@ Partial Public Class PrintForm06
         If Layer23.Picture2 <> "" Then
 
             pic2 = Image.FromFile(Layer23.Picture2)
-            e.Graphics.DrawImage(pic2, rcdLoxs2)
+            e.Graphics.DrawImage(pic2, New Rectangle(Lox3.X, Lox3.Y, Lox4.X - Lox3.X, LoxLD2.Y - Lox3.Y))
 
         End If
 

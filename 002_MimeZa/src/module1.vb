@@ -3637,27 +3637,34 @@ L0:
     ''' its default of FontStyle.Regular when no case matches.
     ''' </summary>
     ''' <summary>
+    ''' Mono's libgdiplus sizes printer text for a 96-dpi screen on a page measured in 1/72 inch, so
+    ''' on the printer (not in the preview) text is drawn at 72/96 to come out at its size.
+    ''' </summary>
+    Private ReadOnly PrinterTextScale As Single = If(Type.GetType("Mono.Runtime") Is Nothing, 1.0F, 72.0F / 96.0F)
+
+    ''' <summary>
     ''' DrawString at (x0, y0) in page units. Mono's libgdiplus reads the point of DrawString in
     ''' device units whatever the PageUnit, but moves text with the transform, so the text is drawn
     ''' at the origin of a page moved to (x0, y0); .NET draws it at the same place.
     ''' </summary>
-    Private Sub DrawStringAt(ByVal g As Graphics, ByVal str As String, ByVal f As Font, ByVal b As Brush, ByVal x0 As Single, ByVal y0 As Single)
-        g.TranslateTransform(x0, y0)
-        g.DrawString(str, f, b, 0, 0)
-        g.TranslateTransform(-x0, -y0)
+    Private Sub DrawStringAt(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal str As String, ByVal f As Font, ByVal b As Brush, ByVal x0 As Single, ByVal y0 As Single)
+        Dim state As Drawing2D.GraphicsState = e.Graphics.Save()
+        e.Graphics.TranslateTransform(x0, y0)
+        If e.Graphics.DpiX = e.PageSettings.PrinterResolution.X Then e.Graphics.ScaleTransform(PrinterTextScale, PrinterTextScale)
+        e.Graphics.DrawString(str, f, b, 0, 0)
+        e.Graphics.Restore(state)
     End Sub
 
     ''' <summary>
     ''' MeasureString in millimetres, the page unit of every PrintForm. libgdiplus measures in device
-    ''' units whatever the PageUnit, so the size is measured in pixels and turned into millimetres,
-    ''' which gives the same on .NET.
+    ''' units whatever the PageUnit, and a printer's device units differ from its DpiX, so the size is
+    ''' measured in pixels on a bitmap and turned into millimetres, which gives the same on .NET.
     ''' </summary>
-    Public Function MeasureStringInPage(ByVal g As Graphics, ByVal str As String, ByVal f As Font) As SizeF
-        Dim unit As GraphicsUnit = g.PageUnit
-        g.PageUnit = GraphicsUnit.Pixel
-        Dim size As SizeF = g.MeasureString(str, f)
-        g.PageUnit = unit
-        Return New SizeF(size.Width * 25.4F / g.DpiX, size.Height * 25.4F / g.DpiY)
+    Public Function MeasureStringInPage(ByVal str As String, ByVal f As Font) As SizeF
+        Using b As New Bitmap(1, 1), g As Graphics = Graphics.FromImage(b)
+            Dim size As SizeF = g.MeasureString(str, f)
+            Return New SizeF(size.Width * 25.4F / g.DpiX, size.Height * 25.4F / g.DpiY)
+        End Using
     End Function
 
     Public Sub DrawStr(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal str As String, ByVal x0 As Single, ByVal y0 As Single, ByVal n As Integer, ByVal styl As Integer)
@@ -3675,7 +3682,7 @@ L0:
         ' The font size n is in points, whatever unit the page uses for positions.
         Font_obj = New Font(PrintFontName, n, ft)
 
-        DrawStringAt(e.Graphics, str, Font_obj, BlackBrush, x0, y0)
+        DrawStringAt(e, str, Font_obj, BlackBrush, x0, y0)
     End Sub
 
 
@@ -3699,10 +3706,10 @@ L0:
                 ft = FontStyle.Bold
         End Select
         Font_obj = New Font(PrintFontName, n, ft)
-        破線Size = MeasureStringInPage(e.Graphics, str, Font_obj)
+        破線Size = MeasureStringInPage(str, Font_obj)
         ' MeasureString includes a little layout padding around the text, so the centring is
         ' approximate rather than exact to the glyphs.
-        DrawStringAt(e.Graphics, str, Font_obj, BlackBrush, x0 + w / 2 - 破線Size.Width / 2, y0)
+        DrawStringAt(e, str, Font_obj, BlackBrush, x0 + w / 2 - 破線Size.Width / 2, y0)
     End Sub
 
     ''' <summary>
@@ -3724,8 +3731,8 @@ L0:
                 ft = FontStyle.Bold
         End Select
         Font_obj = New Font(PrintFontName, n, ft)
-        破線Size = MeasureStringInPage(e.Graphics, str, Font_obj)
-        DrawStringAt(e.Graphics, str, Font_obj, BlackBrush, x0 - 破線Size.Width, y0)
+        破線Size = MeasureStringInPage(str, Font_obj)
+        DrawStringAt(e, str, Font_obj, BlackBrush, x0 - 破線Size.Width, y0)
     End Sub
 
     ''' <summary>
@@ -3764,7 +3771,7 @@ L0:
             st = Mid(str, i * dv + 1, dv)
             ' The 2.85 line step is fixed and does not change with the font size n.
             i_y = y0 + i * 2.85
-            DrawStringAt(e.Graphics, st, Font_obj, BlackBrush, x0, i_y)
+            DrawStringAt(e, st, Font_obj, BlackBrush, x0, i_y)
         Next
     End Sub
 
