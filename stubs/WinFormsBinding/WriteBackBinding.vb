@@ -1,8 +1,9 @@
-' Stand-in for what .NET's Binding does and Mono's does not: on .NET, EndCurrentEdit writes each
-' bound control's value back to the data source; under Mono only a control that loses the focus
-' does. This Binding writes a Text that code puts into a control (not one being typed into) back to
-' the data source at once, when it differs from the source's value and its form is shown, so that
-' showing a row changes nothing and a value set by code is saved as on .NET.
+' Stand-in for what .NET's Binding does and Mono's does not. On .NET a binding writes a control's
+' value back to the data source when the value has changed, when the control is validated or on
+' EndCurrentEdit; Mono writes it back whenever the control is validated, changed or not, and not on
+' EndCurrentEdit. This Binding writes a changed value back itself: when the control is validated,
+' and at once when code puts a text into a control that is not being typed into (while its form is
+' shown), so that showing or visiting a row changes nothing and a value set by code is saved.
 Imports System.ComponentModel
 Imports System.Windows.Forms
 
@@ -13,37 +14,59 @@ Public Class WriteBackBinding
 
     Public Sub New(ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String)
         MyBase.New(propertyName, dataSource, dataMember)
+        DataSourceUpdateMode = DataSourceUpdateMode.Never
     End Sub
 
-    ''' <summary>The first time data reaches the control, start watching its Text.</summary>
+    ''' <summary>The first time data reaches the control, start watching it.</summary>
     Protected Overrides Sub OnFormat(ByVal cevent As ConvertEventArgs)
         MyBase.OnFormat(cevent)
-        If _watched Is Nothing AndAlso Control IsNot Nothing AndAlso PropertyName = "Text" Then
+        If _watched Is Nothing AndAlso Control IsNot Nothing Then
             _watched = Control
-            AddHandler _watched.TextChanged, AddressOf ControlTextChanged
+            AddHandler _watched.Validating, AddressOf ControlValidating
+            If PropertyName = "Text" Then AddHandler _watched.TextChanged, AddressOf ControlTextChanged
         End If
     End Sub
 
     ''' <summary>
-    ''' An empty box means no value. Mono parses an empty text for a number column even when nobody
-    ''' typed in the box, and keeps the focus there when that fails; .NET leaves an untouched box
-    ''' alone.
+    ''' An empty box means no value. Mono parses an empty text for a number column as a number and
+    ''' keeps the focus there when that fails.
     ''' </summary>
     Protected Overrides Sub OnParse(ByVal cevent As ConvertEventArgs)
         If "".Equals(cevent.Value) AndAlso cevent.DesiredType IsNot GetType(String) Then cevent.Value = DBNull.Value
         MyBase.OnParse(cevent)
     End Sub
 
+    ''' <summary>A value that does not parse keeps the focus in the control.</summary>
+    Private Sub ControlValidating(ByVal sender As Object, ByVal e As CancelEventArgs)
+        Try
+            WriteIfChanged()
+        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException
+            e.Cancel = True
+        End Try
+    End Sub
+
     Private Sub ControlTextChanged(ByVal sender As Object, ByVal e As EventArgs)
         ' While its form is hidden (its Load still running) a binding is not yet live on .NET.
-        Dim cm As BindingManagerBase = BindingManagerBase
         Dim form As Form = _watched.FindForm()
-        If form Is Nothing OrElse Not form.Visible OrElse _watched.Focused OrElse Not IsBinding OrElse cm Is Nothing OrElse cm.Position < 0 OrElse cm.Position >= cm.Count Then Return
-        Dim source As PropertyDescriptor = cm.GetItemProperties().Find(BindingMemberInfo.BindingField, True)
-        If source Is Nothing Then Return
-        Dim value As Object = source.GetValue(cm.Current)
-        Dim shown As String = If(value Is Nothing OrElse TypeOf value Is DBNull, "", value.ToString())
-        If _watched.Text <> shown Then WriteValue()
+        If form Is Nothing OrElse Not form.Visible OrElse _watched.Focused Then Return
+        WriteIfChanged()
     End Sub
+
+    Private Sub WriteIfChanged()
+        Dim cm As BindingManagerBase = BindingManagerBase
+        If Not IsBinding OrElse cm Is Nothing OrElse cm.Position < 0 OrElse cm.Position >= cm.Count Then Return
+        Dim source As PropertyDescriptor = cm.GetItemProperties().Find(BindingMemberInfo.BindingField, True)
+        Dim mine As PropertyDescriptor = TypeDescriptor.GetProperties(_watched).Find(PropertyName, True)
+        If source Is Nothing OrElse mine Is Nothing Then Return
+        If Not SameValue(mine.GetValue(_watched), source.GetValue(cm.Current)) Then WriteValue()
+    End Sub
+
+    Private Shared Function SameValue(ByVal shown As Object, ByVal stored As Object) As Boolean
+        Dim noShown As Boolean = shown Is Nothing OrElse TypeOf shown Is DBNull OrElse "".Equals(shown)
+        Dim noStored As Boolean = stored Is Nothing OrElse TypeOf stored Is DBNull OrElse "".Equals(stored)
+        If noShown OrElse noStored Then Return noShown AndAlso noStored
+        If TypeOf shown Is String OrElse TypeOf stored Is String Then Return shown.ToString() = stored.ToString()
+        Return Convert.ToDecimal(shown) = Convert.ToDecimal(stored)
+    End Function
 
 End Class
