@@ -435,10 +435,8 @@ Partial Public Class AppliForm17
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' None of these fields has an initializer. The two flags start False, the integers start 0,
-    ''' and the five arrays start as Nothing. Indexing PanelName, DispFlag, adrs1, adrs2 or Msg
-    ''' before a ReDim or an assignment throws NullReferenceException. After ReDim x(n) the valid
-    ''' indices run 0 to n, so ReDim Msg(4) gives five slots, 0 through 4.
+    ''' The two flags start False and the integers start 0. PanelName, DispFlag and Msg are sized
+    ''' here (indices 0 to n); adrs1 and adrs2 start as Nothing until Load ReDims them.
     ''' </summary>
     Private LayerEnabled As Boolean
     Private RidgeEnabled As Boolean
@@ -447,16 +445,13 @@ Partial Public Class AppliForm17
     ''' loop from 1 To it runs no times.
     ''' </summary>
     Private MaxPanelNum As Integer
-    ''' <summary>
-    ''' UBound on this array while it is still Nothing throws rather than returning a bound.
-    ''' </summary>
-    Private PanelName() As String
+    Private PanelName(3) As String
     ''' <summary>
     ''' This starts at 0, which is also the first valid index of a VB array, so the default alone
     ''' does not show whether anything has been selected.
     ''' </summary>
     Private SelectPosition As Integer
-    Private DispFlag() As Integer
+    Private DispFlag(13) As Integer
     ''' <summary>
     ''' Arrays are reference objects. Assigning adrs1 to adrs2, or the reverse, makes both names
     ''' share one array, and a change through either name shows in both.
@@ -467,7 +462,7 @@ Partial Public Class AppliForm17
     ''' String elements created by ReDim start as Nothing, so calling a member such as Length on a
     ''' slot that was never filled throws.
     ''' </summary>
-    Private Msg() As String
+    Private Msg(13) As String
 
 #End Region
 

@@ -35,7 +35,7 @@ Partial Public Class PrintForm17
     ''' page, 3 for one page per Table28 row, 4 for the demolition page. Pages are added in that
     ''' order, so the kinds always appear in ascending order.
     ''' </summary>
-    Private PageAttr() As Integer
+    Private PageAttr(200) As Integer
     Private xmax As Single
     Private posx As Single, posy As Single
     ''' <summary>
@@ -49,7 +49,7 @@ Partial Public Class PrintForm17
     ''' Indexed by page index, not by Table28 row. It holds the 1-based position of that page among
     ''' the kind 3 pages.
     ''' </summary>
-    Private wRidgeNum() As Integer
+    Private wRidgeNum(200) As Integer
 
     '施工者情報各コントロールの設定
     Private Sub PrintForm17_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
