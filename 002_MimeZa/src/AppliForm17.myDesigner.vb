@@ -9,7 +9,6 @@ Partial Public Class AppliForm17
 
 		'この呼び出しは Windows フォーム デザイナで必要です。
 		InitializeComponent()
-		MonoBindings.Adapt(Me)
 
 	End Sub
 

@@ -176,7 +176,7 @@ Partial Public Class PrintForm17
         '
         Me.Label1.Location = New System.Drawing.Point(176, 8)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(40, 16)
+        Me.Label1.Size = New System.Drawing.Size(40, 20)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "ページ"
         '
@@ -247,6 +247,10 @@ Partial Public Class PrintForm17
         'HelpProvider1
         '
         Me.HelpProvider1.HelpNamespace = "Kenshin.chm"
+        '
+        'PrintForm17
+        '
+        Me.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         '
         'dsShinseikun
         '
