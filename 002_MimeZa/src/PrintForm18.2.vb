@@ -32,7 +32,7 @@ Partial Public Class PrintForm18
     ''' The row index is the page number in print order, column 0 the layer and column 1 the sheet
     ''' within layer 2; only Load fills the rows.
     ''' </summary>
-    Dim PageAttr(,) As Integer      'ページ属性{レイヤー番号,レイヤー内ページ数}
+    Dim PageAttr(3, 1) As Integer      'ページ属性{レイヤー番号,レイヤー内ページ数}
     Dim xmax As Single          '旗揚げの線の長さ
     Dim posx As Single          '印字開始位置 Ｘ軸
     Dim posy As Single          '印字開始位置 Ｙ軸
@@ -157,7 +157,7 @@ Partial Public Class PrintForm18
 
     'ボタンクリック
     Private Sub Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
-        Handles Button11.Click, Button13.Click, Button14.Click, Button15.Click
+        Handles Button11.Click, Button13.Click, Button14.Click, Button15.Click, Button16.Click
 
         Dim di As DialogResult
 
