@@ -207,10 +207,10 @@ Partial Public Class PrintForm19
         DrawPositionStr(e, "（第二面）", posx, posy, 156, 9, 1)
         DrawStr(e, "【1.除却場所】", posx, posy + 9, 9, 1)
         DrawStr(e, "【2.除却予定年月日】", posx, posy + 13.5, 9, 1)
-        DrawStr(e, "平成", posx + 32, posy + 13.5, 9, 1)
-        DrawStr(e, "年", posx + 46, posy + 13.5, 9, 1)
-        DrawStr(e, "月", posx + 57, posy + 13.5, 9, 1)
-        DrawStr(e, "日", posx + 68, posy + 13.5, 9, 1)
+        DrawStr(e, "平成", posx + 40, posy + 13.5, 9, 1)
+        DrawStr(e, "年", posx + 54, posy + 13.5, 9, 1)
+        DrawStr(e, "月", posx + 65, posy + 13.5, 9, 1)
+        DrawStr(e, "日", posx + 76, posy + 13.5, 9, 1)
 
         DrawStr(e, "【3.主要用途】", posx, posy + 18, 9, 1)
         DrawStr(e, "(1) 居住専用建築物", posx + 32, posy + 18, 9, 1)
@@ -248,9 +248,9 @@ Partial Public Class PrintForm19
         Dim Pos1 As Single
 
         DrawStr(e, Layer52.RemovalAddress1 + Layer52.RemovalAddress2, posx + 32, posy + 9, PrintFontSize, PrintFontBold)
-        If Layer52.RemovalDateYear <> "" Then DrawRightStr(e, Layer52.RemovalDateYear, posx + 45.5, posy + 13.5, PrintFontSize, PrintFontBold)
-        If Layer52.RemovalDateMonth <> "" Then DrawRightStr(e, Layer52.RemovalDateMonth, posx + 56.5, posy + 13.5, PrintFontSize, PrintFontBold)
-        If Layer52.RemovalDateDay <> "" Then DrawRightStr(e, Layer52.RemovalDateDay, posx + 67.5, posy + 13.5, PrintFontSize, PrintFontBold)
+        If Layer52.RemovalDateYear <> "" Then DrawRightStr(e, Layer52.RemovalDateYear, posx + 53.5, posy + 13.5, PrintFontSize, PrintFontBold)
+        If Layer52.RemovalDateMonth <> "" Then DrawRightStr(e, Layer52.RemovalDateMonth, posx + 64.5, posy + 13.5, PrintFontSize, PrintFontBold)
+        If Layer52.RemovalDateDay <> "" Then DrawRightStr(e, Layer52.RemovalDateDay, posx + 75.5, posy + 13.5, PrintFontSize, PrintFontBold)
 
         '主要用途（区分は YotoKubun02、YotoKubun03 の行番号＋１）
         Pos1 = posy + 18 + 4.5 * (Layer52.MainUseNum - 1)
