@@ -45,19 +45,19 @@ Public Class MainForm
         If NumberBeams(0) > 0 Then
             ' Left(SABUN, n) gives n zeros, so 2 yields "###,###,##0.00"; SABUN holds eight zeros,
             ' so anything above 8 still gives eight places.
-            NumberFmt(0) = NumberFmt(0) & "." & Left(SABUN, NumberBeams(0))
+            NumberFmt(0) = NumberFmt(0) & "." & Strings.Left(SABUN, NumberBeams(0))
         End If
         NumericFmt(1) = "{0:n" & NumberBeams(1) & "}"
         NumericFmtLen(1) = Len(NumericFmt(1))
         NumberFmt(1) = "###,###,##0"
         If NumberBeams(1) > 0 Then
-            NumberFmt(1) = NumberFmt(1) & "." & Left(SABUN, NumberBeams(1))
+            NumberFmt(1) = NumberFmt(1) & "." & Strings.Left(SABUN, NumberBeams(1))
         End If
         NumericFmt(2) = "{0:n" & NumberBeams(2) & "}"
         NumericFmtLen(2) = Len(NumericFmt(2))
         NumberFmt(2) = "###,###,##0"
         If NumberBeams(2) > 0 Then
-            NumberFmt(2) = NumberFmt(2) & "." & Left(SABUN, NumberBeams(2))
+            NumberFmt(2) = NumberFmt(2) & "." & Strings.Left(SABUN, NumberBeams(2))
         End If
         ROUNDKEISUP(0) = 10 ^ NumberBeams(2)
         ' The lower factor is 9 / 10^(n+1); for NumberBeams(2) = 2 the upper factor is 100 and
@@ -68,7 +68,7 @@ Public Class MainForm
         NumericFmtLen(3) = Len(NumericFmt(3))
         NumberFmt(3) = "###,###,##0"
         If NumberBeams(3) > 0 Then
-            NumberFmt(3) = NumberFmt(3) & "." & Left(SABUN, NumberBeams(3))
+            NumberFmt(3) = NumberFmt(3) & "." & Strings.Left(SABUN, NumberBeams(3))
         End If
         ROUNDKEISUP(1) = 10 ^ NumberBeams(3)
         ROUNDKEISUM(1) = 1 / 10 ^ (NumberBeams(3) + 1) * 9
