@@ -25,7 +25,7 @@ Partial Public Class PrintForm11
 
     Dim PageMax As Integer
     Dim LayerNum As Integer
-    Dim page2 As Integer, PageAttr(,) As Integer
+    Dim page2 As Integer, PageAttr(2, 1) As Integer
     Dim num As Integer
     Dim xmax As Single, posx As Single, posy As Single
 
