@@ -161,13 +161,16 @@ Public Module ChangeForms
         Dim pages As New List(Of String)
         WhileModal(Sub() Click(f, button),
                    Function(d As Form)
-                       If Not d.GetType().Name.StartsWith("PrintForm") Then Return False
+                       ' A print form with no page closes in its Load: its page box stays empty.
+                       If Not d.GetType().Name.StartsWith("PrintForm") OrElse Texts(d, "TextBox1")(0) = "" Then Return False
                        d.Controls.Find("PrintPreviewControl1", True)(0).Refresh()
                        pages.Add(Texts(d, "TextBox1")(0))
-                       Do While d.Controls.Find("Button14", True)(0).Enabled
+                       Dim last As String
+                       Do
+                           last = Texts(d, "TextBox1")(0)
                            Click(d, "Button14")
-                       Loop
-                       pages.Add(Texts(d, "TextBox1")(0))
+                       Loop Until Texts(d, "TextBox1")(0) = last
+                       pages.Add(last)
                        Click(d, "Button16")
                        Return True
                    End Function)

@@ -193,7 +193,7 @@ Partial Public Class AppliForm12
                 Me.BindingContext(DataView17).EndCurrentEdit()
 
                 Dim cng As Integer
-                cng = -(dsShinseikun.HasChanges)
+                cng = (dsShinseikun.HasChanges)
 
                 If cng = True Then
                     bt = MsgBox("編集結果が保存されていません。保存しますか？", 36, "閉じる")

@@ -14,7 +14,7 @@ Partial Public Class PrintForm12
 	''' There is one row per output page. Column 0 is the layer: 1 for the Table17 first face, 2 for
 	''' Table12 pages. Column 1 picks the Table12 face, 1 or 2. Load writes up to three rows.
 	''' </summary>
-	Private PageAttr As Integer(,) '[ページ数, 属性]
+	Private PageAttr(2, 1) As Integer '[ページ数, 属性]
 
 	Private num As Integer
 
@@ -109,6 +109,7 @@ Partial Public Class PrintForm12
 			odaShinseikun12_1.Dispose()
 			odaShinseikun17.Dispose()
 			Me.Close()
+			Exit Sub
 		End If
 
 		Me.Visible = True
