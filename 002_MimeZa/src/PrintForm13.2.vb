@@ -13,7 +13,7 @@ Partial Public Class PrintForm13
     ''' Sub-page for layout 2: 1 draws PrintLayer14 and 2 draws PrintLayer14_1.
     ''' </summary>
     Private page2 As Integer
-    Private PageAttr(,) As Integer
+    Private PageAttr(2, 1) As Integer
     ''' <summary>
     ''' Index of the next page to be printed by PrintPage; kept between calls.
     ''' </summary>

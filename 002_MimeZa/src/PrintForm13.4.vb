@@ -6,7 +6,7 @@ Partial Public Class PrintForm13
     ''' <summary>
     ''' Page-two printing reads this array at indices 0 to 2 only.
     ''' </summary>
-    Private Constnum() As Integer       '工事種別別工法棟数管理用
+    Private Constnum(2) As Integer      '工事種別別工法棟数管理用
 
     '第四面の印刷
     Private Sub PrintDataLayer14(ByVal e As PrintPageEventArgs, ByVal p As Integer)
