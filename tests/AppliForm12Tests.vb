@@ -1,86 +1,90 @@
 Imports MimeZa
 
-' AppliForm12 (計画変更確認申請書・工作物13号, mode 12) and its PrintForm12.
+' AppliForm12 (計画変更確認申請書・工作物13号, mode 12) and its PrintForm12, opened as MainForm opens them.
 Public Class AppliForm12Tests
     Implements IDisposable
 
     Private ReadOnly work As New WorkFolder
 
-    Public Sub New()
-        ChangeForms.Start(12)
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        ChangeForms.CloseAll()
+        PlanChange.CloseAll()
+        PrintSwitch = 0
         work.Dispose()
     End Sub
 
-    Private Shared ReadOnly Fields() As String = {"TextBox101", "TextBox102", "TextBox103", "TextBox104", "TextBox105", "TextBox106", "TextBox107", "TextBox108", "TextBox109", "TextBox110", "ComboBox111", "TextBox112"}
+    Private Shared Function Fields(ByVal f As AppliForm12) As Control()
+        Return {f.TextBox101, f.TextBox102, f.TextBox103, f.TextBox104, f.TextBox105, f.TextBox106, f.TextBox107, f.TextBox108, f.TextBox109, f.TextBox110, f.ComboBox111, f.TextBox112}
+    End Function
+
     Private Shared ReadOnly Values() As String = {"建築主事", "18", "4", "1", "山田　太郎", "代表取締役", "第４５６号", "17", "12", "24", "大阪府知事", "擁壁の高さの変更"}
 
     <Fact>
     Public Sub TakesSavesReopensPreviewsAndPrintsTheApplication()
-        Dim f As Form = ChangeForms.Open(New AppliForm12)
-        Assert.All(ChangeForms.Texts(f, Fields), Sub(t) Assert.Equal("", t))
-        ChangeForms.Type(f, Fields, Values)
-        Dim seen = Dialogs.Answer(Sub() ChangeForms.Click(f, "Button15"), DialogResult.Yes)
-        Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, seen)
+        Dim f = Open(Of AppliForm12)(12)
+        Assert.All(Fields(f), Sub(c) Assert.Equal("", c.Text))
+        For i As Integer = 0 To Values.Length - 1
+            Type(f, Fields(f)(i).Name, Values(i))
+        Next
+        Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.Yes))
 
-        f = ChangeForms.Open(New AppliForm12)
-        Assert.Equal(Values, ChangeForms.Texts(f, Fields))
+        f = Open(Of AppliForm12)(12)
+        Assert.Equal(Values, Array.ConvertAll(Fields(f), Function(c) c.Text))
 
         ' The second face comes from the base application's Table12 and Table12-1: three pages.
-        ChangeForms.Sql("Shinseikun", "INSERT INTO Table12 (HousingID, OwnerName) VALUES (1, '築造主')")
-        ChangeForms.Sql("Shinseikun", "INSERT INTO [Table12-1] (HousingID, ConstName) VALUES (1, '施工者')")
+        PlanChange.Sql("Shinseikun", "INSERT INTO Table12 (HousingID, OwnerName) VALUES (1, '築造主')")
+        PlanChange.Sql("Shinseikun", "INSERT INTO [Table12-1] (HousingID, ConstName) VALUES (1, '施工者')")
         Layer17.Director = ""
-        Assert.Equal({"1/3", "3/3"}, ChangeForms.Preview(f, "Button11"))
+        Assert.Equal("1/3", Preview(Of PrintForm12)(Sub() PlanChange.Press(f.Button11)))
         Assert.Equal("建築主事", Layer17.Director)
         Assert.Equal("大阪府知事", Layer17.BonderName)
         Assert.Equal("施工者", Layer12_1.ConstName)
 
         Layer17.Director = ""
-        Assert.True(ChangeForms.Print(f, "Button12"))
+        Assert.True(PlanChange.Print(f.Button12))
         Assert.Equal("建築主事", Layer17.Director)
     End Sub
 
     <Fact>
-    Public Sub DeleteRemovesTheStoredPageClearEmptiesItAndNoKeepsItUnsaved()
-        Dim f As Form = ChangeForms.Open(New AppliForm12)
-        ChangeForms.Type(f, Fields, Values)
-        Dialogs.Answer(Sub() ChangeForms.Click(f, "Button15"), DialogResult.Yes)
+    Public Sub DeleteRemovesTheStoredPageClearEmptiesItAndNoLeavesItUnsaved()
+        Dim f = Open(Of AppliForm12)(12)
+        Type(f, "TextBox101", "建築主事")
+        CloseSaving(f)
 
-        f = ChangeForms.Open(New AppliForm12)
-        Dialogs.Answer(Sub() ChangeForms.Click(f, "Button1"), DialogResult.Yes)
-        Assert.Equal({"0"}, ChangeForms.Sql("Shinseikun", "SELECT COUNT(*) FROM Table17"))
-        Assert.Equal("", ChangeForms.Texts(f, "TextBox101")(0))
-        ChangeForms.Type(f, Fields, Values)
-        Dialogs.Answer(Sub() ChangeForms.Click(f, "Button2"), DialogResult.Yes)
-        Assert.All(ChangeForms.Texts(f, Fields), Sub(t) Assert.Equal("", t))
-        ChangeForms.Type(f, {"TextBox101"}, {"別の主事"})
-        Dialogs.Answer(Sub() ChangeForms.Click(f, "Button15"), DialogResult.No)
+        f = Open(Of AppliForm12)(12)
+        Dialogs.Answer(Sub() PlanChange.Press(f.Button1), DialogResult.Yes)
+        Assert.Equal({"0"}, PlanChange.Sql("Shinseikun", "SELECT COUNT(*) FROM Table17"))
+        Assert.Equal("", f.TextBox101.Text)
+        For i As Integer = 0 To Values.Length - 1
+            Type(f, Fields(f)(i).Name, Values(i))
+        Next
+        Dialogs.Answer(Sub() PlanChange.Press(f.Button2), DialogResult.Yes)
+        Assert.All(Fields(f), Sub(c) Assert.Equal("", c.Text))
+        Type(f, "TextBox101", "別の主事")
+        Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.No)
 
-        f = ChangeForms.Open(New AppliForm12)
-        Assert.Equal("", ChangeForms.Texts(f, "TextBox101")(0))
-        ' Nothing stored for this housing: the print form closes without a page.
-        Assert.Equal(New String() {}, ChangeForms.Preview(f, "Button11"))
+        f = Open(Of AppliForm12)(12)
+        Assert.Equal("", f.TextBox101.Text)
+        ' Nothing stored for this housing: the PrintForm has no page and closes at once.
+        Assert.True(AppliForm11Tests.ShowsNoPage(f.Button11))
     End Sub
 
     <Fact>
     Public Sub ReferenceListAndCalendarFillTheirFields()
-        ChangeForms.Open(New AppliForm12).Dispose()
-        ChangeForms.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant, Applicant2) VALUES (2, '他の主事', '他', '他')")
-        ChangeForms.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant) VALUES (1, '主事Ａ', '申請者Ａ')")
-        Dim f As Form = ChangeForms.Open(New AppliForm12)
-        Dialogs.Answer(Sub() ChangeForms.Click(f, "Button4"), DialogResult.OK)
-        Assert.Equal({"主事Ａ", "申請者Ａ", ""}, ChangeForms.Texts(f, "TextBox101", "TextBox105", "TextBox106"))
+        Dim f = Open(Of AppliForm12)(12)
+        Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.No)
+        PlanChange.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant, Applicant2) VALUES (2, '他の主事', '他', '他')")
+        PlanChange.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant) VALUES (1, '主事Ａ', '申請者Ａ')")
 
-        ChangeForms.Click(f, "Button102")
-        Dim row = ChangeForms.Sql("ShinSei", "SELECT Name, Name2 FROM ShareTBL5 ORDER BY Name LIMIT 1 OFFSET 1")
-        ChangeForms.Pick(f, 1)
-        Assert.Equal(row, ChangeForms.Texts(f, "TextBox105", "TextBox106"))
+        f = Open(Of AppliForm12)(12)
+        Dialogs.Answer(Sub() PlanChange.Press(f.Button4), DialogResult.OK)
+        Assert.Equal({"主事Ａ", "申請者Ａ", ""}, {f.TextBox101.Text, f.TextBox105.Text, f.TextBox106.Text})
 
-        ChangeForms.Click(f, "Button101")
-        ChangeForms.PickDate(f, New Date(2005, 3, 9))
-        Assert.Equal({"17", "3", "9"}, ChangeForms.Texts(f, "TextBox102", "TextBox103", "TextBox104"))
+        PlanChange.Press(f.Button102)
+        f.ListBox1101.SelectedIndex = 1
+        Assert.Equal(PlanChange.Sql("ShinSei", "SELECT Name, Name2 FROM ShareTBL5 ORDER BY Name LIMIT 1 OFFSET 1"), {f.TextBox105.Text, f.TextBox106.Text})
+
+        PlanChange.Press(f.Button101)
+        AppliForm11Tests.PickDate(f.MonthCalendar1, New Date(2005, 3, 9))
+        Assert.Equal({"17", "3", "9"}, {f.TextBox102.Text, f.TextBox103.Text, f.TextBox104.Text})
     End Sub
 End Class
