@@ -1,0 +1,126 @@
+Imports MimeZa
+
+' AppliForm11 (計画変更確認申請書・昇降機以外の建築設備, mode 11) and its PrintForm11, opened as MainForm opens them.
+Public Class AppliForm11Tests
+    Implements IDisposable
+
+    Private ReadOnly work As New WorkFolder
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        PlanChange.CloseAll()
+        PrintSwitch = 0
+        work.Dispose()
+    End Sub
+
+    Private Shared Function Fields(ByVal f As AppliForm11) As Control()
+        Return {f.TextBox101, f.TextBox102, f.TextBox103, f.TextBox104, f.TextBox105, f.TextBox106, f.TextBox107, f.TextBox108, f.TextBox109, f.TextBox110, f.TextBox111, f.ComboBox112, f.TextBox113}
+    End Function
+
+    Private Shared ReadOnly Values() As String = {"建築主事", "１２３", "18", "4", "1", "山田　太郎", "代表取締役", "第４５６号", "17", "12", "24", "東京都知事", "換気設備の変更"}
+
+    <Fact>
+    Public Sub TakesSavesReopensPreviewsAndPrintsTheApplication()
+        Dim f = Open(Of AppliForm11)(11)
+        Assert.All(Fields(f), Sub(c) Assert.Equal("", c.Text))
+        For i As Integer = 0 To Values.Length - 1
+            Type(f, Fields(f)(i).Name, Values(i))
+        Next
+        Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.Yes))
+
+        f = Open(Of AppliForm11)(11)
+        Assert.Equal(Values, Array.ConvertAll(Fields(f), Function(c) c.Text))
+
+        ' The second face comes from the base application's Table67 and Table67-1: three pages.
+        PlanChange.Sql("Shinseikun", "INSERT INTO Table67 (HousingID, OwnerName) VALUES (1, '設置者')")
+        PlanChange.Sql("Shinseikun", "INSERT INTO [Table67-1] (HousingID, ConstName) VALUES (1, '施工者')")
+        Layer20.Director = ""
+        Assert.Equal("1/3", Preview(Of PrintForm11)(Sub() PlanChange.Press(f.Button11)))
+        Assert.Equal("建築主事", Layer20.Director)
+        Assert.Equal("東京都知事", Layer20.BonderName)
+        Assert.Equal("施工者", Layer67_1.ConstName)
+
+        Layer20.Director = ""
+        Assert.True(PlanChange.Print(f.Button12))
+        Assert.Equal("建築主事", Layer20.Director)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesTheStoredPageClearEmptiesItAndNoLeavesItUnsaved()
+        Dim f = Open(Of AppliForm11)(11)
+        Type(f, "TextBox101", "建築主事")
+        CloseSaving(f)
+
+        f = Open(Of AppliForm11)(11)
+        Dialogs.Answer(Sub() PlanChange.Press(f.Button1), DialogResult.Yes)
+        Assert.Equal({"0"}, PlanChange.Sql("Shinseikun", "SELECT COUNT(*) FROM Table20"))
+        Assert.Equal("", f.TextBox101.Text)
+        For i As Integer = 0 To Values.Length - 1
+            Type(f, Fields(f)(i).Name, Values(i))
+        Next
+        Dialogs.Answer(Sub() PlanChange.Press(f.Button2), DialogResult.Yes)
+        Assert.All(Fields(f), Sub(c) Assert.Equal("", c.Text))
+        Type(f, "TextBox101", "別の主事")
+        Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.No)
+
+        f = Open(Of AppliForm11)(11)
+        Assert.Equal("", f.TextBox101.Text)
+        ' Nothing stored for this housing: the PrintForm has no page and closes at once.
+        Assert.True(ShowsNoPage(f.Button11))
+    End Sub
+
+    <Fact>
+    Public Sub ReferenceListAndCalendarFillTheirFields()
+        Dim f = Open(Of AppliForm11)(11)
+        Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.No)
+        PlanChange.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant, Applicant2) VALUES (2, '他の主事', '他', '他')")
+        PlanChange.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant) VALUES (1, '主事Ａ', '申請者Ａ')")
+
+        f = Open(Of AppliForm11)(11)
+        Dialogs.Answer(Sub() PlanChange.Press(f.Button4), DialogResult.OK)
+        Assert.Equal({"主事Ａ", "申請者Ａ", ""}, {f.TextBox101.Text, f.TextBox106.Text, f.TextBox107.Text})
+
+        PlanChange.Press(f.Button102)
+        f.ListBox1101.SelectedIndex = 1
+        Assert.Equal(PlanChange.Sql("ShinSei", "SELECT Name, Name2 FROM ShareTBL5 ORDER BY Name LIMIT 1 OFFSET 1"), {f.TextBox106.Text, f.TextBox107.Text})
+        Assert.False(f.ListBox1101.Visible)
+
+        PlanChange.Press(f.Button103)
+        PickDate(f.MonthCalendar1, New Date(2005, 3, 9))
+        Assert.Equal({"17", "3", "9"}, {f.TextBox109.Text, f.TextBox110.Text, f.TextBox111.Text})
+        Assert.False(f.MonthCalendar1.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub RunModeMinusOneDisablesPrintingOnOtherDocuments()
+        Open(Of AppliForm11)(11).Close()
+        RunMode = -1
+        Dim f As New AppliForm11
+        f.Show()
+        Assert.False(f.Button12.Enabled)
+        Assert.True(f.Button11.Enabled)
+    End Sub
+
+    ''' <summary>Clicks a preview button; True when its print form closes without showing a page.</summary>
+    Friend Shared Function ShowsNoPage(ByVal button As Button) As Boolean
+        Dim shown As Boolean = False
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                   If d.Modal AndAlso d.Visible AndAlso d.Name.StartsWith("PrintForm") AndAlso C(d, "TextBox1").Text <> "" Then
+                                       shown = True
+                                       Click(d, "Button16")
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        PlanChange.Press(button)
+        t.Dispose()
+        Return Not shown
+    End Function
+
+    ''' <summary>A day picked on the calendar, as a mouse click on it raises DateSelected.</summary>
+    Friend Shared Sub PickDate(ByVal calendar As MonthCalendar, ByVal day As Date)
+        Assert.True(calendar.Visible)
+        GetType(MonthCalendar).GetMethod("OnDateSelected", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(calendar, {New DateRangeEventArgs(day, day)})
+    End Sub
+End Class
