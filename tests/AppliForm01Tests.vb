@@ -122,10 +122,4 @@ Public Class AppliForm01Tests
         Return Jobs() > before
     End Function
 
-    Private Function Jobs() As Integer
-        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("lpstat", "-W all -o PDF") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim n = p.StandardOutput.ReadToEnd().Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries).Length
-        p.WaitForExit()
-        Return n
-    End Function
 End Class

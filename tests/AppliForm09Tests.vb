@@ -128,12 +128,6 @@ Public NotInheritable Class PlanChange
         Return Jobs() > before
     End Function
 
-    Private Shared Function Jobs() As Integer
-        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("lpstat", "-W all -o PDF") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim lines = p.StandardOutput.ReadToEnd().Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries).Length
-        p.WaitForExit()
-        Return lines
-    End Function
 
     ''' <summary>Runs SQL on data\{db}.mdb (SQLite under the OleDb stand-in); returns the first row.</summary>
     Public Shared Function Sql(ByVal db As String, ByVal command As String) As String()

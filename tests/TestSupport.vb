@@ -71,3 +71,17 @@ Public Module Dialogs
         Return CStr(fi.GetValue(f))
     End Function
 End Module
+
+Public Module PrintQueue
+    ''' <summary>The number of the newest job the PDF queue has taken (CUPS numbers jobs upwards).</summary>
+    Public Function Jobs() As Integer
+        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("lpstat", "-W all -o PDF") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim newest As Integer = 0
+        For Each line As String In p.StandardOutput.ReadToEnd().Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+            Dim id As Integer
+            If Integer.TryParse(line.Split(" "c)(0).Replace("PDF-", ""), id) Then newest = Math.Max(newest, id)
+        Next
+        p.WaitForExit()
+        Return newest
+    End Function
+End Module

@@ -1076,8 +1076,8 @@ Partial Public Class AppliForm11
         '
         Me.ListBox1101.ContextMenu = Me.ContextMenu2
         Me.ListBox1101.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ListBox1101.DataSource = Me.dsShinsei.ShareTBL5
-        Me.ListBox1101.DisplayMember = "Name"
+        Me.ListBox1101.DataSource = Me.dsShinsei
+        Me.ListBox1101.DisplayMember = "ShareTBL5.Name"
         Me.ListBox1101.Location = New System.Drawing.Point(656, 24)
         Me.ListBox1101.Name = "ListBox1101"
         Me.ListBox1101.Size = New System.Drawing.Size(320, 134)
