@@ -16,11 +16,10 @@ Partial Public Class PrintForm07
     Friend WithEvents DataView34_2 As System.Data.DataView
 
     ''' <summary>
-    ''' Supervision status grid indexed (stage row, column). PushTable34 writes indexes up to (8, 5)
-    ''' and never resizes it, so it must already be dimensioned to at least 9 by 6 before that
-    ''' method runs.
+    ''' Supervision status grid indexed (stage row, column), 9 by 6: PushTable34 writes indexes up
+    ''' to (8, 5).
     ''' </summary>
-    Dim SuperSitu(,) As String
+    Dim SuperSitu(8, 5) As String
 
     ''' <summary>
     ''' Loads owner, representative architect, designers 1-4, supervisors 1-4, equipment contacts

@@ -123,6 +123,7 @@ Partial Public Class PrintForm07
             Me.odaShinseikun34_1.Dispose()
             Me.odaShinseikun34_2.Dispose()
             Me.Close()
+            Exit Sub
         End If
 
         Me.Visible = True
@@ -374,24 +375,24 @@ Partial Public Class PrintForm07
         DrawCheckBox(e, posx + 10, posy + 160.5)
         DrawCheckBox(e, posx + 70, posy + 160.5)
         DrawCheckBox(e, posx + 10, posy + 165.5)
-        e.Graphics.DrawLine(wPen, posx, posy + 174, posx + 142.5, posy + 174)
-        e.Graphics.DrawLine(wPen, posx, posy + 196, posx + 142.5, posy + 196)
-        e.Graphics.DrawLine(wPen, posx, posy + 205, posx + 142.5, posy + 205)
-        e.Graphics.DrawLine(wPen, posx, posy + 232, posx + 142.5, posy + 232)
+        e.Graphics.DrawLine(wPen, posx, posy + 174, posx + 142.5F, posy + 174)
+        e.Graphics.DrawLine(wPen, posx, posy + 196, posx + 142.5F, posy + 196)
+        e.Graphics.DrawLine(wPen, posx, posy + 205, posx + 142.5F, posy + 205)
+        e.Graphics.DrawLine(wPen, posx, posy + 232, posx + 142.5F, posy + 232)
         e.Graphics.DrawLine(wPen, posx, posy + 174, posx, posy + 232)
-        e.Graphics.DrawLine(wPen, posx + 142.5, posy + 174, posx + 142.5, posy + 232)
+        e.Graphics.DrawLine(wPen, posx + 142.5F, posy + 174, posx + 142.5F, posy + 232)
         ' This draws two short rules at posy+214 and posy+223 (9 mm apart), only in the left and
         ' right columns. That gives room for the date, number and clerk-seal rows.
         For i = 0 To 1
             wPosy = posy + 9 * i + 214
             e.Graphics.DrawLine(wPen, posx, wPosy, posx + 37, wPosy)
-            e.Graphics.DrawLine(wPen, posx + 105.5, wPosy, posx + 142.5, wPosy)
+            e.Graphics.DrawLine(wPen, posx + 105.5F, wPosy, posx + 142.5F, wPosy)
         Next
         ' These four dividers split the 196–232 mm box into the five columns labelled below.
         e.Graphics.DrawLine(wPen, posx + 37, posy + 196, posx + 37, posy + 232)
-        e.Graphics.DrawLine(wPen, posx + 61.5, posy + 196, posx + 61.5, posy + 232)
-        e.Graphics.DrawLine(wPen, posx + 84.5, posy + 196, posx + 84.5, posy + 232)
-        e.Graphics.DrawLine(wPen, posx + 105.5, posy + 196, posx + 105.5, posy + 232)
+        e.Graphics.DrawLine(wPen, posx + 61.5F, posy + 196, posx + 61.5F, posy + 232)
+        e.Graphics.DrawLine(wPen, posx + 84.5F, posy + 196, posx + 84.5F, posy + 232)
+        e.Graphics.DrawLine(wPen, posx + 105.5F, posy + 196, posx + 105.5F, posy + 232)
 
         DrawStr(e, "第二十六号様式（第四条の八、第四条の十一の二関係）（Ａ４）", posx, posy, 9, 1)
 

@@ -12,34 +12,34 @@ Partial Public Class PrintForm07
         Dim str As String
 
         'グリッド
-        e.Graphics.DrawLine(pn1, posx, posy + 7, posx + 164.5, posy + 7)
-        e.Graphics.DrawLine(pn1, posx, posy + 25, posx + 164.5, posy + 25)
-        e.Graphics.DrawLine(pn1, posx, posy + 44.1, posx + 164.5, posy + 44.1)
-        e.Graphics.DrawLine(pn1, posx, posy + 71.75, posx + 164.5, posy + 71.75)
-        e.Graphics.DrawLine(pn1, posx, posy + 99.4, posx + 164.5, posy + 99.4)
-        e.Graphics.DrawLine(pn1, posx, posy + 118.5, posx + 164.5, posy + 118.5)
-        e.Graphics.DrawLine(pn1, posx, posy + 137.6, posx + 164.5, posy + 137.6)
-        e.Graphics.DrawLine(pn1, posx, posy + 162.4, posx + 164.5, posy + 162.4)
-        e.Graphics.DrawLine(pn1, posx, posy + 187.2, posx + 164.5, posy + 187.2)
-        e.Graphics.DrawLine(pn1, posx, posy + 206.3, posx + 164.5, posy + 206.3)
-        e.Graphics.DrawLine(pn1, posx, posy + 233.95, posx + 164.5, posy + 233.95)
-        e.Graphics.DrawLine(pn1, posx, posy + 242.5, posx + 164.5, posy + 242.5)
+        e.Graphics.DrawLine(pn1, posx, posy + 7, posx + 164.5F, posy + 7)
+        e.Graphics.DrawLine(pn1, posx, posy + 25, posx + 164.5F, posy + 25)
+        e.Graphics.DrawLine(pn1, posx, posy + 44.1F, posx + 164.5F, posy + 44.1F)
+        e.Graphics.DrawLine(pn1, posx, posy + 71.75F, posx + 164.5F, posy + 71.75F)
+        e.Graphics.DrawLine(pn1, posx, posy + 99.4F, posx + 164.5F, posy + 99.4F)
+        e.Graphics.DrawLine(pn1, posx, posy + 118.5F, posx + 164.5F, posy + 118.5F)
+        e.Graphics.DrawLine(pn1, posx, posy + 137.6F, posx + 164.5F, posy + 137.6F)
+        e.Graphics.DrawLine(pn1, posx, posy + 162.4F, posx + 164.5F, posy + 162.4F)
+        e.Graphics.DrawLine(pn1, posx, posy + 187.2F, posx + 164.5F, posy + 187.2F)
+        e.Graphics.DrawLine(pn1, posx, posy + 206.3F, posx + 164.5F, posy + 206.3F)
+        e.Graphics.DrawLine(pn1, posx, posy + 233.95F, posx + 164.5F, posy + 233.95F)
+        e.Graphics.DrawLine(pn1, posx, posy + 242.5F, posx + 164.5F, posy + 242.5F)
 
         ' The outer edges and the label column run the full height down to 242.5.
-        e.Graphics.DrawLine(pn1, posx, posy + 7, posx, posy + 242.5)
-        e.Graphics.DrawLine(pn1, posx + 26.5, posy + 7, posx + 26.5, posy + 242.5)
-        e.Graphics.DrawLine(pn1, posx + 164.5, posy + 7, posx + 164.5, posy + 242.5)
+        e.Graphics.DrawLine(pn1, posx, posy + 7, posx, posy + 242.5F)
+        e.Graphics.DrawLine(pn1, posx + 26.5F, posy + 7, posx + 26.5F, posy + 242.5F)
+        e.Graphics.DrawLine(pn1, posx + 164.5F, posy + 7, posx + 164.5F, posy + 242.5F)
 
         ' These inner column lines stop at 233.95, so the last row is one open cell between 26.5
         ' and 164.5.
-        e.Graphics.DrawLine(pn1, posx + 47.5, posy + 7, posx + 47.5, posy + 233.95)
-        e.Graphics.DrawLine(pn1, posx + 68.5, posy + 7, posx + 68.5, posy + 233.95)
-        e.Graphics.DrawLine(pn1, posx + 89.5, posy + 7, posx + 89.5, posy + 233.95)
-        e.Graphics.DrawLine(pn1, posx + 116, posy + 7, posx + 116, posy + 233.95)
-        e.Graphics.DrawLine(pn1, posx + 137, posy + 7, posx + 137, posy + 233.95)
+        e.Graphics.DrawLine(pn1, posx + 47.5F, posy + 7, posx + 47.5F, posy + 233.95F)
+        e.Graphics.DrawLine(pn1, posx + 68.5F, posy + 7, posx + 68.5F, posy + 233.95F)
+        e.Graphics.DrawLine(pn1, posx + 89.5F, posy + 7, posx + 89.5F, posy + 233.95F)
+        e.Graphics.DrawLine(pn1, posx + 116, posy + 7, posx + 116, posy + 233.95F)
+        e.Graphics.DrawLine(pn1, posx + 137, posy + 7, posx + 137, posy + 233.95F)
 
         ' This diagonal splits the top-left heading cell from corner to corner.
-        e.Graphics.DrawLine(pn1, posx, posy + 7, posx + 26.5, posy + 25)
+        e.Graphics.DrawLine(pn1, posx, posy + 7, posx + 26.5F, posy + 25)
 
         str = "（第四面）"
         DrawPositionStr(e, str, posx, posy, 156, 9, 1)
