@@ -62,7 +62,7 @@ Public Class AppliForm07Tests
     End Sub
 
     <Fact>
-    Public Sub ReferenceCopiesTheBuildingApplication()
+    Public Sub ReferenceAndPickListCopyStoredData()
         Dim f = Open(Of AppliForm07)(7)
         Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.No)
         PlanChange.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant, Applicant2) VALUES (1, '主事Ａ', '申請者Ａ', '申請者Ｂ')")
@@ -72,5 +72,13 @@ Public Class AppliForm07Tests
         Assert.Equal({"主事Ａ", "申請者Ａ", "申請者Ｂ", "監理者Ａ"}, {f.TextBox101.Text, f.TextBox105.Text, f.TextBox106.Text, f.TextBox107.Text})
         ' Nothing of this application is stored yet: the PrintForm has no page and closes at once.
         Assert.True(String.IsNullOrEmpty(Preview(Of PrintForm07)(Sub() PlanChange.Press(f.Button11))))
+
+        ' The owner list (Button2301) writes the picked ShareTBL1 row into the owner lines.
+        PlanChange.Press(f.Button002)
+        PlanChange.Press(f.Button2301)
+        Assert.True(f.ListBox2201.Visible)
+        f.ListBox2201.SelectedIndex = 1
+        Assert.Equal(PlanChange.Sql("ShinSei", "SELECT Name, Kana FROM ShareTBL1 ORDER BY Kana LIMIT 1 OFFSET 1"), {f.Edit2001.Text, f.TextBox2002.Text})
+        Assert.False(f.ListBox2201.Visible)
     End Sub
 End Class
