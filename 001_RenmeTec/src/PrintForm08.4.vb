@@ -307,40 +307,40 @@ Partial Public Class PrintForm08
 		Dim wpen As New Pen(Color.Black, 0.1!)
 		
 		'行罫
-		e.Graphics.DrawLine(wpen, posx, posy + 7, posx + 164.5, posy + 7)
+		e.Graphics.DrawLine(wpen, posx, posy + 7, posx + 164.5F, posy + 7)
 		' Row heights repeat so matching rows match in size: 19.1 (25→44.1), 27.65 (44.1→71.75),
 		' 24.8 (137.6→162.4). The header is 18 tall (7→25) and the remarks row 8.55
 		' (233.95→242.5).
-		e.Graphics.DrawLine(wpen, posx, posy + 25, posx + 164.5, posy + 25)
-		e.Graphics.DrawLine(wpen, posx, posy + 44.1, posx + 164.5, posy + 44.1)
-		e.Graphics.DrawLine(wpen, posx, posy + 71.75, posx + 164.5, posy + 71.75)
-		e.Graphics.DrawLine(wpen, posx, posy + 99.4, posx + 164.5, posy + 99.4)
-		e.Graphics.DrawLine(wpen, posx, posy + 118.5, posx + 164.5, posy + 118.5)
-		e.Graphics.DrawLine(wpen, posx, posy + 137.6, posx + 164.5, posy + 137.6)
-		e.Graphics.DrawLine(wpen, posx, posy + 162.4, posx + 164.5, posy + 162.4)
-		e.Graphics.DrawLine(wpen, posx, posy + 187.2, posx + 164.5, posy + 187.2)
-        e.Graphics.DrawLine(wpen, posx, posy + 206.3, posx + 164.5, posy + 206.3)
-        e.Graphics.DrawLine(wpen, posx, posy + 233.95, posx + 164.5, posy + 233.95)
-		e.Graphics.DrawLine(wpen, posx, posy + 242.5, posx + 164.5, posy + 242.5)
+		e.Graphics.DrawLine(wpen, posx, posy + 25, posx + 164.5F, posy + 25)
+		e.Graphics.DrawLine(wpen, posx, posy + 44.1F, posx + 164.5F, posy + 44.1F)
+		e.Graphics.DrawLine(wpen, posx, posy + 71.75F, posx + 164.5F, posy + 71.75F)
+		e.Graphics.DrawLine(wpen, posx, posy + 99.4F, posx + 164.5F, posy + 99.4F)
+		e.Graphics.DrawLine(wpen, posx, posy + 118.5F, posx + 164.5F, posy + 118.5F)
+		e.Graphics.DrawLine(wpen, posx, posy + 137.6F, posx + 164.5F, posy + 137.6F)
+		e.Graphics.DrawLine(wpen, posx, posy + 162.4F, posx + 164.5F, posy + 162.4F)
+		e.Graphics.DrawLine(wpen, posx, posy + 187.2F, posx + 164.5F, posy + 187.2F)
+        e.Graphics.DrawLine(wpen, posx, posy + 206.3F, posx + 164.5F, posy + 206.3F)
+        e.Graphics.DrawLine(wpen, posx, posy + 233.95F, posx + 164.5F, posy + 233.95F)
+		e.Graphics.DrawLine(wpen, posx, posy + 242.5F, posx + 164.5F, posy + 242.5F)
 		
 		'罫線
-		e.Graphics.DrawLine(wpen, posx, posy + 7, posx, posy + 242.5)   'Left
-		e.Graphics.DrawLine(wpen, posx + 26.5, posy + 7, posx + 26.5, posy + 242.5)
-		e.Graphics.DrawLine(wpen, posx + 164.5, posy + 7, posx + 164.5, posy + 242.5)   'right
+		e.Graphics.DrawLine(wpen, posx, posy + 7, posx, posy + 242.5F)   'Left
+		e.Graphics.DrawLine(wpen, posx + 26.5F, posy + 7, posx + 26.5F, posy + 242.5F)
+		e.Graphics.DrawLine(wpen, posx + 164.5F, posy + 7, posx + 164.5F, posy + 242.5F)   'right
 		
 		' The inner column lines stop at 233.95, not 242.5, so the remarks row is one open cell
 		' from 26.5 to the right edge.
-		e.Graphics.DrawLine(wpen, posx + 47.5, posy + 7, posx + 47.5, posy + 233.95)
-		e.Graphics.DrawLine(wpen, posx + 68.5, posy + 7, posx + 68.5, posy + 233.95)
-		e.Graphics.DrawLine(wpen, posx + 89.5, posy + 7, posx + 89.5, posy + 233.95)
-		e.Graphics.DrawLine(wpen, posx + 116, posy + 7, posx + 116, posy + 233.95)
-		e.Graphics.DrawLine(wpen, posx + 137, posy + 7, posx + 137, posy + 233.95)
+		e.Graphics.DrawLine(wpen, posx + 47.5F, posy + 7, posx + 47.5F, posy + 233.95F)
+		e.Graphics.DrawLine(wpen, posx + 68.5F, posy + 7, posx + 68.5F, posy + 233.95F)
+		e.Graphics.DrawLine(wpen, posx + 89.5F, posy + 7, posx + 89.5F, posy + 233.95F)
+		e.Graphics.DrawLine(wpen, posx + 116, posy + 7, posx + 116, posy + 233.95F)
+		e.Graphics.DrawLine(wpen, posx + 137, posy + 7, posx + 137, posy + 233.95F)
 		
 		
 		' Diagonal across the top-left header cell, from its top-left corner (posx, posy + 7) to
 		' the corner where the 26.5 column line meets the 25 row line. Moving either of those
 		' lines means moving this one too.
-		e.Graphics.DrawLine(wpen, posx, posy + 7, posx + 26.5, posy + 25)
+		e.Graphics.DrawLine(wpen, posx, posy + 7, posx + 26.5F, posy + 25)
 		
 		Dim s As String = "（第四面）"
 		DrawPositionStr(e, s, posx, posy, 156, 9, 1)

@@ -19,7 +19,7 @@ Partial Public Class PrintForm08
 	''' <summary>
 	''' Floor table cells are read as SuperSitu(row, column), with rows 0 to 8 and columns 0 to 5.
 	''' </summary>
-	Private SuperSitu(,) As String
+	Private SuperSitu(8, 5) As String
 	
 	
     ''' <summary>
