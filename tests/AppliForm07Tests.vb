@@ -40,10 +40,8 @@ Public Class AppliForm07Tests
         Layer34_2.Note = ""
         Assert.Equal("1/6", Preview(Of PrintForm07)(Sub() PlanChange.Press(f.Button11)))
         Assert.Equal({"建築主事", "山田太郎", "基礎工事", "備考"}, {Layer31.Director, Layer32.OwnerName, Layer33.SpecProcessName, Layer34_2.Note})
-        ' Printing through the print dialog draws the pages for the printer (the queue's job count
-        ' is not checked: CUPS keeps at most 500 finished jobs).
         Layer34_2.Note = ""
-        PlanChange.Print(f.Button12)
+        Assert.True(PrintsToPdf(f, "Button12"))
         Assert.Equal("備考", Layer34_2.Note)
     End Sub
 

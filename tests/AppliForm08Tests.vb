@@ -42,10 +42,8 @@ Public Class AppliForm08Tests
         Layer44_2.Note = ""
         Assert.Equal("1/6", Preview(Of PrintForm08)(Sub() PlanChange.Press(f.Button11)))
         Assert.Equal({"建築主事", "山田太郎", "一丁目1番", "備考"}, {Layer41.Director, Layer42.OwnerName, Layer43.Address0102, Layer44_2.Note})
-        ' Printing through the print dialog draws the pages for the printer (the queue's job count
-        ' is not checked: CUPS keeps at most 500 finished jobs).
         Layer44_2.Note = ""
-        PlanChange.Print(f.Button12)
+        Assert.True(PrintsToPdf(f, "Button12"))
         Assert.Equal("備考", Layer44_2.Note)
     End Sub
 
