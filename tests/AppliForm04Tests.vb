@@ -1,42 +1,6 @@
 Imports MimeZa
 Imports RenmeTec
 
-''' <summary>Printing through a form's print button (PrintSwitch 1), shared by the RenmeTec form tests.</summary>
-Friend Module DirectPrint
-    ''' <summary>
-    ''' Clicks the print button: the print dialog is answered with OK and the print form must print
-    ''' and close itself (it is closed after 20 s otherwise). True when it closed by itself and a
-    ''' new job reached the PDF queue's folder ($HOME/PDF).
-    ''' </summary>
-    Friend Function PrintsToPdf(ByVal f As Form, ByVal button As String) As Boolean
-        Dim pdf As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Dim before As Integer = If(Directory.Exists(pdf), Directory.GetFiles(pdf).Length, 0)
-        Dim closed As Boolean = True
-        Dim clock = Diagnostics.Stopwatch.StartNew()
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each w As Form In Application.OpenForms
-                                   If Not w.Modal OrElse Not w.Visible Then Continue For
-                                   If w.GetType().Assembly Is GetType(Form).Assembly Then
-                                       w.DialogResult = DialogResult.OK
-                                   ElseIf clock.ElapsedMilliseconds > 20000 Then
-                                       closed = False
-                                       w.Close()
-                                   End If
-                                   Exit For
-                               Next
-                           End Sub
-        t.Start()
-        Click(f, button)
-        t.Dispose()
-        For i As Integer = 1 To 100
-            If Directory.Exists(pdf) AndAlso Directory.GetFiles(pdf).Length > before Then Return closed
-            Threading.Thread.Sleep(200)
-        Next
-        Return False
-    End Function
-End Module
-
 Public Class AppliForm04Tests
     Implements IDisposable
 

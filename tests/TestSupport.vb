@@ -1,5 +1,8 @@
+Imports MimeZa
+
 ' Helpers shared by the tests: a fresh working folder that holds data\ as the programs' output
-' folder does, and answers to the message boxes that a form's own code shows.
+' folder does, answers to the message boxes that a form's own code shows, the print queue, and
+' opening and driving a form as the programs' start does.
 
 ' Module1's globals and the working folder are shared by every test: run one test at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -85,3 +88,192 @@ Public Module PrintQueue
         Return newest
     End Function
 End Module
+
+''' <summary>Opens a MimeZa form as MainForm does for a mode and housing, and reaches its parts.</summary>
+Friend Module FormStart
+    Friend Function Open(Of T As {Form, New})(ByVal mode As Integer) As T
+        Module1.RunMode = 1 : Module1.ApplicationMode = mode : Module1.SelectIndex = 1 : Module1.MaxRidgeNum = 2
+        Module1.CurrentHousingName = "テスト１" : If mode <> Module1.HOUSING_DELETE Then Module1.ApplicationName = Module1.DocumentsItem(mode - 1)
+        Module1.CurrentPrinterName = "PDF"
+        Module1.SysLoad()
+        For i As Integer = 0 To 3
+            Module1.NumericFmt(i) = "{0:n" & Module1.NumberBeams(i) & "}"
+            Module1.NumericFmtLen(i) = Len(Module1.NumericFmt(i))
+            Module1.NumberFmt(i) = "###,###,##0" & If(Module1.NumberBeams(i) > 0, "." & New String("0"c, Module1.NumberBeams(i)), "")
+        Next
+        For i As Integer = 0 To 1
+            Module1.ROUNDKEISUP(i) = 10 ^ Module1.NumberBeams(i + 2)
+            Module1.ROUNDKEISUM(i) = 1 / 10 ^ (Module1.NumberBeams(i + 2) + 1) * 9
+        Next
+        Dim f As New T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Friend Function C(ByVal f As Form, ByVal name As String) As Control
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>Types text into a field as the user does: focus, text, on to the next field.</summary>
+    Friend Sub Type(ByVal f As Form, ByVal name As String, ByVal text As String)
+        Dim box As Control = C(f, name)
+        box.Focus()
+        box.Text = text
+        f.SelectNextControl(box, True, True, True, True)
+    End Sub
+
+    Friend Sub Click(ByVal f As Form, ByVal name As String)
+        CType(C(f, name), Button).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Closes the form with its close button, answering the save question with Yes.</summary>
+    Friend Function CloseSaving(ByVal f As Form) As List(Of String)
+        Return Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.Yes)
+    End Function
+
+    ''' <summary>
+    ''' Runs action (which shows the print form modally), lets the preview draw its pages, returns
+    ''' the page counter the form shows and closes it with its close button.
+    ''' </summary>
+    Friend Function Preview(Of T As Form)(ByVal action As Action) As String
+        Dim shown As String = Nothing
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each pf As T In Application.OpenForms.OfType(Of T)().ToArray()
+                                       If pf.Visible Then
+                                           timer.Stop()
+                                           C(pf, "PrintPreviewControl1").Refresh()
+                                           shown = C(pf, "TextBox1").Text
+                                           Click(pf, "Button16")
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        action()
+        timer.Dispose()
+        Return shown
+    End Function
+    ''' <summary>
+    ''' Saves a value on a page, changes it and saves again, checks it, deletes the page with its
+    ''' delete button and checks that a reopened form shows the page empty.
+    ''' </summary>
+    Friend Sub ChangeThenDelete(Of T As {Form, New})(ByVal mode As Integer, ByVal page As Integer, ByVal box As String, ByVal first As String, ByVal second As String)
+        For Each v As String In {first, second, Nothing, ""}
+            Dim f = Open(Of T)(mode)
+            For i As Integer = 2 To page
+                Click(f, "Button002")
+            Next
+            If v Is Nothing Then
+                Assert.Equal(second, C(f, box).Text)
+                Assert.Equal(1, Dialogs.Answer(Sub() Click(f, "Button2"), DialogResult.Yes).Count)
+            ElseIf v = "" Then
+                Assert.Equal("", C(f, box).Text)
+            Else
+                Type(f, box, v)
+            End If
+            Dialogs.Answer(Sub() Click(f, "Button15"), If(v = "", DialogResult.No, DialogResult.Yes))
+        Next
+    End Sub
+End Module
+
+''' <summary>Printing through a form's print button (PrintSwitch 1), shared by the RenmeTec form tests.</summary>
+Friend Module DirectPrint
+    ''' <summary>
+    ''' Clicks the print button: the print dialog is answered with OK and the print form must print
+    ''' and close itself (it is closed after 20 s otherwise). True when it closed by itself and a
+    ''' new job reached the PDF queue's folder ($HOME/PDF).
+    ''' </summary>
+    Friend Function PrintsToPdf(ByVal f As Form, ByVal button As String) As Boolean
+        Dim pdf As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim before As Integer = If(Directory.Exists(pdf), Directory.GetFiles(pdf).Length, 0)
+        Dim closed As Boolean = True
+        Dim clock = Diagnostics.Stopwatch.StartNew()
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each w As Form In Application.OpenForms
+                                   If Not w.Modal OrElse Not w.Visible Then Continue For
+                                   If w.GetType().Assembly Is GetType(Form).Assembly Then
+                                       w.DialogResult = DialogResult.OK
+                                   ElseIf clock.ElapsedMilliseconds > 20000 Then
+                                       closed = False
+                                       w.Close()
+                                   End If
+                                   Exit For
+                               Next
+                           End Sub
+        t.Start()
+        Click(f, button)
+        t.Dispose()
+        For i As Integer = 1 To 100
+            If Directory.Exists(pdf) AndAlso Directory.GetFiles(pdf).Length > before Then Return closed
+            Threading.Thread.Sleep(200)
+        Next
+        Return False
+    End Function
+End Module
+
+''' <summary>
+''' Drives the plan-change forms (modes 9 and 10) through their own buttons beside FormStart: a mouse
+''' click, the print path through the print dialog, and SQL on the stand-in's SQLite files.
+''' </summary>
+Public NotInheritable Class PlanChange
+    Public Shared Sub CloseAll()
+        Dim open As New List(Of Form)
+        For Each f As Form In Application.OpenForms
+            open.Add(f)
+        Next
+        For Each f As Form In open
+            f.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>A click as the mouse gives it: the button takes the focus (the edited box hands its value on), then clicks.</summary>
+    Public Shared Sub Press(ByVal button As Button)
+        button.Focus()
+        button.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a print button and answers the print dialog with OK; the PrintForm then prints to
+    ''' CurrentPrinterName and closes. True when the print queue got a new job.
+    ''' </summary>
+    Public Shared Function Print(ByVal button As Button) As Boolean
+        Dim before As Integer = Jobs()
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms
+                                   If d.Modal AndAlso d.Visible AndAlso d.GetType().Name = "DialogForm" Then
+                                       d.DialogResult = DialogResult.OK
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Press(button)
+        t.Dispose()
+        Return Jobs() > before
+    End Function
+
+
+    ''' <summary>Runs SQL on data\{db}.mdb (SQLite under the OleDb stand-in); returns the first row.</summary>
+    Public Shared Function Sql(ByVal db As String, ByVal command As String) As String()
+        Using c = Common.DbProviderFactories.GetFactory("Mono.Data.Sqlite").CreateConnection()
+            c.ConnectionString = "Data Source=" & Path.Combine("data", db & ".mdb")
+            c.Open()
+            Using cmd = c.CreateCommand()
+                cmd.CommandText = command
+                Using r = cmd.ExecuteReader()
+                    If Not r.Read() Then Return New String() {}
+                    Dim row(r.FieldCount - 1) As String
+                    For i As Integer = 0 To row.Length - 1
+                        row(i) = Convert.ToString(r.GetValue(i))
+                    Next
+                    Return row
+                End Using
+            End Using
+        End Using
+    End Function
+End Class
