@@ -3632,11 +3632,6 @@ L0:
 
 
     ''' <summary>
-    ''' Draws str with its top-left corner at (x0, y0), in the page's current units, using
-    ''' PrintFontName. styl 2 gives bold. styl 1 and any other value give regular, because ft keeps
-    ''' its default of FontStyle.Regular when no case matches.
-    ''' </summary>
-    ''' <summary>
     ''' Mono's libgdiplus sizes printer text for a 96-dpi screen on a page measured in 1/72 inch, so
     ''' on the printer (not in the preview) text is drawn at 72/96 to come out at its size.
     ''' </summary>
@@ -3667,6 +3662,11 @@ L0:
         End Using
     End Function
 
+    ''' <summary>
+    ''' Draws str with its top-left corner at (x0, y0), in the page's current units, using
+    ''' PrintFontName. styl 2 gives bold. styl 1 and any other value give regular, because ft keeps
+    ''' its default of FontStyle.Regular when no case matches.
+    ''' </summary>
     Public Sub DrawStr(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal str As String, ByVal x0 As Single, ByVal y0 As Single, ByVal n As Integer, ByVal styl As Integer)
 
         Dim BlackBrush As New SolidBrush(Color.Black)
