@@ -11,7 +11,6 @@ Partial Public Class PrintForm16
     Private num As Integer
     Private meter As String
     Private hebe As String
-    Private psnt As String
 
     '第四十七号様式（許可申請書（工作物））の印刷プレビュー・印刷
     Private Sub PrintForm16_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -21,7 +20,6 @@ Partial Public Class PrintForm16
         If RunMode = -1 Then Button11.Enabled = False Else Button11.Enabled = True
         meter = " ｍ"
         hebe = " ㎡"
-        psnt = " ％"
 
         Me.Text = "印刷プレビュー"
         Me.Height = 600

@@ -1,5 +1,3 @@
-Imports System.Drawing.Printing
-
 Partial Public Class PrintForm19
     Inherits System.Windows.Forms.Form
 
@@ -288,11 +286,10 @@ Partial Public Class PrintForm19
         If Layer52.BuildingPrise <> 0 Then DrawRightStr(e, Layer52.BuildingPrise & " 千円", posx + 70, posy + 58.5, PrintFontSize, PrintFontBold)
     End Sub
 
-    '第一面のデータを Layer51 に読み込む（無い時は空白）
+    '第一面のデータを Layer51 に読み込む
     Private Sub PushTable51()
-        Dim row As DataRowView = Nothing
         DataView51.RowFilter = "HousingID = " & SelectIndex
-        If DataView51.Count > 0 Then row = DataView51(0)
+        Dim row As DataRowView = DataView51(0)
         Layer51.PassesYear = ReadStr(row, "PassesYear")
         Layer51.PassesMonth = ReadStr(row, "PassesMonth")
         Layer51.PassesDay = ReadStr(row, "PassesDay")
@@ -304,11 +301,10 @@ Partial Public Class PrintForm19
         Layer51.ConstTel = ReadStr(row, "ConstTel")
     End Sub
 
-    '第二面のデータを Layer52 に読み込む（無い時は空白）
+    '第二面のデータを Layer52 に読み込む
     Private Sub PushTable52()
-        Dim row As DataRowView = Nothing
         DataView52.RowFilter = "HousingID = " & SelectIndex
-        If DataView52.Count > 0 Then row = DataView52(0)
+        Dim row As DataRowView = DataView52(0)
         Layer52.RemovalAddress1 = ReadStr(row, "RemovalAddress1")
         Layer52.RemovalAddress2 = ReadStr(row, "RemovalAddress2")
         Layer52.RemovalDateYear = ReadStr(row, "RemovalDateYear")
@@ -327,15 +323,15 @@ Partial Public Class PrintForm19
         Layer52.BuildingPrise = ReadNum(row, "BuildingPrise")
     End Sub
 
-    'DBNull（又は行無し）は "" とする
+    'DBNull は "" とする
     Private Function ReadStr(ByVal row As DataRowView, ByVal itm As String) As String
-        If row Is Nothing OrElse IsDBNull(row.Item(itm)) Then Return ""
+        If IsDBNull(row.Item(itm)) Then Return ""
         Return CType(row.Item(itm), String)
     End Function
 
-    'DBNull（又は行無し）は 0 とする
+    'DBNull は 0 とする
     Private Function ReadNum(ByVal row As DataRowView, ByVal itm As String) As Double
-        If row Is Nothing OrElse IsDBNull(row.Item(itm)) Then Return 0
+        If IsDBNull(row.Item(itm)) Then Return 0
         Return CType(row.Item(itm), Double)
     End Function
 

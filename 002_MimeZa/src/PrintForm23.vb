@@ -3,7 +3,6 @@ Partial Public Class PrintForm23
 
     Private page As Integer
     Private pageMax As Integer
-    Private xmax As Single
     Private posx As Single
     Private posy As Single
     Private num As Integer
@@ -119,7 +118,6 @@ Partial Public Class PrintForm23
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         e.Graphics.PageUnit = GraphicsUnit.Millimeter
-        xmax = 146
         posx = 20 + LeftMargin
         posy = 15 + TopMargin
 
