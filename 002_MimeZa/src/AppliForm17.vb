@@ -459,8 +459,8 @@ Partial Public Class AppliForm17
     Private adrs1() As String
     Private adrs2() As String
     ''' <summary>
-    ''' String elements created by ReDim start as Nothing, so calling a member such as Length on a
-    ''' slot that was never filled throws.
+    ''' String elements start as Nothing, so calling a member such as Length on a slot that was
+    ''' never filled throws.
     ''' </summary>
     Private Msg(13) As String
 

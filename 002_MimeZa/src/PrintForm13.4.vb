@@ -193,9 +193,8 @@ Partial Public Class PrintForm13
 
                 appy = posy + 98.9
 
-                ' Constnum is read at indices 0 to 2, so it must already hold at least three
-                ' entries when page two prints. Counts right-align at posx+57, 90.5 and 124, and
-                ' zeros stay blank.
+                ' Constnum is read at indices 0 to 2. Counts right-align at posx+57, 90.5 and 124,
+                ' and zeros stay blank.
                 For i = 0 To 2
                     If Constnum(i) <> 0 Then
                         s = String.Format("{0:n0}", Constnum(i))

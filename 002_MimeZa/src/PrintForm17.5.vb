@@ -195,8 +195,8 @@ Partial Public Class PrintForm17
 
     ''' <summary>
     ''' Loads one building's row. wRidgeNum(num) picks the building Number within the selected
-    ''' housing record. wRidgeNum must be allocated and num must be within its bounds, otherwise
-    ''' this throws before the filter is changed.
+    ''' housing record. num must be within wRidgeNum's bounds (0 to 200), otherwise this throws
+    ''' before the filter is changed.
     ''' </summary>
     Private Sub PushTable28()
         Dim Filter As String
