@@ -193,9 +193,8 @@ Partial Public Class PrintForm06
         ' or size, the subtitle will overlap the title or leave a gap after it.
         dottedFont = New Font("ＭＳ 明朝", 14, FontStyle.Regular)
         sizee = MeasureStringInPage(strr, dottedFont)
-        ' The subtitle goes right after the measured title width plus a gap of 2. MeasureString
-        ' returns its size in the Graphics page unit, so this sum lines up only if the posx
-        ' offsets use that same unit.
+        ' The subtitle goes right after the measured title width plus a gap of 2. MeasureStringInPage
+        ' returns millimetres, the unit of the posx offsets.
         Dim temp As Single = posx + sizee.Width + 48.5F + 2
         strr = "（第二面）"
         ' Drawn 1.5 lower than the size-14 title, which is drawn at posy.

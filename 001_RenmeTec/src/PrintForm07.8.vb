@@ -268,8 +268,8 @@ Partial Public Class PrintForm07
         cellLen(4) = 5
         cellLen(5) = 6
 
-        ' SuperSitu must hold at least 9 rows and 6 columns before this runs; a smaller or unset
-        ' array makes the loop fail part way through the page.
+        ' SuperSitu must hold at least 9 rows and 6 columns; a smaller array makes the loop fail
+        ' part way through the page.
         For row = 0 To 8
             wPositionY = posy + line(row)
             For col = 0 To 5

@@ -53,9 +53,7 @@ Partial Public Class PrintForm08
     Friend WithEvents OleDbUpdateCommand4 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand4 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbSelectCommand5 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand5 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand5 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand5 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbSelectCommand6 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbInsertCommand6 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand6 As System.Data.OleDb.OleDbCommand
@@ -138,9 +136,7 @@ Partial Public Class PrintForm08
         Me.OleDbUpdateCommand4 = New System.Data.OleDb.OleDbCommand
         Me.OleDbDeleteCommand4 = New System.Data.OleDb.OleDbCommand
         Me.OleDbSelectCommand5 = New System.Data.OleDb.OleDbCommand
-        Me.OleDbInsertCommand5 = New System.Data.OleDb.OleDbCommand
         Me.OleDbUpdateCommand5 = New System.Data.OleDb.OleDbCommand
-        Me.OleDbDeleteCommand5 = New System.Data.OleDb.OleDbCommand
         Me.OleDbSelectCommand6 = New System.Data.OleDb.OleDbCommand
         Me.OleDbInsertCommand6 = New System.Data.OleDb.OleDbCommand
         Me.OleDbUpdateCommand6 = New System.Data.OleDb.OleDbCommand
@@ -324,173 +320,9 @@ Partial Public Class PrintForm08
         '
         'odaShinseikun43
         '
-        Me.odaShinseikun43.DeleteCommand = Me.OleDbDeleteCommand5
-        Me.odaShinseikun43.InsertCommand = Me.OleDbInsertCommand5
         Me.odaShinseikun43.SelectCommand = Me.OleDbSelectCommand5
         Me.odaShinseikun43.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Table43", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("ID", "ID"), New System.Data.Common.DataColumnMapping("HousingID", "HousingID"), New System.Data.Common.DataColumnMapping("Item", "Item"), New System.Data.Common.DataColumnMapping("Address0101", "Address0101"), New System.Data.Common.DataColumnMapping("Address0102", "Address0102"), New System.Data.Common.DataColumnMapping("Address0201", "Address0201"), New System.Data.Common.DataColumnMapping("Address0202", "Address0202"), New System.Data.Common.DataColumnMapping("CheckExistenceNum1", "CheckExistenceNum1"), New System.Data.Common.DataColumnMapping("ConstClass", "ConstClass"), New System.Data.Common.DataColumnMapping("CheckExistenceNum2", "CheckExistenceNum2"), New System.Data.Common.DataColumnMapping("BondNumber", "BondNumber"), New System.Data.Common.DataColumnMapping("BondDateYear", "BondDateYear"), New System.Data.Common.DataColumnMapping("BondDateMonth", "BondDateMonth"), New System.Data.Common.DataColumnMapping("BondDateDay", "BondDateDay"), New System.Data.Common.DataColumnMapping("BonderName", "BonderName"), New System.Data.Common.DataColumnMapping("StartDateYear", "StartDateYear"), New System.Data.Common.DataColumnMapping("StartDateMonth", "StartDateMonth"), New System.Data.Common.DataColumnMapping("StartDateDay", "StartDateDay"), New System.Data.Common.DataColumnMapping("CompletDateYear", "CompletDateYear"), New System.Data.Common.DataColumnMapping("CompletDateMonth", "CompletDateMonth"), New System.Data.Common.DataColumnMapping("CompletDateDay", "CompletDateDay"), New System.Data.Common.DataColumnMapping("FloorArea", "FloorArea"), New System.Data.Common.DataColumnMapping("Inspec01Num1", "Inspec01Num1"), New System.Data.Common.DataColumnMapping("Inspec01Num2", "Inspec01Num2"), New System.Data.Common.DataColumnMapping("Inspec01Name1", "Inspec01Name1"), New System.Data.Common.DataColumnMapping("Inspec01Name2", "Inspec01Name2"), New System.Data.Common.DataColumnMapping("Inspec01Bonder1", "Inspec01Bonder1"), New System.Data.Common.DataColumnMapping("Inspec01Bonder2", "Inspec01Bonder2"), New System.Data.Common.DataColumnMapping("Inspec01BondNum1", "Inspec01BondNum1"), New System.Data.Common.DataColumnMapping("Inspec01BondNum2", "Inspec01BondNum2"), New System.Data.Common.DataColumnMapping("Inspec01Year1", "Inspec01Year1"), New System.Data.Common.DataColumnMapping("Inspec01Month1", "Inspec01Month1"), New System.Data.Common.DataColumnMapping("Inspec01Day1", "Inspec01Day1"), New System.Data.Common.DataColumnMapping("Inspec01Year2", "Inspec01Year2"), New System.Data.Common.DataColumnMapping("Inspec01Month2", "Inspec01Month2"), New System.Data.Common.DataColumnMapping("Inspec01Day2", "Inspec01Day2"), New System.Data.Common.DataColumnMapping("ChangeKind", "ChangeKind"), New System.Data.Common.DataColumnMapping("ChangeOutline", "ChangeOutline"), New System.Data.Common.DataColumnMapping("Note", "Note")})})
         Me.odaShinseikun43.UpdateCommand = Me.OleDbUpdateCommand5
-        '
-        'OleDbDeleteCommand5
-        '
-        Me.OleDbDeleteCommand5.CommandText = "DELETE FROM Table43 WHERE (ID = ?) AND (Address0101 = ? OR ? IS NULL AND Address" & _
-            "0101 IS NULL) AND (Address0102 = ? OR ? IS NULL AND Address0102 IS NULL) AND (Ad" & _
-            "dress0201 = ? OR ? IS NULL AND Address0201 IS NULL) AND (Address0202 = ? OR ? IS" & _
-            " NULL AND Address0202 IS NULL) AND (BondDateDay = ? OR ? IS NULL AND BondDateDay" & _
-            " IS NULL) AND (BondDateMonth = ? OR ? IS NULL AND BondDateMonth IS NULL) AND (Bo" & _
-            "ndDateYear = ? OR ? IS NULL AND BondDateYear IS NULL) AND (BondNumber = ? OR ? I" & _
-            "S NULL AND BondNumber IS NULL) AND (BonderName = ? OR ? IS NULL AND BonderName I" & _
-            "S NULL) AND (ChangeKind = ? OR ? IS NULL AND ChangeKind IS NULL) AND (ChangeOutl" & _
-            "ine = ? OR ? IS NULL AND ChangeOutline IS NULL) AND (CheckExistenceNum1 = ? OR ?" & _
-            " IS NULL AND CheckExistenceNum1 IS NULL) AND (CheckExistenceNum2 = ? OR ? IS NUL" & _
-            "L AND CheckExistenceNum2 IS NULL) AND (CompletDateDay = ? OR ? IS NULL AND Compl" & _
-            "etDateDay IS NULL) AND (CompletDateMonth = ? OR ? IS NULL AND CompletDateMonth I" & _
-            "S NULL) AND (CompletDateYear = ? OR ? IS NULL AND CompletDateYear IS NULL) AND (" & _
-            "ConstClass = ? OR ? IS NULL AND ConstClass IS NULL) AND (FloorArea = ? OR ? IS N" & _
-            "ULL AND FloorArea IS NULL) AND (HousingID = ? OR ? IS NULL AND HousingID IS NULL" & _
-            ") AND (Inspec01BondNum1 = ? OR ? IS NULL AND Inspec01BondNum1 IS NULL) AND (Insp" & _
-            "ec01BondNum2 = ? OR ? IS NULL AND Inspec01BondNum2 IS NULL) AND (Inspec01Bonder1" & _
-            " = ? OR ? IS NULL AND Inspec01Bonder1 IS NULL) AND (Inspec01Bonder2 = ? OR ? IS " & _
-            "NULL AND Inspec01Bonder2 IS NULL) AND (Inspec01Day1 = ? OR ? IS NULL AND Inspec0" & _
-            "1Day1 IS NULL) AND (Inspec01Day2 = ? OR ? IS NULL AND Inspec01Day2 IS NULL) AND " & _
-            "(Inspec01Month1 = ? OR ? IS NULL AND Inspec01Month1 IS NULL) AND (Inspec01Month2" & _
-            " = ? OR ? IS NULL AND Inspec01Month2 IS NULL) AND (Inspec01Name1 = ? OR ? IS NUL" & _
-            "L AND Inspec01Name1 IS NULL) AND (Inspec01Name2 = ? OR ? IS NULL AND Inspec01Nam" & _
-            "e2 IS NULL) AND (Inspec01Num1 = ? OR ? IS NULL AND Inspec01Num1 IS NULL) AND (Ins" & _
-            "pec01Num2 = ? OR ? IS NULL AND Inspec01Num2 IS NULL) AND (Inspec01Year1 = ? OR ?" & _
-            " IS NULL AND Inspec01Year1 IS NULL) AND (Inspec01Year2 = ? OR ? IS NULL AND Inspe" & _
-            "c01Year2 IS NULL) AND (Item = ? OR ? IS NULL AND Item IS NULL) AND ([Note] = ? OR" & _
-            " ? IS NULL AND [Note] IS NULL) AND (StartDateDay = ? OR ? IS NULL AND StartDateDa" & _
-            "y IS NULL) AND (StartDateMonth = ? OR ? IS NULL AND StartDateMonth IS NULL) AND (" & _
-            "StartDateYear = ? OR ? IS NULL AND StartDateYear IS NULL)"
-        Me.OleDbDeleteCommand5.Connection = Me.ocnShinseikun1
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Address0101", System.Data.OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Address0101", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Address01011", System.Data.OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Address0101", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Address0102", System.Data.OleDb.OleDbType.VarWChar, 100, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Address0102", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Address01021", System.Data.OleDb.OleDbType.VarWChar, 100, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Address0102", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Address0201", System.Data.OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Address0201", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Address02011", System.Data.OleDb.OleDbType.VarWChar, 8, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Address0201", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Address0202", System.Data.OleDb.OleDbType.VarWChar, 100, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Address0202", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Address02021", System.Data.OleDb.OleDbType.VarWChar, 100, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Address0202", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_BondDateDay", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "BondDateDay", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_BondDateDay1", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "BondDateDay", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_BondDateMonth", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "BondDateMonth", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_BondDateMonth1", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "BondDateMonth", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_BondDateYear", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "BondDateYear", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_BondDateYear1", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "BondDateYear", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_BondNumber", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "BondNumber", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_BondNumber1", System.Data.OleDb.OleDbType.VarWChar, 18, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "BondNumber", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_BonderName", System.Data.OleDb.OleDbType.VarWChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "BonderName", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_BonderName1", System.Data.OleDb.OleDbType.VarWChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "BonderName", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_ChangeKind", System.Data.OleDb.OleDbType.VarWChar, 30, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ChangeKind", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_ChangeKind1", System.Data.OleDb.OleDbType.VarWChar, 30, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ChangeKind", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_ChangeOutline", System.Data.OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ChangeOutline", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_ChangeOutline1", System.Data.OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ChangeOutline", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_CheckExistenceNum1", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CheckExistenceNum1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_CheckExistenceNum11", System.Data.OleDb.OleDbType.VarWChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CheckExistenceNum1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_CheckExistenceNum2", System.Data.OleDb.OleDbType.VarWChar, 40, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CheckExistenceNum2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_CheckExistenceNum21", System.Data.OleDb.OleDbType.VarWChar, 40, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CheckExistenceNum2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_CompletDateDay", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CompletDateDay", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_CompletDateDay1", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CompletDateDay", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_CompletDateMonth", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CompletDateMonth", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_CompletDateMonth1", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CompletDateMonth", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_CompletDateYear", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CompletDateYear", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_CompletDateYear1", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CompletDateYear", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_ConstClass", System.Data.OleDb.OleDbType.SmallInt, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ConstClass", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_ConstClass1", System.Data.OleDb.OleDbType.SmallInt, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ConstClass", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_FloorArea1", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FloorArea", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_HousingID", System.Data.OleDb.OleDbType.Integer, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "HousingID", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_HousingID1", System.Data.OleDb.OleDbType.Integer, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "HousingID", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01BondNum1", System.Data.OleDb.OleDbType.VarWChar, 30, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01BondNum1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01BondNum11", System.Data.OleDb.OleDbType.VarWChar, 30, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01BondNum1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01BondNum2", System.Data.OleDb.OleDbType.VarWChar, 30, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01BondNum2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01BondNum21", System.Data.OleDb.OleDbType.VarWChar, 30, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01BondNum2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Bonder1", System.Data.OleDb.OleDbType.VarWChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Bonder1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Bonder11", System.Data.OleDb.OleDbType.VarWChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Bonder1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Bonder2", System.Data.OleDb.OleDbType.VarWChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Bonder2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Bonder21", System.Data.OleDb.OleDbType.VarWChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Bonder2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Day1", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Day1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Day11", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Day1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Day2", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Day2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Day21", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Day2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Month1", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Month1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Month11", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Month1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Month2", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Month2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Month21", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Month2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Name1", System.Data.OleDb.OleDbType.VarWChar, 40, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Name1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Name11", System.Data.OleDb.OleDbType.VarWChar, 40, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Name1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Name2", System.Data.OleDb.OleDbType.VarWChar, 40, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Name2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Name21", System.Data.OleDb.OleDbType.VarWChar, 40, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Name2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Num1", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Num1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Num11", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Num1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Num2", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Num2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Num21", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Num2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Year1", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Year1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Year11", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Year1", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Year2", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Year2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Inspec01Year21", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inspec01Year2", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Item", System.Data.OleDb.OleDbType.SmallInt, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Item", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Item1", System.Data.OleDb.OleDbType.SmallInt, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Item", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Note", System.Data.OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Note", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Note1", System.Data.OleDb.OleDbType.VarWChar, 80, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Note", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_StartDateDay", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "StartDateDay", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_StartDateDay1", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "StartDateDay", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_StartDateMonth", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "StartDateMonth", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_StartDateMonth1", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "StartDateMonth", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_StartDateYear", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "StartDateYear", System.Data.DataRowVersion.Original, Nothing))
-        Me.OleDbDeleteCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_StartDateYear1", System.Data.OleDb.OleDbType.VarWChar, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "StartDateYear", System.Data.DataRowVersion.Original, Nothing))
-        '
-        'OleDbInsertCommand5
-        '
-        Me.OleDbInsertCommand5.CommandText = "INSERT INTO Table43(HousingID, Item, Address0101, Address0102, Address0201, Addre" &
-            "ss0202, CheckExistenceNum1, ConstClass, CheckExistenceNum2, BondNumber, BondDate" &
-            "Year, BondDateMonth, BondDateDay, BonderName, StartDateYear, StartDateMonth, Sta" &
-            "rtDateDay, CompletDateYear, CompletDateMonth, CompletDateDay, FloorArea, Inspec0" &
-            "1Num1, Inspec01Num2, Inspec01Name1, Inspec01Name2, Inspec01Bonder1, Inspec01Bond" &
-            "er2, Inspec01BondNum1, Inspec01BondNum2, Inspec01Year1, Inspec01Month1, Inspec0" &
-            "1Day1, Inspec01Year2, Inspec01Month2, Inspec01Day2, ChangeKind, ChangeOutline, [" &
-            "Note]) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?," &
-            " ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
-        Me.OleDbInsertCommand5.Connection = Me.ocnShinseikun1
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("HousingID", System.Data.OleDb.OleDbType.[Integer], 0, "HousingID"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Item", System.Data.OleDb.OleDbType.SmallInt, 0, "Item"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Address0101", System.Data.OleDb.OleDbType.VarWChar, 8, "Address0101"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Address0102", System.Data.OleDb.OleDbType.VarWChar, 100, "Address0102"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Address0201", System.Data.OleDb.OleDbType.VarWChar, 8, "Address0201"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Address0202", System.Data.OleDb.OleDbType.VarWChar, 100, "Address0202"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("CheckExistenceNum1", System.Data.OleDb.OleDbType.VarWChar, 10, "CheckExistenceNum1"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("ConstClass", System.Data.OleDb.OleDbType.SmallInt, 0, "ConstClass"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("CheckExistenceNum2", System.Data.OleDb.OleDbType.VarWChar, 40, "CheckExistenceNum2"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("BondNumber", System.Data.OleDb.OleDbType.VarWChar, 18, "BondNumber"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("BondDateYear", System.Data.OleDb.OleDbType.VarWChar, 2, "BondDateYear"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("BondDateMonth", System.Data.OleDb.OleDbType.VarWChar, 2, "BondDateMonth"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("BondDateDay", System.Data.OleDb.OleDbType.VarWChar, 2, "BondDateDay"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("BonderName", System.Data.OleDb.OleDbType.VarWChar, 20, "BonderName"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("StartDateYear", System.Data.OleDb.OleDbType.VarWChar, 2, "StartDateYear"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("StartDateMonth", System.Data.OleDb.OleDbType.VarWChar, 2, "StartDateMonth"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("StartDateDay", System.Data.OleDb.OleDbType.VarWChar, 2, "StartDateDay"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("CompletDateYear", System.Data.OleDb.OleDbType.VarWChar, 2, "CompletDateYear"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("CompletDateMonth", System.Data.OleDb.OleDbType.VarWChar, 2, "CompletDateMonth"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("CompletDateDay", System.Data.OleDb.OleDbType.VarWChar, 2, "CompletDateDay"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("FloorArea", System.Data.OleDb.OleDbType.[Double], 0, "FloorArea"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Inspec01Num1", System.Data.OleDb.OleDbType.VarWChar, 2, "Inspec01Num1"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Inspec01Num2", System.Data.OleDb.OleDbType.VarWChar, 2, "Inspec01Num2"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Inspec01Name1", System.Data.OleDb.OleDbType.VarWChar, 40, "Inspec01Name1"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Inspec01Name2", System.Data.OleDb.OleDbType.VarWChar, 40, "Inspec01Name2"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Inspec01Bonder1", System.Data.OleDb.OleDbType.VarWChar, 20, "Inspec01Bonder1"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Inspec01Bonder2", System.Data.OleDb.OleDbType.VarWChar, 20, "Inspec01Bonder2"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Inspec01BondNum1", System.Data.OleDb.OleDbType.VarWChar, 30, "Inspec01BondNum1"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Inspec01BondNum2", System.Data.OleDb.OleDbType.VarWChar, 30, "Inspec01BondNum2"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Inspec01Year1", System.Data.OleDb.OleDbType.VarWChar, 2, "Inspec01Year1"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Inspec01Month1", System.Data.OleDb.OleDbType.VarWChar, 2, "Inspec01Month1"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Inspec01Day1", System.Data.OleDb.OleDbType.VarWChar, 2, "Inspec01Day1"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Inspec01Year2", System.Data.OleDb.OleDbType.VarWChar, 2, "Inspec01Year2"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Inspec01Month2", System.Data.OleDb.OleDbType.VarWChar, 2, "Inspec01Month2"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Inspec01Day2", System.Data.OleDb.OleDbType.VarWChar, 2, "Inspec01Day2"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("ChangeKind", System.Data.OleDb.OleDbType.VarWChar, 30, "ChangeKind"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("ChangeOutline", System.Data.OleDb.OleDbType.VarWChar, 80, "ChangeOutline"))
-        Me.OleDbInsertCommand5.Parameters.Add(New System.Data.OleDb.OleDbParameter("Note", System.Data.OleDb.OleDbType.VarWChar, 80, "Note"))
         '
         'OleDbSelectCommand5
         '
