@@ -448,8 +448,6 @@ Partial Public Class PrintForm06
         Dim Lox2 As Point
         Dim LoxLD As Point
 
-        Dim rcdLoxs1() As Point     'No113 変数を追加
-
         ' If a file is missing or cannot be read, execution moves to the next statement. The
         ' failed image and its DrawImage are skipped, and the other picture is still attempted.
         On Error GoTo ErrorHandler
@@ -463,11 +461,10 @@ Partial Public Class PrintForm06
         LoxLD = New Point(CInt(POSX) _
                          , CInt(POSY + 116.5!))
 
-        ' The three points are upper-left, upper-right, lower-left. The image is stretched to the
-        ' rectangle they span, xmax wide and 103 high (116.5 - 13.5), whatever its own aspect
+        ' Lox1, Lox2 and LoxLD are upper-left, upper-right, lower-left. The image is stretched to
+        ' the rectangle they span, xmax wide and 103 high (116.5 - 13.5), whatever its own aspect
         ' ratio; it is drawn into that rectangle, as libgdiplus does not scale a picture drawn on
         ' three points in millimetres.
-        rcdLoxs1 = {Lox1, Lox2, LoxLD}
 
         ' An empty path leaves the upper image area blank.
         If Layer23.Picture1 <> "" Then
@@ -481,8 +478,6 @@ Partial Public Class PrintForm06
         Dim Lox4 As Point
         Dim LoxLD2 As Point
 
-        Dim rcdLoxs2() As Point     'No113 変数を追加
-
         Lox3 = New Point(CInt(POSX) _
                        , CInt(POSY + 127.5!))
         Lox4 = New Point(CInt(POSX + xmax) _
@@ -492,7 +487,6 @@ Partial Public Class PrintForm06
 
         ' The second box is the same 103 high (230.5 - 127.5) and starts 11 below the end of the
         ' first, so both images share one size.
-        rcdLoxs2 = {Lox3, Lox4, LoxLD2}
 
         ' An empty path leaves the lower image area blank.
         If Layer23.Picture2 <> "" Then
