@@ -8,9 +8,7 @@ Public Class AppliForm01Tests
     Private ReadOnly work As New WorkFolder
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
-            f.Dispose()
-        Next
+        PlanChange.CloseAll()
         RunMode = 1 : PrintSwitch = 0
         Array.Clear(MaxFloorNum, 0, MaxFloorNum.Length)
         work.Dispose()
@@ -40,7 +38,7 @@ Public Class AppliForm01Tests
         Assert.Equal("1/9", Preview(Of PrintForm01)(Sub() Click(f, "Button11")))
         Assert.Equal({"建築主事", "山田　太郎", "一丁目１番", "一戸建ての住宅", "階の備考"}, {Layer1.Director, Layer2.OwnerName, Layer3.Address0102, Layer4.UseName1, Layer5.Other})
         Layer5.Other = ""
-        Assert.True(PrintThroughDialog(f))
+        Assert.True(PlanChange.Print(f.Button12))
         Assert.Equal("階の備考", Layer5.Other)
     End Sub
 
@@ -49,7 +47,7 @@ Public Class AppliForm01Tests
         Dim f = Open(Of AppliForm01)(1)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
         MaxFloorNum(0, 0) = 1 : MaxFloorNum(0, 1) = 1
-        f = New AppliForm01 : f.Show()
+        f = OpenFor(Of AppliForm01)(1)
         For i As Integer = 1 To 4 : Click(f, "Button002") : Next
         Assert.Equal("-1階", f.TextBox003.Text)
         Type(f, "TextBox5005", "3.1")
@@ -60,7 +58,7 @@ Public Class AppliForm01Tests
         Assert.Equal("", f.TextBox5005.Text)
         CloseSaving(f)
 
-        f = New AppliForm01 : f.Show()
+        f = OpenFor(Of AppliForm01)(1)
         For i As Integer = 1 To 4 : Click(f, "Button002") : Next
         Assert.Equal("", f.TextBox5005.Text)
         Click(f, "Button006")
@@ -97,29 +95,11 @@ Public Class AppliForm01Tests
         Type(f, "TextBox1001", "建築主事")
         CloseSaving(f)
         RunMode = -1
-        f = New AppliForm01 : f.Show()
+        f = OpenFor(Of AppliForm01)(1)
         Assert.False(f.Button12.Enabled)
         Dim p As New PrintForm01
         p.Show()
         Assert.False(p.Button11.Enabled)
     End Sub
-
-    ''' <summary>
-    ''' Clicks the print button, answers the print dialog with OK; PrintForm01 then prints on
-    ''' CurrentPrinterName and closes. True when the PDF queue got a new job.
-    ''' </summary>
-    Private Function PrintThroughDialog(ByVal f As AppliForm01) As Boolean
-        Dim before As Integer = Jobs()
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                   If d.Modal AndAlso d.Visible AndAlso d.GetType().Name = "DialogForm" Then d.DialogResult = DialogResult.OK
-                               Next
-                           End Sub
-        t.Start()
-        Click(f, "Button12")
-        t.Dispose()
-        Return Jobs() > before
-    End Function
 
 End Class

@@ -12,19 +12,6 @@ Public Class AppliForm02Tests
         work.Dispose()
     End Sub
 
-    ''' <summary>A new form of type T for another housing than FormStart.Open's first one.</summary>
-    Friend Shared Function OpenFor(Of T As {Form, New})(ByVal housing As Integer) As T
-        SelectIndex = housing
-        Dim f As New T
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
-
-    Friend Shared Sub CloseAnswering(ByVal f As Form, ByVal answer As DialogResult)
-        Dialogs.Answer(Sub() Click(f, "Button15"), answer)
-    End Sub
-
     <Fact>
     Public Sub OpensEmptyTakesBothPagesSavesReopensAndPrints()
         Dim f = Open(Of AppliForm02)(KAKUNIN_SHOKOKI)
@@ -43,15 +30,11 @@ Public Class AppliForm02Tests
         Assert.Equal("備考あり", C(f, "TextBox2107").Text)
         Assert.Equal("1/3", Preview(Of PrintForm02)(Sub() Click(f, "Button11")))
         Assert.Equal("建築主事　甲", Layer64.Director)
-        CloseAnswering(f, DialogResult.No)
 
         Layer65_1.Note = ""
-        PrintSwitch = 1
-        Dim p As New PrintForm02
-        p.Show()
-        Application.DoEvents()
-        Assert.True(p.IsDisposed)
+        Assert.True(PlanChange.Print(f.Button12))
         Assert.Equal("備考あり", Layer65_1.Note)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
     End Sub
 
     <Fact>
@@ -72,16 +55,16 @@ Public Class AppliForm02Tests
         Click(f, "Button002")
         Dialogs.Answer(Sub() Click(f, "Button1"), DialogResult.Yes)
         Assert.Equal("", C(f, "Edit2001").Text)
-        CloseAnswering(f, DialogResult.No)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
 
         f = OpenFor(Of AppliForm02)(1)
         Assert.Equal("", C(f, "TextBox1001").Text & C(f, "TextBox1005").Text)
         Click(f, "Button002")
         Assert.Equal("", C(f, "Edit2001").Text)
-        CloseAnswering(f, DialogResult.No)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
         f = OpenFor(Of AppliForm02)(8)
         Assert.Equal("他の物件", C(f, "TextBox1001").Text)
-        CloseAnswering(f, DialogResult.No)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
     End Sub
 
     <Fact>
@@ -102,17 +85,17 @@ Public Class AppliForm02Tests
         Type(f, "Mask2015", "1600023")
         Assert.Equal("東京都", C(f, "ComboBox2016").Text)
         Assert.Equal("新宿区西新宿", C(f, "TextBox2017").Text)
-        CloseAnswering(f, DialogResult.No)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
     End Sub
 
     <Fact>
     Public Sub InputModeBlocksPrintingAndAHousingWithoutDataHasNoPreview()
         Dim f = Open(Of AppliForm02)(KAKUNIN_SHOKOKI)
-        CloseAnswering(f, DialogResult.No)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
         RunMode = -1
         f = OpenFor(Of AppliForm02)(1)
         Assert.False(f.Button12.Enabled)
-        CloseAnswering(f, DialogResult.No)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
 
         Dim p As New PrintForm02
         p.Show()

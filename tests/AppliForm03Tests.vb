@@ -1,6 +1,5 @@
 Imports MimeZa
 Imports RenmeTec
-Imports Tests.AppliForm02Tests
 
 ' AppliForm03 (確認申請書・昇降機以外の建築設備, mode 3) opened as RenmeTec's start opens it, and
 ' its PrintForm03.
@@ -31,15 +30,11 @@ Public Class AppliForm03Tests
         Assert.Equal("設備の備考", C(f, "TextBox2101").Text)
         Assert.Equal("1/3", Preview(Of PrintForm03)(Sub() Click(f, "Button11")))
         Assert.Equal("建築主事　丙", Layer66.Director)
-        CloseAnswering(f, DialogResult.No)
 
         Layer67_1.Note = ""
-        PrintSwitch = 1
-        Dim p As New PrintForm03
-        p.Show()
-        Application.DoEvents()
-        Assert.True(p.IsDisposed)
+        Assert.True(PlanChange.Print(f.Button12))
         Assert.Equal("設備の備考", Layer67_1.Note)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
     End Sub
 
     <Fact>
@@ -65,24 +60,24 @@ Public Class AppliForm03Tests
         Assert.Equal("山田　太郎", C(f, "Edit2001").Text)
         Type(f, "Mask2015", "2310023")
         Assert.Equal("横浜市中区山下町", C(f, "TextBox2017").Text)
-        CloseAnswering(f, DialogResult.No)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
 
         f = Open(Of AppliForm03)(KAKUNIN_SHOKOKIIGAI)
         Assert.Equal("", C(f, "TextBox1001").Text)
-        CloseAnswering(f, DialogResult.No)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
         f = OpenFor(Of AppliForm03)(4)
         Assert.Equal("他の物件", C(f, "TextBox1001").Text)
-        CloseAnswering(f, DialogResult.No)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
     End Sub
 
     <Fact>
     Public Sub InputModeBlocksPrintingAndAHousingWithoutDataClosesQuietly()
         Dim f = Open(Of AppliForm03)(KAKUNIN_SHOKOKIIGAI)
-        CloseAnswering(f, DialogResult.No)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
         RunMode = -1
         f = OpenFor(Of AppliForm03)(1)
         Assert.False(f.Button12.Enabled)
-        CloseAnswering(f, DialogResult.No)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
 
         Dim p As New PrintForm03
         Dim faults As New List(Of Exception)

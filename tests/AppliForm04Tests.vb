@@ -32,7 +32,7 @@ Public Class AppliForm04Tests
         Assert.Equal("大阪市長", Module1.Layer11.Director)
         Assert.Equal("山田　太郎", Module1.Layer12.OwnerName)
         Assert.Equal("30", Module1.Layer12_1.StartDateYear)
-        Assert.True(PrintsToPdf(f, "Button12"))
+        Assert.True(PlanChange.Print(f.Button12))
         f.Close()
     End Sub
 
@@ -73,9 +73,7 @@ Public Class AppliForm04Tests
         Assert.False(f.ListBox1101.Visible)
 
         Click(f, "Button1001")
-        Dim d As New Date(2018, 3, 5)
-        GetType(MonthCalendar).GetMethod("OnDateSelected", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-            .Invoke(f.MonthCalendar1001, {New DateRangeEventArgs(d, d)})
+        PickDate(f.MonthCalendar1001, New Date(2018, 3, 5))
         Assert.Equal({"30", "3", "5"}, {f.TextBox1002.Text, f.TextBox1003.Text, f.TextBox1004.Text})
 
         Click(f, "Button002")

@@ -43,13 +43,8 @@ Public Class AppliForm06Tests
         Assert.Equal("山田太郎", Module1.Layer21.OwnerName)
         Assert.Equal("一丁目1番", Module1.Layer22.Address0102)
         Assert.Equal(picture, Module1.Layer23.Picture1)
+        Assert.True(PlanChange.Print(f.Button12))
         CloseSaving(f)
-
-        Module1.PrintSwitch = 1
-        Dim p As New PrintForm06
-        p.Show()
-        Application.DoEvents()
-        Assert.True(p.IsDisposed)
     End Sub
 
     ''' <summary>Page three, the last of three, is deleted from the database with its delete button.</summary>
@@ -102,9 +97,7 @@ Public Class AppliForm06Tests
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
 
         Module1.RunMode = -1
-        f = New AppliForm06
-        f.Show()
-        Application.DoEvents()
+        f = OpenFor(Of AppliForm06)(1)
         Assert.False(f.Button12.Enabled)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
     End Sub

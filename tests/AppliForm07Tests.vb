@@ -41,7 +41,7 @@ Public Class AppliForm07Tests
         Assert.Equal("1/6", Preview(Of PrintForm07)(Sub() PlanChange.Press(f.Button11)))
         Assert.Equal({"建築主事", "山田太郎", "基礎工事", "備考"}, {Layer31.Director, Layer32.OwnerName, Layer33.SpecProcessName, Layer34_2.Note})
         Layer34_2.Note = ""
-        Assert.True(PrintsToPdf(f, "Button12"))
+        Assert.True(PlanChange.Print(f.Button12))
         Assert.Equal("備考", Layer34_2.Note)
     End Sub
 

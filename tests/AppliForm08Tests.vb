@@ -43,7 +43,7 @@ Public Class AppliForm08Tests
         Assert.Equal("1/6", Preview(Of PrintForm08)(Sub() PlanChange.Press(f.Button11)))
         Assert.Equal({"建築主事", "山田太郎", "一丁目1番", "備考"}, {Layer41.Director, Layer42.OwnerName, Layer43.Address0102, Layer44_2.Note})
         Layer44_2.Note = ""
-        Assert.True(PrintsToPdf(f, "Button12"))
+        Assert.True(PlanChange.Print(f.Button12))
         Assert.Equal("備考", Layer44_2.Note)
     End Sub
 
@@ -71,8 +71,7 @@ Public Class AppliForm08Tests
     Public Sub KensyuRunModeDisablesThePrintButton()
         Open(Of AppliForm08)(8).Close()
         RunMode = E_RunMode.KENSYU
-        Dim f As New AppliForm08
-        f.Show()
+        Dim f = OpenFor(Of AppliForm08)(1)
         Assert.False(f.Button12.Enabled)
         Assert.True(f.Button11.Enabled)
     End Sub

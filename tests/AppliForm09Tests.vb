@@ -78,8 +78,7 @@ Public Class AppliForm09Tests
     Public Sub RunModeMinusOneDisablesPrintingOnOtherDocuments()
         Open(Of AppliForm09)(9).Close()
         RunMode = -1
-        Dim f As New AppliForm09
-        f.Show()
+        Dim f = OpenFor(Of AppliForm09)(1)
         Assert.False(f.Button12.Enabled)
         Assert.True(f.Button11.Enabled)
     End Sub

@@ -65,7 +65,7 @@ Public Class AppliForm11Tests
         f = Open(Of AppliForm11)(11)
         Assert.Equal("", f.TextBox101.Text)
         ' Nothing stored for this housing: the PrintForm has no page and closes at once.
-        Assert.True(ShowsNoPage(f.Button11))
+        Assert.True(String.IsNullOrEmpty(Preview(Of PrintForm11)(Sub() PlanChange.Press(f.Button11))))
     End Sub
 
     <Fact>
@@ -94,33 +94,8 @@ Public Class AppliForm11Tests
     Public Sub RunModeMinusOneDisablesPrintingOnOtherDocuments()
         Open(Of AppliForm11)(11).Close()
         RunMode = -1
-        Dim f As New AppliForm11
-        f.Show()
+        Dim f = OpenFor(Of AppliForm11)(1)
         Assert.False(f.Button12.Enabled)
         Assert.True(f.Button11.Enabled)
-    End Sub
-
-    ''' <summary>Clicks a preview button; True when its print form closes without showing a page.</summary>
-    Friend Shared Function ShowsNoPage(ByVal button As Button) As Boolean
-        Dim shown As Boolean = False
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                   If d.Modal AndAlso d.Visible AndAlso d.Name.StartsWith("PrintForm") AndAlso C(d, "TextBox1").Text <> "" Then
-                                       shown = True
-                                       Click(d, "Button16")
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        PlanChange.Press(button)
-        t.Dispose()
-        Return Not shown
-    End Function
-
-    ''' <summary>A day picked on the calendar, as a mouse click on it raises DateSelected.</summary>
-    Friend Shared Sub PickDate(ByVal calendar As MonthCalendar, ByVal day As Date)
-        Assert.True(calendar.Visible)
-        GetType(MonthCalendar).GetMethod("OnDateSelected", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(calendar, {New DateRangeEventArgs(day, day)})
     End Sub
 End Class

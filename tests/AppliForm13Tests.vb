@@ -65,7 +65,7 @@ Public Class AppliForm13Tests
         f = Open(Of AppliForm13)(13)
         Assert.Equal("", f.TextBox101.Text)
         ' Nothing stored for this housing: the PrintForm has no page and closes at once.
-        Assert.True(AppliForm11Tests.ShowsNoPage(f.Button11))
+        Assert.True(String.IsNullOrEmpty(Preview(Of PrintForm13)(Sub() PlanChange.Press(f.Button11))))
     End Sub
 
     <Fact>
@@ -84,7 +84,7 @@ Public Class AppliForm13Tests
         Assert.Equal(PlanChange.Sql("ShinSei", "SELECT Name, Name2 FROM ShareTBL5 ORDER BY Name LIMIT 1 OFFSET 1"), {f.TextBox105.Text, f.TextBox106.Text})
 
         PlanChange.Press(f.Button101)
-        AppliForm11Tests.PickDate(f.MonthCalendar1, New Date(2005, 3, 9))
+        PickDate(f.MonthCalendar1, New Date(2005, 3, 9))
         Assert.Equal({"17", "3", "9"}, {f.TextBox102.Text, f.TextBox103.Text, f.TextBox104.Text})
     End Sub
 End Class

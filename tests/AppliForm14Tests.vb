@@ -43,13 +43,8 @@ Public Class AppliForm14Tests
         Assert.Equal("一丁目1番", Module1.Layer72.Address0102)
         Assert.Equal("木造", Module1.Layer73.Structure1)
         Assert.Equal("備考", Module1.Layer73_1.Other)
+        Assert.True(PlanChange.Print(f.Button12))
         CloseSaving(f)
-
-        Module1.PrintSwitch = 1
-        Dim p As New PrintForm14
-        p.Show()
-        Application.DoEvents()
-        Assert.True(p.IsDisposed)
     End Sub
 
     <Fact>

@@ -34,13 +34,8 @@ Public Class AppliForm15Tests
         Assert.Equal("山田花子", Module1.Layer74.ApplicantName)
         Assert.Equal("二丁目2番", Module1.Layer75.Address0102)
         Assert.Equal("催事のため", Module1.Layer75.Reason)
+        Assert.True(PlanChange.Print(f.Button12))
         CloseSaving(f)
-
-        Module1.PrintSwitch = 1
-        Dim p As New PrintForm15
-        p.Show()
-        Application.DoEvents()
-        Assert.True(p.IsDisposed)
     End Sub
 
     <Fact>

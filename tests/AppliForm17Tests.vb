@@ -12,24 +12,19 @@ Public Class AppliForm17Tests
         work.Dispose()
     End Sub
 
-    ''' <summary>Clicks a check box as the mouse does (its Click handlers run).</summary>
-    Friend Shared Sub Tick(ByVal box As CheckBox)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub TakesSavesReopensPreviewsAndPrintsTheFourPages()
         Dim f = Open(Of AppliForm17)(17)
         Assert.Equal("", f.TextBox105.Text)
         f.TextBox104.Text = "東京都" : f.TextBox105.Text = "山田　太郎"
-        Tick(f.CheckBox1201)
+        Tick(f, "CheckBox1201")
         PlanChange.Press(f.Button002)
         f.TextBox205.Text = "千代田区一番町１" : f.TextBox238.Text = "3"
         PlanChange.Press(f.Button002)
         f.TextBox307.Text = "12"
         PlanChange.Press(f.Button002)
         f.TextBox407.Text = "2" : f.TextBox408.Text = "5"
-        Tick(f.CheckBox4012)
+        Tick(f, "CheckBox4012")
         Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, CloseSaving(f))
 
         f = Open(Of AppliForm17)(17)

@@ -19,8 +19,8 @@ Public Class AppliForm19Tests
         f.ComboBox104.Text = "東京都" : f.TextBox108.Text = "山田　太郎" : f.TextBox109.Text = "03-1234-5678"
         PlanChange.Press(f.Button002)
         f.TextBox202.Text = "千代田区一番町１" : f.TextBox210.Text = "2"
-        AppliForm17Tests.Tick(f.CheckBox322)
-        AppliForm17Tests.Tick(f.CheckBox342)
+        Tick(f, "CheckBox322")
+        Tick(f, "CheckBox342")
         Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, CloseSaving(f))
 
         f = Open(Of AppliForm19)(19)
@@ -44,7 +44,7 @@ Public Class AppliForm19Tests
         Dim row = PlanChange.Sql("ShinSei", "SELECT Name, Tel FROM ShareTBL4 ORDER BY Name LIMIT 1 OFFSET 1")
         Assert.Equal(row, {f.TextBox108.Text, f.TextBox109.Text})
         PlanChange.Press(f.Button002)
-        AppliForm17Tests.Tick(f.CheckBox302)
+        Tick(f, "CheckBox302")
         PlanChange.Press(f.Button202)
         f.ListBox1221.SelectedIndex = 4
         Assert.Equal({"2", "5", YotoKubun03(4, 2)}, {f.Label206.Text, f.Label2072.Text, f.TextBox302.Text})

@@ -36,7 +36,7 @@ Public Class AppliForm22Tests
         Assert.Equal("第１２３号", Layer62.BondNumber)
         Assert.Equal(150.5, Layer62.SiteArea)
 
-        Assert.True(PrintsToPdf(f, "Button12"))
+        Assert.True(PlanChange.Print(f.Button12))
     End Sub
 
     <Fact>

@@ -11,11 +11,6 @@ Public Class AppliForm23Tests
         work.Dispose()
     End Sub
 
-    ''' <summary>Clicks a check box as a user does (it toggles itself, then raises Click).</summary>
-    Private Sub Tick(ByVal f As Form, ByVal name As String)
-        GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(C(f, name), {EventArgs.Empty})
-    End Sub
-
     Private Function NewLetter(ByVal f As Form) As List(Of String)
         Return Dialogs.Answer(Sub() Click(f, "Button3"), DialogResult.Yes, DialogResult.Yes)
     End Function
@@ -50,7 +45,7 @@ Public Class AppliForm23Tests
         Assert.Equal(1, Layer90.Consignment2)
         Assert.Equal(1, Layer90.PrintFlag)
 
-        Assert.True(PrintsToPdf(f, "Button12"))
+        Assert.True(PlanChange.Print(f.Button12))
     End Sub
 
     <Fact>

@@ -89,10 +89,10 @@ Public Module PrintQueue
     End Function
 End Module
 
-''' <summary>Opens a MimeZa form as MainForm does for a mode and housing, and reaches its parts.</summary>
+''' <summary>Opens a form as the programs' MainForm does for a mode and housing, and reaches its parts.</summary>
 Friend Module FormStart
     Friend Function Open(Of T As {Form, New})(ByVal mode As Integer) As T
-        Module1.RunMode = 1 : Module1.ApplicationMode = mode : Module1.SelectIndex = 1 : Module1.MaxRidgeNum = 2
+        Module1.RunMode = 1 : Module1.ApplicationMode = mode : Module1.MaxRidgeNum = 2
         Module1.CurrentHousingName = "テスト１" : If mode <> Module1.HOUSING_DELETE Then Module1.ApplicationName = Module1.DocumentsItem(mode - 1)
         Module1.CurrentPrinterName = "PDF"
         Module1.SysLoad()
@@ -105,6 +105,12 @@ Friend Module FormStart
             Module1.ROUNDKEISUP(i) = 10 ^ Module1.NumberBeams(i + 2)
             Module1.ROUNDKEISUM(i) = 1 / 10 ^ (Module1.NumberBeams(i + 2) + 1) * 9
         Next
+        Return OpenFor(Of T)(1)
+    End Function
+
+    ''' <summary>A new form of type T for a housing, with the globals as they stand.</summary>
+    Friend Function OpenFor(Of T As {Form, New})(ByVal housing As Integer) As T
+        Module1.SelectIndex = housing
         Dim f As New T
         f.Show()
         Application.DoEvents()
@@ -126,6 +132,17 @@ Friend Module FormStart
     Friend Sub Click(ByVal f As Form, ByVal name As String)
         CType(C(f, name), Button).PerformClick()
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks a check box as a user does (it toggles itself, then raises Click).</summary>
+    Friend Sub Tick(ByVal f As Form, ByVal name As String)
+        GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(C(f, name), {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A day picked on the calendar, as a mouse click on it raises DateSelected.</summary>
+    Friend Sub PickDate(ByVal calendar As MonthCalendar, ByVal day As Date)
+        Assert.True(calendar.Visible)
+        GetType(MonthCalendar).GetMethod("OnDateSelected", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(calendar, {New DateRangeEventArgs(day, day)})
     End Sub
 
     ''' <summary>Closes the form with its close button, answering the save question with Yes.</summary>
@@ -155,6 +172,7 @@ Friend Module FormStart
         timer.Dispose()
         Return shown
     End Function
+
     ''' <summary>
     ''' Saves a value on a page, changes it and saves again, checks it, deletes the page with its
     ''' delete button and checks that a reopened form shows the page empty.
@@ -178,45 +196,9 @@ Friend Module FormStart
     End Sub
 End Module
 
-''' <summary>Printing through a form's print button (PrintSwitch 1), shared by the RenmeTec form tests.</summary>
-Friend Module DirectPrint
-    ''' <summary>
-    ''' Clicks the print button: the print dialog is answered with OK and the print form must print
-    ''' and close itself (it is closed after 20 s otherwise). True when it closed by itself and a
-    ''' new job reached the PDF queue's folder ($HOME/PDF).
-    ''' </summary>
-    Friend Function PrintsToPdf(ByVal f As Form, ByVal button As String) As Boolean
-        Dim pdf As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Dim before As Integer = If(Directory.Exists(pdf), Directory.GetFiles(pdf).Length, 0)
-        Dim closed As Boolean = True
-        Dim clock = Diagnostics.Stopwatch.StartNew()
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each w As Form In Application.OpenForms
-                                   If Not w.Modal OrElse Not w.Visible Then Continue For
-                                   If w.GetType().Assembly Is GetType(Form).Assembly Then
-                                       w.DialogResult = DialogResult.OK
-                                   ElseIf clock.ElapsedMilliseconds > 20000 Then
-                                       closed = False
-                                       w.Close()
-                                   End If
-                                   Exit For
-                               Next
-                           End Sub
-        t.Start()
-        Click(f, button)
-        t.Dispose()
-        For i As Integer = 1 To 100
-            If Directory.Exists(pdf) AndAlso Directory.GetFiles(pdf).Length > before Then Return closed
-            Threading.Thread.Sleep(200)
-        Next
-        Return False
-    End Function
-End Module
-
 ''' <summary>
-''' Drives the plan-change forms (modes 9 and 10) through their own buttons beside FormStart: a mouse
-''' click, the print path through the print dialog, and SQL on the stand-in's SQLite files.
+''' Drives a form through its own buttons beside FormStart: a mouse click, the print path through
+''' the print dialog, and SQL on the stand-in's SQLite files; closes the forms a test left open.
 ''' </summary>
 Public NotInheritable Class PlanChange
     Public Shared Sub CloseAll()
@@ -256,7 +238,6 @@ Public NotInheritable Class PlanChange
         t.Dispose()
         Return Jobs() > before
     End Function
-
 
     ''' <summary>Runs SQL on data\{db}.mdb (SQLite under the OleDb stand-in); returns the first row.</summary>
     Public Shared Function Sql(ByVal db As String, ByVal command As String) As String()
