@@ -8,7 +8,7 @@ Public Class AppliForm01Tests
     Private ReadOnly work As New WorkFolder
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        PlanChange.CloseAll()
+        FormActions.CloseAll()
         RunMode = 1 : PrintSwitch = 0
         Array.Clear(MaxFloorNum, 0, MaxFloorNum.Length)
         work.Dispose()
@@ -38,7 +38,7 @@ Public Class AppliForm01Tests
         Assert.Equal("1/9", Preview(Of PrintForm01)(Sub() Click(f, "Button11")))
         Assert.Equal({"建築主事", "山田　太郎", "一丁目１番", "一戸建ての住宅", "階の備考"}, {Layer1.Director, Layer2.OwnerName, Layer3.Address0102, Layer4.UseName1, Layer5.Other})
         Layer5.Other = ""
-        Assert.True(PlanChange.Print(f.Button12))
+        Assert.True(FormActions.Print(f.Button12))
         Assert.Equal("階の備考", Layer5.Other)
     End Sub
 

@@ -32,7 +32,7 @@ Public Class AppliForm02Tests
         Assert.Equal("建築主事　甲", Layer64.Director)
 
         Layer65_1.Note = ""
-        Assert.True(PlanChange.Print(f.Button12))
+        Assert.True(FormActions.Print(f.Button12))
         Assert.Equal("備考あり", Layer65_1.Note)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
     End Sub

@@ -32,7 +32,7 @@ Public Class AppliForm03Tests
         Assert.Equal("建築主事　丙", Layer66.Director)
 
         Layer67_1.Note = ""
-        Assert.True(PlanChange.Print(f.Button12))
+        Assert.True(FormActions.Print(f.Button12))
         Assert.Equal("設備の備考", Layer67_1.Note)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
     End Sub

@@ -32,7 +32,7 @@ Public Class AppliForm04Tests
         Assert.Equal("大阪市長", Module1.Layer11.Director)
         Assert.Equal("山田　太郎", Module1.Layer12.OwnerName)
         Assert.Equal("30", Module1.Layer12_1.StartDateYear)
-        Assert.True(PlanChange.Print(f.Button12))
+        Assert.True(FormActions.Print(f.Button12))
         f.Close()
     End Sub
 

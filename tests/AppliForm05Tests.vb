@@ -36,7 +36,7 @@ Public Class AppliForm05Tests
         Assert.Equal("大阪市長", Module1.Layer13.Director)
         Assert.Equal("山田　太郎", Module1.Layer14.OwnerName)
         Assert.Equal(12.5, Module1.Layer14_1.StructureHeight)
-        Assert.True(PlanChange.Print(f.Button12))
+        Assert.True(FormActions.Print(f.Button12))
         f.Close()
     End Sub
 

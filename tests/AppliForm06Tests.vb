@@ -43,7 +43,7 @@ Public Class AppliForm06Tests
         Assert.Equal("山田太郎", Module1.Layer21.OwnerName)
         Assert.Equal("一丁目1番", Module1.Layer22.Address0102)
         Assert.Equal(picture, Module1.Layer23.Picture1)
-        Assert.True(PlanChange.Print(f.Button12))
+        Assert.True(FormActions.Print(f.Button12))
         CloseSaving(f)
     End Sub
 

@@ -8,7 +8,7 @@ Public Class AppliForm07Tests
     Private ReadOnly work As New WorkFolder
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        PlanChange.CloseAll()
+        FormActions.CloseAll()
         PrintSwitch = 0
         work.Dispose()
     End Sub
@@ -18,30 +18,30 @@ Public Class AppliForm07Tests
         Dim f = Open(Of AppliForm07)(7)
         Assert.Equal("", f.TextBox101.Text)
         f.TextBox101.Text = "建築主事"
-        PlanChange.Press(f.Button002)
+        FormActions.Press(f.Button002)
         f.Edit2001.Text = "山田太郎"
         Type(f, "Mask2003", "100-0005")
-        PlanChange.Press(f.Button002)
+        FormActions.Press(f.Button002)
         Assert.Equal("千代田区丸の内", f.TextBox2005.Text)
         f.TextBox319.Text = "基礎工事"
-        PlanChange.Press(f.Button002)
+        FormActions.Press(f.Button002)
         f.TextBox401.Text = "敷地" : f.TextBox424.Text = "報告" : f.TextBox455.Text = "備考"
-        Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.Yes))
+        Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.Yes))
 
         f = Open(Of AppliForm07)(7)
         Assert.Equal("建築主事", f.TextBox101.Text)
-        PlanChange.Press(f.Button002)
+        FormActions.Press(f.Button002)
         Assert.Equal({"山田太郎", "千代田区丸の内"}, {f.Edit2001.Text, f.TextBox2005.Text})
-        PlanChange.Press(f.Button002)
+        FormActions.Press(f.Button002)
         Assert.Equal("基礎工事", f.TextBox319.Text)
-        PlanChange.Press(f.Button002)
+        FormActions.Press(f.Button002)
         Assert.Equal({"敷地", "報告", "備考"}, {f.TextBox401.Text, f.TextBox424.Text, f.TextBox455.Text})
 
         Layer34_2.Note = ""
-        Assert.Equal("1/6", Preview(Of PrintForm07)(Sub() PlanChange.Press(f.Button11)))
+        Assert.Equal("1/6", Preview(Of PrintForm07)(Sub() FormActions.Press(f.Button11)))
         Assert.Equal({"建築主事", "山田太郎", "基礎工事", "備考"}, {Layer31.Director, Layer32.OwnerName, Layer33.SpecProcessName, Layer34_2.Note})
         Layer34_2.Note = ""
-        Assert.True(PlanChange.Print(f.Button12))
+        Assert.True(FormActions.Print(f.Button12))
         Assert.Equal("備考", Layer34_2.Note)
     End Sub
 
@@ -50,35 +50,35 @@ Public Class AppliForm07Tests
         Dim f = Open(Of AppliForm07)(7)
         f.ComboBox1000.SelectedIndex = 1
         f.TextBox101.Text = "設備の主事"
-        Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.Yes)
+        Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.Yes)
 
         f = Open(Of AppliForm07)(7)
         Assert.Equal("", f.TextBox101.Text)
         f.ComboBox1000.SelectedIndex = 1
         Assert.Equal("設備の主事", f.TextBox101.Text)
-        Assert.Equal({"削除: 第一面のデータを削除します。"}, Dialogs.Answer(Sub() PlanChange.Press(f.Button3), DialogResult.Yes))
+        Assert.Equal({"削除: 第一面のデータを削除します。"}, Dialogs.Answer(Sub() FormActions.Press(f.Button3), DialogResult.Yes))
         Assert.Equal("", f.TextBox101.Text)
-        Assert.Empty(PlanChange.Sql("Shinseikun", "SELECT Director FROM Table31 WHERE Item = 2 AND Director IS NOT NULL"))
+        Assert.Empty(FormActions.Sql("Shinseikun", "SELECT Director FROM Table31 WHERE Item = 2 AND Director IS NOT NULL"))
     End Sub
 
     <Fact>
     Public Sub ReferenceAndPickListCopyStoredData()
         Dim f = Open(Of AppliForm07)(7)
-        Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.No)
-        PlanChange.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant, Applicant2) VALUES (1, '主事Ａ', '申請者Ａ', '申請者Ｂ')")
-        PlanChange.Sql("Shinseikun", "INSERT INTO [Table2-1] (HousingID, Super1Name) VALUES (1, '監理者Ａ')")
+        Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.No)
+        FormActions.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant, Applicant2) VALUES (1, '主事Ａ', '申請者Ａ', '申請者Ｂ')")
+        FormActions.Sql("Shinseikun", "INSERT INTO [Table2-1] (HousingID, Super1Name) VALUES (1, '監理者Ａ')")
         f = Open(Of AppliForm07)(7)
-        Dialogs.Answer(Sub() PlanChange.Press(f.Button1), DialogResult.OK)
+        Dialogs.Answer(Sub() FormActions.Press(f.Button1), DialogResult.OK)
         Assert.Equal({"主事Ａ", "申請者Ａ", "申請者Ｂ", "監理者Ａ"}, {f.TextBox101.Text, f.TextBox105.Text, f.TextBox106.Text, f.TextBox107.Text})
         ' Nothing of this application is stored yet: the PrintForm has no page and closes at once.
-        Assert.True(String.IsNullOrEmpty(Preview(Of PrintForm07)(Sub() PlanChange.Press(f.Button11))))
+        Assert.True(String.IsNullOrEmpty(Preview(Of PrintForm07)(Sub() FormActions.Press(f.Button11))))
 
         ' The owner list (Button2301) writes the picked ShareTBL1 row into the owner lines.
-        PlanChange.Press(f.Button002)
-        PlanChange.Press(f.Button2301)
+        FormActions.Press(f.Button002)
+        FormActions.Press(f.Button2301)
         Assert.True(f.ListBox2201.Visible)
         f.ListBox2201.SelectedIndex = 1
-        Assert.Equal(PlanChange.Sql("ShinSei", "SELECT Name, Kana FROM ShareTBL1 ORDER BY Kana LIMIT 1 OFFSET 1"), {f.Edit2001.Text, f.TextBox2002.Text})
+        Assert.Equal(FormActions.Sql("ShinSei", "SELECT Name, Kana FROM ShareTBL1 ORDER BY Kana LIMIT 1 OFFSET 1"), {f.Edit2001.Text, f.TextBox2002.Text})
         Assert.False(f.ListBox2201.Visible)
     End Sub
 End Class

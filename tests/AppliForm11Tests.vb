@@ -7,7 +7,7 @@ Public Class AppliForm11Tests
     Private ReadOnly work As New WorkFolder
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        PlanChange.CloseAll()
+        FormActions.CloseAll()
         PrintSwitch = 0
         work.Dispose()
     End Sub
@@ -25,22 +25,22 @@ Public Class AppliForm11Tests
         For i As Integer = 0 To Values.Length - 1
             Type(f, Fields(f)(i).Name, Values(i))
         Next
-        Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.Yes))
+        Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.Yes))
 
         f = Open(Of AppliForm11)(11)
         Assert.Equal(Values, Array.ConvertAll(Fields(f), Function(c) c.Text))
 
         ' The second face comes from the base application's Table67 and Table67-1: three pages.
-        PlanChange.Sql("Shinseikun", "INSERT INTO Table67 (HousingID, OwnerName) VALUES (1, '設置者')")
-        PlanChange.Sql("Shinseikun", "INSERT INTO [Table67-1] (HousingID, ConstName) VALUES (1, '施工者')")
+        FormActions.Sql("Shinseikun", "INSERT INTO Table67 (HousingID, OwnerName) VALUES (1, '設置者')")
+        FormActions.Sql("Shinseikun", "INSERT INTO [Table67-1] (HousingID, ConstName) VALUES (1, '施工者')")
         Layer20.Director = ""
-        Assert.Equal("1/3", Preview(Of PrintForm11)(Sub() PlanChange.Press(f.Button11)))
+        Assert.Equal("1/3", Preview(Of PrintForm11)(Sub() FormActions.Press(f.Button11)))
         Assert.Equal("建築主事", Layer20.Director)
         Assert.Equal("東京都知事", Layer20.BonderName)
         Assert.Equal("施工者", Layer67_1.ConstName)
 
         Layer20.Director = ""
-        Assert.True(PlanChange.Print(f.Button12))
+        Assert.True(FormActions.Print(f.Button12))
         Assert.Equal("建築主事", Layer20.Director)
     End Sub
 
@@ -51,40 +51,40 @@ Public Class AppliForm11Tests
         CloseSaving(f)
 
         f = Open(Of AppliForm11)(11)
-        Dialogs.Answer(Sub() PlanChange.Press(f.Button1), DialogResult.Yes)
-        Assert.Equal({"0"}, PlanChange.Sql("Shinseikun", "SELECT COUNT(*) FROM Table20"))
+        Dialogs.Answer(Sub() FormActions.Press(f.Button1), DialogResult.Yes)
+        Assert.Equal({"0"}, FormActions.Sql("Shinseikun", "SELECT COUNT(*) FROM Table20"))
         Assert.Equal("", f.TextBox101.Text)
         For i As Integer = 0 To Values.Length - 1
             Type(f, Fields(f)(i).Name, Values(i))
         Next
-        Dialogs.Answer(Sub() PlanChange.Press(f.Button2), DialogResult.Yes)
+        Dialogs.Answer(Sub() FormActions.Press(f.Button2), DialogResult.Yes)
         Assert.All(Fields(f), Sub(c) Assert.Equal("", c.Text))
         Type(f, "TextBox101", "別の主事")
-        Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.No)
+        Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.No)
 
         f = Open(Of AppliForm11)(11)
         Assert.Equal("", f.TextBox101.Text)
         ' Nothing stored for this housing: the PrintForm has no page and closes at once.
-        Assert.True(String.IsNullOrEmpty(Preview(Of PrintForm11)(Sub() PlanChange.Press(f.Button11))))
+        Assert.True(String.IsNullOrEmpty(Preview(Of PrintForm11)(Sub() FormActions.Press(f.Button11))))
     End Sub
 
     <Fact>
     Public Sub ReferenceListAndCalendarFillTheirFields()
         Dim f = Open(Of AppliForm11)(11)
-        Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.No)
-        PlanChange.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant, Applicant2) VALUES (2, '他の主事', '他', '他')")
-        PlanChange.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant) VALUES (1, '主事Ａ', '申請者Ａ')")
+        Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.No)
+        FormActions.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant, Applicant2) VALUES (2, '他の主事', '他', '他')")
+        FormActions.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant) VALUES (1, '主事Ａ', '申請者Ａ')")
 
         f = Open(Of AppliForm11)(11)
-        Dialogs.Answer(Sub() PlanChange.Press(f.Button4), DialogResult.OK)
+        Dialogs.Answer(Sub() FormActions.Press(f.Button4), DialogResult.OK)
         Assert.Equal({"主事Ａ", "申請者Ａ", ""}, {f.TextBox101.Text, f.TextBox106.Text, f.TextBox107.Text})
 
-        PlanChange.Press(f.Button102)
+        FormActions.Press(f.Button102)
         f.ListBox1101.SelectedIndex = 1
-        Assert.Equal(PlanChange.Sql("ShinSei", "SELECT Name, Name2 FROM ShareTBL5 ORDER BY Name LIMIT 1 OFFSET 1"), {f.TextBox106.Text, f.TextBox107.Text})
+        Assert.Equal(FormActions.Sql("ShinSei", "SELECT Name, Name2 FROM ShareTBL5 ORDER BY Name LIMIT 1 OFFSET 1"), {f.TextBox106.Text, f.TextBox107.Text})
         Assert.False(f.ListBox1101.Visible)
 
-        PlanChange.Press(f.Button103)
+        FormActions.Press(f.Button103)
         PickDate(f.MonthCalendar1, New Date(2005, 3, 9))
         Assert.Equal({"17", "3", "9"}, {f.TextBox109.Text, f.TextBox110.Text, f.TextBox111.Text})
         Assert.False(f.MonthCalendar1.Visible)

@@ -43,7 +43,7 @@ Public Class AppliForm14Tests
         Assert.Equal("一丁目1番", Module1.Layer72.Address0102)
         Assert.Equal("木造", Module1.Layer73.Structure1)
         Assert.Equal("備考", Module1.Layer73_1.Other)
-        Assert.True(PlanChange.Print(f.Button12))
+        Assert.True(FormActions.Print(f.Button12))
         CloseSaving(f)
     End Sub
 

@@ -34,7 +34,7 @@ Public Class AppliForm15Tests
         Assert.Equal("山田花子", Module1.Layer74.ApplicantName)
         Assert.Equal("二丁目2番", Module1.Layer75.Address0102)
         Assert.Equal("催事のため", Module1.Layer75.Reason)
-        Assert.True(PlanChange.Print(f.Button12))
+        Assert.True(FormActions.Print(f.Button12))
         CloseSaving(f)
     End Sub
 

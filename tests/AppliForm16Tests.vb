@@ -34,7 +34,7 @@ Public Class AppliForm16Tests
         Assert.Equal("工作太郎", Module1.Layer76.Applicant)
         Assert.Equal("工作次郎", Module1.Layer77.ApplicantName)
         Assert.Equal("広告塔", Module1.Layer77.Note)
-        Assert.True(PlanChange.Print(f.Button12))
+        Assert.True(FormActions.Print(f.Button12))
         CloseSaving(f)
     End Sub
 

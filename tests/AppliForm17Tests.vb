@@ -7,7 +7,7 @@ Public Class AppliForm17Tests
     Private ReadOnly work As New WorkFolder
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        PlanChange.CloseAll()
+        FormActions.CloseAll()
         PrintSwitch = 0
         work.Dispose()
     End Sub
@@ -18,44 +18,44 @@ Public Class AppliForm17Tests
         Assert.Equal("", f.TextBox105.Text)
         f.TextBox104.Text = "東京都" : f.TextBox105.Text = "山田　太郎"
         Tick(f, "CheckBox1201")
-        PlanChange.Press(f.Button002)
+        FormActions.Press(f.Button002)
         f.TextBox205.Text = "千代田区一番町１" : f.TextBox238.Text = "3"
-        PlanChange.Press(f.Button002)
+        FormActions.Press(f.Button002)
         f.TextBox307.Text = "12"
-        PlanChange.Press(f.Button002)
+        FormActions.Press(f.Button002)
         f.TextBox407.Text = "2" : f.TextBox408.Text = "5"
         Tick(f, "CheckBox4012")
         Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, CloseSaving(f))
 
         f = Open(Of AppliForm17)(17)
         Assert.Equal({"東京都", "山田　太郎", "1"}, {f.TextBox104.Text, f.TextBox105.Text, f.Label127.Text})
-        PlanChange.Press(f.Button002)
+        FormActions.Press(f.Button002)
         Assert.Equal({"千代田区一番町１", "3"}, {f.TextBox205.Text, f.TextBox238.Text})
-        PlanChange.Press(f.Button002)
+        FormActions.Press(f.Button002)
         Assert.Equal("12", f.TextBox307.Text)
-        PlanChange.Press(f.Button002)
+        FormActions.Press(f.Button002)
         Assert.Equal({"2", "5", "2"}, {f.TextBox407.Text, f.TextBox408.Text, f.Label405.Text})
         Assert.True(f.CheckBox4012.Checked)
 
         ' 除却工事あり (CheckBox1201): first, second, one building and the fourth page.
         Layer29.ResidenceNumber = 0
-        Assert.Equal("1/4", Preview(Of PrintForm17)(Sub() PlanChange.Press(f.Button11)))
+        Assert.Equal("1/4", Preview(Of PrintForm17)(Sub() FormActions.Press(f.Button11)))
         Assert.Equal("山田　太郎", Layer26.OwnerName)
         Assert.Equal(5, Layer29.ResidenceNumber)
-        Assert.True(PlanChange.Print(f.Button12))
+        Assert.True(FormActions.Print(f.Button12))
     End Sub
 
     <Fact>
     Public Sub ReferenceAndPostalCodeFillPageOneAndTheFilledValuesAreSaved()
         Dim f = Open(Of AppliForm17)(17)
-        Dialogs.Answer(Sub() PlanChange.Press(f.Button15), DialogResult.No)
-        PlanChange.Sql("Shinseikun", "INSERT INTO Table2 (HousingID, OwnerName, OwnerTel) VALUES (1, '建築主Ａ', '03-1111-2222')")
+        Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.No)
+        FormActions.Sql("Shinseikun", "INSERT INTO Table2 (HousingID, OwnerName, OwnerTel) VALUES (1, '建築主Ａ', '03-1111-2222')")
         f = Open(Of AppliForm17)(17)
-        Dialogs.Answer(Sub() PlanChange.Press(f.Button1), DialogResult.OK)
+        Dialogs.Answer(Sub() FormActions.Press(f.Button1), DialogResult.OK)
         Assert.Equal({"建築主Ａ", "03-1111-2222"}, {f.TextBox105.Text, f.TextBox109.Text})
         Type(f, "Mask118", "100-0001")
         Assert.Equal({"東京都", "千代田区千代田"}, {f.ComboBox119.Text, f.TextBox120.Text})
-        Dialogs.Answer(Sub() PlanChange.Press(f.Button106), DialogResult.OK)
+        Dialogs.Answer(Sub() FormActions.Press(f.Button106), DialogResult.OK)
         CloseSaving(f)
 
         f = Open(Of AppliForm17)(17)
@@ -65,32 +65,32 @@ Public Class AppliForm17Tests
     <Fact>
     Public Sub DeletingABuildingKeepsTheOtherAndDeletingPageFourEmptiesIt()
         Dim f = Open(Of AppliForm17)(17)
-        PlanChange.Press(f.Button002)
-        PlanChange.Press(f.Button002)
+        FormActions.Press(f.Button002)
+        FormActions.Press(f.Button002)
         f.TextBox307.Text = "12"
-        PlanChange.Press(f.Button004)
+        FormActions.Press(f.Button004)
         Assert.Equal("2棟", f.TextBox002.Text)
         f.TextBox307.Text = "34"
-        Dialogs.Answer(Sub() PlanChange.Press(f.Button5), DialogResult.Yes)
+        Dialogs.Answer(Sub() FormActions.Press(f.Button5), DialogResult.Yes)
         Assert.Equal({"1棟", "12"}, {f.TextBox002.Text, f.TextBox307.Text})
-        Assert.Equal({"1", "12"}, PlanChange.Sql("Shinseikun", "SELECT count(*), max(HouseNum1) FROM Table28"))
+        Assert.Equal({"1", "12"}, FormActions.Sql("Shinseikun", "SELECT count(*), max(HouseNum1) FROM Table28"))
         CloseSaving(f)
 
         f = Open(Of AppliForm17)(17)
         For i As Integer = 1 To 3
-            PlanChange.Press(f.Button002)
+            FormActions.Press(f.Button002)
         Next
         f.TextBox407.Text = "3"
         CloseSaving(f)
         f = Open(Of AppliForm17)(17)
         For i As Integer = 1 To 3
-            PlanChange.Press(f.Button002)
+            FormActions.Press(f.Button002)
         Next
         Assert.Equal("3", f.TextBox407.Text)
-        Dialogs.Answer(Sub() PlanChange.Press(f.Button3), DialogResult.Yes)
+        Dialogs.Answer(Sub() FormActions.Press(f.Button3), DialogResult.Yes)
         Assert.Equal("", f.TextBox407.Text)
-        Assert.Equal({"0"}, PlanChange.Sql("Shinseikun", "SELECT count(*) FROM Table29 WHERE BuildingNumber IS NOT NULL"))
+        Assert.Equal({"0"}, FormActions.Sql("Shinseikun", "SELECT count(*) FROM Table29 WHERE BuildingNumber IS NOT NULL"))
         ' Without 除却工事 (RemovelApplication) the preview has no fourth page.
-        Assert.Equal("1/3", Preview(Of PrintForm17)(Sub() PlanChange.Press(f.Button11)))
+        Assert.Equal("1/3", Preview(Of PrintForm17)(Sub() FormActions.Press(f.Button11)))
     End Sub
 End Class

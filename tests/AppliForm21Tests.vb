@@ -7,7 +7,7 @@ Public Class AppliForm21Tests
     Private ReadOnly work As New WorkFolder
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        PlanChange.CloseAll()
+        FormActions.CloseAll()
         work.Dispose()
     End Sub
 

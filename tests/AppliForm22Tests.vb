@@ -7,7 +7,7 @@ Public Class AppliForm22Tests
     Private ReadOnly work As New WorkFolder
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        PlanChange.CloseAll()
+        FormActions.CloseAll()
         work.Dispose()
     End Sub
 
@@ -36,7 +36,7 @@ Public Class AppliForm22Tests
         Assert.Equal("第１２３号", Layer62.BondNumber)
         Assert.Equal(150.5, Layer62.SiteArea)
 
-        Assert.True(PlanChange.Print(f.Button12))
+        Assert.True(FormActions.Print(f.Button12))
     End Sub
 
     <Fact>

@@ -7,7 +7,7 @@ Public Class AppliForm23Tests
     Private ReadOnly work As New WorkFolder
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        PlanChange.CloseAll()
+        FormActions.CloseAll()
         work.Dispose()
     End Sub
 
@@ -45,7 +45,7 @@ Public Class AppliForm23Tests
         Assert.Equal(1, Layer90.Consignment2)
         Assert.Equal(1, Layer90.PrintFlag)
 
-        Assert.True(PlanChange.Print(f.Button12))
+        Assert.True(FormActions.Print(f.Button12))
     End Sub
 
     <Fact>

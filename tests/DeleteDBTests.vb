@@ -8,7 +8,7 @@ Public Class DeleteDBTests
     Private ReadOnly work As New WorkFolder
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        PlanChange.CloseAll()
+        FormActions.CloseAll()
         work.Dispose()
     End Sub
 
@@ -18,7 +18,7 @@ Public Class DeleteDBTests
 
     ''' <summary>The number of rows of a housing in each of those tables.</summary>
     Private Shared Function Counts(ByVal housing As Integer) As String
-        Return String.Join(",", From t In Tables Select PlanChange.Sql("Shinseikun", "SELECT COUNT(*) FROM [" & t & "] WHERE HousingID = " & housing)(0))
+        Return String.Join(",", From t In Tables Select FormActions.Sql("Shinseikun", "SELECT COUNT(*) FROM [" & t & "] WHERE HousingID = " & housing)(0))
     End Function
 
     Private Shared Function Each69(ByVal n As Integer) As String
@@ -30,7 +30,7 @@ Public Class DeleteDBTests
         ' A housing with nothing stored: the delete runs through and the store is made.
         Dialogs.Answer(Sub() Click(Open(Of DeleteDB)(HOUSING_DELETE), "Button1"), DialogResult.OK, DialogResult.OK)
         For Each t In Tables
-            PlanChange.Sql("Shinseikun", "INSERT INTO [" & t & "] (HousingID) VALUES (1), (2), (1)")
+            FormActions.Sql("Shinseikun", "INSERT INTO [" & t & "] (HousingID) VALUES (1), (2), (1)")
         Next
 
         Dim f = Open(Of DeleteDB)(HOUSING_DELETE)

@@ -200,7 +200,7 @@ End Module
 ''' Drives a form through its own buttons beside FormStart: a mouse click, the print path through
 ''' the print dialog, and SQL on the stand-in's SQLite files; closes the forms a test left open.
 ''' </summary>
-Public NotInheritable Class PlanChange
+Public NotInheritable Class FormActions
     Public Shared Sub CloseAll()
         Dim open As New List(Of Form)
         For Each f As Form In Application.OpenForms
