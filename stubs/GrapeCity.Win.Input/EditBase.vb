@@ -44,36 +44,6 @@ Public Class EditBase
         Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
-    ''' <summary>Text set by code (not typed) goes to the data source at once.</summary>
-    Protected Overrides Sub OnTextChanged(e As EventArgs)
-        MyBase.OnTextChanged(e)
-        If Not Focused Then WriteBack()
-    End Sub
-
-    ''' <summary>
-    ''' Writes each bound property that differs from its data source back to it, so that a value set
-    ''' by code reaches the DataView without the box being validated (typed values go back when the
-    ''' box is validated, as usual). Equal values are not written, so showing a row changes nothing.
-    ''' </summary>
-    Protected Sub WriteBack()
-        For Each b As Binding In DataBindings
-            Dim cm As BindingManagerBase = b.BindingManagerBase
-            If Not b.IsBinding OrElse cm Is Nothing OrElse cm.Position < 0 OrElse cm.Position >= cm.Count Then Continue For
-            Dim source As PropertyDescriptor = cm.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
-            Dim mine As PropertyDescriptor = TypeDescriptor.GetProperties(Me).Find(b.PropertyName, True)
-            If source Is Nothing OrElse mine Is Nothing Then Continue For
-            If Not SameValue(mine.GetValue(Me), source.GetValue(cm.Current)) Then b.WriteValue()
-        Next
-    End Sub
-
-    Private Shared Function SameValue(a As Object, b As Object) As Boolean
-        Dim noA As Boolean = a Is Nothing OrElse TypeOf a Is DBNull OrElse a.Equals("")
-        Dim noB As Boolean = b Is Nothing OrElse TypeOf b Is DBNull OrElse b.Equals("")
-        If noA OrElse noB Then Return noA AndAlso noB
-        If TypeOf a Is String OrElse TypeOf b Is String Then Return a.ToString() = b.ToString()
-        Return Convert.ToDecimal(a) = Convert.ToDecimal(b)
-    End Function
-
     ''' <summary>True between BeginInit and EndInit, while designer code sets the properties.</summary>
     Protected ReadOnly Property Initializing As Boolean
         Get
@@ -94,16 +64,16 @@ End Class
 ''' <summary>The keys given to Shortcuts.Add, each moving to the next control.</summary>
 Public Class ShortcutCollection
 
-    Private ReadOnly _actions As New Dictionary(Of Keys, KeyActions)
+    Private ReadOnly _keys As New HashSet(Of Keys)
 
     ''' <summary>Makes key move to the next control; every action (also the number 1) means that.</summary>
     Public Sub Add(key As Keys, action As KeyActions)
-        _actions(key) = action
+        _keys.Add(key)
     End Sub
 
     ''' <summary>Moves on from owner when keyData is one of the keys; True when it did.</summary>
     Friend Function Run(owner As Control, keyData As Keys) As Boolean
-        If Not _actions.ContainsKey(keyData) Then Return False
+        If Not _keys.Contains(keyData) Then Return False
         MoveNext(owner)
         Return True
     End Function

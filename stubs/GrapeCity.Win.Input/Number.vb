@@ -2,10 +2,9 @@
 ' and a Decimal otherwise; it takes Double, Integer, Decimal, text, Nothing or DBNull (empty). Every
 ' set of Value or Text bounds the number by MinValue/MaxValue, shows it through DisplayFormat.Digit
 ' (Format.Digit while the box has the focus) and raises ValueChanged (not while the designer code
-' initializes the box, between BeginInit and EndInit), which is also the change event
-' through which a Binding on "Value" writes the number back to its DataView; a number set by code
-' is written back at once where it differs. Typing is limited to what Format.Digit and
-' MinValue/MaxValue allow; the value follows the typed text at once.
+' initializes the box, between BeginInit and EndInit), the change event through which a Binding on
+' "Value" writes a number set by code back to its DataView. Typing is limited to what Format.Digit
+' and MinValue/MaxValue allow; the value follows the typed text at once.
 
 Imports System.Globalization
 Imports System.Text.RegularExpressions
@@ -104,7 +103,6 @@ Public Class Number
         If v.HasValue Then v = Math.Min(Math.Max(v.Value, MinValue), MaxValue)
         _value = v
         Render()
-        WriteBack()
         If Not Initializing Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
     End Sub
 

@@ -2,8 +2,9 @@
 ' value back to the data source when the value has changed, when the control is validated or on
 ' EndCurrentEdit; Mono writes it back whenever the control is validated, changed or not, and not on
 ' EndCurrentEdit. This Binding writes a changed value back itself: when the control is validated,
-' and at once when code puts a text into a control that is not being typed into (while its form is
-' shown), so that showing or visiting a row changes nothing and a value set by code is saved.
+' and at once when code sets the bound property (Text, or an input box's Value) of a control that is
+' not being typed into (while its form is shown), so that showing or visiting a row changes nothing
+' and a value set by code is saved.
 Imports System.ComponentModel
 Imports System.Windows.Forms
 
@@ -23,7 +24,8 @@ Public Class WriteBackBinding
         If _watched Is Nothing AndAlso Control IsNot Nothing Then
             _watched = Control
             AddHandler _watched.Validating, AddressOf ControlValidating
-            If PropertyName = "Text" Then AddHandler _watched.TextChanged, AddressOf ControlTextChanged
+            Dim changed As EventDescriptor = TypeDescriptor.GetEvents(_watched).Find(PropertyName & "Changed", False)
+            If changed IsNot Nothing Then changed.AddEventHandler(_watched, New EventHandler(AddressOf ControlChanged))
         End If
     End Sub
 
@@ -45,7 +47,7 @@ Public Class WriteBackBinding
         End Try
     End Sub
 
-    Private Sub ControlTextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ControlChanged(ByVal sender As Object, ByVal e As EventArgs)
         ' While its form is hidden (its Load still running) a binding is not yet live on .NET.
         Dim form As Form = _watched.FindForm()
         If form Is Nothing OrElse Not form.Visible OrElse _watched.Focused Then Return
