@@ -61,13 +61,9 @@ Public Class ImeHandler
 
 End Class
 
-''' <summary>The reading handed to ResultString.</summary>
+''' <summary>The reading handed to ResultString (never raised here).</summary>
 Public Class ResultStringEventArgs
     Inherits EventArgs
-
-    Public Sub New(readString As String)
-        Me.ReadString = readString
-    End Sub
 
     Public ReadOnly Property ReadString As String
 

@@ -2,23 +2,20 @@
 ' NumberFormat.Digit is a .NET custom number pattern (such as ###,###,##0.00) through which a Number
 ' box shows its value; changing it re-renders the box. MaskFormat reads a pattern such as \D{3}-\D{4}
 ' (\D a digit, {n} a repeat, anything else a literal) into the positions a Mask box fills. Spin and
-' DropDown only store what they are given.
+' DropDown only decorate: they take their settings and keep none.
 
 ''' <summary>The number pattern of a Number box.</summary>
 Public Class NumberFormat
 
     Private _digit As String
-    Private ReadOnly _texts() As String
 
     ''' <summary>Raised when Digit changes, so that the box showing it re-renders.</summary>
     Friend Event Changed As EventHandler
 
-    ''' <param name="digit">Custom number pattern, such as ###,###,##0.00.</param>
-    ''' <param name="negativePrefix">Sign put before a negative number ("-").</param>
+    ''' <param name="digit">Custom number pattern, such as ###,###,##0.00; the other texts are not used.</param>
     Public Sub New(digit As String, positivePrefix As String, positiveSuffix As String,
                    negativePrefix As String, negativeSuffix As String, text6 As String, text7 As String)
         _digit = digit
-        _texts = {positivePrefix, positiveSuffix, negativePrefix, negativeSuffix, text6, text7}
     End Sub
 
     ''' <summary>Custom number pattern, such as ###,###,##0.00.</summary>
@@ -125,25 +122,19 @@ Public Class MaskFormat
 
 End Class
 
-''' <summary>A spin button description; stored only.</summary>
+''' <summary>A spin button description; its settings are not used.</summary>
 Public Class Spin
-
-    Private ReadOnly _settings() As Object
 
     Public Sub New(action As Integer, increment As Single, flag3 As Boolean, flag4 As Boolean,
                    position As ButtonPosition, flag6 As Boolean, visible As Visibility, style As FlatStyle)
-        _settings = {action, increment, flag3, flag4, position, flag6, visible, style}
     End Sub
 
 End Class
 
-''' <summary>A drop-down button description; stored only.</summary>
+''' <summary>A drop-down button description; its settings are not used.</summary>
 Public Class DropDown
 
-    Private ReadOnly _settings() As Object
-
     Public Sub New(position As ButtonPosition, flag2 As Boolean, visible As Visibility, style As FlatStyle)
-        _settings = {position, flag2, visible, style}
     End Sub
 
 End Class

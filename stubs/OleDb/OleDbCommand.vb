@@ -1,7 +1,7 @@
 ' Stand-in for System.Data.OleDb over SQLite (Mono.Data.Sqlite): Mono has no OleDb provider.
 ' The command hands its text to SQLite as it is (SQLite reads Access's [brackets] too) and binds
-' its parameters to the ? markers by position, each by the type of its value: a parameter
-' declared Single or Decimal keeps the Double it is given.
+' its parameters to the ? markers by position, each by the type of its value (a Decimal or Single
+' as a Double).
 
 Imports System.Data.Common
 Imports Mono.Data.Sqlite
@@ -13,9 +13,6 @@ Namespace Global.System.Data.OleDb
 
         Private _connection As OleDbConnection
         Private ReadOnly _parameters As New OleDbParameterCollection()
-
-        Public Sub New()
-        End Sub
 
         Public Overrides Property CommandText As String = ""
         Public Overrides Property CommandTimeout As Integer = 30

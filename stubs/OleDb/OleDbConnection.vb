@@ -17,9 +17,6 @@ Namespace Global.System.Data.OleDb
         ' SQLite commands made on this connection, finalized when it closes.
         Private ReadOnly _commands As New Generic.List(Of SqliteCommand)
 
-        Public Sub New()
-        End Sub
-
         Public Overrides Property ConnectionString As String
             Get
                 Return _connectionString

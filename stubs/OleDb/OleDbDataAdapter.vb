@@ -9,9 +9,6 @@ Namespace Global.System.Data.OleDb
     Friend Class OleDbDataAdapter
         Inherits DbDataAdapter
 
-        Public Sub New()
-        End Sub
-
         Public Shadows Property SelectCommand As OleDbCommand
             Get
                 Return CType(MyBase.SelectCommand, OleDbCommand)

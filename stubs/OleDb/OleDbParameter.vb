@@ -1,5 +1,7 @@
 ' Stand-in for System.Data.OleDb over SQLite (Mono.Data.Sqlite): Mono has no OleDb provider.
-' A parameter of a designer-made command and the collection that holds them in ? order.
+' A parameter of a designer-made command and the collection that holds them in ? order. The
+' command binds each value by its own type, so the declared type, size, precision and scale go
+' unused.
 
 Imports System.Data.Common
 
@@ -13,7 +15,6 @@ Namespace Global.System.Data.OleDb
 
         Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal srcColumn As String)
             ParameterName = name
-            OleDbType = dataType
             Me.Size = size
             SourceColumn = srcColumn
         End Sub
@@ -22,51 +23,23 @@ Namespace Global.System.Data.OleDb
             Me.New(parameterName, dbType, size, srcColumn)
             Me.Direction = direction
             Me.IsNullable = isNullable
-            Me.Precision = precision
-            Me.Scale = scale
             SourceVersion = srcVersion
             Me.Value = value
         End Sub
 
-        Public Property OleDbType As OleDbType = OleDbType.VarWChar
         Public Overrides Property ParameterName As String = ""
         Public Overrides Property Size As Integer
         Public Overrides Property Direction As ParameterDirection = ParameterDirection.Input
         Public Overrides Property IsNullable As Boolean
-        Public Overrides Property Precision As Byte
-        Public Overrides Property Scale As Byte
         Public Overrides Property SourceColumn As String = ""
         Public Overrides Property SourceColumnNullMapping As Boolean
         Public Overrides Property SourceVersion As DataRowVersion = DataRowVersion.Current
         Public Overrides Property Value As Object
 
-        Public Overrides Property DbType As DbType
-            Get
-                Select Case OleDbType
-                    Case OleDbType.SmallInt : Return DbType.Int16
-                    Case OleDbType.Integer : Return DbType.Int32
-                    Case OleDbType.Single : Return DbType.Single
-                    Case OleDbType.Double : Return DbType.Double
-                    Case OleDbType.Decimal : Return DbType.Decimal
-                    Case OleDbType.WChar : Return DbType.StringFixedLength
-                    Case Else : Return DbType.String
-                End Select
-            End Get
-            Set(ByVal value As DbType)
-                Select Case value
-                    Case DbType.Int16 : OleDbType = OleDbType.SmallInt
-                    Case DbType.Int32 : OleDbType = OleDbType.Integer
-                    Case DbType.Single : OleDbType = OleDbType.Single
-                    Case DbType.Double : OleDbType = OleDbType.Double
-                    Case DbType.Decimal : OleDbType = OleDbType.Decimal
-                    Case DbType.StringFixedLength : OleDbType = OleDbType.WChar
-                    Case Else : OleDbType = OleDbType.VarWChar
-                End Select
-            End Set
-        End Property
+        Public Overrides Property DbType As DbType = DbType.String
 
         Public Overrides Sub ResetDbType()
-            OleDbType = OleDbType.VarWChar
+            DbType = DbType.String
         End Sub
     End Class
 
