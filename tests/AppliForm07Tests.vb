@@ -43,6 +43,11 @@ Public Class AppliForm07Tests
         Layer34_2.Note = ""
         Assert.True(FormActions.Print(f.Button12))
         Assert.Equal("備考", Layer34_2.Note)
+        f.TextBox455.Text = "備考２"
+        FormActions.Press(f.Button001)
+        f.TextBox319.Text = "杭工事"
+        Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.Yes)
+        Assert.Equal({"杭工事", "備考２"}, FormActions.Sql("Shinseikun", "SELECT SpecProcessName, (SELECT [Note] FROM [Table34-2]) FROM Table33"))
     End Sub
 
     <Fact>
@@ -50,6 +55,8 @@ Public Class AppliForm07Tests
         Dim f = Open(Of AppliForm07)(7)
         f.ComboBox1000.SelectedIndex = 1
         f.TextBox101.Text = "設備の主事"
+        FormActions.Press(f.Button002)
+        f.Edit2001.Text = "設備の建築主"
         Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.Yes)
 
         f = Open(Of AppliForm07)(7)
@@ -59,6 +66,9 @@ Public Class AppliForm07Tests
         Assert.Equal({"削除: 第一面のデータを削除します。"}, Dialogs.Answer(Sub() FormActions.Press(f.Button3), DialogResult.Yes))
         Assert.Equal("", f.TextBox101.Text)
         Assert.Empty(FormActions.Sql("Shinseikun", "SELECT Director FROM Table31 WHERE Item = 2 AND Director IS NOT NULL"))
+        FormActions.Press(f.Button002)
+        Assert.Equal({"削除: 第二面のデータを削除します。"}, Dialogs.Answer(Sub() FormActions.Press(f.Button3), DialogResult.Yes))
+        Assert.Empty(FormActions.Sql("Shinseikun", "SELECT ID FROM Table32 WHERE Item = 2 UNION ALL SELECT ID FROM [Table32-1] WHERE Item = 2"))
     End Sub
 
     <Fact>
