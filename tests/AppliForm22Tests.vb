@@ -36,7 +36,9 @@ Public Class AppliForm22Tests
         Assert.Equal("第１２３号", Layer62.BondNumber)
         Assert.Equal(150.5, Layer62.SiteArea)
 
+        Layer62.BondNumber = ""
         Assert.True(FormActions.Print(f.Button12))
+        Assert.Equal("第１２３号", Layer62.BondNumber)
     End Sub
 
     <Fact>

@@ -215,13 +215,13 @@ Partial Public Class PrintForm22
             ' 大項目（【数字.】）は罫線の下の左端、小項目は字下げ
             If titles(i) = "" Then
             ElseIf Char.IsDigit(titles(i).Chars(1)) Then
-                DrawKeisen(e, posx, RowY(i) - 1.0, 1, xmax)
+                DrawKeisen(e, posx, RowY(i), 1, xmax)
                 DrawStr(e, titles(i), posx, RowY(i), 9, 1)
             Else
                 DrawStr(e, titles(i), posx + 7.0, RowY(i), 9, 1)
             End If
         Next
-        DrawKeisen(e, posx, RowY(titles.Length) - 1.0, 1, xmax)
+        DrawKeisen(e, posx, RowY(titles.Length), 1, xmax)
 
         DrawStr(e, "建築士", posx + 59.0, RowY(7), 9, 1)
         DrawStr(e, "登録第", posx + 109.5, RowY(7), 9, 1)
@@ -229,17 +229,16 @@ Partial Public Class PrintForm22
         DrawStr(e, "建築士事務所", posx + 59.0, RowY(9), 9, 1)
         DrawStr(e, "知事登録第", posx + 102.5, RowY(9), 9, 1)
         DrawStr(e, "号", posx + 139.0, RowY(9), 9, 1)
-        DrawStr(e, "造　一部", posx + 75.0, RowY(20), 9, 1)
-        DrawStr(e, "造", posx + 120.0, RowY(20), 9, 1)
+        DrawStr(e, "一部", posx + 90.5, RowY(20), 9, 1)
         DrawStr(e, "地上", posx + 43.0, RowY(21), 9, 1)
         DrawStr(e, "階　　地下", posx + 60.0, RowY(21), 9, 1)
         DrawStr(e, "階", posx + 85.0, RowY(21), 9, 1)
         DrawDateForm(e, posx + 50.0, RowY(25))
         DrawDateForm(e, posx + 50.0, RowY(26))
         DrawDateForm(e, posx + 30.0, RowY(27))
-        DrawStr(e, "から", posx + 67.0, RowY(27), 9, 1)
+        DrawStr(e, "から", posx + 70.5, RowY(27), 9, 1)
         DrawDateForm(e, posx + 80.0, RowY(27))
-        DrawStr(e, "まで", posx + 117.0, RowY(27), 9, 1)
+        DrawStr(e, "まで", posx + 120.5, RowY(27), 9, 1)
         DrawStr(e, "第", posx + 43.0, RowY(29), 9, 1)
         DrawStr(e, "号", posx + 80.0, RowY(29), 9, 1)
         DrawDateForm(e, posx + 50.0, RowY(30))
@@ -295,7 +294,7 @@ Partial Public Class PrintForm22
         DrawStr(e, Layer62.Area, x, RowY(18), PrintFontSize, PrintFontBold)
         DrawStr(e, Layer62.Use, x, RowY(19), PrintFontSize, PrintFontBold)
         DrawStr(e, Layer62.BuildingStructure1, x, RowY(20), PrintFontSize, PrintFontBold)
-        DrawStr(e, Layer62.BuildingStructure2, posx + 90.0, RowY(20), PrintFontSize, PrintFontBold)
+        DrawStr(e, Layer62.BuildingStructure2, posx + 98.0, RowY(20), PrintFontSize, PrintFontBold)
         If Layer62.BuildingLayer1 <> 0 Then DrawRightStr(e, CStr(Layer62.BuildingLayer1), posx + 59.0, RowY(21), PrintFontSize, PrintFontBold)
         If Layer62.BuildingLayer2 <> 0 Then DrawRightStr(e, CStr(Layer62.BuildingLayer2), posx + 84.0, RowY(21), PrintFontSize, PrintFontBold)
         If Layer62.SiteArea <> 0 Then
