@@ -21,8 +21,9 @@ Public Class AppliForm01Tests
         Type(f, "TextBox1001", "建築主事")
         Click(f, "Button002") : Type(f, "Edit2001", "山田　太郎")
         Click(f, "Button002") : Type(f, "TextBox3002", "一丁目１番")
-        Click(f, "Button002") : Type(f, "ComboBox4003", "一戸建ての住宅")
-        Click(f, "Button002") : Type(f, "TextBox5005", "2.8") : Type(f, "TextBox5025", "階の備考")
+        Click(f, "Button002") : Type(f, "ComboBox4003", "一戸建ての住宅") : Type(f, "TextBox4022", "2")
+        Click(f, "Button002") : Type(f, "TextBox5005", "2.8")
+        Click(f, "Button006") : Type(f, "TextBox5025", "階の備考")
         Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, CloseSaving(f))
 
         f = Open(Of AppliForm01)(1)
@@ -30,13 +31,14 @@ Public Class AppliForm01Tests
         Click(f, "Button002") : shown.Add(f.Edit2001.Text)
         Click(f, "Button002") : shown.Add(f.TextBox3002.Text)
         Click(f, "Button002") : shown.Add(f.ComboBox4003.Text)
-        Click(f, "Button002") : shown.AddRange({f.TextBox5005.Text, f.TextBox5025.Text})
-        Assert.Equal({"建築主事", "山田　太郎", "一丁目１番", "一戸建ての住宅", "2.8", "階の備考"}, shown)
+        Click(f, "Button002") : shown.AddRange({f.TextBox003.Text, f.TextBox5005.Text})
+        Click(f, "Button006") : shown.AddRange({f.TextBox003.Text, f.TextBox5025.Text})
+        Assert.Equal({"建築主事", "山田　太郎", "一丁目１番", "一戸建ての住宅", "1階", "2.8", "2階", "階の備考"}, shown)
 
-        ' 第一面, four sheets of 第二面, two of 第三面, the building's 第四面 and its floor's 第五面.
+        ' 第一面, four sheets of 第二面, two of 第三面, the building's 第四面 and its two floors' 第五面.
         Layer1.Director = "" : Layer5.Other = ""
-        Assert.Equal("1/9", Preview(Of PrintForm01)(Sub() Click(f, "Button11")))
-        Assert.Equal({"建築主事", "山田　太郎", "一丁目１番", "一戸建ての住宅", "階の備考"}, {Layer1.Director, Layer2.OwnerName, Layer3.Address0102, Layer4.UseName1, Layer5.Other})
+        Assert.Equal("1/10", Preview(Of PrintForm01)(Sub() Click(f, "Button11")))
+        Assert.Equal({"建築主事", "山田　太郎", "一丁目１番", "一戸建ての住宅", "階の備考", "2"}, {Layer1.Director, Layer2.OwnerName, Layer3.Address0102, Layer4.UseName1, Layer5.Other, CStr(Layer5.Floor)})
         Layer5.Other = ""
         Assert.True(FormActions.Print(f.Button12))
         Assert.Equal("階の備考", Layer5.Other)
@@ -45,10 +47,11 @@ Public Class AppliForm01Tests
     <Fact>
     Public Sub DeleteOnPageFiveRemovesTheFloorShownAndKeepsTheOthers()
         Dim f = Open(Of AppliForm01)(1)
-        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
-        MaxFloorNum(0, 0) = 1 : MaxFloorNum(0, 1) = 1
-        f = OpenFor(Of AppliForm01)(1)
-        For i As Integer = 1 To 4 : Click(f, "Button002") : Next
+        For i As Integer = 1 To 3 : Click(f, "Button002") : Next
+        Type(f, "TextBox4022", "1") : Type(f, "TextBox4023", "1")
+        Reply(Sub() Click(f, "Button1"), "2")
+        Assert.Equal({"2棟", "1", "1"}, {f.TextBox002.Text, f.TextBox4022.Text, f.TextBox4023.Text})
+        Click(f, "Button003") : Click(f, "Button002")
         Assert.Equal("-1階", f.TextBox003.Text)
         Type(f, "TextBox5005", "3.1")
         Click(f, "Button006") : Type(f, "TextBox5005", "2.9")

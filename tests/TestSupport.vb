@@ -64,6 +64,23 @@ Public Module Dialogs
         Return seen
     End Function
 
+    ''' <summary>Answers the InputBox that action opens (a plain modal Form with a text box) with text and OK.</summary>
+    Public Sub Reply(ByVal action As Action, ByVal text As String)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.Modal AndAlso f.Visible AndAlso f.GetType() Is GetType(Form) AndAlso f.DialogResult = DialogResult.None Then
+                                       f.Controls.OfType(Of TextBox)().First().Text = text
+                                       f.DialogResult = DialogResult.OK
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        action()
+        t.Dispose()
+    End Sub
+
     Private Function IsMessageBox(ByVal f As Form) As Boolean
         Return f.GetType().FullName.Contains("MessageBox")
     End Function

@@ -18,13 +18,17 @@ Partial Public Class AppliForm01
         If PanelNum < 5 Then
             PanelNum = PanelNum + 1
             ' On page 4 the first building is selected and MaxFloor is recomputed for it. On page
-            ' 5 only the floor is reset, so the building chosen on page 4 carries over.
+            ' 5 the building chosen on page 4 carries over, and its floors are those given on page
+            ' 4: ｲ.地階を除く階数 (TextBox4022) and ﾛ.地階の階数 (TextBox4023).
             If PanelNum = 4 Then
                 RidgeNum = 1
                 FloorNum = 1
                 SetMaxFloor()
             ElseIf PanelNum = 5 Then
                 FloorNum = 1
+                MaxFloorNum(RidgeNum - 1, 0) = Val(TextBox4022.Text)
+                MaxFloorNum(RidgeNum - 1, 1) = Val(TextBox4023.Text)
+                SetMaxFloor()
             End If
             SetPanel()
         End If
@@ -66,7 +70,7 @@ Partial Public Class AppliForm01
     End Sub
 
     Private Sub Button006_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button006.Click    'Next Floor
-        ' MaxFloor is the upper bound. It is set by SetMaxFloor when the building changes.
+        ' MaxFloor is the upper bound. It is set by SetMaxFloor when page 5 opens for a building.
         If FloorNum < MaxFloor Then
             FloorNum += 1
             EditPage05()
@@ -131,6 +135,7 @@ retry:
                 End If
                 BindingContext(DataView4).Position = 0
                 PopTable4(0)
+                DataView4(0).EndEdit()
                 EditPage04()
             Case 5
                 Dim wsta As String
