@@ -32,7 +32,14 @@ Public Class AppliForm05Tests
         Assert.Equal(12.5D, CDec(f.Number2087.Value))
 
         Module1.Layer13.Director = "" : Module1.Layer14.OwnerName = "" : Module1.Layer14_1.StructureHeight = 0
-        Assert.Equal("1/3", Preview(Of PrintForm05)(Sub() Click(f, "Button11")))
+        Dim printed As Boolean, after As String = Nothing
+        Assert.Equal("1/3", Preview(Of PrintForm05)(Sub() Click(f, "Button11"), Sub(pf)
+                                                                                  pf.MenuItem2.PerformClick()
+                                                                                  printed = FormActions.Print(pf.Button11)
+                                                                                  Click(pf, "Button14") : C(pf, "PrintPreviewControl1").Refresh() : after = pf.TextBox1.Text
+                                                                              End Sub))
+        Assert.True(printed)
+        Assert.Equal("2/3", after)
         Assert.Equal("大阪市長", Module1.Layer13.Director)
         Assert.Equal("山田　太郎", Module1.Layer14.OwnerName)
         Assert.Equal(12.5, Module1.Layer14_1.StructureHeight)

@@ -152,9 +152,9 @@ Friend Module FormStart
 
     ''' <summary>
     ''' Runs action (which shows the print form modally), lets the preview draw its pages, returns
-    ''' the page counter the form shows and closes it with its close button.
+    ''' the page counter the form shows, runs inPreview on it and closes it with its close button.
     ''' </summary>
-    Friend Function Preview(Of T As Form)(ByVal action As Action) As String
+    Friend Function Preview(Of T As Form)(ByVal action As Action, Optional ByVal inPreview As Action(Of T) = Nothing) As String
         Dim shown As String = Nothing
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
@@ -163,6 +163,7 @@ Friend Module FormStart
                                            timer.Stop()
                                            C(pf, "PrintPreviewControl1").Refresh()
                                            shown = C(pf, "TextBox1").Text
+                                           If inPreview IsNot Nothing Then inPreview(pf)
                                            Click(pf, "Button16")
                                        End If
                                    Next

@@ -100,6 +100,7 @@ Partial Public Class PrintForm01
                 If PrintDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
                 num = 0
                 PrintDialog1.Document = PrintDocument1
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()
             Case 13
                 If page > 0 Then

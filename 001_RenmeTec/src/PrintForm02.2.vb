@@ -126,6 +126,7 @@ Partial Public Class PrintForm02
                 ' run leaves it at pageMax.
                 num = 0 'Integer
                 PrintDialog1.Document = PrintDocument1
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()
 
             Case 13 : If page > 0 Then

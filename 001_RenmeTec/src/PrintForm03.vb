@@ -180,6 +180,7 @@ Partial Public Class PrintForm03
 				' or an earlier print left it at.
 				num = 0
 				PrintDialog1.Document = PrintDocument1
+				PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
 				PrintDocument1.Print()
 			Case 13 '?O??
 				' Paging stays within 0 to pageMax - 1. Outside that range the click does nothing.

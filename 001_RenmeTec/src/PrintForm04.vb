@@ -178,6 +178,7 @@ Partial Public Class PrintForm04
                 num = 0
 
                 Me.PrintDialog1.Document = Me.PrintDocument1
+                Me.PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 Me.PrintDocument1.Print()
 
             Case 13

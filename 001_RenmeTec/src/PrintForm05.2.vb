@@ -128,6 +128,7 @@ Partial Public Class PrintForm05
                     ' leaves num at pageMax.
                     num = 0
                     PrintDialog1.Document = PrintDocument1
+                    PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                     PrintDocument1.Print()
                 End If
 

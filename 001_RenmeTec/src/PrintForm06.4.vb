@@ -220,6 +220,7 @@ Partial Public Class PrintForm06
                     ' preview is showing.
                     num = 0
                     PrintDialog1.Document = PrintDocument1
+                    PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                     PrintDocument1.Print()
                 End If
 

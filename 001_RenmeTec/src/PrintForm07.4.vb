@@ -168,6 +168,7 @@ Partial Public Class PrintForm07
                 If PrintDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then Return
                 num = 0
                 PrintDialog1.Document = PrintDocument1
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()      '印刷
             Case 13 '前頁ボタンクリック
                 If page > 0 Then

@@ -184,6 +184,7 @@ Partial Public Class PrintForm08
                 ' the same form would start past the last page and produce a single blank page.
                 num = 0
                 PrintDialog1.Document = PrintDocument1
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()
             Case 13
                 '前頁

@@ -213,6 +213,7 @@ Partial Public Class PrintForm09
                 num = 0
 
                 PrintDialog1.Document = PrintDocument1
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()
 
             Case 13

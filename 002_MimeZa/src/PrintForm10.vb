@@ -119,6 +119,7 @@ Partial Public Class PrintForm10
                 ' otherwise num is already at PageMax and the job prints nothing.
                 num = 0
                 PrintDialog1.Document = PrintDocument1
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()
             Case 13     '戻る
                 ' Stops at the first page, so page never goes below 0.

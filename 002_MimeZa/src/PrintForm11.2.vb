@@ -152,6 +152,7 @@ Partial Public Class PrintForm11
                 ' PrintPage and leaves num at PageMax, and from there the loop would draw nothing.
                 num = 0
                 PrintDialog1.Document = PrintDocument1
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()
 
             Case 13

@@ -154,6 +154,7 @@ Partial Public Class PrintForm12
 				' PageMax. Without this, a single blank page would be printed.
 				num = 0
 				PrintDialog1.Document = PrintDocument1
+				PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
 				PrintDocument1.Print()
 
 			Case 13 '戻る

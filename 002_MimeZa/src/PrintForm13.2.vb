@@ -141,6 +141,7 @@ Partial Public Class PrintForm13
                 ' Reset here so a second print from the button starts again at the first page.
                 num = 0
                 PrintDialog1.Document = PrintDocument1
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()
             Case 13
                 If page > 0 Then

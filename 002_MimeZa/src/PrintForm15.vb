@@ -80,6 +80,7 @@ Partial Public Class PrintForm15
                 End If
                 num = 0
                 PrintDialog1.Document = PrintDocument1
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()
             Case 13
                 If page > 0 Then

@@ -78,6 +78,7 @@ Partial Public Class PrintForm16
                 End If
                 num = 0
                 PrintDialog1.Document = PrintDocument1
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()
             Case 13
                 If page > 0 Then

@@ -194,6 +194,7 @@ Partial Public Class PrintForm17
                 ' finding num already at pageMax.
                 num = 0
                 PrintDialog1.Document = PrintDocument1
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()
 
             Case 13			'１ページ前へボタン処理

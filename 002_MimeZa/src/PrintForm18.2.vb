@@ -173,6 +173,7 @@ Partial Public Class PrintForm18
                 ' rather than from the first page.
                 num = 0
                 PrintDialog1.Document = PrintDocument1
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()
             Case 13         '前ページへ
                 If page > 0 Then

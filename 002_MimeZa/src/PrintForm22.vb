@@ -72,6 +72,7 @@ Partial Public Class PrintForm22
                     Exit Sub
                 End If
                 num = 0
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()
             Case 13
                 If page > 0 Then

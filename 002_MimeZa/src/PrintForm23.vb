@@ -60,6 +60,7 @@ Partial Public Class PrintForm23
                     Exit Sub
                 End If
                 num = 0
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()
             Case 13
                 If page > 0 Then
