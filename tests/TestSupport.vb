@@ -64,6 +64,28 @@ Public Module Dialogs
         Return seen
     End Function
 
+    ''' <summary>Runs action, typing text into the first input box (InputBox) it shows and pressing OK; later ones are cancelled.</summary>
+    Public Sub Input(ByVal action As Action, ByVal text As String)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.Modal AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None AndAlso f.GetType() Is GetType(Form) Then
+                                       f.Controls.OfType(Of TextBox)().First().Text = text
+                                       f.DialogResult = If(text Is Nothing, DialogResult.Cancel, DialogResult.OK)
+                                       text = Nothing
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+    End Sub
+
     Private Function IsMessageBox(ByVal f As Form) As Boolean
         Return f.GetType().FullName.Contains("MessageBox")
     End Function

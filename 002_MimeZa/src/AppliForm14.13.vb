@@ -92,6 +92,7 @@ TryNext:
 		RidgeEnabled = False
     msg = "HousingID = " & SelectIndex & " And Number = " & RidgeNum
     DataView73.RowFilter = msg
+    DataView73_1.RowFilter = msg
     i = DataView73.Count
 
     If i > 0 Then
@@ -111,6 +112,8 @@ TryNext:
 
     ' Runs only after RidgeNum points at the target and its rows exist.
     PopTable73()
+    DataView73(0).EndEdit()
+    DataView73_1(0).EndEdit()
 
     EditPage03()
 

@@ -192,7 +192,7 @@ Partial Public Class AppliForm14
             ComboBox201.Text = ReadDataView3(0, "Address0101")
             TextBox202.Text = ReadDataView3(0, "Address0102")
             ComboBox203.Text = ReadDataView3(0, "Address0201")
-            TextBox204.Text = ReadDataView3(0, "Address0102")
+            TextBox204.Text = ReadDataView3(0, "Address0202")
             ' Label205 holds the numeric code that ReCalc2 turns into one checked box among
             ' CheckBox1211 to 1214.
             Label205.Text = ReadDataView3(0, "Fire")

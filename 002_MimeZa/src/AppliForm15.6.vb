@@ -517,7 +517,7 @@ CombSelect_Click_Error:
             ComboBox201.Text = ReadDataView3(0, "Address0101")
             TextBox202.Text = ReadDataView3(0, "Address0102")
             ComboBox203.Text = ReadDataView3(0, "Address0201")
-            TextBox204.Text = ReadDataView3(0, "Address0102")
+            TextBox204.Text = ReadDataView3(0, "Address0202")
 
             ' A null code becomes 0 and the label shows "0" rather than staying empty.
             Label205.Text = CType(ReadDataView3int(0, "Fire"), String)

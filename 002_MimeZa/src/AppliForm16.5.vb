@@ -385,7 +385,7 @@ Partial Public Class AppliForm16
             ComboBox219.Text = ReadDataView3(0, "Address0101")   '地名地番住居
             TextBox220.Text = ReadDataView3(0, "Address0102")    '地名地番住居
             ComboBox221.Text = ReadDataView3(0, "Address0201")   '住居番号マンション名
-            TextBox222.Text = ReadDataView3(0, "Address0102")    '住居番号マンション名
+            TextBox222.Text = ReadDataView3(0, "Address0202")    '住居番号マンション名
             TextBox237.Text = ReadDataView3(0, "StartDateYear")  '申請日（年）
             TextBox238.Text = ReadDataView3(0, "StartDateMonth") '申請日（月）
             TextBox239.Text = ReadDataView3(0, "StartDateDay")   '申請日（日）

@@ -451,7 +451,7 @@ Partial Public Class PrintForm14
 
         Else
             'レコードが無い時
-            Layer73Clear()
+            Layer73_1Clear()
 
         End If
 
