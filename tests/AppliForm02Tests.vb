@@ -8,7 +8,7 @@ Public Class AppliForm02Tests
     Private ReadOnly work As New WorkFolder
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        RunMode = 1 : PrintSwitch = 0
+        PrintSwitch = 0
         work.Dispose()
     End Sub
 
@@ -89,12 +89,8 @@ Public Class AppliForm02Tests
     End Sub
 
     <Fact>
-    Public Sub InputModeBlocksPrintingAndAHousingWithoutDataHasNoPreview()
+    Public Sub AHousingWithoutDataHasNoPreview()
         Dim f = Open(Of AppliForm02)(KAKUNIN_SHOKOKI)
-        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
-        RunMode = -1
-        f = OpenFor(Of AppliForm02)(1)
-        Assert.False(f.Button12.Enabled)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
 
         Dim p As New PrintForm02

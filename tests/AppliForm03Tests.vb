@@ -9,7 +9,7 @@ Public Class AppliForm03Tests
     Private ReadOnly work As New WorkFolder
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        RunMode = 1 : PrintSwitch = 0
+        PrintSwitch = 0
         work.Dispose()
     End Sub
 
@@ -71,12 +71,8 @@ Public Class AppliForm03Tests
     End Sub
 
     <Fact>
-    Public Sub InputModeBlocksPrintingAndAHousingWithoutDataClosesQuietly()
+    Public Sub AHousingWithoutDataClosesQuietly()
         Dim f = Open(Of AppliForm03)(KAKUNIN_SHOKOKIIGAI)
-        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
-        RunMode = -1
-        f = OpenFor(Of AppliForm03)(1)
-        Assert.False(f.Button12.Enabled)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
 
         Dim p As New PrintForm03

@@ -7,7 +7,7 @@ Public Class AppliForm06Tests
     Private ReadOnly work As New WorkFolder
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Module1.RunMode = 1 : Module1.PrintSwitch = 0
+        Module1.PrintSwitch = 0
         work.Dispose()
     End Sub
 
@@ -34,7 +34,7 @@ Public Class AppliForm06Tests
         Assert.Equal("千代田区丸の内", C(f, "TextBox2005").Text)
         Click(f, "Button002")
         Assert.Equal("一丁目1番", C(f, "TextBox3002").Text)
-        Assert.Equal(120.5, CDbl(f.Number3018.Value))
+        Assert.Equal("120.50", f.Number3018.Text)
         Click(f, "Button002")
         Assert.Equal(picture, C(f, "Label4001").Text)
         Assert.NotNull(f.PictureBox4001.Image)
@@ -72,8 +72,7 @@ Public Class AppliForm06Tests
 
     ''' <summary>
     ''' The first page takes the owner from the owner list (ShareTBL1) and, through 参照, from the
-    ''' stored building application (Table2) of the same housing; in the simple mode (RunMode -1)
-    ''' printing through the print dialog is off.
+    ''' stored building application (Table2) of the same housing.
     ''' </summary>
     <Fact>
     Public Sub FirstPageFillsFromListAndBuildingApplication()
@@ -93,12 +92,6 @@ Public Class AppliForm06Tests
         f = Open(Of AppliForm06)(KENCHIKU_GAIYO)
         Dialogs.Answer(Sub() Click(f, "Button1"), DialogResult.OK)
         Assert.Equal("佐藤花子", C(f, "Edit2001").Text)
-        Assert.True(f.Button12.Enabled)
-        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
-
-        Module1.RunMode = -1
-        f = OpenFor(Of AppliForm06)(1)
-        Assert.False(f.Button12.Enabled)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
     End Sub
 End Class

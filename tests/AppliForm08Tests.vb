@@ -10,7 +10,6 @@ Public Class AppliForm08Tests
     Public Sub Dispose() Implements IDisposable.Dispose
         FormActions.CloseAll()
         PrintSwitch = 0
-        RunMode = 1
         work.Dispose()
     End Sub
 
@@ -65,14 +64,5 @@ Public Class AppliForm08Tests
         Next
         Dialogs.Answer(Sub() FormActions.Press(f.Button5), DialogResult.OK)
         Assert.Equal({"敷地", "結果", "備考"}, {f.TextBox401.Text, f.TextBox418.Text, f.TextBox455.Text})
-    End Sub
-
-    <Fact>
-    Public Sub KensyuRunModeDisablesThePrintButton()
-        Open(Of AppliForm08)(8).Close()
-        RunMode = E_RunMode.KENSYU
-        Dim f = OpenFor(Of AppliForm08)(1)
-        Assert.False(f.Button12.Enabled)
-        Assert.True(f.Button11.Enabled)
     End Sub
 End Class

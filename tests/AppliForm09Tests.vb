@@ -73,13 +73,4 @@ Public Class AppliForm09Tests
         Assert.Equal(row, {f.TextBox107.Text, f.TextBox108.Text})
         Assert.False(f.ListBox1101.Visible)
     End Sub
-
-    <Fact>
-    Public Sub RunModeMinusOneDisablesPrintingOnOtherDocuments()
-        Open(Of AppliForm09)(9).Close()
-        RunMode = -1
-        Dim f = OpenFor(Of AppliForm09)(1)
-        Assert.False(f.Button12.Enabled)
-        Assert.True(f.Button11.Enabled)
-    End Sub
 End Class

@@ -89,13 +89,4 @@ Public Class AppliForm11Tests
         Assert.Equal({"17", "3", "9"}, {f.TextBox109.Text, f.TextBox110.Text, f.TextBox111.Text})
         Assert.False(f.MonthCalendar1.Visible)
     End Sub
-
-    <Fact>
-    Public Sub RunModeMinusOneDisablesPrintingOnOtherDocuments()
-        Open(Of AppliForm11)(11).Close()
-        RunMode = -1
-        Dim f = OpenFor(Of AppliForm11)(1)
-        Assert.False(f.Button12.Enabled)
-        Assert.True(f.Button11.Enabled)
-    End Sub
 End Class

@@ -18,7 +18,7 @@ Public Class DeleteDBTests
 
     ''' <summary>The number of rows of a housing in each of those tables.</summary>
     Private Shared Function Counts(ByVal housing As Integer) As String
-        Return String.Join(",", From t In Tables Select FormActions.Sql("Shinseikun", "SELECT COUNT(*) FROM [" & t & "] WHERE HousingID = " & housing)(0))
+        Return String.Join(",", From t In Tables Select FormActions.Sql("Shinseikun", "SELECT COUNT(*) FROM [" & t & "] WHERE HousingID = ?", housing)(0))
     End Function
 
     Private Shared Function Each69(ByVal n As Integer) As String

@@ -92,19 +92,7 @@ End Module
 ''' <summary>Opens a form as the programs' MainForm does for a mode and housing, and reaches its parts.</summary>
 Friend Module FormStart
     Friend Function Open(Of T As {Form, New})(ByVal mode As Integer) As T
-        Module1.RunMode = 1 : Module1.ApplicationMode = mode : Module1.MaxRidgeNum = 2
-        Module1.CurrentHousingName = "テスト１" : If mode <> Module1.HOUSING_DELETE Then Module1.ApplicationName = Module1.DocumentsItem(mode - 1)
-        Module1.CurrentPrinterName = "PDF"
-        Module1.SysLoad()
-        For i As Integer = 0 To 3
-            Module1.NumericFmt(i) = "{0:n" & Module1.NumberBeams(i) & "}"
-            Module1.NumericFmtLen(i) = Len(Module1.NumericFmt(i))
-            Module1.NumberFmt(i) = "###,###,##0" & If(Module1.NumberBeams(i) > 0, "." & New String("0"c, Module1.NumberBeams(i)), "")
-        Next
-        For i As Integer = 0 To 1
-            Module1.ROUNDKEISUP(i) = 10 ^ Module1.NumberBeams(i + 2)
-            Module1.ROUNDKEISUM(i) = 1 / 10 ^ (Module1.NumberBeams(i + 2) + 1) * 9
-        Next
+        Start.Run("1", CStr(mode), "1", "2", "テスト１", "PDF")
         Return OpenFor(Of T)(1)
     End Function
 
@@ -239,13 +227,16 @@ Public NotInheritable Class FormActions
         Return Jobs() > before
     End Function
 
-    ''' <summary>Runs SQL on data\{db}.mdb (SQLite under the OleDb stand-in); returns the first row.</summary>
-    Public Shared Function Sql(ByVal db As String, ByVal command As String) As String()
+    ''' <summary>Runs SQL with ? values on data\{db}.mdb (SQLite under the OleDb stand-in); returns the first row.</summary>
+    Public Shared Function Sql(ByVal db As String, ByVal command As String, ParamArray values() As Object) As String()
         Using c = Common.DbProviderFactories.GetFactory("Mono.Data.Sqlite").CreateConnection()
             c.ConnectionString = "Data Source=" & Path.Combine("data", db & ".mdb")
             c.Open()
             Using cmd = c.CreateCommand()
                 cmd.CommandText = command
+                For Each v In values
+                    Dim p = cmd.CreateParameter() : p.Value = v : cmd.Parameters.Add(p)
+                Next
                 Using r = cmd.ExecuteReader()
                     If Not r.Read() Then Return New String() {}
                     Dim row(r.FieldCount - 1) As String
@@ -257,4 +248,26 @@ Public NotInheritable Class FormActions
             End Using
         End Using
     End Function
+End Class
+
+''' <summary>
+''' MimeZa's start (RenmeTec's MainForm inherits it) on command-line tokens: its Load reads them,
+''' runs SysLoad and sets the number formats; the test opens the form where GotoAppliForm shows it.
+''' </summary>
+Friend Class Start
+    Inherits MimeZa.MainForm
+    Private tokens() As String
+
+    Friend Shared Sub Run(ParamArray tokens() As String)
+        Using s As New Start With {.tokens = tokens}
+            s.OnLoad(EventArgs.Empty)
+        End Using
+    End Sub
+
+    Protected Overrides Function GetCommandLineArgs() As String()
+        Return tokens
+    End Function
+
+    Protected Overrides Sub GotoAppliForm()
+    End Sub
 End Class

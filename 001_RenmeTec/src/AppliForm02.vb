@@ -72,7 +72,7 @@ Partial Public Class AppliForm02
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     ''' <summary>
     ''' The field has the same name as the typed DataSet class, so inside this class a bare
-    ''' dsShinsei means this field. The type has to be written in full as EasyAppli.dsShinsei, as it
+    ''' dsShinsei means this field. The type has to be written in full as MimeZa.dsShinsei, as it
     ''' is here, or the declaration and any New of the type will not resolve.
     ''' </summary>
     Friend WithEvents dsShinsei As MimeZa.dsShinsei
@@ -84,7 +84,7 @@ Partial Public Class AppliForm02
     Friend WithEvents PrintDialog As System.Windows.Forms.PrintDialog
     ''' <summary>
     ''' The same name rule applies here: a bare dsShinseikun is the field, and
-    ''' EasyAppli.dsShinseikun is the type.
+    ''' MimeZa.dsShinseikun is the type.
     ''' </summary>
     Friend WithEvents dsShinseikun As MimeZa.dsShinseikun
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument

@@ -148,7 +148,7 @@ Public Class MainForm
 
     End Sub
 
-    Private Function GetCommandLineArgs() As String()
+    Protected Overridable Function GetCommandLineArgs() As String()
 
         Dim args() As String
         Dim comline As String

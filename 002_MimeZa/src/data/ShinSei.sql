@@ -1,133 +1,102 @@
 -- Schema of data\ShinSei.mdb (ocnShinsei): the pick lists ShareTBL1-12. The OleDb stand-in
 -- (stubs/OleDb) makes the SQLite file data\ShinSei.mdb from this script where it is missing.
 -- Used through: ocnShinsei; typed DataSet dsShinsei. A few entries per list at the end.
--- Derived from the VB sources (CommandText SELECT/INSERT/UPDATE/DELETE, OleDbParameter types/sizes,
--- TableMappings, dsShinseikun fragments, DataBindings/DataView column references). 12 tables, 59 columns.
--- Type mapping (checked with Mono.Data.Sqlite 4.0 on Mono 6.8: declared type -> DataColumn type after Fill):
---   OleDbType.Integer -> INT (Int32)      OleDbType.SmallInt -> SMALLINT (Int16)
---   OleDbType.Double/Single/Decimal -> DOUBLE (Double; never REAL, which Mono.Data.Sqlite reads as Single)
---   OleDbType.VarWChar/WChar(n) -> NVARCHAR(n) (String; length not enforced)   LongVarWChar -> NTEXT (String)
---   AutoNumber ID -> INTEGER PRIMARY KEY AUTOINCREMENT (Int64 in an untyped Fill; the typed DataSets use Int32)
 -- Identifiers are double-quoted; the application SQL uses [brackets], which SQLite also accepts.
 PRAGMA encoding = 'UTF-8';
 
--- ShareTBL1: 7 columns; sources: DELETE-WHEREx3, INSERTx1, MAPx3, SELECTx2, UPDATEx2, UPDATE-WHEREx2
---   filled by: 001/AppliForm01, 001/AppliForm02, 001/AppliForm03, 001/AppliForm04, 001/AppliForm05, 001/AppliForm07, 001/AppliForm08, 002/AppliForm09, 002/AppliForm10, 002/AppliForm11, 002/AppliForm12, 002/AppliForm13, 002/AppliForm14, 002/AppliForm15, 002/AppliForm16, 002/AppliForm17, 002/AppliForm18, 002/AppliForm22, 002/AppliForm23
 CREATE TABLE IF NOT EXISTS "ShareTBL1" (
-  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,                    -- AutoNumber; WHERE (ID = ?) with OleDbType.Integer
-  "Kana" NVARCHAR(64),                                       -- VarWChar(64)
-  "Name" NVARCHAR(64),                                       -- VarWChar(64)
-  "Mail" NVARCHAR(8),                                        -- VarWChar(8)
-  "Address1" NVARCHAR(8),                                    -- VarWChar(8)
-  "Address2" NVARCHAR(50),                                   -- VarWChar(50)
-  "Tel" NVARCHAR(15)                                         -- VarWChar(15)
+  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
+  "Kana" NVARCHAR(64),
+  "Name" NVARCHAR(64),
+  "Mail" NVARCHAR(8),
+  "Address1" NVARCHAR(8),
+  "Address2" NVARCHAR(50),
+  "Tel" NVARCHAR(15)
 );
 
--- ShareTBL2: 14 columns; sources: DELETE-WHEREx6, INSERTx6, MAPx6, SELECTx6, UPDATEx7, UPDATE-WHEREx7
---   filled by: 001/AppliForm01, 001/AppliForm02, 001/AppliForm03, 001/AppliForm04, 001/AppliForm05, 001/AppliForm07, 001/AppliForm08, 002/AppliForm09, 002/AppliForm10, 002/AppliForm11, 002/AppliForm12, 002/AppliForm13, 002/AppliForm14, 002/AppliForm15, 002/AppliForm16, 002/AppliForm17, 002/AppliForm18, 002/AppliForm19, 002/AppliForm22, 002/AppliForm23
 CREATE TABLE IF NOT EXISTS "ShareTBL2" (
-  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,                    -- AutoNumber; WHERE (ID = ?) with OleDbType.Integer
-  "Qualification" NVARCHAR(4),                               -- VarWChar(4)
-  "RegistClass1" NVARCHAR(12),                               -- VarWChar(12)
-  "RegistNum1" NVARCHAR(10),                                 -- VarWChar(10)
-  "Name" NVARCHAR(20),                                       -- VarWChar(20)
-  "Office" NVARCHAR(4),                                      -- VarWChar(4)
-  "RegistClass2" NVARCHAR(8),                                -- VarWChar(8)
-  "RegistNum2" NVARCHAR(10),                                 -- VarWChar(10)
-  "OfficeName" NVARCHAR(30),                                 -- VarWChar(30)
-  "Mail" NVARCHAR(8),                                        -- VarWChar(8)
-  "Address1" NVARCHAR(8),                                    -- VarWChar(8)
-  "Address2" NVARCHAR(50),                                   -- VarWChar(50)
-  "Tel" NVARCHAR(15),                                        -- VarWChar(15)
-  "Books" NVARCHAR(40)                                       -- VarWChar(40)
+  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
+  "Qualification" NVARCHAR(4),
+  "RegistClass1" NVARCHAR(12),
+  "RegistNum1" NVARCHAR(10),
+  "Name" NVARCHAR(20),
+  "Office" NVARCHAR(4),
+  "RegistClass2" NVARCHAR(8),
+  "RegistNum2" NVARCHAR(10),
+  "OfficeName" NVARCHAR(30),
+  "Mail" NVARCHAR(8),
+  "Address1" NVARCHAR(8),
+  "Address2" NVARCHAR(50),
+  "Tel" NVARCHAR(15),
+  "Books" NVARCHAR(40)
 );
 
--- ShareTBL3: 9 columns; sources: DELETE-WHEREx4, INSERTx5, MAPx3, SELECTx5, UPDATEx5, UPDATE-WHEREx5
---   filled by: 001/AppliForm01, 001/AppliForm04, 001/AppliForm05, 001/AppliForm07, 001/AppliForm08
 CREATE TABLE IF NOT EXISTS "ShareTBL3" (
-  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,                    -- AutoNumber; WHERE (ID = ?) with OleDbType.Integer
-  "Name" NVARCHAR(20),                                       -- VarWChar(20)
-  "OfficeName" NVARCHAR(30),                                 -- VarWChar(30)
-  "Mail" NVARCHAR(8),                                        -- VarWChar(8)
-  "Address1" NVARCHAR(8),                                    -- VarWChar(8)
-  "Address2" NVARCHAR(50),                                   -- VarWChar(50)
-  "Tel" NVARCHAR(15),                                        -- VarWChar(15)
-  "Num" NVARCHAR(20),                                        -- VarWChar(20)
-  "Books" NVARCHAR(40)                                       -- VarWChar(40)
+  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
+  "Name" NVARCHAR(20),
+  "OfficeName" NVARCHAR(30),
+  "Mail" NVARCHAR(8),
+  "Address1" NVARCHAR(8),
+  "Address2" NVARCHAR(50),
+  "Tel" NVARCHAR(15),
+  "Num" NVARCHAR(20),
+  "Books" NVARCHAR(40)
 );
 
--- ShareTBL4: 9 columns; sources: DELETE-WHEREx4, INSERTx5, MAPx4, SELECTx5, UPDATEx5, UPDATE-WHEREx5
---   filled by: 001/AppliForm01, 001/AppliForm02, 001/AppliForm03, 001/AppliForm04, 001/AppliForm05, 001/AppliForm07, 001/AppliForm08, 002/AppliForm17, 002/AppliForm18, 002/AppliForm19
 CREATE TABLE IF NOT EXISTS "ShareTBL4" (
-  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,                    -- AutoNumber; WHERE (ID = ?) with OleDbType.Integer
-  "Name" NVARCHAR(20),                                       -- VarWChar(20)
-  "PermissionClass" NVARCHAR(12),                            -- VarWChar(12)
-  "RegistNum" NVARCHAR(10),                                  -- VarWChar(10)
-  "OfficeName" NVARCHAR(30),                                 -- VarWChar(30)
-  "Mail" NVARCHAR(8),                                        -- VarWChar(8)
-  "Address1" NVARCHAR(8),                                    -- VarWChar(8)
-  "Address2" NVARCHAR(50),                                   -- VarWChar(50)
-  "Tel" NVARCHAR(15)                                         -- VarWChar(15)
+  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
+  "Name" NVARCHAR(20),
+  "PermissionClass" NVARCHAR(12),
+  "RegistNum" NVARCHAR(10),
+  "OfficeName" NVARCHAR(30),
+  "Mail" NVARCHAR(8),
+  "Address1" NVARCHAR(8),
+  "Address2" NVARCHAR(50),
+  "Tel" NVARCHAR(15)
 );
 
--- ShareTBL5: 3 columns; sources: CODE-REFSx1, DELETE-WHEREx4, INSERTx4, MAPx4, SELECTx4, UPDATEx4, UPDATE-WHEREx4
---   filled by: 001/AppliForm01, 001/AppliForm02, 001/AppliForm03, 001/AppliForm04, 001/AppliForm05, 001/AppliForm07, 001/AppliForm08, 002/AppliForm09, 002/AppliForm10, 002/AppliForm11, 002/AppliForm12, 002/AppliForm13, 002/AppliForm14, 002/AppliForm15, 002/AppliForm16, 002/AppliForm17, 002/AppliForm18, 002/AppliForm19, 002/AppliForm22
 CREATE TABLE IF NOT EXISTS "ShareTBL5" (
-  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,                    -- AutoNumber; WHERE (ID = ?) with OleDbType.Integer
-  "Name" NVARCHAR(64),                                       -- VarWChar(64)
-  "Name2" NVARCHAR(64)                                       -- VarWChar(64)
+  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
+  "Name" NVARCHAR(64),
+  "Name2" NVARCHAR(64)
 );
 
--- ShareTBL6: 3 columns; sources: CODE-REFSx1, DELETE-WHEREx1, INSERTx1, MAPx1, SELECTx1, UPDATEx1, UPDATE-WHEREx1
---   filled by: 001/AppliForm01
 CREATE TABLE IF NOT EXISTS "ShareTBL6" (
-  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,                    -- AutoNumber; WHERE (ID = ?) with OleDbType.Integer
-  "Permission" NVARCHAR(80),                                 -- VarWChar(80)
-  "Permission2" NVARCHAR(80)                                 -- VarWChar(80)
+  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
+  "Permission" NVARCHAR(80),
+  "Permission2" NVARCHAR(80)
 );
 
--- ShareTBL7: 2 columns; sources: DELETE-WHEREx1, INSERTx1, MAPx1, SELECTx1, UPDATEx1, UPDATE-WHEREx1
---   filled by: 001/AppliForm01
 CREATE TABLE IF NOT EXISTS "ShareTBL7" (
-  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,                    -- AutoNumber; WHERE (ID = ?) with OleDbType.Integer
-  "Roof" NVARCHAR(40)                                        -- VarWChar(40)
+  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
+  "Roof" NVARCHAR(40)
 );
 
--- ShareTBL8: 2 columns; sources: DELETE-WHEREx1, INSERTx1, MAPx1, SELECTx1, UPDATEx1, UPDATE-WHEREx1
---   filled by: 001/AppliForm01
 CREATE TABLE IF NOT EXISTS "ShareTBL8" (
-  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,                    -- AutoNumber; WHERE (ID = ?) with OleDbType.Integer
-  "Wall" NVARCHAR(40)                                        -- VarWChar(40)
+  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
+  "Wall" NVARCHAR(40)
 );
 
--- ShareTBL9: 2 columns; sources: DELETE-WHEREx3, INSERTx2, MAPx3, SELECTx2, UPDATEx2, UPDATE-WHEREx2
---   filled by: 001/AppliForm01, 001/AppliForm02, 001/AppliForm03, 001/AppliForm04, 001/AppliForm05, 001/AppliForm07, 001/AppliForm08
 CREATE TABLE IF NOT EXISTS "ShareTBL9" (
-  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,                    -- AutoNumber; WHERE (ID = ?) with OleDbType.Integer
-  "Process" NVARCHAR(40)                                     -- VarWChar(40)
+  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
+  "Process" NVARCHAR(40)
 );
 
--- ShareTBL10: 2 columns; sources: DELETE-WHEREx2, INSERTx3, MAPx2, SELECTx3, UPDATEx3, UPDATE-WHEREx3
---   filled by: 001/AppliForm01, 002/AppliForm14, 002/AppliForm15, 002/AppliForm16, 002/AppliForm18, 002/AppliForm22
 CREATE TABLE IF NOT EXISTS "ShareTBL10" (
-  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,                    -- AutoNumber; WHERE (ID = ?) with OleDbType.Integer
-  "Structure" NVARCHAR(26)                                   -- VarWChar(26)
+  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
+  "Structure" NVARCHAR(26)
 );
 
--- ShareTBL11: 4 columns; sources: CODE-REFSx1, DELETE-WHEREx5, INSERTx5, MAPx5, SELECTx5, UPDATEx5, UPDATE-WHEREx5
---   filled by: 001/AppliForm01, 001/AppliForm02, 001/AppliForm03, 001/AppliForm04, 001/AppliForm05, 001/AppliForm07, 001/AppliForm08, 002/AppliForm14, 002/AppliForm15, 002/AppliForm16, 002/AppliForm17, 002/AppliForm18, 002/AppliForm19, 002/AppliForm22, 002/AppliForm23
 CREATE TABLE IF NOT EXISTS "ShareTBL11" (
-  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,                    -- AutoNumber; WHERE (ID = ?) with OleDbType.Integer
-  "Mail" NVARCHAR(8),                                        -- VarWChar(8)
-  "Address1" NVARCHAR(8),                                    -- VarWChar(8)
-  "Address2" NVARCHAR(50)                                    -- VarWChar(50)
+  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
+  "Mail" NVARCHAR(8),
+  "Address1" NVARCHAR(8),
+  "Address2" NVARCHAR(50)
 );
 
--- ShareTBL12: 2 columns; sources: DELETE-WHEREx1, INSERTx1, SELECTx1, UPDATEx1, UPDATE-WHEREx1
---   filled by: 001/AppliForm01
 CREATE TABLE IF NOT EXISTS "ShareTBL12" (
-  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,                    -- AutoNumber; WHERE (ID = ?) with OleDbType.Integer
-  "EquipmentKind1" NVARCHAR(40)                              -- VarWChar(40)
+  "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
+  "EquipmentKind1" NVARCHAR(40)
 );
 
 
