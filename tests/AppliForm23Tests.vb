@@ -15,6 +15,15 @@ Public Class AppliForm23Tests
         Return Dialogs.Answer(Sub() Click(f, "Button3"), DialogResult.Yes, DialogResult.Yes)
     End Function
 
+    ''' <summary>Opens a pick list with its button and picks a row as a click on it does: selection, then Click.</summary>
+    Private Sub Pick(ByVal f As Form, ByVal button As String, ByVal list As String, ByVal row As Integer)
+        Click(f, button)
+        Dim l As Object = C(f, list)
+        l.SelectedIndex = row
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l, {EventArgs.Empty})
+        Assert.False(C(f, list).Visible)
+    End Sub
+
     <Fact>
     Public Sub ALetterIsCreatedSavedReopenedPreviewedAndPrinted()
         Dim f = Open(Of AppliForm23)(23)
@@ -22,8 +31,9 @@ Public Class AppliForm23Tests
         Assert.Equal("0", C(f, "Label005").Text)
         NewLetter(f)
         Assert.True(C(f, "Panel10").Enabled)
-        Type(f, "TextBox101", "佐藤　一郎")
-        Type(f, "TextBox127", "山田　太郎")
+        Pick(f, "Button1001", "ListBox1101", 1)
+        Pick(f, "Button1002", "ListBox1201", 2)
+        Pick(f, "Button1003", "ListBox1301", 2)
         Tick(f, "CheckBox1002")
         Tick(f, "CheckBox1401")
         Assert.Contains("閉じる: 編集結果が保存されていません。保存しますか？", CloseSaving(f))
@@ -34,6 +44,7 @@ Public Class AppliForm23Tests
         Assert.Equal(Format(Now.Year - 1988, "00"), C(f, "Label001").Text)
         Assert.Equal("佐藤　一郎", C(f, "TextBox101").Text)
         Assert.Equal("山田　太郎", C(f, "TextBox127").Text)
+        Assert.Equal({"佐藤建築設計事務所", "神奈川県", "横浜市中区山下町10番地", "東京都"}, {C(f, "TextBox108").Text, C(f, "ComboBox113").Text, C(f, "TextBox114").Text, C(f, "ComboBox125").Text})
         Assert.True(CType(C(f, "CheckBox1002"), CheckBox).Checked)
         Assert.False(CType(C(f, "CheckBox1001"), CheckBox).Checked)
         Assert.True(CType(C(f, "CheckBox1401"), CheckBox).Checked)
@@ -42,6 +53,7 @@ Public Class AppliForm23Tests
         Layer90.RepreName = ""
         Assert.Equal("1/1", Preview(Of PrintForm23)(Sub() Click(f, "Button11")))
         Assert.Equal("佐藤　一郎", Layer90.RepreName)
+        Assert.Equal("神奈川県", Layer90.Address0101)
         Assert.Equal(1, Layer90.Consignment2)
         Assert.Equal(1, Layer90.PrintFlag)
 

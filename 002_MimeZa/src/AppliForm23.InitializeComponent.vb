@@ -1894,7 +1894,7 @@ Partial Public Class AppliForm23
         Me.ListBox1101.Location = New System.Drawing.Point(656, 0)
         Me.ListBox1101.Name = "ListBox1101"
         Me.ListBox1101.Size = New System.Drawing.Size(320, 134)
-        Me.ListBox1101.TabIndex = 0
+        Me.ListBox1101.TabIndex = 1101
         Me.ListBox1101.TabStop = False
         Me.ListBox1101.Visible = False
         '
@@ -1907,7 +1907,7 @@ Partial Public Class AppliForm23
         Me.ListBox1201.Location = New System.Drawing.Point(656, 0)
         Me.ListBox1201.Name = "ListBox1201"
         Me.ListBox1201.Size = New System.Drawing.Size(320, 134)
-        Me.ListBox1201.TabIndex = 0
+        Me.ListBox1201.TabIndex = 1201
         Me.ListBox1201.TabStop = False
         Me.ListBox1201.Visible = False
         '
@@ -1922,7 +1922,7 @@ Partial Public Class AppliForm23
         Me.ListBox1301.Location = New System.Drawing.Point(656, 0)
         Me.ListBox1301.Name = "ListBox1301"
         Me.ListBox1301.Size = New System.Drawing.Size(320, 134)
-        Me.ListBox1301.TabIndex = 0
+        Me.ListBox1301.TabIndex = 1301
         Me.ListBox1301.TabStop = False
         Me.ListBox1301.Visible = False
         '
