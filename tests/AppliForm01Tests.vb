@@ -3,15 +3,12 @@ Imports RenmeTec
 
 ' AppliForm01 (確認申請書・建築物, mode 1) and its PrintForm01, opened as RenmeTec's start opens them.
 Public Class AppliForm01Tests
-    Implements IDisposable
+    Inherits WorkFolder
 
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        RunMode = 1 : PrintSwitch = 0
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
+        RunMode = 1
         Array.Clear(MaxFloorNum, 0, MaxFloorNum.Length)
-        work.Dispose()
     End Sub
 
     <Fact>

@@ -3,14 +3,7 @@ Imports RenmeTec
 
 ' AppliForm02 (確認申請書・昇降機, mode 2) opened as RenmeTec's start opens it, and its PrintForm02.
 Public Class AppliForm02Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        PrintSwitch = 0
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub OpensEmptyTakesBothPagesSavesReopensAndPrints()

@@ -4,14 +4,7 @@ Imports RenmeTec
 ' AppliForm03 (確認申請書・昇降機以外の建築設備, mode 3) opened as RenmeTec's start opens it, and
 ' its PrintForm03.
 Public Class AppliForm03Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        PrintSwitch = 0
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub OpensEmptyTakesBothPagesSavesReopensAndPrints()

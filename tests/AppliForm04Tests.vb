@@ -2,13 +2,7 @@ Imports MimeZa
 Imports RenmeTec
 
 Public Class AppliForm04Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub EnteredPagesAreSavedOnCloseReopenedPreviewedAndPrinted()

@@ -2,18 +2,11 @@ Imports MimeZa
 Imports RenmeTec
 
 Public Class AppliForm06Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Module1.PrintSwitch = 0
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub EnteredPagesSaveReopenAndPrint()
-        Dim picture As String = Path.Combine(work.Folder, "map.png")
+        Dim picture As String = Path.Combine(Folder, "map.png")
         Using b As New Drawing.Bitmap(4, 4)
             b.Save(picture, Drawing.Imaging.ImageFormat.Png)
         End Using

@@ -3,15 +3,7 @@ Imports RenmeTec
 
 ' AppliForm07 (中間検査申請書, mode 7) and its PrintForm07, opened as RenmeTec's start opens them.
 Public Class AppliForm07Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        PrintSwitch = 0
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub EnteredPagesSaveReopenPreviewAndPrint()

@@ -3,15 +3,7 @@ Imports RenmeTec
 
 ' AppliForm08 (完了検査申請書, mode 8) and its PrintForm08, opened as RenmeTec's start opens them.
 Public Class AppliForm08Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        PrintSwitch = 0
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub EnteredPagesSaveReopenPreviewAndPrint()

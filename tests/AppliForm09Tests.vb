@@ -2,15 +2,7 @@ Imports MimeZa
 
 ' AppliForm09 (計画変更確認申請書・建築物, mode 9) and its PrintForm09, opened as MainForm opens them.
 Public Class AppliForm09Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        PrintSwitch = 0
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub TakesSavesReopensPreviewsAndPrintsTheApplication()

@@ -2,15 +2,7 @@ Imports MimeZa
 
 ' AppliForm10 (計画変更確認申請書・昇降機, mode 10) and its PrintForm10, opened as MainForm opens them.
 Public Class AppliForm10Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        PrintSwitch = 0
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub TakesSavesReopensPreviewsAndPrintsTheApplication()

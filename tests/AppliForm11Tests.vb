@@ -2,15 +2,7 @@ Imports MimeZa
 
 ' AppliForm11 (計画変更確認申請書・昇降機以外の建築設備, mode 11) and its PrintForm11, opened as MainForm opens them.
 Public Class AppliForm11Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        PrintSwitch = 0
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     Private Shared Function Fields(ByVal f As AppliForm11) As Control()
         Return {f.TextBox101, f.TextBox102, f.TextBox103, f.TextBox104, f.TextBox105, f.TextBox106, f.TextBox107, f.TextBox108, f.TextBox109, f.TextBox110, f.TextBox111, f.ComboBox112, f.TextBox113}

@@ -2,15 +2,7 @@ Imports MimeZa
 
 ' AppliForm12 (計画変更確認申請書・工作物13号, mode 12) and its PrintForm12, opened as MainForm opens them.
 Public Class AppliForm12Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        PrintSwitch = 0
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     Private Shared Function Fields(ByVal f As AppliForm12) As Control()
         Return {f.TextBox101, f.TextBox102, f.TextBox103, f.TextBox104, f.TextBox105, f.TextBox106, f.TextBox107, f.TextBox108, f.TextBox109, f.TextBox110, f.ComboBox111, f.TextBox112}

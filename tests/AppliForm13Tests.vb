@@ -2,15 +2,7 @@ Imports MimeZa
 
 ' AppliForm13 (計画変更確認申請書・工作物14号, mode 13) and its PrintForm13, opened as MainForm opens them.
 Public Class AppliForm13Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        PrintSwitch = 0
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     Private Shared Function Fields(ByVal f As AppliForm13) As Control()
         Return {f.TextBox101, f.TextBox102, f.TextBox103, f.TextBox104, f.TextBox105, f.TextBox106, f.TextBox107, f.TextBox108, f.TextBox109, f.TextBox110, f.ComboBox111, f.TextBox112}

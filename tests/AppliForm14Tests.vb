@@ -1,14 +1,7 @@
 Imports MimeZa
 
 Public Class AppliForm14Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Module1.PrintSwitch = 0
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub EnteredPagesSaveReopenAndPrint()

@@ -2,15 +2,7 @@ Imports MimeZa
 
 ' AppliForm17 (建築工事届, mode 17) and its PrintForm17, opened as MainForm opens them.
 Public Class AppliForm17Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        PrintSwitch = 0
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub TakesSavesReopensPreviewsAndPrintsTheFourPages()

@@ -2,15 +2,7 @@ Imports MimeZa
 
 ' AppliForm18 (工事完了届, mode 18) and its PrintForm18, opened as MainForm opens them.
 Public Class AppliForm18Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        PrintSwitch = 0
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub TakesSavesReopensPreviewsAndPrintsTheThreePages()

@@ -2,15 +2,7 @@ Imports MimeZa
 
 ' AppliForm19 (建築物除却届, mode 19) and its PrintForm19, opened as MainForm opens them.
 Public Class AppliForm19Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        PrintSwitch = 0
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub TakesSavesReopensPreviewsAndPrintsBothPages()

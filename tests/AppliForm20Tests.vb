@@ -2,14 +2,7 @@ Imports MimeZa
 
 ' AppliForm20 (仮使用承認申請書・特定行政庁, mode 20), opened for a housing as MainForm opens it.
 Public Class AppliForm20Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub ValuesOnBothPagesAreSavedOnCloseAndReopenUnchanged()

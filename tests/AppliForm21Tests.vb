@@ -2,14 +2,7 @@ Imports MimeZa
 
 ' AppliForm21 (仮使用承認申請書・建築主事, mode 21), opened for a housing as MainForm opens it.
 Public Class AppliForm21Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub ValuesOnBothPagesAreSavedOnCloseAndReopenUnchanged()

@@ -2,14 +2,7 @@ Imports MimeZa
 
 ' AppliForm22 (安全上の措置等に関する計画届, mode 22) and its PrintForm22, opened as MainForm opens them.
 Public Class AppliForm22Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub ValuesAreSavedReopenedPreviewedAndPrinted()

@@ -2,14 +2,7 @@ Imports MimeZa
 
 ' AppliForm23 (委任状, mode 23) and its PrintForm23, opened as MainForm opens them.
 Public Class AppliForm23Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     Private Function NewLetter(ByVal f As Form) As List(Of String)
         Return Dialogs.Answer(Sub() Click(f, "Button3"), DialogResult.Yes, DialogResult.Yes)
@@ -18,9 +11,8 @@ Public Class AppliForm23Tests
     ''' <summary>Opens a pick list with its button and picks a row as a click on it does: selection, then Click.</summary>
     Private Sub Pick(ByVal f As Form, ByVal button As String, ByVal list As String, ByVal row As Integer)
         Click(f, button)
-        Dim l As Object = C(f, list)
-        l.SelectedIndex = row
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l, {EventArgs.Empty})
+        CType(C(f, list), ListControl).SelectedIndex = row
+        Tick(f, list)
         Assert.False(C(f, list).Visible)
     End Sub
 

@@ -3,14 +3,7 @@ Imports RenmeTec
 
 ' DeleteDB (物件の削除, mode 24) and the DeleteDB2 it opens, started as RenmeTec's MainForm starts them.
 Public Class DeleteDBTests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormActions.CloseAll()
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     ''' <summary>The tables that hold a housing's rows: the 69 that the two forms cover.</summary>
     Private Shared ReadOnly Tables As String() = (From t As DataTable In New dsShinseikun().Tables

@@ -1,13 +1,7 @@
 Imports MimeZa
 
 Public Class Module1Tests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub SysSaveThenSysLoadRoundTripsTheSettings()

@@ -2,13 +2,7 @@ Imports MimeZa.Module1
 Imports RenmeTec
 
 Public Class SetNumericTests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     Private Function Open() As SetNumeric
         Dim f As New SetNumeric

@@ -2,13 +2,7 @@ Imports MimeZa.Module1
 Imports RenmeTec
 
 Public Class SetPrinterTests
-    Implements IDisposable
-
-    Private ReadOnly work As New WorkFolder
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        work.Dispose()
-    End Sub
+    Inherits WorkFolder
 
     <Fact>
     Public Sub ChangedMarginsAndFontAreSavedAndReadOnTheNextStart()

@@ -7,6 +7,7 @@ Imports MimeZa
 ' Module1's globals and the working folder are shared by every test: run one test at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+''' <summary>Each test class inherits it: a fresh working folder per test; at its end the forms left open close and PrintSwitch is reset.</summary>
 Public Class WorkFolder
     Implements IDisposable
 
@@ -26,7 +27,9 @@ Public Class WorkFolder
         Environment.CurrentDirectory = Folder
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        FormActions.CloseAll()
+        Module1.PrintSwitch = 0
         Environment.CurrentDirectory = oldDir
         Try
             Directory.Delete(Folder, True)
@@ -44,12 +47,28 @@ Public Module Dialogs
     Public Function Answer(ByVal action As Action, ParamArray answers() As DialogResult) As List(Of String)
         Dim seen As New List(Of String)
         Dim queue As New Queue(Of DialogResult)(answers)
+        Watch(action, AddressOf IsMessageBox, Sub(f)
+                                                 seen.Add(f.Text & ": " & MessageText(f))
+                                                 f.DialogResult = If(queue.Count > 0, queue.Dequeue(), DialogResult.Cancel)
+                                             End Sub)
+        Return seen
+    End Function
+
+    ''' <summary>Answers the InputBox that action opens (a plain modal Form with a text box) with text and OK.</summary>
+    Public Sub Reply(ByVal action As Action, ByVal text As String)
+        Watch(action, Function(f) f.GetType() Is GetType(Form), Sub(f)
+                                                                   f.Controls.OfType(Of TextBox)().First().Text = text
+                                                                   f.DialogResult = DialogResult.OK
+                                                               End Sub)
+    End Sub
+
+    ''' <summary>Runs action; meanwhile each visible modal form not yet answered that isOne picks is handed to answer, which closes it.</summary>
+    Friend Sub Watch(ByVal action As Action, ByVal isOne As Func(Of Form, Boolean), ByVal answer As Action(Of Form))
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
-                                   If f.Modal AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None AndAlso IsMessageBox(f) Then
-                                       seen.Add(f.Text & ": " & MessageText(f))
-                                       f.DialogResult = If(queue.Count > 0, queue.Dequeue(), DialogResult.Cancel)
+                                   If f.Modal AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None AndAlso isOne(f) Then
+                                       answer(f)
                                        Exit For
                                    End If
                                Next
@@ -58,27 +77,8 @@ Public Module Dialogs
         Try
             action()
         Finally
-            t.Stop()
             t.Dispose()
         End Try
-        Return seen
-    End Function
-
-    ''' <summary>Answers the InputBox that action opens (a plain modal Form with a text box) with text and OK.</summary>
-    Public Sub Reply(ByVal action As Action, ByVal text As String)
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms
-                                   If f.Modal AndAlso f.Visible AndAlso f.GetType() Is GetType(Form) AndAlso f.DialogResult = DialogResult.None Then
-                                       f.Controls.OfType(Of TextBox)().First().Text = text
-                                       f.DialogResult = DialogResult.OK
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        action()
-        t.Dispose()
     End Sub
 
     Private Function IsMessageBox(ByVal f As Form) As Boolean
@@ -139,9 +139,9 @@ Friend Module FormStart
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Clicks a check box as a user does (it toggles itself, then raises Click).</summary>
+    ''' <summary>Clicks a control as a user does through its OnClick (a check box toggles itself, then raises Click).</summary>
     Friend Sub Tick(ByVal f As Form, ByVal name As String)
-        GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(C(f, name), {EventArgs.Empty})
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(C(f, name), {EventArgs.Empty})
     End Sub
 
     ''' <summary>A day picked on the calendar, as a mouse click on it raises DateSelected.</summary>
@@ -161,21 +161,12 @@ Friend Module FormStart
     ''' </summary>
     Friend Function Preview(Of T As Form)(ByVal action As Action, Optional ByVal inPreview As Action(Of T) = Nothing) As String
         Dim shown As String = Nothing
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each pf As T In Application.OpenForms.OfType(Of T)().ToArray()
-                                       If pf.Visible Then
-                                           timer.Stop()
-                                           C(pf, "PrintPreviewControl1").Refresh()
-                                           shown = C(pf, "TextBox1").Text
-                                           If inPreview IsNot Nothing Then inPreview(pf)
-                                           Click(pf, "Button16")
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        action()
-        timer.Dispose()
+        Watch(action, Function(pf) TypeOf pf Is T AndAlso shown Is Nothing, Sub(pf)
+                                                                               C(pf, "PrintPreviewControl1").Refresh()
+                                                                               shown = C(pf, "TextBox1").Text
+                                                                               If inPreview IsNot Nothing Then inPreview(DirectCast(pf, T))
+                                                                               Click(pf, "Button16")
+                                                                           End Sub)
         Return shown
     End Function
 
@@ -230,18 +221,7 @@ Public NotInheritable Class FormActions
     ''' </summary>
     Public Shared Function Print(ByVal button As Button) As Boolean
         Dim before As Integer = Jobs()
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms
-                                   If d.Modal AndAlso d.Visible AndAlso d.GetType().Name = "DialogForm" Then
-                                       d.DialogResult = DialogResult.OK
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Press(button)
-        t.Dispose()
+        Watch(Sub() Press(button), Function(d) d.GetType().Name = "DialogForm", Sub(d) d.DialogResult = DialogResult.OK)
         Return Jobs() > before
     End Function
 
