@@ -5,12 +5,6 @@ Imports RenmeTec
 Public Class AppliForm01Tests
     Inherits WorkFolder
 
-    Public Overrides Sub Dispose()
-        MyBase.Dispose()
-        RunMode = 1
-        Array.Clear(MaxFloorNum, 0, MaxFloorNum.Length)
-    End Sub
-
     <Fact>
     Public Sub TakesSavesReopensPreviewsAndPrintsItsFivePages()
         Dim f = Open(Of AppliForm01)(1)

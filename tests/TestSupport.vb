@@ -27,7 +27,7 @@ Public Class WorkFolder
         Environment.CurrentDirectory = Folder
     End Sub
 
-    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+    Public Sub Dispose() Implements IDisposable.Dispose
         FormActions.CloseAll()
         Module1.PrintSwitch = 0
         Environment.CurrentDirectory = oldDir
