@@ -60,6 +60,19 @@ Public Class AppliForm01Tests
     End Sub
 
     <Fact>
+    Public Sub CopyOnPageFiveMakesTheTargetFloorAndShowsIt()
+        Dim f = Open(Of AppliForm01)(1)
+        For i As Integer = 1 To 3 : Click(f, "Button002") : Next
+        Type(f, "TextBox4022", "3")
+        Click(f, "Button002") : Type(f, "TextBox5005", "3.2") : Type(f, "TextBox5025", "一階")
+        Reply(Sub() Click(f, "Button1"), "2")
+        Assert.Equal({"2階", "3.2", "一階"}, {f.TextBox003.Text, f.TextBox5005.Text, f.TextBox5025.Text})
+        Type(f, "TextBox5025", "二階")
+        CloseSaving(f)
+        Assert.Equal({"1:3.2:一階 2:3.2:二階"}, FormActions.Sql("Shinseikun", "SELECT group_concat(Floor || ':' || FloorHeight || ':' || Other, ' ') FROM (SELECT * FROM Table5 ORDER BY Floor)"))
+    End Sub
+
+    <Fact>
     Public Sub ClearEmptiesThePageAndNoAtCloseKeepsTheStoredValues()
         Dim f = Open(Of AppliForm01)(1)
         Type(f, "TextBox1001", "建築主事")

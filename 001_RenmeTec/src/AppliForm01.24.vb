@@ -167,9 +167,10 @@ retry:
                 End If
                 BindingContext(DataView5).Position = 0
                 PushTable5(0)
-                ' The target floor becomes the current floor, so the page shows the copy after
-                ' EditPage05.
+                ' The target floor becomes the current floor, and FloorNum its place in FloorTBL,
+                ' so the page shows the copy after EditPage05.
                 CurrentFloorNum = CInt(wsta)
+                FloorNum = Array.IndexOf(FloorTBL, CurrentFloorNum) + 1
                 Layer5.Floor = CurrentFloorNum
                 FloorEnabled = False
                 vFilter = "HousingID = " & SelectIndex & " And Numb = " & RidgeNum & " And Floor = " & CurrentFloorNum
@@ -183,6 +184,7 @@ retry:
                 End If
                 BindingContext(DataView5).Position = 0
                 PopTable5(0)
+                DataView5(0).EndEdit()
                 EditPage05()
         End Select
         Cursor.Current = Cursors.Default
