@@ -568,12 +568,13 @@ Partial Public Class AppliForm01
                 ' InputBox returns "" both on Cancel and on empty input. In either case the click
                 ' changes nothing and the flag stays 0.
                 If ins = "" Then Return
-                ' Len counts characters, not bytes, so the limit is 6 characters of any width. For
-                ' example, "ABCDEFGH" becomes "ABCDEF", and a 4-character full-width title is kept
-                ' whole.
-                If Len(ins) > 6 Then
-                    ins = Microsoft.VisualBasic.Left(ins, 6)
-                End If
+                ' The limit is counted in Shift_JIS bytes, so it is 12 half-width or 6 full-width
+                ' characters. For example, "ABCDEFGHIJKLMN" becomes "ABCDEFGHIJKL", and a
+                ' 4-character full-width title is kept whole.
+                Dim sjis As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
+                Do While sjis.GetByteCount(ins) > 12
+                    ins = Microsoft.VisualBasic.Left(ins, Len(ins) - 1)
+                Loop
                 ' The flag and the title are also copied into labels. With Option Strict Off,
                 ' Fire4Flag is converted implicitly to the text "1" or "0".
                 Fire4Flag = 1
