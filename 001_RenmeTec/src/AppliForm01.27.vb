@@ -99,6 +99,7 @@ Partial Public Class AppliForm01
             ListBox4105.BringToFront()
             ListBox4105.Visible = True
             ListBox4101.Visible = False
+            ListBox4102.Visible = False
             ListBox4103.Visible = False
             Call ClearDispFlag()
             DispFlag(34) = 1
