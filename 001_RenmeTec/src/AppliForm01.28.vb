@@ -182,6 +182,7 @@ Partial Public Class AppliForm01
                 ListBox4101.Visible = False
                 ListBox4102.Visible = False
                 ListBox4103.Visible = False
+                ListBox4105.Visible = False
                 Call ClearDispFlag()
 
         End Select
@@ -677,7 +678,7 @@ Partial Public Class AppliForm01
         ' Same weighting as the 25% display, but the rounding digits come from NumberBeams(3) and
         ' the rule from NumericRound(1).
         For i = 0 To 3
-            w(i) = SiteArea(0, i) * SiteAreaRatioArr(i) * 0.01F
+            w(i) = SiteArea(0, i) * SiteAreaRatioArr(i) * 0.01
             w1 = w1 + w(i)
         Next
 
