@@ -530,6 +530,7 @@ err_htn:
             Dim Dlg As PrintForm01
             Dlg = New PrintForm01
             Dlg.ShowDialog()
+            Dlg.Dispose()
         End If
     End Sub
 

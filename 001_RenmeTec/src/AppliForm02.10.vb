@@ -455,6 +455,7 @@ Partial Public Class AppliForm02
         ' it is open.
         Dim Print As New PrintForm02
         Print.ShowDialog()
+        Print.Dispose()
 
     End Sub
 

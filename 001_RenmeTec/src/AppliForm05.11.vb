@@ -489,6 +489,7 @@ Partial Public Class AppliForm05
 
         MyPrint = New PrintForm05
         MyPrint.ShowDialog()
+        MyPrint.Dispose()
 
     End Sub
 
