@@ -498,6 +498,7 @@ INIT_EXIT:
         Dim newform As PrintForm03
         newform = New PrintForm03()
         newform.ShowDialog()
+        newform.Dispose()
     End Sub
 
     'ＦＤ出力
