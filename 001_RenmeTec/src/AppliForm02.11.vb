@@ -43,6 +43,7 @@ Partial Public Class AppliForm02
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     ' Clear first and then set. The reverse order would wipe this button's own
                     ' flag, and the next click would reopen the popup instead of closing it.
                     Call ClearDispFlag()
@@ -65,6 +66,7 @@ Partial Public Class AppliForm02
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     Call ClearDispFlag()
                     DispFlag(3) = 1
                 Else
@@ -83,6 +85,7 @@ Partial Public Class AppliForm02
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     Call ClearDispFlag()
                     DispFlag(4) = 1
                 Else
@@ -100,6 +103,7 @@ Partial Public Class AppliForm02
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     Call ClearDispFlag()
                     DispFlag(5) = 1
                 Else
@@ -117,6 +121,7 @@ Partial Public Class AppliForm02
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     Call ClearDispFlag()
                     DispFlag(6) = 1
                 Else
@@ -134,6 +139,7 @@ Partial Public Class AppliForm02
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     Call ClearDispFlag()
                     DispFlag(7) = 1
                 Else
@@ -151,6 +157,7 @@ Partial Public Class AppliForm02
                     ListBox2211.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     Call ClearDispFlag()
                     DispFlag(8) = 1
                 Else
@@ -628,6 +635,7 @@ skip:
             Case 10000
                 ListBox1101.Visible = False
                 MonthCalendar1001.Visible = False
+                Call ClearDispFlag()
 
             Case 20000
                 ListBox2201.Visible = False
@@ -636,6 +644,7 @@ skip:
                 ListBox2261.Visible = False
                 ListBox2271.Visible = False
                 MonthCalendar2001.Visible = False
+                Call ClearDispFlag()
         End Select
     End Sub
 

@@ -27,6 +27,7 @@ Partial Public Class AppliForm03
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     ' Every flag is cleared before this button's flag is set, so at most one
                     ' button is marked open at a time.
                     ClearDispFlag()
@@ -49,6 +50,7 @@ Partial Public Class AppliForm03
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     ClearDispFlag()
                     DispFlag(3) = 1
                 Else
@@ -66,6 +68,7 @@ Partial Public Class AppliForm03
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     ClearDispFlag()
                     DispFlag(4) = 1
                 Else
@@ -83,6 +86,7 @@ Partial Public Class AppliForm03
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     ClearDispFlag()
                     DispFlag(5) = 1
                 Else
@@ -100,6 +104,7 @@ Partial Public Class AppliForm03
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     ClearDispFlag()
                     DispFlag(6) = 1
                 Else
@@ -117,6 +122,7 @@ Partial Public Class AppliForm03
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     ClearDispFlag()
                     DispFlag(7) = 1
                 Else
@@ -136,6 +142,7 @@ Partial Public Class AppliForm03
                     ListBox2211.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     ClearDispFlag()
                     DispFlag(8) = 1
                 Else
@@ -592,10 +599,11 @@ On_Error:
                 ListBox2261.Visible = False
             Case 2213, 2215
                 ListBox2271.Visible = False
-            ' The panel cases only hide the popups; the DispFlag values are left as they are.
+            ' The panel cases hide the popups and clear the DispFlag values.
             Case 10000
                 ListBox1101.Visible = False
                 MonthCalendar1001.Visible = False
+                ClearDispFlag()
             Case 20000
                 ListBox2201.Visible = False
                 ListBox2211.Visible = False
@@ -603,6 +611,7 @@ On_Error:
                 ListBox2261.Visible = False
                 ListBox2271.Visible = False
                 MonthCalendar2001.Visible = False
+                ClearDispFlag()
         End Select
     End Sub
 

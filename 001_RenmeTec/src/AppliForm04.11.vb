@@ -51,6 +51,7 @@ Partial Public Class AppliForm04
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     Call ClearDispFlag()
                     ' Set only after ClearDispFlag so that call cannot reset it. A second click on
                     ' the same button then finds 1 and takes the Else branch, closing the list.
@@ -75,6 +76,7 @@ Partial Public Class AppliForm04
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     Call ClearDispFlag()
                     DispFlag(3) = 1
                 Else
@@ -93,6 +95,7 @@ Partial Public Class AppliForm04
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     Call ClearDispFlag()
                     DispFlag(4) = 1
                 Else
@@ -111,6 +114,7 @@ Partial Public Class AppliForm04
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     Call ClearDispFlag()
                     DispFlag(5) = 1
                 Else
@@ -129,6 +133,7 @@ Partial Public Class AppliForm04
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     Call ClearDispFlag()
                     DispFlag(6) = 1
                 Else
@@ -147,6 +152,7 @@ Partial Public Class AppliForm04
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     Call ClearDispFlag()
                     DispFlag(7) = 1
                 Else
@@ -165,6 +171,7 @@ Partial Public Class AppliForm04
                     ListBox2211.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     Call ClearDispFlag()
                     DispFlag(8) = 1
                 Else

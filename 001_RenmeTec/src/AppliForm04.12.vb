@@ -43,6 +43,7 @@ Partial Public Class AppliForm04
             Case 10000
                 ListBox1101.Visible = False
                 MonthCalendar1001.Visible = False
+                ClearDispFlag()
             Case 20000
                 ListBox2201.Visible = False
                 ListBox2211.Visible = False
@@ -51,6 +52,7 @@ Partial Public Class AppliForm04
                 ListBox2271.Visible = False
 
                 MonthCalendar2001.Visible = False
+                ClearDispFlag()
         End Select
 
     End Sub

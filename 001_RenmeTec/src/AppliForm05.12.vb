@@ -27,6 +27,7 @@ Partial Public Class AppliForm05
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     ClearDispFlag()
                     ' Set only after ClearDispFlag so this popup stays marked open. On the next
                     ' press of the same button the flag is 1 and the Else branch closes it
@@ -50,6 +51,7 @@ Partial Public Class AppliForm05
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     ClearDispFlag()
                     DispFlag(3) = 1
                 Else
@@ -68,6 +70,7 @@ Partial Public Class AppliForm05
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     ClearDispFlag()
                     DispFlag(4) = 1
                 Else
@@ -86,6 +89,7 @@ Partial Public Class AppliForm05
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     ClearDispFlag()
                     DispFlag(5) = 1
                 Else
@@ -104,6 +108,7 @@ Partial Public Class AppliForm05
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     ClearDispFlag()
                     DispFlag(6) = 1
                 Else
@@ -122,6 +127,7 @@ Partial Public Class AppliForm05
                     ListBox2241.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     ClearDispFlag()
                     DispFlag(7) = 1
                 Else
@@ -142,6 +148,7 @@ Partial Public Class AppliForm05
                     ListBox2211.Visible = False
                     ListBox2261.Visible = False
                     ListBox2271.Visible = False
+                    MonthCalendar2001.Visible = False
                     ClearDispFlag()
                     DispFlag(8) = 1
                 Else

@@ -33,6 +33,7 @@ Partial Public Class AppliForm05
             Case 10000
                 ListBox1101.Visible = False
                 MonthCalendar1001.Visible = False
+                Call ClearDispFlag()
             Case 20000
                 ListBox2201.Visible = False
                 ListBox2211.Visible = False
@@ -40,6 +41,7 @@ Partial Public Class AppliForm05
                 ListBox2261.Visible = False
                 ListBox2271.Visible = False
                 MonthCalendar2001.Visible = False
+                Call ClearDispFlag()
         End Select
         Exit Sub
     End Sub
