@@ -486,6 +486,7 @@ Partial Public Class AppliForm04
         ' PrintSwitch is assigned before this modal form opens.
         Dim F As New PrintForm04
         F.ShowDialog()
+        F.Dispose()
 
     End Sub
 
