@@ -201,6 +201,7 @@ Partial Public Class AppliForm04
                 ' Clearing Label2088 resets the stored flag value, and SetCheckBox1 reads an empty
                 ' label as 0.
                 Label2088.Text = ""
+                SetCheckBoxSub1(0)
 
                 TextBox2092.Text = ""
                 TextBox2093.Text = ""

@@ -229,6 +229,7 @@ Partial Public Class AppliForm05
                 ' Clearing Label2088 resets the option mask, which SetCheckBox1 reads as no box
                 ' checked.
                 Label2088.Text = ""
+                Call SetCheckBoxSub1(0)
                 TextBox2092.Text = ""
                 Number2093.Text = ""
                 Number2094.Text = ""
