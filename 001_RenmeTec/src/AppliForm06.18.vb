@@ -202,7 +202,7 @@ Partial Public Class AppliForm06
         Dim Rtn As Integer
 
         ' With Resume Next, a failing statement is skipped and the next one runs. A failed Update
-        ' on close does not stop the rest of the disposal or the Close call.
+        ' on close stops the save, shows the error and leaves the form open.
         On Error GoTo VBPG_ErrHandler
 
         ' The action is chosen by TabIndex, not by which button was clicked. Button11 to Button15
@@ -238,8 +238,9 @@ Partial Public Class AppliForm06
                     '   データセットが変更されている場合
                     If MsgBox("編集結果が保存されていません。保存しますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "閉じる") = MsgBoxResult.Yes Then
                         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
-                        ' The five tables are written one after another. If one fails, Resume Next
-                        ' still runs the others, so a save can be partial.
+                        ' The five tables are written one after another. If one fails, the rest
+                        ' are not written and the form stays open.
+                        On Error GoTo VBPG_SaveErr
                         RtnLng = Me.odaShinseikun21.Update(Me.dsShinseikun, "Table21")
 
                         RtnLng = Me.odaShinseikun21_1.Update(Me.dsShinseikun, "Table21-1")
@@ -247,6 +248,7 @@ Partial Public Class AppliForm06
                         RtnLng = Me.odaShinseikun21_2.Update(Me.dsShinseikun, "Table21-2")
                         RtnLng = Me.odaShinseikun22.Update(Me.dsShinseikun, "Table22")
                         RtnLng = Me.odaShinseikun23.Update(Me.dsShinseikun, "Table23")
+                        On Error GoTo VBPG_ErrHandler
 
                         System.Windows.Forms.Cursor.Current = Cursors.Default
 
@@ -297,6 +299,11 @@ Partial Public Class AppliForm06
 
 VBPG_ErrHandler:
         Resume Next
+
+VBPG_SaveErr:
+        System.Windows.Forms.Cursor.Current = Cursors.Default
+        MsgBox("保存できませんでした。" & Err.Description, MsgBoxStyle.OKOnly + MsgBoxStyle.Exclamation, "閉じる")
+        Exit Sub
 
     End Sub
 #End Region
@@ -628,7 +635,7 @@ VBPG_ErrHandler:
         Dim DRV As DataRowView
 
         ' With Resume Next, if Image.FromFile fails (missing or unreadable file), the assignment
-        ' is skipped. The picture box then keeps whatever image it showed before.
+        ' is skipped. The picture box is then left empty.
         On Error GoTo VBPG_ErrHandle
 
         '   カーソルを待機にする
@@ -655,6 +662,10 @@ VBPG_ErrHandler:
         End If
 
         '   断面イメージ1画像のセット
+        If Me.PictureBox4001.Image IsNot Nothing Then Me.PictureBox4001.Image.Dispose()
+        Me.PictureBox4001.Image = Nothing
+        If Me.PictureBox4002.Image IsNot Nothing Then Me.PictureBox4002.Image.Dispose()
+        Me.PictureBox4002.Image = Nothing
         If String.Compare(Label4001.Text, "") = 0 Then
             Me.PictureBox4001.Image = Nothing
         Else
