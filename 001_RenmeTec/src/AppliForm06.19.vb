@@ -539,10 +539,12 @@ Partial Public Class AppliForm06
                 ' InputBox returns an empty string both on Cancel and on empty input. Either
                 ' way the form is left unchanged.
                 If str = "" Then Exit Sub
-                ' Len counts characters, not bytes. Any title over six characters, half-width
-                ' or full-width, keeps only its first six; for example, "ABCDEFGH" becomes
-                ' "ABCDEF".
-                If Len(str) > 6 Then str = Microsoft.VisualBasic.Left(str, 6)
+                ' The title is measured in Shift_JIS bytes. Characters are dropped from the end
+                ' until it fits in twelve bytes, so twelve half-width or six full-width remain.
+                Dim sjis As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
+                Do While sjis.GetByteCount(str) > 12
+                    str = Microsoft.VisualBasic.Left(str, Len(str) - 1)
+                Loop
                 Fire4Flag = 1
                 ' The integer is converted to text implicitly, so the label shows "1" or "0"
                 ' to match Fire4Flag.
@@ -563,10 +565,9 @@ Partial Public Class AppliForm06
     End Sub
 
     Private Sub Button4001_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4001.Click
-        ' Any error resumes at the statement after the one that failed. If Image.FromFile
-        ' rejects the chosen file, for example one picked under the all-files filter,
-        ' Label4001 already holds the path, PictureBox4001 keeps its previous image and the
-        ' directory is still restored.
+        ' Any error shows a message and restores the directory. If Image.FromFile rejects the
+        ' chosen file, for example one picked under the all-files filter, Label4001 and
+        ' PictureBox4001 keep their previous contents.
         On Error GoTo Err_Button4001_Click
         Dim TPath As String
         OpenFileDialog1.Title = "付近見取図ファイル指定"
@@ -578,17 +579,20 @@ Partial Public Class AppliForm06
         ' name skips the load.
         If Len(OpenFileDialog1.FileName) Then
             TPath = OpenFileDialog1.FileName
+            ' Image.FromFile keeps the file open until the image is disposed. It is disposed
+            ' when replaced here or by the clear button below.
+            Dim NewImage As Image = Image.FromFile(TPath)
+            If PictureBox4001.Image IsNot Nothing Then PictureBox4001.Image.Dispose()
+            PictureBox4001.Image = NewImage
             Label4001.Text = TPath
-            ' Image.FromFile keeps the file open until the image is disposed. The clear button
-            ' below disposes it.
-            PictureBox4001.Image = Image.FromFile(TPath)
             ' The file dialog can change the process's current directory, so it is set back to
             ' CurrentDir after each load.
             ChDir(CurrentDir)
         End If
         Exit Sub
 Err_Button4001_Click:
-        Resume Next
+        MsgBox(Err.Description, vbExclamation, OpenFileDialog1.Title)
+        ChDir(CurrentDir)
     End Sub
 
     Private Sub Button4003_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4003.Click
