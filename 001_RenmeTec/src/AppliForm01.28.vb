@@ -122,8 +122,7 @@ Partial Public Class AppliForm01
                 ListBox2241.Visible = False
                 Call ClearDispFlag()
 
-            ' TabIndex 1302 falls outside the 3200 range but still closes ListBox3201.
-            Case 3201, 1302
+            Case 3201, 3202
                 ListBox3201.Visible = False
                 Call ClearDispFlag()
 

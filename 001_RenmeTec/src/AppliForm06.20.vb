@@ -9,8 +9,8 @@ Partial Public Class AppliForm06
     Private Sub Button4002_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4002.Click
 
 
-        ' Any error moves on to the next statement, so the working directory is still restored
-        ' after a failed load.
+        ' Any error shows a message and moves on to the next statement, so the working directory
+        ' is still restored after a failed load.
         On Error GoTo err_control
         OpenFileDialog1.Title = "配置図ファイル指定"
         '各拡張子の指定
@@ -32,13 +32,18 @@ Partial Public Class AppliForm06
             'フルパス名（ファイル名を含む）
             FilePath = OpenFileDialog1.FileName
 
-            ' The path is shown before the image loads. If the file is not a readable image,
-            ' Resume Next leaves the path in the label while the old picture stays.
-            Me.Label4002.Text = FilePath
+            ' The path is shown only after the image loads. If the file is not a readable image,
+            ' the label and the old picture both stay as they were.
+            Dim NewImage As Image = Nothing
 
             ' Image.FromFile keeps the file open until the image is disposed. The delete button
             ' disposes it for that reason.
-            PictureBox4002.Image = Image.FromFile(FilePath)
+            NewImage = Image.FromFile(FilePath)
+            If Not NewImage Is Nothing Then
+                If Not PictureBox4002.Image Is Nothing Then PictureBox4002.Image.Dispose()
+                PictureBox4002.Image = NewImage
+                Me.Label4002.Text = FilePath
+            End If
             'カレントディレクトリを元に戻しておきます。
             ChDir(CurrentDir)
 
@@ -47,6 +52,7 @@ Partial Public Class AppliForm06
         Exit Sub
 
 err_control:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         Resume Next
 
     End Sub
@@ -598,7 +604,7 @@ err_control:
                 Me.Label3085.Text = CStr(idx - 3084)
                 SetCheckBox25(idx - 3084)
 
-            Case 3201, 1302
+            Case 3201, 3202
                 Me.ListBox3201.Visible = False
                 ClearDispFlag()
             Case 3203
