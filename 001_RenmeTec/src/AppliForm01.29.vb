@@ -35,9 +35,11 @@ Partial Public Class AppliForm01
         ' exact midpoints off the tie that Math.Round would otherwise send to the even digit. The
         ' result keeps one more decimal place than NumberBeams(1).
         TotalAreaTotal = System.Math.Round(TotalAreaTotal + 0.000000001, NumberBeams(1) + 1)
-        ' A zero or negative total leaves Number3071 showing whatever value it held before.
+        ' A zero or negative total is shown as 0 in Number3071.
         If TotalAreaTotal > 0 Then
             Me.Number3071.Value = TotalAreaTotal
+        Else
+            Me.Number3071.Value = 0
         End If
 
         ' The limit is strictly greater than 10, so a total of exactly 10 keeps both fields

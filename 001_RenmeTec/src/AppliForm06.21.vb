@@ -281,7 +281,7 @@ Partial Public Class AppliForm06
         For i0 As Integer = 0 To 3
             ' The same row-by-percentage product as in DispSiteAreaCapacity, here using
             ' SiteAreaRatioArr.
-            clsSiteAreaRatio(i0) = SiteArea(0, i0) * SiteAreaRatioArr(i0) * 0.01F
+            clsSiteAreaRatio(i0) = SiteArea(0, i0) * SiteAreaRatioArr(i0) * 0.01
             SiteAreaRatioTotal = SiteAreaRatioTotal + clsSiteAreaRatio(i0)
         Next   '枚数分繰り返し(i用)
 
@@ -698,9 +698,11 @@ Partial Public Class AppliForm06
         ' 1 decimals here.
         Module1.TotalAreaTotal = System.Math.Round(Module1.TotalAreaTotal + 0.000000001, NumberBeams(1) + 1)
 
-        ' A zero or negative result is not written to Number3071.
+        ' A zero or negative result is shown as 0 in Number3071.
         If Module1.TotalAreaTotal > 0 Then
             Number3071.Value = Module1.TotalAreaTotal
+        Else
+            Number3071.Value = 0
         End If
 
         ' Number3073 and Number3074 are enabled only when the result is strictly greater than 10.
