@@ -211,6 +211,11 @@ Partial Public Class AppliForm06
                 Label3005.Text = ""
                 SetCheckBox22(0)
                 Label3011.Text = ""
+                Label3000fire4.Text = ""
+                Label3000fire4name.Text = ""
+                Fire4Flag = 0
+                CheckBox3014.Visible = False
+                Button3003.Text = "第４項目追加"
                 TextBox3015.Text = ""
                 Number3016.Text = ""
                 Number3017.Text = ""
@@ -633,7 +638,7 @@ Partial Public Class AppliForm06
             Number3076.Value = ReadDataView3dbl(0, "BuildingHeight2")
             Number3077.Value = ReadDataView3int(0, "BuildingLayer0101")
             Number3078.Value = ReadDataView3int(0, "BuildingLayer0102")
-            Number3079.Value = ReadDataView3int(0, "BuildingLayer0101")
+            Number3079.Value = ReadDataView3int(0, "BuildingLayer0201")
             Number3080.Value = ReadDataView3int(0, "BuildingLayer0202")
             ComboBox3081.Text = ReadDataView3(0, "BuildingStructure1")
             ComboBox3082.Text = ReadDataView3(0, "BuildingStructure2")
