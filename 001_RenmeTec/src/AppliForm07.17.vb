@@ -120,6 +120,7 @@ Partial Public Class AppliForm07
         Dim PrintFm As New PrintForm07
         ' The print form is modal, so this screen waits until it closes.
         PrintFm.ShowDialog()
+        PrintFm.Dispose()
     End Sub
 
     Private Sub HousingMakeFD()
