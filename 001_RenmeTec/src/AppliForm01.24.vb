@@ -437,13 +437,19 @@ err_htn:
                         Dim Cnt As Long
                         ' Each table is written with its own adapter. Table5 is written last,
                         ' after Table4.
-                        Cnt = Me.odaShinseikun1.Update(Me.dsShinseikun, "Table1")
-                        Cnt = Me.odaShinseikun2.Update(Me.dsShinseikun, "Table2")
-                        Cnt = Me.odaShinseikun2_1.Update(Me.dsShinseikun, "Table2-1")
-                        Cnt = Me.odaShinseikun2_2.Update(Me.dsShinseikun, "Table2-2")
-                        Cnt = Me.odaShinseikun3.Update(Me.dsShinseikun, "Table3")
-                        Cnt = Me.odaShinseikun4.Update(Me.dsShinseikun, "Table4")
-                        Cnt = Me.odaShinseikun5.Update(Me.dsShinseikun, "Table5")
+                        Try
+                            Cnt = Me.odaShinseikun1.Update(Me.dsShinseikun, "Table1")
+                            Cnt = Me.odaShinseikun2.Update(Me.dsShinseikun, "Table2")
+                            Cnt = Me.odaShinseikun2_1.Update(Me.dsShinseikun, "Table2-1")
+                            Cnt = Me.odaShinseikun2_2.Update(Me.dsShinseikun, "Table2-2")
+                            Cnt = Me.odaShinseikun3.Update(Me.dsShinseikun, "Table3")
+                            Cnt = Me.odaShinseikun4.Update(Me.dsShinseikun, "Table4")
+                            Cnt = Me.odaShinseikun5.Update(Me.dsShinseikun, "Table5")
+                        Catch ex As Exception
+                            Cursor.Current = Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
                         Cursor.Current = Cursors.Default
                     End If
                 End If

@@ -402,9 +402,15 @@ Partial Public Class AppliForm02
 
                         ' All three page tables are written whatever changed. Update on a table
                         ' with no changed rows does nothing.
-                        cnt = odaShinseikun64.Update(dsShinseikun, "Table64")
-                        cnt = odaShinseikun65.Update(dsShinseikun, "Table65")
-                        cnt = odaShinseikun65_1.Update(dsShinseikun, "Table65-1")
+                        Try
+                            cnt = odaShinseikun64.Update(dsShinseikun, "Table64")
+                            cnt = odaShinseikun65.Update(dsShinseikun, "Table65")
+                            cnt = odaShinseikun65_1.Update(dsShinseikun, "Table65-1")
+                        Catch ex As Exception
+                            Cursor.Current = Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
 
                         Cursor.Current = Cursors.Default
 

@@ -436,9 +436,15 @@ INIT_EXIT:
                             Cursor.Current = Cursors.WaitCursor
                             ' All three tables are written on Yes; answering No closes and drops
                             ' the unsaved edits.
-                            updcnt = odaShinseikun66.Update(dsShinseikun, "Table66")
-                            updcnt = odaShinseikun67.Update(dsShinseikun, "Table67")
-                            updcnt = odaShinseikun67_1.Update(dsShinseikun, "Table67-1")
+                            Try
+                                updcnt = odaShinseikun66.Update(dsShinseikun, "Table66")
+                                updcnt = odaShinseikun67.Update(dsShinseikun, "Table67")
+                                updcnt = odaShinseikun67_1.Update(dsShinseikun, "Table67-1")
+                            Catch ex As Exception
+                                Cursor.Current = Cursors.Default
+                                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                                Exit Sub
+                            End Try
 
                             Cursor.Current = Cursors.Default
                     End Select

@@ -424,9 +424,15 @@ Partial Public Class AppliForm04
                     If Ans = vbYes Then
                         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
                         ' Each table is saved in turn. The return counts are not checked.
-                        Rtc = odaShinseikun11.Update(dsShinseikun, "Table11")
-                        Rtc = odaShinseikun12.Update(dsShinseikun, "Table12")
-                        Rtc = odaShinseikun12_1.Update(dsShinseikun, "Table12-1")
+                        Try
+                            Rtc = odaShinseikun11.Update(dsShinseikun, "Table11")
+                            Rtc = odaShinseikun12.Update(dsShinseikun, "Table12")
+                            Rtc = odaShinseikun12_1.Update(dsShinseikun, "Table12-1")
+                        Catch ex As Exception
+                            System.Windows.Forms.Cursor.Current = Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
                         System.Windows.Forms.Cursor.Current = Cursors.Default
                     End If
                 End If

@@ -429,9 +429,15 @@ Partial Public Class AppliForm05
                         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
                         ' Only Table13, Table14 and Table14-1 are written back; the other filled
                         ' tables are used read-only on this screen.
-                        Result = odaShinseikun13.Update(dsShinseikun, "Table13")
-                        Result = odaShinseikun14.Update(dsShinseikun, "Table14")
-                        Result = odaShinseikun14_1.Update(dsShinseikun, "Table14-1")
+                        Try
+                            Result = odaShinseikun13.Update(dsShinseikun, "Table13")
+                            Result = odaShinseikun14.Update(dsShinseikun, "Table14")
+                            Result = odaShinseikun14_1.Update(dsShinseikun, "Table14-1")
+                        Catch ex As Exception
+                            System.Windows.Forms.Cursor.Current = Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
                         System.Windows.Forms.Cursor.Current = Cursors.Default
                     End If
                 End If

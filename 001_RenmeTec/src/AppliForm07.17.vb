@@ -38,15 +38,21 @@ Partial Public Class AppliForm07
                             Cursor.Current = Cursors.WaitCursor
                             ' Only these eight tables are written, one adapter each, in this
                             ' order. An exception from any Update stops the sequence, so later
-                            ' tables stay unwritten and the close below is skipped.
-                            lngRtn = Me.odaShinseikun31.Update(Me.dsShinseikun, "Table31")
-                            lngRtn = Me.odaShinseikun32.Update(Me.dsShinseikun, "Table32")
-                            lngRtn = Me.odaShinseikun32_1.Update(Me.dsShinseikun, "Table32-1")
-                            lngRtn = Me.odaShinseikun32_2.Update(Me.dsShinseikun, "Table32-2")
-                            lngRtn = Me.odaShinseikun33.Update(Me.dsShinseikun, "Table33")
-                            lngRtn = Me.odaShinseikun34.Update(Me.dsShinseikun, "Table34")
-                            lngRtn = Me.odaShinseikun34_1.Update(Me.dsShinseikun, "Table34-1")
-                            lngRtn = Me.odaShinseikun34_2.Update(Me.dsShinseikun, "Table34-2")
+                            ' tables stay unwritten; the error is shown and the form stays open.
+                            Try
+                                lngRtn = Me.odaShinseikun31.Update(Me.dsShinseikun, "Table31")
+                                lngRtn = Me.odaShinseikun32.Update(Me.dsShinseikun, "Table32")
+                                lngRtn = Me.odaShinseikun32_1.Update(Me.dsShinseikun, "Table32-1")
+                                lngRtn = Me.odaShinseikun32_2.Update(Me.dsShinseikun, "Table32-2")
+                                lngRtn = Me.odaShinseikun33.Update(Me.dsShinseikun, "Table33")
+                                lngRtn = Me.odaShinseikun34.Update(Me.dsShinseikun, "Table34")
+                                lngRtn = Me.odaShinseikun34_1.Update(Me.dsShinseikun, "Table34-1")
+                                lngRtn = Me.odaShinseikun34_2.Update(Me.dsShinseikun, "Table34-2")
+                            Catch ex As Exception
+                                Cursor.Current = Cursors.Default
+                                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                                Exit Sub
+                            End Try
                             Cursor.Current = Cursors.Default
                         ' No goes straight on to close, so the edits held in the dataset are lost
                         ' with the form.

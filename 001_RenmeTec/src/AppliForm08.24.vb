@@ -45,15 +45,21 @@ Partial Public Class AppliForm08
                         'カーソルをビジー状態にする
                         Cursor.Current = Cursors.WaitCursor
                         ' Tables are written one after another; if one Update throws, the later
-                        ' tables are not written and the wait cursor is not reset here.
-                        rcount = Me.odaShinseikun41.Update(dsShinseikun, "Table41")
-                        rcount = Me.odaShinseikun42.Update(dsShinseikun, "Table42")
-                        rcount = Me.odaShinseikun42_1.Update(dsShinseikun, "Table42-1")
-                        rcount = Me.odaShinseikun42_2.Update(dsShinseikun, "Table42-2")
-                        rcount = Me.odaShinseikun43.Update(dsShinseikun, "Table43")
-                        rcount = Me.odaShinseikun44.Update(dsShinseikun, "Table44")
-                        rcount = Me.odaShinseikun44_1.Update(dsShinseikun, "Table44-1")
-                        rcount = Me.odaShinseikun44_2.Update(dsShinseikun, "Table44-2")
+                        ' tables are not written and the form stays open so saving can be retried.
+                        Try
+                            rcount = Me.odaShinseikun41.Update(dsShinseikun, "Table41")
+                            rcount = Me.odaShinseikun42.Update(dsShinseikun, "Table42")
+                            rcount = Me.odaShinseikun42_1.Update(dsShinseikun, "Table42-1")
+                            rcount = Me.odaShinseikun42_2.Update(dsShinseikun, "Table42-2")
+                            rcount = Me.odaShinseikun43.Update(dsShinseikun, "Table43")
+                            rcount = Me.odaShinseikun44.Update(dsShinseikun, "Table44")
+                            rcount = Me.odaShinseikun44_1.Update(dsShinseikun, "Table44-1")
+                            rcount = Me.odaShinseikun44_2.Update(dsShinseikun, "Table44-2")
+                        Catch ex As Exception
+                            Cursor.Current = Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
                         Cursor.Current = Cursors.Default
                     End If
                 End If
@@ -120,6 +126,7 @@ Partial Public Class AppliForm08
         End If
         Dim fPrint As New PrintForm08
         fPrint.ShowDialog()
+        fPrint.Dispose()
         fPrint = Nothing
     End Sub
 

@@ -245,7 +245,13 @@ Partial Public Class AppliForm09
                     ' lost.
                     If rn = vbYes Then
                         Windows.Forms.Cursor.Current = Cursors.WaitCursor
-                        rc = odaShinseikun16.Update(dsShinseikun, "Table16")
+                        Try
+                            rc = odaShinseikun16.Update(dsShinseikun, "Table16")
+                        Catch ex As Exception
+                            Windows.Forms.Cursor.Current = Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
                         Windows.Forms.Cursor.Current = Cursors.Default
                     End If
                 End If

@@ -154,7 +154,13 @@ Partial Public Class AppliForm10
                         Dim i As Integer = MsgBox("編集結果が保存されていません。保存しますか？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "閉じる")
                         If i = MsgBoxResult.Yes Then
                             Cursor.Current = Cursors.WaitCursor
-                            j1 = odaShinseikun19.Update(Me.dsShinseikun, "Table19")
+                            Try
+                                j1 = odaShinseikun19.Update(Me.dsShinseikun, "Table19")
+                            Catch ex As Exception
+                                Cursor.Current = Cursors.Default
+                                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                                Exit Sub
+                            End Try
                             Cursor.Current = Cursors.Default
                         End If
                 End Select

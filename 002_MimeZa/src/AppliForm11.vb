@@ -205,7 +205,13 @@ Partial Public Class AppliForm11
                     If answer = vbYes Then
                         Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
                         'データを書き込む
-                        ret2 = Me.odaShinseikun20.Update(Me.dsShinseikun, "Table20")
+                        Try
+                            ret2 = Me.odaShinseikun20.Update(Me.dsShinseikun, "Table20")
+                        Catch ex As Exception
+                            Cursor.Current = System.Windows.Forms.Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
                         Cursor.Current = System.Windows.Forms.Cursors.Default
                     End If
                 End If

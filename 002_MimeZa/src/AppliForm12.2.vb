@@ -201,7 +201,13 @@ Partial Public Class AppliForm12
                         '
                         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
                         '
-                        cntx = Me.odaShinseikun17.Update(Me.dsShinseikun, "Table17")
+                        Try
+                            cntx = Me.odaShinseikun17.Update(Me.dsShinseikun, "Table17")
+                        Catch ex As Exception
+                            System.Windows.Forms.Cursor.Current = Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
                         '
                         System.Windows.Forms.Cursor.Current = Cursors.Default
                     End If

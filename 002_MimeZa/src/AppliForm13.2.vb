@@ -167,7 +167,13 @@ Partial Public Class AppliForm13
                     Dim i As Integer = MsgBox("編集結果が保存されていません。保存しますか？", 36, "閉じる")
                     If i = 6 Then
                         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
-                        cn = odaShinseikun18.Update(Me.dsShinseikun, "Table18")
+                        Try
+                            cn = odaShinseikun18.Update(Me.dsShinseikun, "Table18")
+                        Catch ex As Exception
+                            System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
                         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
                     End If
                 End If

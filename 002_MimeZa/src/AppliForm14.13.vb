@@ -304,10 +304,16 @@ EndSub:
                         If result = MsgBoxResult.Yes Then
                             Cursor.Current = Cursors.WaitCursor
 
-                            ans = odaShinseikun71.Update(dsShinseikun, "Table71")
-                            ans = odaShinseikun72.Update(dsShinseikun, "Table72")
-                            ans = odaShinseikun73.Update(dsShinseikun, "Table73")
-                            ans = odaShinseikun73_1.Update(dsShinseikun, "Table73-1")
+                            Try
+                                ans = odaShinseikun71.Update(dsShinseikun, "Table71")
+                                ans = odaShinseikun72.Update(dsShinseikun, "Table72")
+                                ans = odaShinseikun73.Update(dsShinseikun, "Table73")
+                                ans = odaShinseikun73_1.Update(dsShinseikun, "Table73-1")
+                            Catch ex As Exception
+                                Cursor.Current = Cursors.Default
+                                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                                Exit Sub
+                            End Try
 
                             Cursor.Current = Cursors.Default
 

@@ -403,8 +403,14 @@ Partial Public Class AppliForm15
                     If result = MsgBoxResult.Yes Then
                         Cursor.Current = Cursors.WaitCursor
                         '----- データベースに反映
-                        updateCount = odaShinseikun74.Update(dsShinseikun, "Table74")
-                        updateCount = odaShinseikun75.Update(dsShinseikun, "Table75")
+                        Try
+                            updateCount = odaShinseikun74.Update(dsShinseikun, "Table74")
+                            updateCount = odaShinseikun75.Update(dsShinseikun, "Table75")
+                        Catch ex As Exception
+                            Cursor.Current = Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
                         Cursor.Current = Cursors.Default
 
                     End If

@@ -325,8 +325,14 @@ Partial Public Class AppliForm16
                     If message = MsgBoxResult.Yes Then
                         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
-                        rows = odaShinseikun76.Update(dsShinseikun, "Table76")
-                        rows = odaShinseikun77.Update(dsShinseikun, "Table77")
+                        Try
+                            rows = odaShinseikun76.Update(dsShinseikun, "Table76")
+                            rows = odaShinseikun77.Update(dsShinseikun, "Table77")
+                        Catch ex As Exception
+                            System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
 
                         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
                     End If
@@ -373,6 +379,7 @@ Partial Public Class AppliForm16
 
         a_form = New PrintForm16
         a_form.ShowDialog()
+        a_form.Dispose()
     End Sub
 
 #End Region

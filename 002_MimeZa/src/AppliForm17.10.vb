@@ -548,10 +548,16 @@ Partial Public Class AppliForm17
                         Cursor.Current = Cursors.WaitCursor
                         ' All four page tables are written, so edits on any page are saved
                         ' whichever page is showing.
-                        UpdateRecord = odaShinseikun26.Update(dsShinseikun, "Table26")
-                        UpdateRecord = odaShinseikun27.Update(dsShinseikun, "Table27")
-                        UpdateRecord = odaShinseikun28.Update(dsShinseikun, "Table28")
-                        UpdateRecord = odaShinseikun29.Update(dsShinseikun, "Table29")
+                        Try
+                            UpdateRecord = odaShinseikun26.Update(dsShinseikun, "Table26")
+                            UpdateRecord = odaShinseikun27.Update(dsShinseikun, "Table27")
+                            UpdateRecord = odaShinseikun28.Update(dsShinseikun, "Table28")
+                            UpdateRecord = odaShinseikun29.Update(dsShinseikun, "Table29")
+                        Catch ex As Exception
+                            Cursor.Current = Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
                         Cursor.Current = Cursors.Default
                     End If
                 End If

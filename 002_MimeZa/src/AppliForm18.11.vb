@@ -473,10 +473,16 @@ Partial Public Class AppliForm18
 						Cursor.Current = Cursors.WaitCursor              'マウスポインタを砂時計にす
 						' Only the four sheet tables are written. The tables filled only for
 						' lookups are never updated from this form.
-						updcnt = odaShinseikun81.Update(Me.dsShinseikun, "Table81") '表題部
-						updcnt = odaShinseikun82.Update(Me.dsShinseikun, "Table82") '敷地面積
-						updcnt = odaShinseikun82_1.Update(Me.dsShinseikun, "Table82-1") '敷地面積
-						updcnt = odaShinseikun83.Update(Me.dsShinseikun, "Table83") '屋根・外壁・床等の構造
+						Try
+							updcnt = odaShinseikun81.Update(Me.dsShinseikun, "Table81") '表題部
+							updcnt = odaShinseikun82.Update(Me.dsShinseikun, "Table82") '敷地面積
+							updcnt = odaShinseikun82_1.Update(Me.dsShinseikun, "Table82-1") '敷地面積
+							updcnt = odaShinseikun83.Update(Me.dsShinseikun, "Table83") '屋根・外壁・床等の構造
+						Catch ex As Exception
+							Cursor.Current = Cursors.Default
+							MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+							Exit Sub
+						End Try
 						Cursor.Current = Cursors.Default
 					End If
 				End If

@@ -252,8 +252,14 @@ Partial Public Class AppliForm19
                     ' closes.
                     If rtn = 6 Then
                         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
-                        dbupd = odaShinseikun51.Update(dsShinseikun, "Table51")
-                        dbupd = odaShinseikun52.Update(dsShinseikun, "Table52")
+                        Try
+                            dbupd = odaShinseikun51.Update(dsShinseikun, "Table51")
+                            dbupd = odaShinseikun52.Update(dsShinseikun, "Table52")
+                        Catch ex As Exception
+                            System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
                         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
                     End If
                 End If

@@ -213,8 +213,14 @@ Partial Public Class AppliForm20
                     myResult = MsgBox("編集結果が保存されていません。保存しますか？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "閉じる")
                     If myResult = MsgBoxResult.Yes Then
                         Cursor.Current = Cursors.WaitCursor
-                        odaShinseikun53.Update(Me.dsShinseikun, "Table53")
-                        odaShinseikun54.Update(Me.dsShinseikun, "Table54")
+                        Try
+                            odaShinseikun53.Update(Me.dsShinseikun, "Table53")
+                            odaShinseikun54.Update(Me.dsShinseikun, "Table54")
+                        Catch ex As Exception
+                            Cursor.Current = Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
                         Cursor.Current = Cursors.Default
                     End If
                 End If

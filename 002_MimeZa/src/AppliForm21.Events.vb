@@ -213,8 +213,14 @@ Partial Public Class AppliForm21
                     myResult = MsgBox("編集結果が保存されていません。保存しますか？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "閉じる")
                     If myResult = MsgBoxResult.Yes Then
                         Cursor.Current = Cursors.WaitCursor
-                        odaShinseikun55.Update(Me.dsShinseikun, "Table55")
-                        odaShinseikun56.Update(Me.dsShinseikun, "Table56")
+                        Try
+                            odaShinseikun55.Update(Me.dsShinseikun, "Table55")
+                            odaShinseikun56.Update(Me.dsShinseikun, "Table56")
+                        Catch ex As Exception
+                            Cursor.Current = Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
                         Cursor.Current = Cursors.Default
                     End If
                 End If

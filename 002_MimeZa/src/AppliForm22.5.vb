@@ -314,8 +314,14 @@ Partial Public Class AppliForm22
                         Cursor.Current = Cursors.WaitCursor
                         ' Only Table61 and Table62 are written back. The row counts returned here
                         ' are not checked.
-                        myRi = odaShinseikun61.Update(Me.dsShinseikun, "Table61")
-                        myRi = odaShinseikun62.Update(Me.dsShinseikun, "Table62")
+                        Try
+                            myRi = odaShinseikun61.Update(Me.dsShinseikun, "Table61")
+                            myRi = odaShinseikun62.Update(Me.dsShinseikun, "Table62")
+                        Catch ex As Exception
+                            Cursor.Current = Cursors.Default
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
                         'マウスカーソルを元に戻す
                         Cursor.Current = Cursors.Default
                     End If

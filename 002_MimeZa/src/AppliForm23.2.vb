@@ -319,7 +319,12 @@ Partial Public Class AppliForm23
                 If dsShinseikun.HasChanges() = True Then
                     ans = MsgBox("編集結果が保存されていません。保存しますか？", MsgBoxStyle.YesNo, "閉じる")
                     If ans = MsgBoxResult.Yes Then
-                        res = odaShinseikun90.Update(dsShinseikun, "Table90")
+                        Try
+                            res = odaShinseikun90.Update(dsShinseikun, "Table90")
+                        Catch ex As Exception
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "閉じる")
+                            Exit Sub
+                        End Try
                     End If
                 End If
 
