@@ -346,7 +346,7 @@ Partial Public Class AppliForm08
         If DispFlag(18) = 0 Then
             ListBox1301.Left = ComboBox301.Left
             ListBox1301.Top = ComboBox301.Top + ComboBox301.Height
-            ' ListBox1301 is shared with ComboBox303, where it gets 1302 instead, so the TabIndex
+            ' ListBox1301 is shared with ComboBox303, where it gets 1303 instead, so the TabIndex
             ' shows which combo box it was opened under.
             ListBox1301.TabIndex = 1301
             ListBox1301.BringToFront()
@@ -366,7 +366,7 @@ Partial Public Class AppliForm08
         If DispFlag(19) = 0 Then
             ListBox1301.Left = ComboBox303.Left
             ListBox1301.Top = ComboBox303.Top + ComboBox303.Height
-            ListBox1301.TabIndex = 1302
+            ListBox1301.TabIndex = 1303
             ListBox1301.BringToFront()
             ListBox1301.Visible = True
             ListBox1305.Visible = False

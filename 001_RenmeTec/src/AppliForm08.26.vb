@@ -447,7 +447,7 @@ L0:
                 ListBox2241.Visible = False
                 ClearDispFlag()
 
-            Case 1301,1302    '住所
+            Case 1301,1302,1303,1304    '住所
                 ListBox1301.Visible = False
 
             ' TabIndex values 1319, 1326/1327 and 1340/1341 all share ListBox1305, so each one
