@@ -248,9 +248,9 @@ Partial Public Class AppliForm08
                 TextBox336.Text = ""  '摘　　要
 
             Case 4  '公共建築物の工事概要
-                ' Case 4 covers TextBox401 to TextBox454: the three blocks of eighteen that
+                ' Case 4 covers TextBox401 to TextBox455: the three blocks of eighteen that
                 ' Reference34 fills from DataView34 (401 to 418), DataView34_1 (419 to 436) and
-                ' DataView34_2 (437 to 454).
+                ' DataView34_2 (437 to 454), plus the Note in TextBox455.
                 TextBox401.Text = ""
                 TextBox402.Text = ""
                 TextBox403.Text = ""
@@ -305,6 +305,7 @@ Partial Public Class AppliForm08
                 TextBox452.Text = ""
                 TextBox453.Text = ""
                 TextBox454.Text = ""
+                TextBox455.Text = ""
         End Select
     End Sub
     '-------------------------------------------------------------
