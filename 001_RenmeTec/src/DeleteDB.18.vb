@@ -47,6 +47,7 @@ Partial Public Class DeleteDB
             Dim NDB As New DeleteDB2
 
             NDB.ShowDialog()
+            NDB.Dispose()
 
             ' The wait cursor is restored only after DeleteDB2 is closed, so it spans both the
             ' deletion and the follow-up window.
