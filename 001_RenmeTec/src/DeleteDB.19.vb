@@ -463,6 +463,7 @@ Partial Public Class DeleteDB
         odaShinseikun21_1.Dispose()
         odaShinseikun21_2.Dispose()
         odaShinseikun22.Dispose()
+        odaShinseikun23.Dispose()
         odaShinseikun31.Dispose()
         odaShinseikun32.Dispose()
         odaShinseikun32_1.Dispose()
