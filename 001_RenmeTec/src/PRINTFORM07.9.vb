@@ -326,7 +326,7 @@ Partial Public Class PrintForm07
             Layer33.Inspec02Num1 = ReadDataView33(0, "Inspec02Num1")
             Layer33.Inspec02Num2 = ReadDataView33(0, "Inspec02Num2")
             Layer33.Inspec02Name1 = ReadDataView33(0, "Inspec02Name1")
-            Layer33.Inspec02Name2 = ReadDataView33(0, "Inspec02Name1")
+            Layer33.Inspec02Name2 = ReadDataView33(0, "Inspec02Name2")
             Layer33.Inspec02Year1 = ReadDataView33(0, "Inspec02Year1")
             Layer33.Inspec02Month1 = ReadDataView33(0, "Inspec02Month1")
             Layer33.Inspec02Day1 = ReadDataView33(0, "Inspec02Day1")
