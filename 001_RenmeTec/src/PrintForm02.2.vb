@@ -358,6 +358,7 @@ Partial Public Class PrintForm02
         DrawStr(e, "係員印", posx + 2.5F, posy + 171, 9, 1)
         DrawStr(e, "係員印", posx + 108, posy + 171, 9, 1)
 
+        pen.Dispose()
         Exit Sub
     End Sub
     Private Sub PrintLayer65(ByVal e As System.Drawing.Printing.PrintPageEventArgs)
