@@ -479,6 +479,7 @@ Partial Public Class PrintForm04
         DrawStr(e, "係員印", posx + 2.5, posy + 171, 9, 1)
         '係員印
         DrawStr(e, "係員印", posx + 108, posy + 171, 9, 1)
+        p.Dispose()
 
     End Sub
 
