@@ -372,6 +372,7 @@ Partial Public Class PrintForm05
         ' columns, whose labels sit at x 2.5, 39.5 and 108.
         e.Graphics.DrawLine(myPen, posx + 37, posy + 140.5F, posx + 37, posy + 176.5F)
         e.Graphics.DrawLine(myPen, posx + 105.5F, posy + 140.5F, posx + 105.5F, posy + 176.5F)
+        myPen.Dispose()
 
         ' 帳票番号
         DrawStr(e, "第十一号様式（第三条、第三条の三関係）", posx, posy, 9, 1)
