@@ -573,7 +573,7 @@ Partial Public Class AppliForm01
             ' 6.257 becomes 6.25.
             w2 = Int(w2 * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
         ElseIf w3 = "四捨五入" Then
-            w2 = Math.Round(w2, NumberBeams(2))
+            w2 = Math.Round(w2, NumberBeams(2), MidpointRounding.AwayFromZero)
         End If
 
         Number3040.Value = w2
@@ -697,7 +697,7 @@ Partial Public Class AppliForm01
         ElseIf w3 = "切り捨て" Then
             w2 = Int(w2 * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
         ElseIf w3 = "四捨五入" Then
-            w2 = Math.Round(w2, NumberBeams(3))
+            w2 = Math.Round(w2, NumberBeams(3), MidpointRounding.AwayFromZero)
         End If
 
         Number3041.Value = w2
@@ -787,7 +787,7 @@ Partial Public Class AppliForm01
         ElseIf w3 = "切り捨て" Then
             ConstAreaRatio = Int(ConstAreaRatio * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
         ElseIf w3 = "四捨五入" Then
-            ConstAreaRatio = Math.Round(ConstAreaRatio, NumberBeams(3))
+            ConstAreaRatio = Math.Round(ConstAreaRatio, NumberBeams(3), MidpointRounding.AwayFromZero)
         End If
 
         Number3055.Value = ConstAreaRatio

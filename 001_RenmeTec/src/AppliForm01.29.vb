@@ -80,9 +80,8 @@ Partial Public Class AppliForm01
             Case "切り捨て"
                 TotalAreaCapacity = Int(TotalAreaCapacity * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
-                ' Math.Round sends exact midpoints to the even digit. This case therefore matches
-                ' half-up only when the value is not an exact tie.
-                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberBeams(2))
+                ' Math.Round is told to round an exact midpoint away from zero, so a tie goes up.
+                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberBeams(2), MidpointRounding.AwayFromZero)
         End Select
         Me.Number3072.Value = TotalAreaCapacity
 

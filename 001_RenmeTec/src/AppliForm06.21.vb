@@ -189,9 +189,8 @@ Partial Public Class AppliForm06
                 ' With ROUNDKEISUP(0) at 10, 12.39 gives Int(123.9) / 10 = 12.3.
                 SiteAreaCapacityTotal70ALL = Int(SiteAreaCapacityTotal70ALL * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
-                ' This mode uses Math.Round, which rounds a midpoint to even. Only the 1E-9 added
-                ' before the division in the lines above moves an exact midpoint upward.
-                SiteAreaCapacityTotal70ALL = System.Math.Round(SiteAreaCapacityTotal70ALL, NumberBeams(2))
+                ' Math.Round is told to round a midpoint away from zero, so an exact half goes up.
+                SiteAreaCapacityTotal70ALL = System.Math.Round(SiteAreaCapacityTotal70ALL, NumberBeams(2), MidpointRounding.AwayFromZero)
         End Select
 
         Number3040.Value = SiteAreaCapacityTotal70ALL
@@ -303,7 +302,7 @@ Partial Public Class AppliForm06
             Case "切り捨て"
                 SiteAreaRatioTotal70ALL = Int(SiteAreaRatioTotal70ALL * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
             Case "四捨五入"
-                SiteAreaRatioTotal70ALL = System.Math.Round(SiteAreaRatioTotal70ALL, NumberBeams(3))
+                SiteAreaRatioTotal70ALL = System.Math.Round(SiteAreaRatioTotal70ALL, NumberBeams(3), MidpointRounding.AwayFromZero)
         End Select
 
         Number3041.Value = SiteAreaRatioTotal70ALL
@@ -380,7 +379,7 @@ Partial Public Class AppliForm06
             Case "切り捨て"
                 ConstAreaRatio = Int(ConstAreaRatio * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
             Case "四捨五入"
-                ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberBeams(3))
+                ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberBeams(3), MidpointRounding.AwayFromZero)
         End Select
 
         Number3055.Value = ConstAreaRatio
@@ -746,7 +745,7 @@ Partial Public Class AppliForm06
             Case "切り捨て"
                 TotalAreaCapacity = Int(TotalAreaCapacity * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
-                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberBeams(2))
+                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberBeams(2), MidpointRounding.AwayFromZero)
         End Select
 
         Number3072.Value = TotalAreaCapacity

@@ -194,10 +194,10 @@ Partial Public Class PrintForm06
                 ' With a factor of 10, 123.47 becomes Int(1234.7) / 10 = 123.4.
                 SiteAreaTotalCapacity = (Int(Layer22.SiteAreaCapacity * ROUNDKEISUP(0))) / ROUNDKEISUP(0)
             Case "四捨五入"
-                ' Math.Round with a digit count rounds ties to even by default. A ratio of exactly
-                ' 12.25 rounded to 1 digit becomes 12.2, not 12.3. The pre-round to one extra
+                ' Math.Round is told to round ties away from zero. A value of exactly
+                ' 12.25 rounded to 1 digit becomes 12.3, not 12.2. The pre-round to one extra
                 ' digit also strips the small added offset before this step.
-                SiteAreaTotalCapacity = System.Math.Round(Layer22.SiteAreaCapacity, NumberBeams(2))
+                SiteAreaTotalCapacity = System.Math.Round(Layer22.SiteAreaCapacity, NumberBeams(2), MidpointRounding.AwayFromZero)
         End Select
         Layer22.SiteAreaRatio = ReadDataView22dbl(0, "SiteAreaRatio")
         Layer22.SiteAreaRatio = System.Math.Round(Layer22.SiteAreaRatio, NumberBeams(3) + 1)
@@ -209,7 +209,7 @@ Partial Public Class PrintForm06
             Case "切り捨て"
                 SiteAreaTotalRatio = (Int(Layer22.SiteAreaRatio * ROUNDKEISUP(1))) / ROUNDKEISUP(1)
             Case "四捨五入"
-                SiteAreaTotalRatio = System.Math.Round(Layer22.SiteAreaRatio, NumberBeams(3))
+                SiteAreaTotalRatio = System.Math.Round(Layer22.SiteAreaRatio, NumberBeams(3), MidpointRounding.AwayFromZero)
         End Select
 
         '建築面積
@@ -234,7 +234,7 @@ Partial Public Class PrintForm06
             Case "切り捨て"
                 ConstAreaRatio = (Int(ConstAreaRatio * ROUNDKEISUP(1))) / ROUNDKEISUP(1)
             Case "四捨五入"
-                ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberBeams(3))
+                ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberBeams(3), MidpointRounding.AwayFromZero)
         End Select
 
         '延べ面積
@@ -285,7 +285,7 @@ Partial Public Class PrintForm06
             Case "切り捨て"
                 TotalAreaCapacity = (Int(TotalAreaCapacity * ROUNDKEISUP(0))) / ROUNDKEISUP(0)
             Case "四捨五入"
-                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberBeams(2))
+                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberBeams(2), MidpointRounding.AwayFromZero)
         End Select
     End Sub
 

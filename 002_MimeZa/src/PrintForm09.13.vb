@@ -177,7 +177,7 @@ Partial Public Class PrintForm09
                 ' from zero.
                 SiteAreaTotalCapacity = Int(Layer3.SiteAreaCapacity * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
-                SiteAreaTotalCapacity = Math.Round(Layer3.SiteAreaCapacity, NumberBeams(2))
+                SiteAreaTotalCapacity = Math.Round(Layer3.SiteAreaCapacity, NumberBeams(2), MidpointRounding.AwayFromZero)
         End Select
 
         '敷地建ぺい率 => SiteAreaTotalRatio 四捨五入後の端数処理
@@ -191,7 +191,7 @@ Partial Public Class PrintForm09
             Case "切り捨て"
                 SiteAreaTotalRatio = Int(Layer3.SiteAreaRatio * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
             Case "四捨五入"
-                SiteAreaTotalRatio = Math.Round(Layer3.SiteAreaRatio, NumberBeams(3))
+                SiteAreaTotalRatio = Math.Round(Layer3.SiteAreaRatio, NumberBeams(3), MidpointRounding.AwayFromZero)
         End Select
 
         '建ぺい率
@@ -215,7 +215,7 @@ Partial Public Class PrintForm09
             Case "切り捨て"
                 ConstAreaRatio = Int(ConstAreaRatio * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
             Case "四捨五入"
-                ConstAreaRatio = Math.Round(ConstAreaRatio, NumberBeams(3))
+                ConstAreaRatio = Math.Round(ConstAreaRatio, NumberBeams(3), MidpointRounding.AwayFromZero)
         End Select
 
         '延べ床面積計
@@ -255,7 +255,7 @@ Partial Public Class PrintForm09
             Case "切り捨て"
                 TotalAreaCapacity = Int(TotalAreaCapacity * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
-                TotalAreaCapacity = Math.Round(TotalAreaCapacity, NumberBeams(2))
+                TotalAreaCapacity = Math.Round(TotalAreaCapacity, NumberBeams(2), MidpointRounding.AwayFromZero)
         End Select
 
     End Sub
