@@ -441,6 +441,7 @@ Partial Public Class PrintForm07
         DrawStr(e, "号", posx + 136.5, posy + 217.5, 9, 1)
         DrawStr(e, "係員印", posx + 2.5, posy + 226.5, 9, 1)
         DrawStr(e, "係員印", posx + 108, posy + 226.5, 9, 1)
+        wPen.Dispose()
     End Sub
     Private Sub PrintLayer32(ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         '*************************************************

@@ -79,6 +79,7 @@ Partial Public Class PrintForm07
 
         ' This is 2.85 below the 233.95 line, not the 1.425 used for the other rows.
         DrawDivisionStr(e, "備　　　　考", pos_x, posy + 236.8, 7, 9, 1)
+        pn1.Dispose()
     End Sub
 
     ''' <summary>
