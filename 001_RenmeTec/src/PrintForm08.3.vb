@@ -564,6 +564,9 @@ Partial Public Class PrintForm08
         DrawStr(e, VBstr, posx + 108.0, posy + 226.5, 9, 1)
 #End Region
 
+        'ペン解放
+        pen.Dispose()
+
     End Sub
 
 #End Region
