@@ -410,6 +410,7 @@ Partial Public Class PrintForm08
 
         s = "備　　　　考"
 		DrawDivisionStr(e, s, tmpx, posy + 236.8, 7, 9, 1)
+		wpen.Dispose()
 		
 	End Sub
 	
