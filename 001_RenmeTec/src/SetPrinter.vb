@@ -36,7 +36,7 @@ Public Class SetPrinter
         Combo5.Items.Add("する")
 
         ' The module settings are shown first; the copies below are the baseline for
-        ' CheckSystemChange and for restoring margins on cancel.
+        ' CheckSystemChange and for restoring the settings on cancel.
         Number1.Value = LeftMargin
         Number2.Value = TopMargin
         Edit3.Text = PrintFontName
@@ -78,9 +78,11 @@ Public Class SetPrinter
         '余白設定をもとに戻す
         LeftMargin = wLeftMargin
         TopMargin = wTopMargin
+        PrintFontName = wPrintFontName
+        PrintFontSize = wPrintFontSize
+        PrintFontBold = wPrintFontBold
 
-        ' Only the margins are put back; font name, size and bold already written by their
-        ' handlers stay as changed.
+        ' Font name, size and bold already written by their handlers are put back as well.
         Me.Close()
 
     End Sub
