@@ -353,7 +353,7 @@ Partial Public Class AppliForm07
         Me.Label37.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.TextBox2061.BackColor = System.Drawing.Color.LightCyan
         Me.TextBox2061.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me.TextBox2061.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView32, "Designer4Quolification"))
+        Me.TextBox2061.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataView32, "Designer4Name"))
         Me.TextBox2061.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.TextBox2061.ImeMode = System.Windows.Forms.ImeMode.On
         Me.TextBox2061.Location = New System.Drawing.Point(208, 1028)
