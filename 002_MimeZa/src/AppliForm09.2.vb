@@ -296,6 +296,7 @@ Partial Public Class AppliForm09
         ' 印刷処理
         Dim f As New PrintForm09
         f.ShowDialog()
+        f.Dispose()
 
     End Sub
 
@@ -439,6 +440,7 @@ Partial Public Class AppliForm09
 
             ListBox1101.BringToFront()
             ListBox1101.Visible = True
+            MonthCalendar1.Visible = False
             ClearDispFlag()
             DispFlag(3) = 1
 
@@ -572,9 +574,9 @@ lsterr:
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub MixedControls_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox102.TabIndexChanged, TextBox103.TabIndexChanged _
-                                , TextBox104.TabIndexChanged, TextBox110.TabIndexChanged, TextBox111.TabIndexChanged, TextBox112.TabIndexChanged
-        ' This runs on TabIndexChanged of the date boxes, not on text changes.
+    Private Sub MixedControls_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox102.TextChanged, TextBox103.TextChanged _
+                                , TextBox104.TextChanged, TextBox110.TextChanged, TextBox111.TextChanged, TextBox112.TextChanged
+        ' This runs when the text of a date box changes.
         MonthCalendar1.Visible = False
     End Sub
 

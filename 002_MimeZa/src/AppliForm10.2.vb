@@ -188,6 +188,7 @@ Partial Public Class AppliForm10
         End If
         Dim hs As New PrintForm10
         hs.ShowDialog()
+        hs.Dispose()
 
     End Sub
     Private Sub HousingMakeFD()

@@ -243,6 +243,7 @@ Partial Public Class AppliForm12
         Dim printF As PrintForm12 = New PrintForm12()
 
         printF.ShowDialog()
+        printF.Dispose()
 
     End Sub
 

@@ -208,6 +208,7 @@ Partial Public Class AppliForm13
 
         Dim dp As New PrintForm13()
         dp.ShowDialog()
+        dp.Dispose()
     End Sub
 
     Private Sub HousingMakeFD()

@@ -463,6 +463,7 @@ Partial Public Class AppliForm15
 
         fm = New PrintForm15
         fm.ShowDialog()
+        fm.Dispose()
     End Sub
 
     '*****************************************************

@@ -538,6 +538,7 @@ Partial Public Class AppliForm18
 		End If
 		fmn = New PrintForm18
 		fmn.ShowDialog()					'印刷処理呼び出し
+		fmn.Dispose()
 	End Sub
 	'-------------------------------------
 	' ファイル作成

@@ -364,6 +364,7 @@ Partial Public Class AppliForm22
         Dim MyDlg As New PrintForm22
         'プリントダイアログを開く
         MyDlg.ShowDialog()
+        MyDlg.Dispose()
 
         Exit Sub
     End Sub
