@@ -342,7 +342,7 @@ ErrorHandler:
                 MonthCalendar1.Visible = False
         End Select
     End Sub
-    Private Sub MixedControls_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox103.TabIndexChanged, TextBox104.TabIndexChanged, TextBox105.TabIndexChanged, TextBox111.TabIndexChanged, TextBox109.TabIndexChanged, TextBox110.TabIndexChanged
+    Private Sub MixedControls_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox103.TextChanged, TextBox104.TextChanged, TextBox105.TextChanged, TextBox111.TextChanged, TextBox109.TextChanged, TextBox110.TextChanged
         MonthCalendar1.Visible = False
     End Sub
     Private Sub ClearPanel()
