@@ -249,6 +249,7 @@ Partial Public Class AppliForm11
         Dim AppliPrint As PrintForm11
         AppliPrint = New PrintForm11
         AppliPrint.ShowDialog()
+        AppliPrint.Dispose()
     End Sub
     Private Sub HousingMakeFD()
 
@@ -433,7 +434,7 @@ ERR01:
         End Select
     End Sub
 
-    Private Sub MixedControls_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox103.TabIndexChanged, TextBox104.TabIndexChanged, TextBox105.TabIndexChanged, TextBox111.TabIndexChanged, TextBox110.TabIndexChanged, TextBox109.TabIndexChanged
+    Private Sub MixedControls_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox103.TextChanged, TextBox104.TextChanged, TextBox105.TextChanged, TextBox111.TextChanged, TextBox110.TextChanged, TextBox109.TextChanged
         MonthCalendar1.Visible = False
     End Sub
 
