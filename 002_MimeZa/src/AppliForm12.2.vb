@@ -430,8 +430,8 @@ E_:
     End Sub
 
     Private Sub MixedControls_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-                                   Handles TextBox102.TabIndexChanged, TextBox103.TabIndexChanged, TextBox104.TabIndexChanged, _
-                                           TextBox108.TabIndexChanged, TextBox109.TabIndexChanged, TextBox110.TabIndexChanged
+                                   Handles TextBox102.TextChanged, TextBox103.TextChanged, TextBox104.TextChanged, _
+                                           TextBox108.TextChanged, TextBox109.TextChanged, TextBox110.TextChanged
 
         MonthCalendar1.Visible = False
         '

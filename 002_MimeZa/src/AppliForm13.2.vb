@@ -400,8 +400,8 @@ L0:
     End Sub
 
     Private Sub MixedControls_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
-        Handles TextBox104.TabIndexChanged, TextBox103.TabIndexChanged, TextBox102.TabIndexChanged, _
-        TextBox110.TabIndexChanged, TextBox109.TabIndexChanged, TextBox108.TabIndexChanged
+        Handles TextBox104.TextChanged, TextBox103.TextChanged, TextBox102.TextChanged, _
+        TextBox110.TextChanged, TextBox109.TextChanged, TextBox108.TextChanged
         MonthCalendar1.Visible = False
     End Sub
 
