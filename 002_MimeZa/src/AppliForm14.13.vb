@@ -366,6 +366,7 @@ EndSub:
 		' プレビューまたはプリンターで印刷
 		Dim prtfrm As PrintForm14 = New PrintForm14
 		Call prtfrm.ShowDialog()
+		prtfrm.Dispose()
 	End Sub
 	
 	Private Sub HousingMakeFD()
@@ -720,10 +721,11 @@ EndSub:
 				sInputText = InputBox(sMessage, sTitle, sDefault)
 				' An empty answer, including Cancel, adds nothing.
 				If sInputText = "" Then Exit Sub
-				' Len counts characters, so the cut is six characters whatever their width.
-				If Len(sInputText) > 6 Then
-					sInputText = Strings.Left(sInputText, 6)
-				End If
+				' The limit is counted in Shift_JIS bytes, so 12 half-width or 6 full-width characters remain.
+				Dim sjis As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
+				Do While sjis.GetByteCount(sInputText) > 12
+					sInputText = Strings.Left(sInputText, Len(sInputText) - 1)
+				Loop
 				Fire4Flag = 1
 				Labelfire4.Text = CStr(Fire4Flag)
 				Labelfire4name.Text = sInputText

@@ -620,6 +620,7 @@ Partial Public Class AppliForm17
 
         Dim frm1 As New PrintForm17
         frm1.ShowDialog()
+        frm1.Dispose()
 
     End Sub
 
