@@ -636,7 +636,7 @@ EndSub:
 		If DispFlag(1) = 0 Then
 			ListBox1111.Left = TextBox110.Left
 			ListBox1111.Top = TextBox110.Top + TextBox110.Height
-			ListBox1111.TabIndex = 1112
+			ListBox1111.TabIndex = 1111
 			ListBox1111.BringToFront()
 			ListBox1111.Visible = True
 			ListBox1121.Visible = False

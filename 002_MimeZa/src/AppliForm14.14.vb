@@ -53,7 +53,7 @@ Partial Public Class AppliForm14
         On Error GoTo TERR
         tbx = sender.tabindex
         Select Case tbx
-            Case 1112
+            Case 1111
                 idx = ListBox1111.SelectedIndex
 
                 If IsDBNull(dsShinsei.ShareTBL5(idx)("Name")) = True Then
@@ -576,9 +576,8 @@ TERR:
                 ' s = 100, 12.3456 becomes 12.34.
                 Total = Int(Total * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
-                ' Math.Round without a mode sends exact midpoints to the even digit, not always
-                ' up.
-                Total = System.Math.Round(Total, NumberBeams(2))
+                ' Math.Round with AwayFromZero sends exact midpoints up, away from zero.
+                Total = System.Math.Round(Total, NumberBeams(2), System.MidpointRounding.AwayFromZero)
         End Select
 
         Number231.Value = Total

@@ -60,9 +60,8 @@ Partial Public Class AppliForm14
             tatalarea3 = Int((tatalarea3) * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
             ' 数値処理(四捨五入)
         ElseIf NumericRound(1) = "四捨五入" Then
-            ' System.Math.Round without a MidpointRounding argument rounds an exact midpoint to
-            ' the even digit.
-            tatalarea3 = System.Math.Round(tatalarea3, NumberBeams(3))
+            ' AwayFromZero rounds an exact midpoint up, away from zero.
+            tatalarea3 = System.Math.Round(tatalarea3, NumberBeams(3), System.MidpointRounding.AwayFromZero)
         End If
 
         ' 敷地面積比表示
@@ -158,7 +157,7 @@ Partial Public Class AppliForm14
             ConstAreaRatio = Int((ConstAreaRatio) * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
             ' 数値処理(四捨五入)
         ElseIf NumericRound(1) = "四捨五入" Then
-            ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberBeams(3))
+            ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberBeams(3), System.MidpointRounding.AwayFromZero)
         End If
 
         ' 敷地面積比表示
@@ -545,7 +544,7 @@ Partial Public Class AppliForm14
             TotalAreaCapacity = Int((TotalAreaCapacity) * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             ' 数値処理(四捨五入)
         ElseIf NumericRound(0) = "四捨五入" Then
-            TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberBeams(2))
+            TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberBeams(2), System.MidpointRounding.AwayFromZero)
         End If
 
         ' 面積比表示

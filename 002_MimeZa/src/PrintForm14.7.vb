@@ -156,7 +156,7 @@ Partial Public Class PrintForm14
             Case "切り捨て"
                 SiteAreaTotalCapacity = Int(Layer72.SiteAreaCapacity * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
-                SiteAreaTotalCapacity = System.Math.Round(Layer72.SiteAreaCapacity, NumberBeams(2))
+                SiteAreaTotalCapacity = System.Math.Round(Layer72.SiteAreaCapacity, NumberBeams(2), System.MidpointRounding.AwayFromZero)
         End Select
 
         '敷地面積のAに対する比率
@@ -170,7 +170,7 @@ Partial Public Class PrintForm14
             Case "切り捨て"
                 SiteAreaTotalRatio = Int(Layer72.SiteAreaRatio * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
             Case "四捨五入"
-                SiteAreaTotalRatio = System.Math.Round(Layer72.SiteAreaRatio, NumberBeams(3))
+                SiteAreaTotalRatio = System.Math.Round(Layer72.SiteAreaRatio, NumberBeams(3), System.MidpointRounding.AwayFromZero)
         End Select
 
         '建築面積の計（両４－計）	
@@ -196,7 +196,7 @@ Partial Public Class PrintForm14
             Case "切り捨て"
                 ConstAreaRatio = Int(ConstAreaRatio * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
             Case "四捨五入"
-                ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberBeams(3))
+                ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberBeams(3), System.MidpointRounding.AwayFromZero)
         End Select
 
         '延べ面積
@@ -251,7 +251,7 @@ Partial Public Class PrintForm14
             Case "切り捨て"
                 TotalAreaCapacity = Int(TotalAreaCapacity * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
-                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberBeams(2))
+                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberBeams(2), System.MidpointRounding.AwayFromZero)
         End Select
     End Sub
 
