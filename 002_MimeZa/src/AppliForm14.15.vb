@@ -505,10 +505,12 @@ Partial Public Class AppliForm14
         ' Rounded to one digit more than NumberBeams(1), after the same bias the ratios use.
         TotalAreaTotal = System.Math.Round(TotalAreaTotal + 0.000000001, NumberBeams(1) + 1)
 
-        ' At zero or below, the display keeps whatever it showed before. TotalAreaTotal still
+        ' At zero or below, the display is cleared. TotalAreaTotal still
         ' holds the new value, and that is what the 10 m² check and DispTotalAreaCapacity read.
         If TotalAreaTotal > 0 Then
             Number256.Value = TotalAreaTotal
+        Else
+            Number256.Value = Nothing
         End If
 
         '住宅専用と住宅含むの延べ床面積は住宅含む延べ床面積が10m2を超える場合入力可能
