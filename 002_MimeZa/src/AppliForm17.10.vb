@@ -472,10 +472,10 @@ Partial Public Class AppliForm17
             DataView28.RowFilter = Filter
             EditCount = DataView28.Count
 
-            ' If the housing still has other buildings, the view steps back one building number.
-            ' If none are left, it returns to building 1.
+            ' If the housing still has other buildings, the view steps back one building number,
+            ' but not below building 1. If none are left, it returns to building 1.
             If EditCount > 0 Then
-                RidgeNum = RidgeNum - 1
+                If RidgeNum > 1 Then RidgeNum = RidgeNum - 1
             Else
                 RidgeNum = 1
             End If
