@@ -169,36 +169,36 @@ Partial Public Class AppliForm17
         Dim ya As Integer
 
 
-        ' Each empty date part is passed to DateCalc as 0 rather than being skipped.
+        ' Each empty or non-numeric date part is passed to DateCalc as 0 rather than being skipped.
         If TextBox207.Text = "" Then
             t = 0
         Else
-            t = CInt(TextBox207.Text)
+            Call Integer.TryParse(TextBox207.Text, t)
         End If
         If TextBox208.Text = "" Then
             d = 0
         Else
-            d = CInt(TextBox208.Text)
+            Call Integer.TryParse(TextBox208.Text, d)
         End If
         If TextBox209.Text = "" Then
             y = 0
         Else
-            y = CInt(TextBox209.Text)
+            Call Integer.TryParse(TextBox209.Text, y)
         End If
         If TextBox210.Text = "" Then
             ta = 0
         Else
-            ta = CInt(TextBox210.Text)
+            Call Integer.TryParse(TextBox210.Text, ta)
         End If
         If TextBox211.Text = "" Then
             da = 0
         Else
-            da = CInt(TextBox211.Text)
+            Call Integer.TryParse(TextBox211.Text, da)
         End If
         If TextBox212.Text = "" Then
             ya = 0
         Else
-            ya = CInt(TextBox212.Text)
+            Call Integer.TryParse(TextBox212.Text, ya)
         End If
 
         Dim Days As Integer

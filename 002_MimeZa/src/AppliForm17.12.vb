@@ -308,37 +308,37 @@ ee:
             Case 207, 208, 209, 210, 211, 212
                 Me.MonthCalendar2.Visible = False
                 Dim yy2, mm2, dd2, yy3, mm3, dd3 As Integer
-                ' Blank fields count as 0. Any other text must be a whole number, because CType
-                ' throws on non-numeric text and this handler has no error trap.
+                ' Blank fields count as 0. Any other text that is not a whole number also counts
+                ' as 0.
                 If Me.TextBox207.Text = "" Then
                     yy2 = 0
                 Else
-                    yy2 = CType(Me.TextBox207.Text, Integer)
+                    Call Integer.TryParse(Me.TextBox207.Text, yy2)
                 End If
                 If Me.TextBox208.Text = "" Then
                     mm2 = 0
                 Else
-                    mm2 = CType(Me.TextBox208.Text, Integer)
+                    Call Integer.TryParse(Me.TextBox208.Text, mm2)
                 End If
                 If Me.TextBox209.Text = "" Then
                     dd2 = 0
                 Else
-                    dd2 = CType(Me.TextBox209.Text, Integer)
+                    Call Integer.TryParse(Me.TextBox209.Text, dd2)
                 End If
                 If Me.TextBox210.Text = "" Then
                     yy3 = 0
                 Else
-                    yy3 = CType(Me.TextBox210.Text, Integer)
+                    Call Integer.TryParse(Me.TextBox210.Text, yy3)
                 End If
                 If Me.TextBox211.Text = "" Then
                     mm3 = 0
                 Else
-                    mm3 = CType(Me.TextBox211.Text, Integer)
+                    Call Integer.TryParse(Me.TextBox211.Text, mm3)
                 End If
                 If Me.TextBox212.Text = "" Then
                     dd3 = 0
                 Else
-                    dd3 = CType(Me.TextBox212.Text, Integer)
+                    Call Integer.TryParse(Me.TextBox212.Text, dd3)
                 End If
                 Dim dd, mm, yy As Integer
                 ' The start date comes from TextBox207 to 209 and the completion date from 210 to
@@ -556,14 +556,12 @@ ee:
         If rCount > 0 Then
             Me.ComboBox204.Text = ReadDataView3(0, "Address0101")
             Me.TextBox205.Text = ReadDataView3(0, "Address0102")
-            ' A null CityPlan reads as 0, so the label shows "0" rather than blank.
-            Me.Label206.Text = CStr(ReadDataView3int(0, "CityPlan"))
-            If Me.Label206.Text = "" Then
-                n = 0
-            Else
-                n = CType(Me.Label206.Text, Integer)
-            End If
-            Call SetCheckBox04(n - 1)
+            ' Table3 stores 都市計画区域内 as 1 and this page's options (1) to (5) as 2 to 6, so the
+            ' code is one lower here. A null CityPlan or a bare 都市計画区域内 gives 0, no option.
+            n = ReadDataView3int(0, "CityPlan")
+            If n > 0 Then n = n - 1
+            Me.Label206.Text = CStr(n)
+            Call SetCheckBox04(n)
             ' Each of these six assignments fires MixedControls_TextChanged, so the period is
             ' recomputed six times on partly loaded dates. Only the pass after TextBox212 sees
             ' both complete dates.
