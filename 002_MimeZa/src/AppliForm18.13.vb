@@ -349,6 +349,7 @@ L_ERR:
         Select Case senderIndex
             Case 1101
                 ListBox1101.Visible = False
+                ClearDispFlag()
             Case 2201
                 ListBox2201.Visible = False
                 ClearDispFlag()
