@@ -300,6 +300,7 @@ Partial Public Class AppliForm19
 
         DialogForm1 = New PrintForm19
         DialogForm1.ShowDialog()
+        DialogForm1.Dispose()
     End Sub
 
     Private Sub HousingMakeFD()
