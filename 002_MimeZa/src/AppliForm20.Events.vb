@@ -547,6 +547,8 @@ ErrHandler:
     ''' 「カレンダー」を閉じる関数・リストBoxを閉じる関数
     ''' </summary>
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+        MonthCalendar1.Visible = False
+        MonthCalendar2.Visible = False
         ListBox1101.Visible = False
         ListBox1201.Visible = False
         ListBox1202.Visible = False

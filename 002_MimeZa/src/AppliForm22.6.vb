@@ -279,7 +279,7 @@ ErrHandler:
             Case 101, 102, 103
                 MonthCalendar1.Visible = False
 
-            Case 232, 233, 234, 250, 251, 252, 238, 239, 240, 241, 242, 243, 245, 246, 247, 250, 251, 252
+            Case 232, 233, 234, 235, 236, 237, 238, 239, 240, 241, 242, 243, 245, 246, 247, 250, 251, 252
                 MonthCalendar2.Visible = False
 
         End Select
@@ -493,7 +493,9 @@ ErrHandler:
     ''' 「カレンダー」を閉じる関数・リストBoxを閉じる関数
     ''' </summary>
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
-        ' Hides only the list boxes. The calendars and DispFlag are left as they are.
+        ' Hides the list boxes and the calendars. DispFlag is left as it is.
+        MonthCalendar1.Visible = False
+        MonthCalendar2.Visible = False
         ListBox1101.Visible = False
         ListBox1201.Visible = False
         ListBox1202.Visible = False
