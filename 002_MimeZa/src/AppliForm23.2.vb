@@ -359,6 +359,7 @@ Partial Public Class AppliForm23
         Dim f As New PrintForm23
 
         f.ShowDialog()
+        f.Dispose()
 
     End Sub
 
@@ -684,8 +685,8 @@ Err_:
                 Else
                     Label128.Text = 2
                 End If
-                ' Subtracting 1400 gives 1 for CheckBox1401 and 2 for CheckBox1402.
-                SetCheckBox02(tbt - 1400)
+                ' The boxes are redrawn from the value just stored in Label128.
+                SetCheckBox02(CInt(Label128.Text))
 
             Case 1402
                 If CheckBox1402.Checked Then
@@ -693,7 +694,7 @@ Err_:
                 Else
                     Label128.Text = 1
                 End If
-                SetCheckBox02(tbt - 1400)
+                SetCheckBox02(CInt(Label128.Text))
 
             ' ListBoxの始末
             Case 1101
