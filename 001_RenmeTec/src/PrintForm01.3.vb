@@ -43,6 +43,7 @@ Partial Public Class PrintForm01
         DrawStr(e, Layer1.Applicant2, posx + 35, posy + 105, PrintFontSize, PrintFontBold)
         DrawStr(e, Layer1.Designer, posx + 35, posy + 115, PrintFontSize, PrintFontBold)
         DrawStr(e, Layer1.Designer2, posx + 35, posy + 120, PrintFontSize, PrintFontBold)
+        pen.Dispose()
     End Sub
 
     '第二面（建築主等の概要）: sheet 1 and 2 from Table2, 3 from Table2-1, 4 from Table2-2

@@ -428,6 +428,7 @@ Partial Public Class PrintForm03
 		DrawStr(e, "係員印", posx + 2.5, posy + 171, 9, 1)
 		DrawStr(e, "係員印", posx + 108, posy + 171, 9, 1)
 
+		myPen.Dispose()
 	End Sub
 
 #End Region

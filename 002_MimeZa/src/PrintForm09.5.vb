@@ -543,6 +543,7 @@ Partial Public Class PrintForm09
         DrawStr(e, "号", posx + 136.5!, posy + 213, 9, 1)
         DrawStr(e, "係員印", posx + 2.5!, posy + 222, 9, 1)
         DrawStr(e, "係員印", posx + 108.0!, posy + 222, 9, 1)
+        myPen.Dispose()
 
     End Sub
 

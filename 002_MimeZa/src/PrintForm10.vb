@@ -331,6 +331,7 @@ Partial Public Class PrintForm10
         DrawStr(e, "①　申請者の氏名の記載を自署で行う場合においては、押印を省略することができます。", posx + 3.4, posy + 226.5, 9, 1)
         DrawStr(e, "②　数字は算用数字を用いてください。", posx + 3.4, posy + 231.5, 9, 1)
         DrawStr(e, "③　※印のある欄は記入しないでください。", posx + 3.4, posy + 236.5, 9, 1)
+        kei.Dispose()
     End Sub
     Private Sub PrintLayer65(ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         ' Field rows are 4.4 mm apart. For example, the fifth row of section 1 sits at 13.9 + 4.4

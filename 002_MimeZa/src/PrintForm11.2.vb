@@ -498,6 +498,8 @@ Partial Public Class PrintForm11
         Call DrawStr(e, "②　数字は算用数字を用いてください。", posx + 3.4F, posy + 231.5F, 9, 1)
         Call DrawStr(e, "③　※印のある欄は記入しないでください。", posx + 3.4F, posy + 236.5F, 9, 1)
 
+        pn.Dispose()
+
     End Sub
 
     Private Sub PrintLayer67(ByVal e As System.Drawing.Printing.PrintPageEventArgs)

@@ -477,6 +477,7 @@ Partial Public Class PrintForm12
 		hani = "係員印"
 		Call DrawStr(e, hani, posx + 108, posy + 202, 9, 1)
 
+		pen.Dispose()
 	End Sub
 
 	''' <summary>

@@ -214,6 +214,7 @@ Partial Public Class PrintForm15
         DrawStr(e, "【ﾆ.郵便番号】", posx + 7.0F, posy + 142.0F, 9, 1)
         DrawStr(e, "【ﾎ.所在地】", posx + 7.0F, posy + 146.0F, 9, 1)
         DrawStr(e, "【ﾍ.電話番号】", posx + 7.0F, posy + 150.0F, 9, 1)
+        myPen.Dispose()
     End Sub
 
     '第一面（データ）

@@ -187,6 +187,7 @@ Partial Public Class PrintForm16
 
         DrawStr(e, "申請者氏名", posx + 10.5F, posy + 75.0F, 9, 1)
         DrawStr(e, "印", posx + 138.5F, posy + 75.0F, 9, 1)
+        myPen.Dispose()
     End Sub
 
     '第一面（データ）

@@ -395,6 +395,7 @@ Partial Public Class PrintForm18
         DrawStr(e, "号", posx + 131.7, posy + 138, 9, 1)
         '係員印
         DrawStr(e, "係員印", posx + 100.5, posy + 147, 9, 1)
+        penThin.Dispose()
     End Sub
 
     '工事完了届　第二面

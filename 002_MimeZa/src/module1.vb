@@ -3788,14 +3788,17 @@ L0:
                 Dim Blackpen_obj As New Pen(Color.Black, 0.1)
                 Blackpen_obj.DashStyle = System.Drawing.Drawing2D.DashStyle.Solid
                 e.Graphics.DrawLine(Blackpen_obj, x0, y0, x0 + xmax, y0)
+                Blackpen_obj.Dispose()
             Case 2
                 Dim Blackpen_obj As New Pen(Color.Black, 0.1)
                 Blackpen_obj.DashStyle = System.Drawing.Drawing2D.DashStyle.Dot
                 e.Graphics.DrawLine(Blackpen_obj, x0, y0, x0 + xmax, y0)
+                Blackpen_obj.Dispose()
             Case 3
                 Dim Blackpen_obj As New Pen(Color.Black, 0.3)
                 Blackpen_obj.DashStyle = System.Drawing.Drawing2D.DashStyle.Solid
                 e.Graphics.DrawLine(Blackpen_obj, x0, y0, x0 + xmax, y0)
+                Blackpen_obj.Dispose()
         End Select
     End Sub
 
@@ -3811,6 +3814,7 @@ L0:
         e.Graphics.DrawLine(Blackpen_obj, x0, y0 + 2.7F, x0 + 2.7F, y0 + 2.7F)
         e.Graphics.DrawLine(Blackpen_obj, x0, y0, x0, y0 + 2.7F)
         e.Graphics.DrawLine(Blackpen_obj, x0 + 2.7F, y0, x0 + 2.7F, y0 + 2.7F)
+        Blackpen_obj.Dispose()
 
     End Sub
 
@@ -3824,6 +3828,7 @@ L0:
         Dim Blackpen_obj As New Pen(Color.Black, 0.2)
         e.Graphics.DrawLine(Blackpen_obj, x0 + 0.2F, y0 + 1.2F, x0 + 1, y0 + 2.1F)
         e.Graphics.DrawLine(Blackpen_obj, x0 + 2.5F, y0 + 0.2F, x0 + 1, y0 + 2.1F)
+        Blackpen_obj.Dispose()
     End Sub
 
     ''' <summary>
@@ -3835,5 +3840,6 @@ L0:
         Dim Blackpen_obj As New Pen(Color.Black, 0.1)
         ' A start angle of 0 with a sweep of 360 degrees closes the arc into a full circle.
         e.Graphics.DrawArc(Blackpen_obj, x0 + 0.1F, y0 - 1.2F, 5.4F, 5.4F, 0, 360)
+        Blackpen_obj.Dispose()
     End Sub
 End Module
