@@ -364,6 +364,7 @@ Partial Public Class PrintForm13
         Call DrawStr(e, "号", posx + 136.5, posy + 193, 9, 1)
         Call DrawStr(e, "係員印", posx + 2.5, posy + 202, 9, 1)
         Call DrawStr(e, "係員印", posx + 108, posy + 202, 9, 1)
+        p.Dispose()
     End Sub
 
     ''' <summary>
