@@ -339,8 +339,13 @@ Partial Public Class PrintForm13
         Layer14_1.SiteAreaOtherAddress = ""
         Layer14_1.StructureClass = ""
         Layer14_1.StructureClassName = ""
-        ' ConstArea and Constnum are not reset here. They keep whatever the last matching record
-        ' set.
+        ' ConstArea and Constnum are reset to 0 too, so their totals match an all-null record.
+        ConstArea(0) = 0
+        ConstArea(1) = 0
+        ConstArea(2) = 0
+        Constnum(0) = 0
+        Constnum(1) = 0
+        Constnum(2) = 0
         Layer14_1.StructureHeight = 0
         Layer14_1.StructureConst1 = 0
         Layer14_1.StructureConst2 = ""
