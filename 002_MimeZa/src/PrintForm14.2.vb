@@ -437,6 +437,7 @@ Partial Public Class PrintForm14
         DrawStr(e, "係員印", posx + 39.0, posy + 238.3, 9, 1)
         DrawStr(e, "係員印", posx + 111.0, posy + 238.3, 9, 1)
 
+        myPen.Dispose()
     End Sub
 
 End Class
