@@ -139,7 +139,7 @@ Partial Public Class PrintForm14
         SiteAreaTotal2 = System.Math.Round(SiteAreaTotal2 + 1.0E-9, NumberBeams(1) + 1)
 
         '敷地面積のa
-        Layer72.SiteAreaCapacity = ReadDataView72dbl(0, "SiteAreaCapacity")
+        If cap > 0 Then Layer72.SiteAreaCapacity = ReadDataView72dbl(0, "SiteAreaCapacity")
         ' Pre-rounding to one digit beyond NumberBeams(2) removes floating-point residue, so the
         ' truncation in round-up or round-down below acts on the intended digits.
         Layer72.SiteAreaCapacity = System.Math.Round(Layer72.SiteAreaCapacity, NumberBeams(2) + 1)
@@ -160,7 +160,7 @@ Partial Public Class PrintForm14
         End Select
 
         '敷地面積のAに対する比率
-        Layer72.SiteAreaRatio = ReadDataView72dbl(0, "SiteAreaRatio")
+        If cap > 0 Then Layer72.SiteAreaRatio = ReadDataView72dbl(0, "SiteAreaRatio")
         Layer72.SiteAreaRatio = System.Math.Round(Layer72.SiteAreaRatio, NumberBeams(3) + 1)
         ' If NumericRound(1) matches none of the cases, SiteAreaTotalRatio keeps the value from
         ' the previous call.
@@ -452,6 +452,10 @@ Partial Public Class PrintForm14
         Else
             'レコードが無い時
             Layer73_1Clear()
+            For r As Integer = 12 To 24
+                FloorArea25(r, 0) = 0
+                FloorArea25(r, 1) = 0
+            Next
 
         End If
 
