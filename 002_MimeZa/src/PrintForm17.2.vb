@@ -468,6 +468,7 @@ Partial Public Class PrintForm17
         DrawStr(e, "電話番号", posx + 14.5, posy + 188, 9, 1)
 
         DrawStr(e, "※受付経由機関記載欄", posx, posy + 197.5, 9, 1)
+        peng.Dispose()
     End Sub
 
     'レイヤー処理 ''2007/06/06 背表紙の複数記載
