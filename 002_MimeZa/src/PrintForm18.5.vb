@@ -434,6 +434,7 @@ Partial Public Class PrintForm18
         Layer83.Address0201 = ""
         Layer83.Address0202 = ""
         Layer83.SiteAreaUse = ""
+        Layer83.BuildingNumber = ""
         Layer83.BuildingUse = ""
         Layer83.BuildingStructure1 = ""
         Layer83.BuildingStructure2 = ""
