@@ -97,6 +97,17 @@ Public Class AppliForm01Tests
     End Sub
 
     <Fact>
+    Public Sub FourthItemTitleKeepsTwelveHalfWidthOrSixFullWidthCharacters()
+        Dim f = Open(Of AppliForm01)(1)
+        Click(f, "Button002") : Click(f, "Button002")
+        Reply(Sub() Click(f, "Button3003"), "ABCDEFGHIJKLMN")
+        Assert.Equal("ABCDEFGHIJKL", f.Label3000fire4name.Text)
+        Click(f, "Button3003")
+        Reply(Sub() Click(f, "Button3003"), "あいうえおかき")
+        Assert.Equal("あいうえおか", f.Label3000fire4name.Text)
+    End Sub
+
+    <Fact>
     Public Sub RunModeMinusOneDisablesPrintingThroughTheDialog()
         Dim f = Open(Of AppliForm01)(1)
         Type(f, "TextBox1001", "建築主事")

@@ -76,4 +76,15 @@ Public Class AppliForm04Tests
         Assert.Equal("新宿区西新宿", f.TextBox2005.Text)
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub ClearOnPageTwoUnchecksTheStructureBoxes()
+        Dim f = Open(Of AppliForm04)(4)
+        Click(f, "Button002")
+        Tick(f, "CheckBox2089")
+        Assert.Equal({"4", "True"}, {f.Label2088.Text, CStr(f.CheckBox2089.Checked)})
+        Dialogs.Answer(Sub() Click(f, "Button2"), DialogResult.Yes)
+        Assert.Equal({"", "False"}, {f.Label2088.Text, CStr(f.CheckBox2089.Checked)})
+        f.Close()
+    End Sub
 End Class
