@@ -87,4 +87,38 @@ Public Class AppliForm06Tests
         Assert.Equal("佐藤花子", C(f, "Edit2001").Text)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
     End Sub
+
+    ''' <summary>Page two: a fourth fire-zone title of twelve half-width characters is kept whole, and 参照 copies each layer count from its own column.</summary>
+    <Fact>
+    Public Sub PageTwoKeepsFourthItemTitleAndReferencedLayers()
+        Dim f = Open(Of AppliForm06)(KENCHIKU_GAIYO)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
+        FormActions.Sql("Shinseikun", "INSERT INTO Table3 (HousingID, BuildingLayer0101, BuildingLayer0201) VALUES (1, 3, 5)")
+        f = Open(Of AppliForm06)(KENCHIKU_GAIYO)
+        Click(f, "Button002")
+        Dialogs.Answer(Sub() Click(f, "Button1"), DialogResult.OK)
+        Assert.Equal({3, 5}, {CInt(f.Number3077.Value), CInt(f.Number3079.Value)})
+        Dialogs.Reply(Sub() Click(f, "Button3003"), "ABCDEFGHIJKL")
+        Assert.Equal("ABCDEFGHIJKL", f.CheckBox3014.Text)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
+    End Sub
+
+    ''' <summary>With 四捨五入, a coverage ratio of exactly 12.125 (97 on 800) is shown and printed as 12.13.</summary>
+    <Fact>
+    Public Sub CoverageRatioRoundsHalfUp()
+        Dim f = Open(Of AppliForm06)(KENCHIKU_GAIYO)
+        Module1.NumericRound(1) = "四捨五入"
+        Click(f, "Button002")
+        Type(f, "Number3018", "800")
+        Type(f, "Number3052", "97")
+        Assert.Equal("12.13", f.Number3055.Text)
+        CloseSaving(f)
+
+        f = Open(Of AppliForm06)(KENCHIKU_GAIYO)
+        Module1.NumericRound(1) = "四捨五入"
+        Dim printed As Double
+        Preview(Of PrintForm06)(Sub() Click(f, "Button11"), Sub(pf) printed = CDbl(GetType(PrintForm06).GetField("ConstAreaRatio", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pf)))
+        Assert.Equal(12.13, printed)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
+    End Sub
 End Class

@@ -83,4 +83,20 @@ Public Class AppliForm07Tests
         Assert.Equal(FormActions.Sql("ShinSei", "SELECT Name, Kana FROM ShareTBL1 ORDER BY Kana LIMIT 1 OFFSET 1"), {f.Edit2001.Text, f.TextBox2002.Text})
         Assert.False(f.ListBox2201.Visible)
     End Sub
+
+    ''' <summary>The fourth designer's name is stored in its own column, and the second inspection's second inspector is printed.</summary>
+    <Fact>
+    Public Sub FourthDesignerAndSecondInspectorNamesAreKept()
+        Dim f = Open(Of AppliForm07)(7)
+        FormActions.Press(f.Button002)
+        f.TextBox2061.Text = "設計四郎"
+        FormActions.Press(f.Button002)
+        f.TextBox340.Text = "検査一郎" : f.TextBox341.Text = "検査二郎"
+        Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.Yes)
+        Assert.Equal({"設計四郎", ""}, FormActions.Sql("Shinseikun", "SELECT Designer4Name, Designer4Quolification FROM Table32"))
+
+        f = Open(Of AppliForm07)(7)
+        Preview(Of PrintForm07)(Sub() FormActions.Press(f.Button11))
+        Assert.Equal({"検査一郎", "検査二郎"}, {Layer33.Inspec02Name1, Layer33.Inspec02Name2})
+    End Sub
 End Class

@@ -34,4 +34,17 @@ Public Class SetPrinterTests
         Assert.Equal(0.0F, LeftMargin)
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub CancelPutsBackTheFontSizeAndBold()
+        SysLoad()
+        Dim f As New SetPrinter
+        f.Show()
+        Application.DoEvents()
+        f.Combo4.Text = "12"
+        f.Combo5.SelectedIndex = 1
+        f.Button1.PerformClick()
+        Assert.Equal(10, PrintFontSize)
+        Assert.Equal(1, PrintFontBold)
+    End Sub
 End Class
