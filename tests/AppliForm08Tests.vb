@@ -57,4 +57,29 @@ Public Class AppliForm08Tests
         Dialogs.Answer(Sub() FormActions.Press(f.Button5), DialogResult.OK)
         Assert.Equal({"敷地", "結果", "備考"}, {f.TextBox401.Text, f.TextBox418.Text, f.TextBox455.Text})
     End Sub
+
+    <Fact>
+    Public Sub TheSecondAddressListFillsTheSecondAddress()
+        Dim f = Open(Of AppliForm08)(8)
+        FormActions.Press(f.Button002)
+        FormActions.Press(f.Button002)
+        FormActions.Press(f.Button302)
+        f.ListBox1301.SelectedIndex = 1
+        Assert.Equal({"", "", "東京都", "新宿区西新宿二丁目3番1号"}, {f.ComboBox301.Text, f.TextBox302.Text, f.ComboBox303.Text, f.TextBox304.Text})
+        Assert.False(f.ListBox1301.Visible)
+        FormActions.Press(f.Button302)
+        Tick(f, "ListBox1301")
+        Assert.False(f.ListBox1301.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesTheNoteOnTheLastPage()
+        Dim f = Open(Of AppliForm08)(8)
+        For i As Integer = 2 To 4
+            FormActions.Press(f.Button002)
+        Next
+        f.TextBox401.Text = "敷地" : f.TextBox455.Text = "備考"
+        Dialogs.Answer(Sub() FormActions.Press(f.Button4), DialogResult.Yes)
+        Assert.Equal({"", ""}, {f.TextBox401.Text, f.TextBox455.Text})
+    End Sub
 End Class
