@@ -84,4 +84,14 @@ Public Class AppliForm23Tests
         Assert.Equal("神奈川県", C(f, "ComboBox110").Text)
         Assert.Equal("横浜市中区山下町", C(f, "TextBox111").Text)
     End Sub
+
+    <Fact>
+    Public Sub UncheckingOneOwnerBoxShowsTheOtherAsItIsStored()
+        Dim f = Open(Of AppliForm23)(23)
+        NewLetter(f)
+        Tick(f, "CheckBox1401")
+        Tick(f, "CheckBox1401")
+        Assert.Equal("2", C(f, "Label128").Text)
+        Assert.Equal({False, True}, {CType(C(f, "CheckBox1401"), CheckBox).Checked, CType(C(f, "CheckBox1402"), CheckBox).Checked})
+    End Sub
 End Class
