@@ -56,4 +56,31 @@ Public Class AppliForm14Tests
     Public Sub ChangedAndDeletedFirstPageReachTheDatabase()
         ChangeThenDelete(Of AppliForm14)(14, 1, "TextBox101", "10", "11")
     End Sub
+
+    <Fact>
+    Public Sub FirstListFillsTheNamesAndTheFourthTitleKeepsTwelveHalfWidthCharacters()
+        Dim f = Open(Of AppliForm14)(14)
+        Click(f, "Button102")
+        f.ListBox1111.SelectedIndex = 1
+        Assert.Equal(FormActions.Sql("ShinSei", "SELECT Name, Name2 FROM ShareTBL5 ORDER BY Name LIMIT 1 OFFSET 1"), {f.TextBox110.Text, f.TextBox111.Text})
+        ' Clicking the item already picked closes the list.
+        Click(f, "Button102")
+        Tick(f, "ListBox1111")
+        Assert.False(f.ListBox1111.Visible)
+        Click(f, "Button002")
+        Dialogs.Reply(Sub() Click(f, "Button203"), "ABCDEFGHIJKLMN")
+        Assert.Equal("ABCDEFGHIJKL", f.Labelfire4name.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ABuildingWithoutATable73_1RowPrintsNoAreasOfTheBuildingBefore()
+        Dim f = Open(Of AppliForm14)(14)
+        Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
+        FormActions.Sql("Shinseikun", "INSERT INTO Table73 (HousingID, Number) VALUES (1, 1), (1, 2)")
+        FormActions.Sql("Shinseikun", "INSERT INTO [Table73-1] (HousingID, Number, FloorArea4104) VALUES (1, 1, 50)")
+        f = Open(Of AppliForm14)(14)
+        Dim areas(,) As Double = Nothing
+        Assert.Equal("1/2", Preview(Of PrintForm14)(Sub() Click(f, "Button11"), Sub(pf) areas = CType(GetType(PrintForm14).GetField("FloorArea25", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pf), Double(,))))
+        Assert.Equal(0.0, areas(12, 0))
+    End Sub
 End Class

@@ -85,4 +85,34 @@ Public Class AppliForm17Tests
         ' Without 除却工事 (RemovelApplication) the preview has no fourth page.
         Assert.Equal("1/3", Preview(Of PrintForm17)(Sub() FormActions.Press(f.Button11)))
     End Sub
+
+    <Fact>
+    Public Sub ReferenceGivesPageTwoTheCityPlanOptionAndItsDatesTakeAnyText()
+        Dim f = Open(Of AppliForm17)(17)
+        Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.No)
+        ' Table3's 2 is 市街化区域, option (1) on page two.
+        FormActions.Sql("Shinseikun", "INSERT INTO Table3 (HousingID, CityPlan) VALUES (1, 2)")
+        f = Open(Of AppliForm17)(17)
+        FormActions.Press(f.Button002)
+        Dialogs.Answer(Sub() FormActions.Press(f.Button1), DialogResult.OK)
+        Assert.Equal("1", f.Label206.Text)
+        Assert.True(f.CheckBox2131.Checked)
+        f.TextBox207.Text = "令和"
+        FormActions.Press(f.Button001)
+        FormActions.Press(f.Button002)
+        Assert.Equal("令和", f.TextBox207.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DeletingBuildingOneWhileBuildingTwoStaysShowsBuildingOne()
+        Dim f = Open(Of AppliForm17)(17)
+        FormActions.Press(f.Button002)
+        FormActions.Press(f.Button002)
+        f.TextBox307.Text = "12"
+        FormActions.Press(f.Button004)
+        f.TextBox307.Text = "34"
+        FormActions.Press(f.Button003)
+        Dialogs.Answer(Sub() FormActions.Press(f.Button5), DialogResult.Yes)
+        Assert.Equal("1棟", f.TextBox002.Text)
+    End Sub
 End Class
