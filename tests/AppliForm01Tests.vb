@@ -105,6 +105,10 @@ Public Class AppliForm01Tests
         Click(f, "Button3003")
         Reply(Sub() Click(f, "Button3003"), "あいうえおかき")
         Assert.Equal("あいうえおか", f.Label3000fire4name.Text)
+        ' The list opened for the second address closes on a click; a total brought to 0 shows 0.
+        Click(f, "Button3002") : Tick(f, "ListBox3201")
+        Type(f, "Number3056", "100") : Type(f, "Number3056", "0")
+        Assert.Equal({"False", "0"}, {CStr(f.ListBox3201.Visible), CStr(f.Number3071.Value)})
     End Sub
 
     <Fact>
