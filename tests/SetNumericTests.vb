@@ -22,9 +22,9 @@ Public Class SetNumericTests
         f.Button2.PerformClick()
 
         Assert.Equal("###,###,##0.0000", NumberFmt(2))
-        NumberBeams(2) = 0 : NumericRound(0) = ""
+        NumberDigits(2) = 0 : NumericRound(0) = ""
         SysLoad()
-        Assert.Equal(4, NumberBeams(2))
+        Assert.Equal(4, NumberDigits(2))
         Assert.Equal("四捨五入", NumericRound(0))
         Assert.Equal(10000.0, ROUNDKEISUP(0))
     End Sub
@@ -34,11 +34,11 @@ Public Class SetNumericTests
         SysLoad()
         Dim f = Open()
         f.Number1.Value = 5
-        Assert.Equal(5, NumberBeams(0))
+        Assert.Equal(5, NumberDigits(0))
         f.Button1.PerformClick()
-        Assert.Equal(3, NumberBeams(0))
+        Assert.Equal(3, NumberDigits(0))
 
-        NumberBeams(2) = 5
+        NumberDigits(2) = 5
         f = Open()
         f.Button4.PerformClick()
         Assert.Equal(2D, f.Number3.Value)

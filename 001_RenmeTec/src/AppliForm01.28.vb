@@ -334,9 +334,9 @@ Partial Public Class AppliForm01
             SiteAreaTotal1 = SiteAreaTotal1 + SiteArea(0, i)
         Next
         ' Adding 1e-9 first pushes an exact midpoint up, because Math.Round on Double rounds
-        ' halves to even. The total keeps one more decimal than NumberBeams(1). For example, with
-        ' NumberBeams(1) = 2, a sum of 100.1234 becomes 100.123.
-        SiteAreaTotal1 = Math.Round(SiteAreaTotal1 + 0.000000001, NumberBeams(1) + 1)
+        ' halves to even. The total keeps one more decimal than NumberDigits(1). For example, with
+        ' NumberDigits(1) = 2, a sum of 100.1234 becomes 100.123.
+        SiteAreaTotal1 = Math.Round(SiteAreaTotal1 + 0.000000001, NumberDigits(1) + 1)
 
         Number3038.Value = SiteAreaTotal1
 
@@ -440,7 +440,7 @@ Partial Public Class AppliForm01
         Next
         ' Row 1 of SiteArea is totalled on its own and only shown in Number3039. The ratios below
         ' divide by SiteAreaTotal1 only.
-        SiteAreaTotal2 = Math.Round(SiteAreaTotal2 + 0.000000001, NumberBeams(1) + 1)
+        SiteAreaTotal2 = Math.Round(SiteAreaTotal2 + 0.000000001, NumberDigits(1) + 1)
 
         Number3039.Value = SiteAreaTotal2
 
@@ -560,8 +560,8 @@ Partial Public Class AppliForm01
         End If
 
         'ヌメリックの端数処理から限度値を取得()
-        w2 = Math.Round(w2, NumberBeams(2) + 1)
-        ' The ratio is first rounded to one digit beyond NumberBeams(2). Then rule 0 is applied. A
+        w2 = Math.Round(w2, NumberDigits(2) + 1)
+        ' The ratio is first rounded to one digit beyond NumberDigits(2). Then rule 0 is applied. A
         ' rule string other than the three below leaves that one-extra-digit value as it is.
         w3 = NumericRound(0)        '0:25%
         If w3 = "切り上げ" Then
@@ -573,7 +573,7 @@ Partial Public Class AppliForm01
             ' 6.257 becomes 6.25.
             w2 = Int(w2 * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
         ElseIf w3 = "四捨五入" Then
-            w2 = Math.Round(w2, NumberBeams(2), MidpointRounding.AwayFromZero)
+            w2 = Math.Round(w2, NumberDigits(2), MidpointRounding.AwayFromZero)
         End If
 
         Number3040.Value = w2
@@ -674,7 +674,7 @@ Partial Public Class AppliForm01
         Dim w2 As Double
         Dim w3 As String
 
-        ' Same weighting as the 25% display, but the rounding digits come from NumberBeams(3) and
+        ' Same weighting as the 25% display, but the rounding digits come from NumberDigits(3) and
         ' the rule from NumericRound(1).
         For i = 0 To 3
             w(i) = SiteArea(0, i) * SiteAreaRatioArr(i) * 0.01
@@ -688,7 +688,7 @@ Partial Public Class AppliForm01
         End If
 
         'ヌメリックの端数処理から限度値を取得()
-        w2 = Math.Round(w2, NumberBeams(3) + 1)
+        w2 = Math.Round(w2, NumberDigits(3) + 1)
         ' The rounding rule is read from slot 1. The 40% ratio and the in-site area ratio share
         ' it.
         w3 = NumericRound(1)
@@ -697,7 +697,7 @@ Partial Public Class AppliForm01
         ElseIf w3 = "切り捨て" Then
             w2 = Int(w2 * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
         ElseIf w3 = "四捨五入" Then
-            w2 = Math.Round(w2, NumberBeams(3), MidpointRounding.AwayFromZero)
+            w2 = Math.Round(w2, NumberDigits(3), MidpointRounding.AwayFromZero)
         End If
 
         Number3041.Value = w2
@@ -775,9 +775,9 @@ Partial Public Class AppliForm01
             ConstAreaRatio = (ConstArea(2) / SiteAreaTotal1) * 100 + 0.000000001
         End If
 
-        ' This uses the same digits (NumberBeams(3)) and rule slot (NumericRound(1)) as
+        ' This uses the same digits (NumberDigits(3)) and rule slot (NumericRound(1)) as
         ' DispSiteAreaRatio, so both ratios follow one setting.
-        ConstAreaRatio = Math.Round(ConstAreaRatio, NumberBeams(3) + 1)
+        ConstAreaRatio = Math.Round(ConstAreaRatio, NumberDigits(3) + 1)
 
         Dim w3 As String
 
@@ -787,7 +787,7 @@ Partial Public Class AppliForm01
         ElseIf w3 = "切り捨て" Then
             ConstAreaRatio = Int(ConstAreaRatio * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
         ElseIf w3 = "四捨五入" Then
-            ConstAreaRatio = Math.Round(ConstAreaRatio, NumberBeams(3), MidpointRounding.AwayFromZero)
+            ConstAreaRatio = Math.Round(ConstAreaRatio, NumberDigits(3), MidpointRounding.AwayFromZero)
         End If
 
         Number3055.Value = ConstAreaRatio

@@ -33,8 +33,8 @@ Partial Public Class AppliForm01
         ' Adding 1e-9 before rounding lifts values that binary floating point stores just under a
         ' midpoint, so 1.005, held as 1.00499999…, rounds to 1.01 at two places. It also moves
         ' exact midpoints off the tie that Math.Round would otherwise send to the even digit. The
-        ' result keeps one more decimal place than NumberBeams(1).
-        TotalAreaTotal = System.Math.Round(TotalAreaTotal + 0.000000001, NumberBeams(1) + 1)
+        ' result keeps one more decimal place than NumberDigits(1).
+        TotalAreaTotal = System.Math.Round(TotalAreaTotal + 0.000000001, NumberDigits(1) + 1)
         ' A zero or negative total is shown as 0 in Number3071.
         If TotalAreaTotal > 0 Then
             Me.Number3071.Value = TotalAreaTotal
@@ -65,10 +65,10 @@ Partial Public Class AppliForm01
             ' The ratio is a percentage: a total of 150 on a site of 200 gives 75.
             TotalAreaCapacity = TotalAreaTotal / SiteAreaTotal1 * 100 + 0.000000001
         End If
-        ' The ratio is first rounded to one place beyond NumberBeams(2). The configured mode below
+        ' The ratio is first rounded to one place beyond NumberDigits(2). The configured mode below
         ' then works on that value. If NumericRound(0) matches none of the three cases, only this
         ' rounding applies.
-        TotalAreaCapacity = System.Math.Round(TotalAreaCapacity + 0.000000001, NumberBeams(2) + 1)
+        TotalAreaCapacity = System.Math.Round(TotalAreaCapacity + 0.000000001, NumberDigits(2) + 1)
 
         Select Case NumericRound(0)
             Case "切り上げ"
@@ -81,7 +81,7 @@ Partial Public Class AppliForm01
                 TotalAreaCapacity = Int(TotalAreaCapacity * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
                 ' Math.Round is told to round an exact midpoint away from zero, so a tie goes up.
-                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberBeams(2), MidpointRounding.AwayFromZero)
+                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberDigits(2), MidpointRounding.AwayFromZero)
         End Select
         Me.Number3072.Value = TotalAreaCapacity
 

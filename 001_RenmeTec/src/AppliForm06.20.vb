@@ -737,9 +737,9 @@ err_control:
             SiteAreaTotal1 = SiteAreaTotal1 + SiteArea(0, i)
         Next i
         ' Adding 1e-9 before rounding makes halves round up. Math.Round otherwise rounds a
-        ' midpoint to even, and float sums can land just below .5. Example: with NumberBeams(1) =
+        ' midpoint to even, and float sums can land just below .5. Example: with NumberDigits(1) =
         ' 1 (two decimals), a total of 12.345 becomes 12.35 instead of 12.34.
-        SiteAreaTotal1 = System.Math.Round(SiteAreaTotal1 + 0.000000001, NumberBeams(1) + 1)
+        SiteAreaTotal1 = System.Math.Round(SiteAreaTotal1 + 0.000000001, NumberDigits(1) + 1)
         Me.Number3038.Value = SiteAreaTotal1
 
 

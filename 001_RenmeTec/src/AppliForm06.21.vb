@@ -67,8 +67,8 @@ Partial Public Class AppliForm06
             SiteAreaTotal2 = SiteAreaTotal2 + SiteArea(1, i0)
         Next   '枚数分繰り返し(i用)
         ' The 1E-9 pushes an exact midpoint upward before Math.Round, which would otherwise round
-        ' it to even. The total keeps NumberBeams(1) + 1 decimals.
-        SiteAreaTotal2 = System.Math.Round(SiteAreaTotal2 + 0.000000001, Module1.NumberBeams(1) + 1)
+        ' it to even. The total keeps NumberDigits(1) + 1 decimals.
+        SiteAreaTotal2 = System.Math.Round(SiteAreaTotal2 + 0.000000001, Module1.NumberDigits(1) + 1)
 
         Number3039.Value = SiteAreaTotal2
     End Sub
@@ -171,12 +171,12 @@ Partial Public Class AppliForm06
             ' The zero test keeps an empty site total from dividing by zero and shows 0 instead.
             SiteAreaCapacityTotal70ALL = SiteAreaCapacityTotal / SiteAreaTotal1 * 100 + 0.000000001
         End If
-        ' The ratio is first rounded to one more decimal than the display setting NumberBeams(2).
+        ' The ratio is first rounded to one more decimal than the display setting NumberDigits(2).
         ' This clears binary noise before the chosen mode runs. For example, 29.99999999 becomes
         ' 30.00 first, so a later truncation to one decimal gives 30.0 and not 29.9.
-        SiteAreaCapacityTotal70ALL = System.Math.Round(SiteAreaCapacityTotal70ALL, Module1.NumberBeams(2) + 1)
+        SiteAreaCapacityTotal70ALL = System.Math.Round(SiteAreaCapacityTotal70ALL, Module1.NumberDigits(2) + 1)
 
-        ' NumericRound(0) picks the mode for this value, and NumberBeams(2) sets its decimals.
+        ' NumericRound(0) picks the mode for this value, and NumberDigits(2) sets its decimals.
         ' Those two indexes must stay paired, as they are in DispTotalAreaCapacity. If the string
         ' matches no Case, the value keeps the extra-decimal result from the line above.
         Select Case NumericRound(0)
@@ -190,7 +190,7 @@ Partial Public Class AppliForm06
                 SiteAreaCapacityTotal70ALL = Int(SiteAreaCapacityTotal70ALL * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
                 ' Math.Round is told to round a midpoint away from zero, so an exact half goes up.
-                SiteAreaCapacityTotal70ALL = System.Math.Round(SiteAreaCapacityTotal70ALL, NumberBeams(2), MidpointRounding.AwayFromZero)
+                SiteAreaCapacityTotal70ALL = System.Math.Round(SiteAreaCapacityTotal70ALL, NumberDigits(2), MidpointRounding.AwayFromZero)
         End Select
 
         Number3040.Value = SiteAreaCapacityTotal70ALL
@@ -289,10 +289,10 @@ Partial Public Class AppliForm06
         Else
             SiteAreaRatioTotal70ALL = SiteAreaRatioTotal / SiteAreaTotal1 * 100 + 0.000000001
         End If
-        ' This value uses NumberBeams(3) together with NumericRound(1), ROUNDKEISUM(1) and
+        ' This value uses NumberDigits(3) together with NumericRound(1), ROUNDKEISUM(1) and
         ' ROUNDKEISUP(1). DispConstAreaRatio uses the same set, so both ratios are shown with the
         ' same rounding.
-        SiteAreaRatioTotal70ALL = System.Math.Round(SiteAreaRatioTotal70ALL, Module1.NumberBeams(3) + 1)
+        SiteAreaRatioTotal70ALL = System.Math.Round(SiteAreaRatioTotal70ALL, Module1.NumberDigits(3) + 1)
 
         ' If the NumericRound(1) string matches no Case, the extra-decimal value from the line
         ' above is shown.
@@ -302,7 +302,7 @@ Partial Public Class AppliForm06
             Case "切り捨て"
                 SiteAreaRatioTotal70ALL = Int(SiteAreaRatioTotal70ALL * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
             Case "四捨五入"
-                SiteAreaRatioTotal70ALL = System.Math.Round(SiteAreaRatioTotal70ALL, NumberBeams(3), MidpointRounding.AwayFromZero)
+                SiteAreaRatioTotal70ALL = System.Math.Round(SiteAreaRatioTotal70ALL, NumberDigits(3), MidpointRounding.AwayFromZero)
         End Select
 
         Number3041.Value = SiteAreaRatioTotal70ALL
@@ -371,7 +371,7 @@ Partial Public Class AppliForm06
         End If
         ' This uses the same two-step rounding as the other ratios: one extra decimal first, then
         ' the mode chosen by NumericRound(1).
-        ConstAreaRatio = System.Math.Round(ConstAreaRatio, Module1.NumberBeams(3) + 1)
+        ConstAreaRatio = System.Math.Round(ConstAreaRatio, Module1.NumberDigits(3) + 1)
 
         Select Case NumericRound(1)
             Case "切り上げ"
@@ -379,7 +379,7 @@ Partial Public Class AppliForm06
             Case "切り捨て"
                 ConstAreaRatio = Int(ConstAreaRatio * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
             Case "四捨五入"
-                ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberBeams(3), MidpointRounding.AwayFromZero)
+                ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberDigits(3), MidpointRounding.AwayFromZero)
         End Select
 
         Number3055.Value = ConstAreaRatio
@@ -693,9 +693,9 @@ Partial Public Class AppliForm06
         ' nothing was entered in row 0.
         Module1.TotalAreaTotal = TotalArea(0) - TotalArea(1) - TotalArea(2) - TotalArea(3)
         ' Math.Round rounds an exact midpoint to the even digit, so 2.5 rounds to 2. Adding 1E-9
-        ' first moves a true midpoint just above it, so it rounds up. Areas keep NumberBeams(1) +
+        ' first moves a true midpoint just above it, so it rounds up. Areas keep NumberDigits(1) +
         ' 1 decimals here.
-        Module1.TotalAreaTotal = System.Math.Round(Module1.TotalAreaTotal + 0.000000001, NumberBeams(1) + 1)
+        Module1.TotalAreaTotal = System.Math.Round(Module1.TotalAreaTotal + 0.000000001, NumberDigits(1) + 1)
 
         ' A zero or negative result is shown as 0 in Number3071.
         If Module1.TotalAreaTotal > 0 Then
@@ -733,11 +733,11 @@ Partial Public Class AppliForm06
         Else
             TotalAreaCapacity = TotalAreaTotal / SiteAreaTotal1 * 100 + 0.000000001
         End If
-        ' This value uses the same rounding set as DispSiteAreaCapacity: NumberBeams(2) and
+        ' This value uses the same rounding set as DispSiteAreaCapacity: NumberDigits(2) and
         ' NumericRound(0).
-        TotalAreaCapacity = System.Math.Round(TotalAreaCapacity + 0.000000001, NumberBeams(2) + 1)
+        TotalAreaCapacity = System.Math.Round(TotalAreaCapacity + 0.000000001, NumberDigits(2) + 1)
 
-        ' If the NumericRound(0) string matches no Case, the value rounded to NumberBeams(2) + 1
+        ' If the NumericRound(0) string matches no Case, the value rounded to NumberDigits(2) + 1
         ' decimals is shown.
         Select Case NumericRound(0)
             Case "切り上げ"
@@ -745,7 +745,7 @@ Partial Public Class AppliForm06
             Case "切り捨て"
                 TotalAreaCapacity = Int(TotalAreaCapacity * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
-                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberBeams(2), MidpointRounding.AwayFromZero)
+                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberDigits(2), MidpointRounding.AwayFromZero)
         End Select
 
         Number3072.Value = TotalAreaCapacity

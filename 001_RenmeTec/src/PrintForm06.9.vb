@@ -167,12 +167,12 @@ Partial Public Class PrintForm06
         ' The tiny offset lifts sums that land just under a rounding boundary because of binary
         ' fractions. It is far smaller than any displayed digit. The total is kept to one extra
         ' digit so the later rounding modes see a stable value.
-        SiteAreaTotal1 = System.Math.Round(SiteAreaTotal1 + 0.000000001, NumberBeams(1) + 1)
+        SiteAreaTotal1 = System.Math.Round(SiteAreaTotal1 + 0.000000001, NumberDigits(1) + 1)
         SiteAreaTotal2 = 0
         For I = 0 To 3
             SiteAreaTotal2 += SiteArea(1, I)
         Next
-        SiteAreaTotal2 = System.Math.Round(SiteAreaTotal2 + 0.000000001, NumberBeams(1) + 1)
+        SiteAreaTotal2 = System.Math.Round(SiteAreaTotal2 + 0.000000001, NumberDigits(1) + 1)
 
 
 
@@ -181,7 +181,7 @@ Partial Public Class PrintForm06
         ' Pre-rounding to one more digit than shown drops floating noise far below the displayed
         ' digit. Without it, a stored 200.0000000001 would be lifted to the next step by the
         ' round-up branch.
-        Layer22.SiteAreaCapacity = System.Math.Round(Layer22.SiteAreaCapacity, NumberBeams(2) + 1)
+        Layer22.SiteAreaCapacity = System.Math.Round(Layer22.SiteAreaCapacity, NumberDigits(2) + 1)
         ' There is no Case Else. If NumericRound(0) holds any other string, SiteAreaTotalCapacity
         ' is left unchanged. Because it is a field, it keeps whatever the previous call stored.
         Select Case NumericRound(0)
@@ -197,19 +197,19 @@ Partial Public Class PrintForm06
                 ' Math.Round is told to round ties away from zero. A value of exactly
                 ' 12.25 rounded to 1 digit becomes 12.3, not 12.2. The pre-round to one extra
                 ' digit also strips the small added offset before this step.
-                SiteAreaTotalCapacity = System.Math.Round(Layer22.SiteAreaCapacity, NumberBeams(2), MidpointRounding.AwayFromZero)
+                SiteAreaTotalCapacity = System.Math.Round(Layer22.SiteAreaCapacity, NumberDigits(2), MidpointRounding.AwayFromZero)
         End Select
         Layer22.SiteAreaRatio = ReadDataView22dbl(0, "SiteAreaRatio")
-        Layer22.SiteAreaRatio = System.Math.Round(Layer22.SiteAreaRatio, NumberBeams(3) + 1)
+        Layer22.SiteAreaRatio = System.Math.Round(Layer22.SiteAreaRatio, NumberDigits(3) + 1)
         ' Both ratio-type values, SiteAreaTotalRatio and ConstAreaRatio, use slot 1 of
-        ' NumericRound, ROUNDKEISUM, ROUNDKEISUP and NumberBeams(3). Keep the two blocks matching.
+        ' NumericRound, ROUNDKEISUM, ROUNDKEISUP and NumberDigits(3). Keep the two blocks matching.
         Select Case NumericRound(1)
             Case "切り上げ"
                 SiteAreaTotalRatio = (Int((Layer22.SiteAreaRatio + ROUNDKEISUM(1)) * ROUNDKEISUP(1))) / ROUNDKEISUP(1)
             Case "切り捨て"
                 SiteAreaTotalRatio = (Int(Layer22.SiteAreaRatio * ROUNDKEISUP(1))) / ROUNDKEISUP(1)
             Case "四捨五入"
-                SiteAreaTotalRatio = System.Math.Round(Layer22.SiteAreaRatio, NumberBeams(3), MidpointRounding.AwayFromZero)
+                SiteAreaTotalRatio = System.Math.Round(Layer22.SiteAreaRatio, NumberDigits(3), MidpointRounding.AwayFromZero)
         End Select
 
         '建築面積
@@ -227,14 +227,14 @@ Partial Public Class PrintForm06
             ConstAreaRatio = ConstArea(2) / SiteAreaTotal1 * 100 + 0.000000001
         End If
 
-        ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberBeams(3) + 1)
+        ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberDigits(3) + 1)
         Select Case NumericRound(1)
             Case "切り上げ"
                 ConstAreaRatio = (Int((ConstAreaRatio + ROUNDKEISUM(1)) * ROUNDKEISUP(1))) / ROUNDKEISUP(1)
             Case "切り捨て"
                 ConstAreaRatio = (Int(ConstAreaRatio * ROUNDKEISUP(1))) / ROUNDKEISUP(1)
             Case "四捨五入"
-                ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberBeams(3), MidpointRounding.AwayFromZero)
+                ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberDigits(3), MidpointRounding.AwayFromZero)
         End Select
 
         '延べ面積
@@ -264,7 +264,7 @@ Partial Public Class PrintForm06
         End If
         TotalAreaTotal = ArrTotalArea(0) - ArrTotalArea(1) - ArrTotalArea(2) - ArrTotalArea(3)
 
-        TotalAreaTotal = System.Math.Round(TotalAreaTotal + 0.000000001, NumberBeams(1) + 1)
+        TotalAreaTotal = System.Math.Round(TotalAreaTotal + 0.000000001, NumberDigits(1) + 1)
 
         '容積
         '容積
@@ -276,8 +276,8 @@ Partial Public Class PrintForm06
             TotalAreaCapacity = TotalAreaTotal / SiteAreaTotal1 * 100 + 0.000000001
         End If
 
-        TotalAreaCapacity = System.Math.Round(TotalAreaCapacity + 0.000000001, NumberBeams(2) + 1)
-        ' The capacity-type values use slot 0 and NumberBeams(2), the same settings as
+        TotalAreaCapacity = System.Math.Round(TotalAreaCapacity + 0.000000001, NumberDigits(2) + 1)
+        ' The capacity-type values use slot 0 and NumberDigits(2), the same settings as
         ' SiteAreaTotalCapacity. If the mode string matches no case, the pre-rounded value stays.
         Select Case NumericRound(0)
             Case "切り上げ"
@@ -285,7 +285,7 @@ Partial Public Class PrintForm06
             Case "切り捨て"
                 TotalAreaCapacity = (Int(TotalAreaCapacity * ROUNDKEISUP(0))) / ROUNDKEISUP(0)
             Case "四捨五入"
-                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberBeams(2), MidpointRounding.AwayFromZero)
+                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberDigits(2), MidpointRounding.AwayFromZero)
         End Select
     End Sub
 

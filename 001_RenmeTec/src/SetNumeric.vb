@@ -5,7 +5,7 @@ Public Class SetNumeric
     ''' back, and confirm compares against it. Index 0 is widths, lengths and heights, 1 is area, 2
     ''' is floor-area ratio and 3 is building coverage.
     ''' </summary>
-    Private wNumberBeams(3) As Integer
+    Private wNumberDigits(3) As Integer
     ''' <summary>
     ''' Snapshot of the two rounding choices: index 0 for floor-area ratio, 1 for building coverage.
     ''' </summary>
@@ -35,7 +35,7 @@ Public Class SetNumeric
         ' The snapshot must be taken before DispSetNumeric, because setting the boxes there raises
         ' ValueChanged, which writes straight into the shared settings.
         For i As Integer = 0 To 3
-            wNumberBeams(i) = NumberBeams(i)
+            wNumberDigits(i) = NumberDigits(i)
         Next i
         For i As Integer = 0 To 1
             wNumericRound(i) = NumericRound(i)
@@ -88,7 +88,7 @@ Public Class SetNumeric
         ' Edits were already written live into the shared settings, so they are put back here and
         ' the formats rebuilt from the old values.
         For i As Integer = 0 To 3
-            NumberBeams(i) = wNumberBeams(i)
+            NumberDigits(i) = wNumberDigits(i)
         Next i
         For i As Integer = 0 To 1
             NumericRound(i) = wNumericRound(i)
@@ -115,15 +115,15 @@ Public Class SetNumeric
     '-------------------------------------------------------------------------------
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' 面積、容積率、建ぺい率の小数点以下を各々既定値にする
-        NumberBeams(0) = 3
-        NumberBeams(1) = 2
-        NumberBeams(2) = 2
-        NumberBeams(3) = 2
+        NumberDigits(0) = 3
+        NumberDigits(1) = 2
+        NumberDigits(2) = 2
+        NumberDigits(3) = 2
         ' With the default of 2 digits, ROUNDKEISUP is 100 and ROUNDKEISUM is 9 / 1000 = 0.009.
-        ROUNDKEISUP(0) = 10 ^ NumberBeams(2)
-        ROUNDKEISUP(1) = 10 ^ NumberBeams(3)
-        ROUNDKEISUM(0) = 1 / 10 ^ (NumberBeams(2) + 1) * 9
-        ROUNDKEISUM(1) = 1 / 10 ^ (NumberBeams(3) + 1) * 9
+        ROUNDKEISUP(0) = 10 ^ NumberDigits(2)
+        ROUNDKEISUP(1) = 10 ^ NumberDigits(3)
+        ROUNDKEISUM(0) = 1 / 10 ^ (NumberDigits(2) + 1) * 9
+        ROUNDKEISUM(1) = 1 / 10 ^ (NumberDigits(3) + 1) * 9
         NumericRound(0) = "切り上げ"
         NumericRound(1) = "切り上げ"
         ' 既定の項目データを画面に表示
@@ -139,56 +139,56 @@ Public Class SetNumeric
                 Handles Number1.ValueChanged, Number2.ValueChanged, Number3.ValueChanged, _
                         Number5.ValueChanged
         Dim intNum As Integer
-        Dim wMaxBeams As String = "00000000"
+        Dim wMaxDigits As String = "00000000"
 
-        ' The TabIndex picks the setting: 1, 2, 3 and 5 map to NumberBeams 0 to 3. Renumbering the
+        ' The TabIndex picks the setting: 1, 2, 3 and 5 map to NumberDigits 0 to 3. Renumbering the
         ' tab order breaks this mapping. The property is read late-bound from sender.
         intNum = CInt(sender.tabindex)
         Select Case intNum
             Case 1
-                NumberBeams(0) = CInt(Number1.Value)
-                NumericFmt(0) = "{0:n" & CStr(NumberBeams(0)) + "}"
+                NumberDigits(0) = CInt(Number1.Value)
+                NumericFmt(0) = "{0:n" & CStr(NumberDigits(0)) + "}"
                 NumericFmtLen(0) = Len(NumericFmt(0))
                 NumberFmt(0) = "###,###,##0"
-                If NumberBeams(0) > 0 Then
-                    ' wMaxBeams has 8 zeros and the boxes allow 0 to 5, so Left never runs short.
+                If NumberDigits(0) > 0 Then
+                    ' wMaxDigits has 8 zeros and the boxes allow 0 to 5, so Left never runs short.
                     ' For 2 digits this gives "###,###,##0.00" and NumericFmt "{0:n2}", length 6.
-                    NumberFmt(0) += "." + Strings.Left(wMaxBeams, NumberBeams(0))
+                    NumberFmt(0) += "." + Strings.Left(wMaxDigits, NumberDigits(0))
                 End If
             Case 2
-                NumberBeams(1) = CInt(Number2.Value)
-                NumericFmt(1) = "{0:n" & CStr(NumberBeams(1)) + "}"
+                NumberDigits(1) = CInt(Number2.Value)
+                NumericFmt(1) = "{0:n" & CStr(NumberDigits(1)) + "}"
                 NumericFmtLen(1) = Len(NumericFmt(1))
                 NumberFmt(1) = "###,###,##0"
-                If NumberBeams(1) > 0 Then
-                    NumberFmt(1) += "." + Strings.Left(wMaxBeams, NumberBeams(1))
+                If NumberDigits(1) > 0 Then
+                    NumberFmt(1) += "." + Strings.Left(wMaxDigits, NumberDigits(1))
                 End If
             Case 3
-                NumberBeams(2) = CInt(Number3.Value)
-                NumericFmt(2) = "{0:n" & CStr(NumberBeams(2)) + "}"
+                NumberDigits(2) = CInt(Number3.Value)
+                NumericFmt(2) = "{0:n" & CStr(NumberDigits(2)) + "}"
                 NumericFmtLen(2) = Len(NumericFmt(2))
                 NumberFmt(2) = "###,###,##0"
-                If NumberBeams(2) > 0 Then
-                    NumberFmt(2) += "." + Strings.Left(wMaxBeams, NumberBeams(2))
+                If NumberDigits(2) > 0 Then
+                    NumberFmt(2) += "." + Strings.Left(wMaxDigits, NumberDigits(2))
                 End If
                 ' Shows the decimal place that gets rounded, one past the kept digits: 2 digits
                 ' shows "3".
-                Label521.Text = CStr(NumberBeams(2) + 1)
+                Label521.Text = CStr(NumberDigits(2) + 1)
                 ' For 2 digits: ROUNDKEISUP = 10 ^ 2 = 100, and ROUNDKEISUM = 1 / 10 ^ 3 * 9 =
                 ' 0.009.
-                ROUNDKEISUP(0) = 10 ^ NumberBeams(2)
-                ROUNDKEISUM(0) = 1 / 10 ^ (NumberBeams(2) + 1) * 9
+                ROUNDKEISUP(0) = 10 ^ NumberDigits(2)
+                ROUNDKEISUM(0) = 1 / 10 ^ (NumberDigits(2) + 1) * 9
             Case 5
-                NumberBeams(3) = CInt(Number5.Value)
-                NumericFmt(3) = "{0:n" & CStr(NumberBeams(3)) + "}"
+                NumberDigits(3) = CInt(Number5.Value)
+                NumericFmt(3) = "{0:n" & CStr(NumberDigits(3)) + "}"
                 NumericFmtLen(3) = Len(NumericFmt(3))
                 NumberFmt(3) = "###,###,##0"
-                If NumberBeams(3) > 0 Then
-                    NumberFmt(3) += "." + Strings.Left(wMaxBeams, NumberBeams(3))
+                If NumberDigits(3) > 0 Then
+                    NumberFmt(3) += "." + Strings.Left(wMaxDigits, NumberDigits(3))
                 End If
-                Label522.Text = CStr(NumberBeams(3) + 1)
-                ROUNDKEISUP(1) = 10 ^ NumberBeams(3)
-                ROUNDKEISUM(1) = 1 / 10 ^ (NumberBeams(3) + 1) * 9
+                Label522.Text = CStr(NumberDigits(3) + 1)
+                ROUNDKEISUP(1) = 10 ^ NumberDigits(3)
+                ROUNDKEISUM(1) = 1 / 10 ^ (NumberDigits(3) + 1) * 9
         End Select
     End Sub
 
@@ -211,10 +211,10 @@ Public Class SetNumeric
         End Select
     End Sub
     Private Sub DispSetNumeric()
-        Number1.Value = NumberBeams(0)
-        Number2.Value = NumberBeams(1)
-        Number3.Value = NumberBeams(2)
-        Number5.Value = NumberBeams(3)
+        Number1.Value = NumberDigits(0)
+        Number2.Value = NumberDigits(1)
+        Number3.Value = NumberDigits(2)
+        Number5.Value = NumberDigits(3)
         Combo4.Text = NumericRound(0)
         Combo6.Text = NumericRound(1)
     End Sub
@@ -224,7 +224,7 @@ Public Class SetNumeric
         ' True only when all match.
         CheckSystemChange = True
         For i = 0 To 3
-            If NumberBeams(i) <> wNumberBeams(i) Then
+            If NumberDigits(i) <> wNumberDigits(i) Then
                 CheckSystemChange = False
                 Exit Function
             End If
@@ -237,37 +237,37 @@ Public Class SetNumeric
         Next i
     End Function
     ''' <summary>
-    ''' Rebuilds every format from NumberBeams. Only indexes 2 and 3 get rounding coefficients.
+    ''' Rebuilds every format from NumberDigits. Only indexes 2 and 3 get rounding coefficients.
     ''' </summary>
     Private Sub SetNumFormat()
-        Dim wMaxBeams As String = "00000000"
-        NumericFmt(0) = "{0:n" & CStr(NumberBeams(0)) + "}"
+        Dim wMaxDigits As String = "00000000"
+        NumericFmt(0) = "{0:n" & CStr(NumberDigits(0)) + "}"
         NumericFmtLen(0) = Len(NumericFmt(0))
         NumberFmt(0) = "###,###,##0"
-        If NumberBeams(0) > 0 Then
-            NumberFmt(0) += "." + Strings.Left(wMaxBeams, NumberBeams(0))
+        If NumberDigits(0) > 0 Then
+            NumberFmt(0) += "." + Strings.Left(wMaxDigits, NumberDigits(0))
         End If
-        NumericFmt(1) = "{0:n" & CStr(NumberBeams(1)) + "}"
+        NumericFmt(1) = "{0:n" & CStr(NumberDigits(1)) + "}"
         NumericFmtLen(1) = Len(NumericFmt(1))
         NumberFmt(1) = "###,###,##0"
-        If NumberBeams(1) > 0 Then
-            NumberFmt(1) += "." + Strings.Left(wMaxBeams, NumberBeams(1))
+        If NumberDigits(1) > 0 Then
+            NumberFmt(1) += "." + Strings.Left(wMaxDigits, NumberDigits(1))
         End If
-        NumericFmt(2) = "{0:n" & CStr(NumberBeams(2)) + "}"
+        NumericFmt(2) = "{0:n" & CStr(NumberDigits(2)) + "}"
         NumericFmtLen(2) = Len(NumericFmt(2))
         NumberFmt(2) = "###,###,##0"
-        If NumberBeams(2) > 0 Then
-            NumberFmt(2) += "." + Strings.Left(wMaxBeams, NumberBeams(2))
+        If NumberDigits(2) > 0 Then
+            NumberFmt(2) += "." + Strings.Left(wMaxDigits, NumberDigits(2))
         End If
-        ROUNDKEISUP(0) = 10 ^ NumberBeams(2)
-        ROUNDKEISUM(0) = 1 / 10 ^ (NumberBeams(2) + 1) * 9
-        NumericFmt(3) = "{0:n" & CStr(NumberBeams(3)) + "}"
+        ROUNDKEISUP(0) = 10 ^ NumberDigits(2)
+        ROUNDKEISUM(0) = 1 / 10 ^ (NumberDigits(2) + 1) * 9
+        NumericFmt(3) = "{0:n" & CStr(NumberDigits(3)) + "}"
         NumericFmtLen(3) = Len(NumericFmt(3))
         NumberFmt(3) = "###,###,##0"
-        If NumberBeams(3) > 0 Then
-            NumberFmt(3) += "." + Strings.Left(wMaxBeams, NumberBeams(3))
+        If NumberDigits(3) > 0 Then
+            NumberFmt(3) += "." + Strings.Left(wMaxDigits, NumberDigits(3))
         End If
-        ROUNDKEISUP(1) = 10 ^ NumberBeams(3)
-        ROUNDKEISUM(1) = 1 / 10 ^ (NumberBeams(3) + 1) * 9
+        ROUNDKEISUP(1) = 10 ^ NumberDigits(3)
+        ROUNDKEISUM(1) = 1 / 10 ^ (NumberDigits(3) + 1) * 9
     End Sub
 End Class

@@ -409,9 +409,9 @@ TERR:
         For i1 = 0 To 3
             SiteAreaTotal1 = SiteAreaTotal1 + SiteArea(0, i1)
         Next
-        ' The total keeps one digit more than NumberBeams(1). Without the 1e-9, a sum stored just
+        ' The total keeps one digit more than NumberDigits(1). Without the 1e-9, a sum stored just
         ' under a step, or an exact midpoint, could round down.
-        SiteAreaTotal1 = Math.Round(SiteAreaTotal1 + 0.000000001, NumberBeams(1) + 1)
+        SiteAreaTotal1 = Math.Round(SiteAreaTotal1 + 0.000000001, NumberDigits(1) + 1)
         Number229.Value = SiteAreaTotal1
     End Sub
 
@@ -479,7 +479,7 @@ TERR:
         For i1 = 0 To 3
             SiteAreaTotal2 = SiteAreaTotal2 + SiteArea(1, i1)
         Next
-        SiteAreaTotal2 = Math.Round(SiteAreaTotal2 + 0.000000001, NumberBeams(1) + 1)
+        SiteAreaTotal2 = Math.Round(SiteAreaTotal2 + 0.000000001, NumberDigits(1) + 1)
         Number230.Value = SiteAreaTotal2
     End Sub
 
@@ -562,11 +562,11 @@ TERR:
             Total = WorkTotal / SiteAreaTotal1 * 100 + 0.000000001
         End If
         ' This pre-round to one digit more than the display removes float noise before the
-        ' rounding mode runs. With NumberBeams(2) = 2, a raw 59.9999986589 becomes 60.000, so 切り捨て
+        ' rounding mode runs. With NumberDigits(2) = 2, a raw 59.9999986589 becomes 60.000, so 切り捨て
         ' then gives 60.00 instead of 59.99.
-        Total = Math.Round(Total, NumberBeams(2) + 1)
+        Total = Math.Round(Total, NumberDigits(2) + 1)
 
-        ' Any other NumericRound value skips all three branches and leaves Total at NumberBeams(2)
+        ' Any other NumericRound value skips all three branches and leaves Total at NumberDigits(2)
         ' + 1 digits.
         Select Case NumericRound(0)
             Case "切り上げ"
@@ -577,7 +577,7 @@ TERR:
                 Total = Int(Total * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
                 ' Math.Round with AwayFromZero sends exact midpoints up, away from zero.
-                Total = System.Math.Round(Total, NumberBeams(2), System.MidpointRounding.AwayFromZero)
+                Total = System.Math.Round(Total, NumberDigits(2), System.MidpointRounding.AwayFromZero)
         End Select
 
         Number231.Value = Total

@@ -46,7 +46,7 @@ Partial Public Class AppliForm14
         ' Rounding to one digit more than the 四捨五入 branch keeps clears leftover floating noise
         ' before Int() cuts digits. If NumericRound(1) matches none of the three strings, the
         ' ratio is shown at this extra precision.
-        tatalarea3 = System.Math.Round(tatalarea3, NumberBeams(3) + 1)
+        tatalarea3 = System.Math.Round(tatalarea3, NumberDigits(3) + 1)
 
         ' 数値処理(切り上げ)
         If NumericRound(1) = "切り上げ" Then
@@ -61,7 +61,7 @@ Partial Public Class AppliForm14
             ' 数値処理(四捨五入)
         ElseIf NumericRound(1) = "四捨五入" Then
             ' AwayFromZero rounds an exact midpoint up, away from zero.
-            tatalarea3 = System.Math.Round(tatalarea3, NumberBeams(3), System.MidpointRounding.AwayFromZero)
+            tatalarea3 = System.Math.Round(tatalarea3, NumberDigits(3), System.MidpointRounding.AwayFromZero)
         End If
 
         ' 敷地面積比表示
@@ -147,7 +147,7 @@ Partial Public Class AppliForm14
             ' ConstArea(2) as the numerator.
             ConstAreaRatio = (ConstArea(2) / SiteAreaTotal1) * 100 + 0.000000001
         End If
-        ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberBeams(3) + 1)
+        ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberDigits(3) + 1)
 
         ' 数値処理(切り上げ)
         If NumericRound(1) = "切り上げ" Then
@@ -157,7 +157,7 @@ Partial Public Class AppliForm14
             ConstAreaRatio = Int((ConstAreaRatio) * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
             ' 数値処理(四捨五入)
         ElseIf NumericRound(1) = "四捨五入" Then
-            ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberBeams(3), System.MidpointRounding.AwayFromZero)
+            ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberDigits(3), System.MidpointRounding.AwayFromZero)
         End If
 
         ' 敷地面積比表示
@@ -502,8 +502,8 @@ Partial Public Class AppliForm14
         ' Nothing stops this from going negative. With row 0 at 0, row 4 at 30 and row 1 at 20,
         ' row 1 is capped to 10 and the result is -10.
         TotalAreaTotal = myArea(0) - myArea(1) - myArea(2) - myArea(3)
-        ' Rounded to one digit more than NumberBeams(1), after the same bias the ratios use.
-        TotalAreaTotal = System.Math.Round(TotalAreaTotal + 0.000000001, NumberBeams(1) + 1)
+        ' Rounded to one digit more than NumberDigits(1), after the same bias the ratios use.
+        TotalAreaTotal = System.Math.Round(TotalAreaTotal + 0.000000001, NumberDigits(1) + 1)
 
         ' At zero or below, the display is cleared. TotalAreaTotal still
         ' holds the new value, and that is what the 10 m² check and DispTotalAreaCapacity read.
@@ -535,9 +535,9 @@ Partial Public Class AppliForm14
             ' zero-site case, where rounding to a few digits takes it back to 0.
             TotalAreaCapacity = (TotalAreaTotal / SiteAreaTotal1) * 100 + 0.000000001
         End If
-        ' The capacity ratio uses rounding slot 0 and NumberBeams(2). The site and floor ratios
-        ' share slot 1 and NumberBeams(3), so changing slot 1 affects both of them.
-        TotalAreaCapacity = System.Math.Round(TotalAreaCapacity + 0.000000001, NumberBeams(2) + 1)
+        ' The capacity ratio uses rounding slot 0 and NumberDigits(2). The site and floor ratios
+        ' share slot 1 and NumberDigits(3), so changing slot 1 affects both of them.
+        TotalAreaCapacity = System.Math.Round(TotalAreaCapacity + 0.000000001, NumberDigits(2) + 1)
         ' 数値処理(切り上げ)
         If NumericRound(0) = "切り上げ" Then
             TotalAreaCapacity = Int((TotalAreaCapacity + ROUNDKEISUM(0)) * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
@@ -546,7 +546,7 @@ Partial Public Class AppliForm14
             TotalAreaCapacity = Int((TotalAreaCapacity) * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             ' 数値処理(四捨五入)
         ElseIf NumericRound(0) = "四捨五入" Then
-            TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberBeams(2), System.MidpointRounding.AwayFromZero)
+            TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberDigits(2), System.MidpointRounding.AwayFromZero)
         End If
 
         ' 面積比表示

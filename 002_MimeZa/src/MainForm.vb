@@ -38,40 +38,40 @@ Public Class MainForm
         Call SysLoad()
 
         Dim SABUN As String = "00000000"
-        ' With NumberBeams(0) = 2 this is "{0:n2}", and NumericFmtLen(0) is 5.
-        NumericFmt(0) = "{0:n" & NumberBeams(0) & "}"
+        ' With NumberDigits(0) = 2 this is "{0:n2}", and NumericFmtLen(0) is 5.
+        NumericFmt(0) = "{0:n" & NumberDigits(0) & "}"
         NumericFmtLen(0) = Len(NumericFmt(0))
         NumberFmt(0) = "###,###,##0"
-        If NumberBeams(0) > 0 Then
+        If NumberDigits(0) > 0 Then
             ' Left(SABUN, n) gives n zeros, so 2 yields "###,###,##0.00"; SABUN holds eight zeros,
             ' so anything above 8 still gives eight places.
-            NumberFmt(0) = NumberFmt(0) & "." & Strings.Left(SABUN, NumberBeams(0))
+            NumberFmt(0) = NumberFmt(0) & "." & Strings.Left(SABUN, NumberDigits(0))
         End If
-        NumericFmt(1) = "{0:n" & NumberBeams(1) & "}"
+        NumericFmt(1) = "{0:n" & NumberDigits(1) & "}"
         NumericFmtLen(1) = Len(NumericFmt(1))
         NumberFmt(1) = "###,###,##0"
-        If NumberBeams(1) > 0 Then
-            NumberFmt(1) = NumberFmt(1) & "." & Strings.Left(SABUN, NumberBeams(1))
+        If NumberDigits(1) > 0 Then
+            NumberFmt(1) = NumberFmt(1) & "." & Strings.Left(SABUN, NumberDigits(1))
         End If
-        NumericFmt(2) = "{0:n" & NumberBeams(2) & "}"
+        NumericFmt(2) = "{0:n" & NumberDigits(2) & "}"
         NumericFmtLen(2) = Len(NumericFmt(2))
         NumberFmt(2) = "###,###,##0"
-        If NumberBeams(2) > 0 Then
-            NumberFmt(2) = NumberFmt(2) & "." & Strings.Left(SABUN, NumberBeams(2))
+        If NumberDigits(2) > 0 Then
+            NumberFmt(2) = NumberFmt(2) & "." & Strings.Left(SABUN, NumberDigits(2))
         End If
-        ROUNDKEISUP(0) = 10 ^ NumberBeams(2)
-        ' The lower factor is 9 / 10^(n+1); for NumberBeams(2) = 2 the upper factor is 100 and
+        ROUNDKEISUP(0) = 10 ^ NumberDigits(2)
+        ' The lower factor is 9 / 10^(n+1); for NumberDigits(2) = 2 the upper factor is 100 and
         ' this one is 0.009.
-        ROUNDKEISUM(0) = 1 / 10 ^ (NumberBeams(2) + 1) * 9
+        ROUNDKEISUM(0) = 1 / 10 ^ (NumberDigits(2) + 1) * 9
         '備考書換え銀行名支店名欄
-        NumericFmt(3) = "{0:n" & NumberBeams(3) & "}"
+        NumericFmt(3) = "{0:n" & NumberDigits(3) & "}"
         NumericFmtLen(3) = Len(NumericFmt(3))
         NumberFmt(3) = "###,###,##0"
-        If NumberBeams(3) > 0 Then
-            NumberFmt(3) = NumberFmt(3) & "." & Strings.Left(SABUN, NumberBeams(3))
+        If NumberDigits(3) > 0 Then
+            NumberFmt(3) = NumberFmt(3) & "." & Strings.Left(SABUN, NumberDigits(3))
         End If
-        ROUNDKEISUP(1) = 10 ^ NumberBeams(3)
-        ROUNDKEISUM(1) = 1 / 10 ^ (NumberBeams(3) + 1) * 9
+        ROUNDKEISUP(1) = 10 ^ NumberDigits(3)
+        ROUNDKEISUM(1) = 1 / 10 ^ (NumberDigits(3) + 1) * 9
 
 
         Call GotoAppliForm()

@@ -154,19 +154,19 @@ Partial Public Class PrintForm09
         Next
         ' The 1e-9 nudge lifts a sum such as 2.4999999999, which should be 2.5, back over the
         ' boundary. It also moves an exact .5 off the tie, so Math.Round, which by default rounds
-        ' ties to even, rounds it up instead. Rounding keeps one digit more than NumberBeams(1).
-        SiteAreaTotal1 = Math.Round(SiteAreaTotal1 + 1.0# / (10 ^ 9), NumberBeams(1) + 1)
+        ' ties to even, rounds it up instead. Rounding keeps one digit more than NumberDigits(1).
+        SiteAreaTotal1 = Math.Round(SiteAreaTotal1 + 1.0# / (10 ^ 9), NumberDigits(1) + 1)
         SiteAreaTotal2 = 0
         For e = 0 To 3
             SiteAreaTotal2 = SiteAreaTotal2 + SiteArea(1, e)
         Next
-        SiteAreaTotal2 = Math.Round(SiteAreaTotal2 + 1.0# / (10 ^ 9), NumberBeams(1) + 1)
+        SiteAreaTotal2 = Math.Round(SiteAreaTotal2 + 1.0# / (10 ^ 9), NumberDigits(1) + 1)
 
         '敷地容積率 => SiteAreaTotalCapacity 四捨五入後の端数処理
         If g > 0 Then Layer3.SiteAreaCapacity = ReadDataView3dbl(0, "SiteAreaCapacity")
-        ' Rounding one digit past NumberBeams(2) first strips binary noise. A stored 59.9999999 is
+        ' Rounding one digit past NumberDigits(2) first strips binary noise. A stored 59.9999999 is
         ' then seen as 60, and the truncating cases below do not drop it a step.
-        Layer3.SiteAreaCapacity = Math.Round(Layer3.SiteAreaCapacity, NumberBeams(2) + 1)
+        Layer3.SiteAreaCapacity = Math.Round(Layer3.SiteAreaCapacity, NumberDigits(2) + 1)
         ' If NumericRound(0) holds none of the three labels, no case runs and
         ' SiteAreaTotalCapacity keeps whatever value the previous call left in it.
         Select Case NumericRound(0)
@@ -177,13 +177,13 @@ Partial Public Class PrintForm09
                 ' from zero.
                 SiteAreaTotalCapacity = Int(Layer3.SiteAreaCapacity * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
-                SiteAreaTotalCapacity = Math.Round(Layer3.SiteAreaCapacity, NumberBeams(2), MidpointRounding.AwayFromZero)
+                SiteAreaTotalCapacity = Math.Round(Layer3.SiteAreaCapacity, NumberDigits(2), MidpointRounding.AwayFromZero)
         End Select
 
         '敷地建ぺい率 => SiteAreaTotalRatio 四捨五入後の端数処理
         If g > 0 Then Layer3.SiteAreaRatio = ReadDataView3dbl(0, "SiteAreaRatio")
-        Layer3.SiteAreaRatio = Math.Round(Layer3.SiteAreaRatio, NumberBeams(3) + 1)
-        ' Coverage uses NumericRound(1) and NumberBeams(3), the same settings as ConstAreaRatio
+        Layer3.SiteAreaRatio = Math.Round(Layer3.SiteAreaRatio, NumberDigits(3) + 1)
+        ' Coverage uses NumericRound(1) and NumberDigits(3), the same settings as ConstAreaRatio
         ' below, so both figures come out at matching precision.
         Select Case NumericRound(1)
             Case "切り上げ"
@@ -191,7 +191,7 @@ Partial Public Class PrintForm09
             Case "切り捨て"
                 SiteAreaTotalRatio = Int(Layer3.SiteAreaRatio * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
             Case "四捨五入"
-                SiteAreaTotalRatio = Math.Round(Layer3.SiteAreaRatio, NumberBeams(3), MidpointRounding.AwayFromZero)
+                SiteAreaTotalRatio = Math.Round(Layer3.SiteAreaRatio, NumberDigits(3), MidpointRounding.AwayFromZero)
         End Select
 
         '建ぺい率
@@ -206,8 +206,8 @@ Partial Public Class PrintForm09
         Else
             ConstAreaRatio = (ConstArea(2) / SiteAreaTotal1) * 100 + 1.0# / (10 ^ 9)
         End If
-        ConstAreaRatio = Math.Round(ConstAreaRatio, NumberBeams(3) + 1)
-        ' With no matching label, the ratio is left at its value rounded to NumberBeams(3) + 1
+        ConstAreaRatio = Math.Round(ConstAreaRatio, NumberDigits(3) + 1)
+        ' With no matching label, the ratio is left at its value rounded to NumberDigits(3) + 1
         ' digits.
         Select Case NumericRound(1)
             Case "切り上げ"
@@ -215,7 +215,7 @@ Partial Public Class PrintForm09
             Case "切り捨て"
                 ConstAreaRatio = Int(ConstAreaRatio * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
             Case "四捨五入"
-                ConstAreaRatio = Math.Round(ConstAreaRatio, NumberBeams(3), MidpointRounding.AwayFromZero)
+                ConstAreaRatio = Math.Round(ConstAreaRatio, NumberDigits(3), MidpointRounding.AwayFromZero)
         End Select
 
         '延べ床面積計
@@ -238,7 +238,7 @@ Partial Public Class PrintForm09
         If TotalAreaR(2) > (TotalAreaR(0) / 5) Then TotalAreaR(2) = TotalAreaR(0) / 5
         If TotalAreaR(3) > (TotalAreaR(0) / 5) Then TotalAreaR(3) = TotalAreaR(0) / 5
         TotalAreaTotal = TotalAreaR(0) - TotalAreaR(1) - TotalAreaR(2) - TotalAreaR(3)
-        TotalAreaTotal = Math.Round(TotalAreaTotal + 1.0# / (10 ^ 9), NumberBeams(1) + 1)
+        TotalAreaTotal = Math.Round(TotalAreaTotal + 1.0# / (10 ^ 9), NumberDigits(1) + 1)
 
         '容積率
         If SiteAreaTotal1 = 0 Then
@@ -246,8 +246,8 @@ Partial Public Class PrintForm09
         Else
             TotalAreaCapacity = (TotalAreaTotal / SiteAreaTotal1) * 100 + 1.0# / (10 ^ 9)
         End If
-        TotalAreaCapacity = Math.Round(TotalAreaCapacity + 1.0# / (10 ^ 9), NumberBeams(2) + 1)
-        ' With no matching label, TotalAreaCapacity keeps the value rounded to NumberBeams(2) + 1
+        TotalAreaCapacity = Math.Round(TotalAreaCapacity + 1.0# / (10 ^ 9), NumberDigits(2) + 1)
+        ' With no matching label, TotalAreaCapacity keeps the value rounded to NumberDigits(2) + 1
         ' digits.
         Select Case NumericRound(0)
             Case "切り上げ"
@@ -255,7 +255,7 @@ Partial Public Class PrintForm09
             Case "切り捨て"
                 TotalAreaCapacity = Int(TotalAreaCapacity * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
-                TotalAreaCapacity = Math.Round(TotalAreaCapacity, NumberBeams(2), MidpointRounding.AwayFromZero)
+                TotalAreaCapacity = Math.Round(TotalAreaCapacity, NumberDigits(2), MidpointRounding.AwayFromZero)
         End Select
 
     End Sub

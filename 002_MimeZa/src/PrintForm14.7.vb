@@ -127,8 +127,8 @@ Partial Public Class PrintForm14
         Next i
         ' The 1.0E-9 nudge lifts sums that binary floating point leaves just under a rounding
         ' boundary. Example: 1.005 is stored slightly below itself, so Round(1.005, 2) gives 1.00
-        ' without the nudge and 1.01 with it. One digit more than NumberBeams(1) is kept.
-        SiteAreaTotal1 = System.Math.Round(SiteAreaTotal1 + 1.0E-9, NumberBeams(1) + 1)
+        ' without the nudge and 1.01 with it. One digit more than NumberDigits(1) is kept.
+        SiteAreaTotal1 = System.Math.Round(SiteAreaTotal1 + 1.0E-9, NumberDigits(1) + 1)
 
         '敷地面積２－計
         SiteAreaTotal2 = 0
@@ -136,15 +136,15 @@ Partial Public Class PrintForm14
             SiteAreaTotal2 = SiteAreaTotal2 + SiteArea(1, i)
         Next i
         ' Same nudge and extra digit as the first site total.
-        SiteAreaTotal2 = System.Math.Round(SiteAreaTotal2 + 1.0E-9, NumberBeams(1) + 1)
+        SiteAreaTotal2 = System.Math.Round(SiteAreaTotal2 + 1.0E-9, NumberDigits(1) + 1)
 
         '敷地面積のa
         If cap > 0 Then Layer72.SiteAreaCapacity = ReadDataView72dbl(0, "SiteAreaCapacity")
-        ' Pre-rounding to one digit beyond NumberBeams(2) removes floating-point residue, so the
+        ' Pre-rounding to one digit beyond NumberDigits(2) removes floating-point residue, so the
         ' truncation in round-up or round-down below acts on the intended digits.
-        Layer72.SiteAreaCapacity = System.Math.Round(Layer72.SiteAreaCapacity, NumberBeams(2) + 1)
-        ' NumericRound(0), NumberBeams(2) and index 0 of ROUNDKEISUM and ROUNDKEISUP govern the
-        ' capacity figures. Index 1 with NumberBeams(3) governs the ratio figures. If the setting
+        Layer72.SiteAreaCapacity = System.Math.Round(Layer72.SiteAreaCapacity, NumberDigits(2) + 1)
+        ' NumericRound(0), NumberDigits(2) and index 0 of ROUNDKEISUM and ROUNDKEISUP govern the
+        ' capacity figures. Index 1 with NumberDigits(3) governs the ratio figures. If the setting
         ' matches none of the three cases, SiteAreaTotalCapacity is not assigned and keeps its
         ' value from the previous call.
         Select Case NumericRound(0)
@@ -156,12 +156,12 @@ Partial Public Class PrintForm14
             Case "切り捨て"
                 SiteAreaTotalCapacity = Int(Layer72.SiteAreaCapacity * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
-                SiteAreaTotalCapacity = System.Math.Round(Layer72.SiteAreaCapacity, NumberBeams(2), System.MidpointRounding.AwayFromZero)
+                SiteAreaTotalCapacity = System.Math.Round(Layer72.SiteAreaCapacity, NumberDigits(2), System.MidpointRounding.AwayFromZero)
         End Select
 
         '敷地面積のAに対する比率
         If cap > 0 Then Layer72.SiteAreaRatio = ReadDataView72dbl(0, "SiteAreaRatio")
-        Layer72.SiteAreaRatio = System.Math.Round(Layer72.SiteAreaRatio, NumberBeams(3) + 1)
+        Layer72.SiteAreaRatio = System.Math.Round(Layer72.SiteAreaRatio, NumberDigits(3) + 1)
         ' If NumericRound(1) matches none of the cases, SiteAreaTotalRatio keeps the value from
         ' the previous call.
         Select Case NumericRound(1)
@@ -170,7 +170,7 @@ Partial Public Class PrintForm14
             Case "切り捨て"
                 SiteAreaTotalRatio = Int(Layer72.SiteAreaRatio * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
             Case "四捨五入"
-                SiteAreaTotalRatio = System.Math.Round(Layer72.SiteAreaRatio, NumberBeams(3), System.MidpointRounding.AwayFromZero)
+                SiteAreaTotalRatio = System.Math.Round(Layer72.SiteAreaRatio, NumberDigits(3), System.MidpointRounding.AwayFromZero)
         End Select
 
         '建築面積の計（両４－計）	
@@ -187,7 +187,7 @@ Partial Public Class PrintForm14
             ' Example: building areas 60 and 0 on a site total of 200 give 60 / 200 * 100 = 30.
             ConstAreaRatio = ConstArea(2) / SiteAreaTotal1 * 100 + 1.0E-9
         End If
-        ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberBeams(3) + 1)
+        ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberDigits(3) + 1)
         ' The coverage ratio shares the rounding setting and digits of the site area ratio. An
         ' unmatched setting leaves it at the pre-rounded value.
         Select Case NumericRound(1)
@@ -196,7 +196,7 @@ Partial Public Class PrintForm14
             Case "切り捨て"
                 ConstAreaRatio = Int(ConstAreaRatio * ROUNDKEISUP(1)) / ROUNDKEISUP(1)
             Case "四捨五入"
-                ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberBeams(3), System.MidpointRounding.AwayFromZero)
+                ConstAreaRatio = System.Math.Round(ConstAreaRatio, NumberDigits(3), System.MidpointRounding.AwayFromZero)
         End Select
 
         '延べ面積
@@ -234,7 +234,7 @@ Partial Public Class PrintForm14
         ' The capped Under, Common and Garage parts are subtracted here, and the uncapped values
         ' in TotalArea stay unchanged.
         TotalAreaTotal = system_parts(0) - system_parts(1) - system_parts(2) - system_parts(3)
-        TotalAreaTotal = System.Math.Round(TotalAreaTotal + 1.0E-9, NumberBeams(1) + 1)
+        TotalAreaTotal = System.Math.Round(TotalAreaTotal + 1.0E-9, NumberDigits(1) + 1)
         '容積率
         If SiteAreaTotal1 = 0 Then
             TotalAreaCapacity = 0
@@ -243,7 +243,7 @@ Partial Public Class PrintForm14
             ' gives 0. Example: 240 on a site of 200 gives 120.
             TotalAreaCapacity = TotalAreaTotal / SiteAreaTotal1 * 100 + 1.0E-9
         End If
-        TotalAreaCapacity = System.Math.Round(TotalAreaCapacity + 1.0E-9, NumberBeams(2) + 1)
+        TotalAreaCapacity = System.Math.Round(TotalAreaCapacity + 1.0E-9, NumberDigits(2) + 1)
         ' An unmatched setting leaves TotalAreaCapacity at its pre-rounded value.
         Select Case NumericRound(0)
             Case "切り上げ"
@@ -251,7 +251,7 @@ Partial Public Class PrintForm14
             Case "切り捨て"
                 TotalAreaCapacity = Int(TotalAreaCapacity * ROUNDKEISUP(0)) / ROUNDKEISUP(0)
             Case "四捨五入"
-                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberBeams(2), System.MidpointRounding.AwayFromZero)
+                TotalAreaCapacity = System.Math.Round(TotalAreaCapacity, NumberDigits(2), System.MidpointRounding.AwayFromZero)
         End Select
     End Sub
 

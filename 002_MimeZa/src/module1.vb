@@ -3377,10 +3377,10 @@ Public Module Module1
         ' defaults.
         FileGetObject(fn, LeftMargin)
         FileGetObject(fn, TopMargin)
-        ' The loop bound 3 matches NumberBeams(3), which has four elements (0 to 3). The matching
+        ' The loop bound 3 matches NumberDigits(3), which has four elements (0 to 3). The matching
         ' loop in SysSave must use the same bound.
         For i = 0 To 3
-            FileGetObject(fn, NumberBeams(i))
+            FileGetObject(fn, NumberDigits(i))
         Next
         ' NumericRound(1) holds two entries, so this loop and the one in SysSave both run 0 to 1.
         For i = 0 To 1
@@ -3391,16 +3391,16 @@ Public Module Module1
         FileGetObject(fn, PrintFontSize)
         FileGetObject(fn, PrintFontBold)
         FileClose(fn)
-        ' ROUNDKEISUP holds ten to the power of the decimal-place counts in NumberBeams(2) and
-        ' NumberBeams(3). With the default of 2 places this is 10 ^ 2 = 100, and with 3 places it
+        ' ROUNDKEISUP holds ten to the power of the decimal-place counts in NumberDigits(2) and
+        ' NumberDigits(3). With the default of 2 places this is 10 ^ 2 = 100, and with 3 places it
         ' is 1000. The ^ operator returns Double, which matches the array type.
-        ROUNDKEISUP(0) = 10 ^ NumberBeams(2)
-        ROUNDKEISUP(1) = 10 ^ NumberBeams(3)
+        ROUNDKEISUP(0) = 10 ^ NumberDigits(2)
+        ROUNDKEISUP(1) = 10 ^ NumberDigits(3)
         ' ROUNDKEISUM is nine units in the first digit past the kept decimals. With 2 places it is
         ' 1 / 10 ^ 3 * 9 = 0.009, and with 3 places it is 0.0009. It is worked out again from
-        ' NumberBeams on every load and is never stored in SYSDAT itself.
-        ROUNDKEISUM(0) = 1 / (10 ^ (NumberBeams(2) + 1)) * 9
-        ROUNDKEISUM(1) = 1 / (10 ^ (NumberBeams(3) + 1)) * 9
+        ' NumberDigits on every load and is never stored in SYSDAT itself.
+        ROUNDKEISUM(0) = 1 / (10 ^ (NumberDigits(2) + 1)) * 9
+        ROUNDKEISUM(1) = 1 / (10 ^ (NumberDigits(3) + 1)) * 9
         ' Exit Sub stops a successful load from running on into the default block below.
         Exit Sub
 L0:
@@ -3409,12 +3409,12 @@ L0:
         FileClose(fn)
         LeftMargin = 0
         TopMargin = 0
-        ' These are the default decimal-place counts for the four NumberBeams slots: 3, 2, 2 and
+        ' These are the default decimal-place counts for the four NumberDigits slots: 3, 2, 2 and
         ' 2.
-        NumberBeams(0) = 3
-        NumberBeams(1) = 2
-        NumberBeams(2) = 2
-        NumberBeams(3) = 2
+        NumberDigits(0) = 3
+        NumberDigits(1) = 2
+        NumberDigits(2) = 2
+        NumberDigits(3) = 2
         ' Both rounding modes default to the truncate text. This exact text is the value that gets
         ' stored, so any other spelling is a different value.
         NumericRound(0) = "切り捨て"
@@ -3446,7 +3446,7 @@ L0:
         FilePutObject(fn, LeftMargin)
         FilePutObject(fn, TopMargin)
         For i = 0 To 3
-            FilePutObject(fn, NumberBeams(i))
+            FilePutObject(fn, NumberDigits(i))
         Next
         For i = 0 To 1
             FilePutObject(fn, NumericRound(i))
@@ -3506,10 +3506,10 @@ L0:
 
 
     ''' <summary>
-    ''' NumberBeams and NumericRound are stored in SYSDAT. NumericFmt, NumberFmt and NumericFmtLen
+    ''' NumberDigits and NumericRound are stored in SYSDAT. NumericFmt, NumberFmt and NumericFmtLen
     ''' below are not part of the file.
     ''' </summary>
-    Public NumberBeams(3) As Integer
+    Public NumberDigits(3) As Integer
     Public NumericRound(1) As String
     Public NumericFmt(3) As String
     Public NumberFmt(3) As String
@@ -3521,8 +3521,8 @@ L0:
     ''' </summary>
     Public MaxFloorNum(9, 1) As Integer
     ''' <summary>
-    ''' Both arrays are derived in SysLoad. Index 0 follows NumberBeams(2) and index 1 follows
-    ''' NumberBeams(3).
+    ''' Both arrays are derived in SysLoad. Index 0 follows NumberDigits(2) and index 1 follows
+    ''' NumberDigits(3).
     ''' </summary>
     Public ROUNDKEISUP(1) As Double
     Public ROUNDKEISUM(1) As Double
