@@ -7,7 +7,7 @@ Public Class AppliForm01Tests
 
     <Fact>
     Public Sub TakesSavesReopensPreviewsAndPrintsItsFivePages()
-        Dim f = Open(Of AppliForm01)(1)
+        Dim f = Open(Of AppliForm01)(KAKUNIN_KENCHIKUBUTSU)
         Assert.Equal("", f.TextBox1001.Text)
         Type(f, "TextBox1001", "建築主事")
         Click(f, "Button002") : Type(f, "Edit2001", "山田　太郎")
@@ -17,7 +17,7 @@ Public Class AppliForm01Tests
         Click(f, "Button006") : Type(f, "TextBox5025", "階の備考")
         Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, CloseSaving(f))
 
-        f = Open(Of AppliForm01)(1)
+        f = Open(Of AppliForm01)(KAKUNIN_KENCHIKUBUTSU)
         Dim shown As New List(Of String) From {f.TextBox1001.Text}
         Click(f, "Button002") : shown.Add(f.Edit2001.Text)
         Click(f, "Button002") : shown.Add(f.TextBox3002.Text)
@@ -37,7 +37,7 @@ Public Class AppliForm01Tests
 
     <Fact>
     Public Sub DeleteOnPageFiveRemovesTheFloorShownAndKeepsTheOthers()
-        Dim f = Open(Of AppliForm01)(1)
+        Dim f = Open(Of AppliForm01)(KAKUNIN_KENCHIKUBUTSU)
         For i As Integer = 1 To 3 : Click(f, "Button002") : Next
         Type(f, "TextBox4022", "1") : Type(f, "TextBox4023", "1")
         Reply(Sub() Click(f, "Button1"), "2")
@@ -61,7 +61,7 @@ Public Class AppliForm01Tests
 
     <Fact>
     Public Sub CopyOnPageFiveMakesTheTargetFloorAndShowsIt()
-        Dim f = Open(Of AppliForm01)(1)
+        Dim f = Open(Of AppliForm01)(KAKUNIN_KENCHIKUBUTSU)
         For i As Integer = 1 To 3 : Click(f, "Button002") : Next
         Type(f, "TextBox4022", "3")
         Click(f, "Button002") : Type(f, "TextBox5005", "3.2") : Type(f, "TextBox5025", "一階")
@@ -74,20 +74,20 @@ Public Class AppliForm01Tests
 
     <Fact>
     Public Sub ClearEmptiesThePageAndNoAtCloseKeepsTheStoredValues()
-        Dim f = Open(Of AppliForm01)(1)
+        Dim f = Open(Of AppliForm01)(KAKUNIN_KENCHIKUBUTSU)
         Type(f, "TextBox1001", "建築主事")
         CloseSaving(f)
 
-        f = Open(Of AppliForm01)(1)
+        f = Open(Of AppliForm01)(KAKUNIN_KENCHIKUBUTSU)
         Dialogs.Answer(Sub() Click(f, "Button3"), DialogResult.Yes)
         Assert.Equal("", f.TextBox1001.Text)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
-        Assert.Equal("建築主事", Open(Of AppliForm01)(1).TextBox1001.Text)
+        Assert.Equal("建築主事", Open(Of AppliForm01)(KAKUNIN_KENCHIKUBUTSU).TextBox1001.Text)
     End Sub
 
     <Fact>
     Public Sub PostalCodeFillsAnEmptyAddressOnly()
-        Dim f = Open(Of AppliForm01)(1)
+        Dim f = Open(Of AppliForm01)(KAKUNIN_KENCHIKUBUTSU)
         Click(f, "Button002")
         Type(f, "Mask2003", "160-0023")
         Assert.Equal({"東京都", "新宿区西新宿"}, {f.ComboBox2004.Text, f.TextBox2005.Text})
@@ -98,7 +98,7 @@ Public Class AppliForm01Tests
 
     <Fact>
     Public Sub FourthItemTitleKeepsTwelveHalfWidthOrSixFullWidthCharacters()
-        Dim f = Open(Of AppliForm01)(1)
+        Dim f = Open(Of AppliForm01)(KAKUNIN_KENCHIKUBUTSU)
         Click(f, "Button002") : Click(f, "Button002")
         Reply(Sub() Click(f, "Button3003"), "ABCDEFGHIJKLMN")
         Assert.Equal("ABCDEFGHIJKL", f.Label3000fire4name.Text)
@@ -113,7 +113,7 @@ Public Class AppliForm01Tests
 
     <Fact>
     Public Sub RunModeMinusOneDisablesPrintingThroughTheDialog()
-        Dim f = Open(Of AppliForm01)(1)
+        Dim f = Open(Of AppliForm01)(KAKUNIN_KENCHIKUBUTSU)
         Type(f, "TextBox1001", "建築主事")
         CloseSaving(f)
         RunMode = -1

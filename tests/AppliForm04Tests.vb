@@ -6,7 +6,7 @@ Public Class AppliForm04Tests
 
     <Fact>
     Public Sub EnteredPagesAreSavedOnCloseReopenedPreviewedAndPrinted()
-        Dim f = Open(Of AppliForm04)(4)
+        Dim f = Open(Of AppliForm04)(KAKUNIN_KOSAKUBUTSU10)
         Assert.Equal("", f.TextBox1001.Text)
         Type(f, "TextBox1001", "大阪市長")
         Click(f, "Button002")
@@ -15,7 +15,7 @@ Public Class AppliForm04Tests
         Type(f, "TextBox2094", "30")
         Assert.Single(CloseSaving(f))
 
-        f = Open(Of AppliForm04)(4)
+        f = Open(Of AppliForm04)(KAKUNIN_KOSAKUBUTSU10)
         Assert.Equal("大阪市長", f.TextBox1001.Text)
         Click(f, "Button002")
         Assert.Equal("山田　太郎", f.Edit2001.Text)
@@ -32,19 +32,19 @@ Public Class AppliForm04Tests
 
     <Fact>
     Public Sub DeleteEmptiesThePageOfThisHousingOnly()
-        Dim f = Open(Of AppliForm04)(4)
+        Dim f = Open(Of AppliForm04)(KAKUNIN_KOSAKUBUTSU10)
         Dim r As DataRow = f.dsShinseikun.Table11.NewRow()
         r("HousingID") = 2 : r("Director") = "主事2"
         f.dsShinseikun.Table11.Rows.Add(r)
         Type(f, "TextBox1001", "主事1")
         CloseSaving(f)
 
-        f = Open(Of AppliForm04)(4)
+        f = Open(Of AppliForm04)(KAKUNIN_KOSAKUBUTSU10)
         Assert.Equal("主事1", f.TextBox1001.Text)
         Assert.Single(Dialogs.Answer(Sub() Click(f, "Button1"), DialogResult.Yes))
         Assert.Equal("", f.TextBox1001.Text)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
-        f = Open(Of AppliForm04)(4)
+        f = Open(Of AppliForm04)(KAKUNIN_KOSAKUBUTSU10)
         Assert.Equal("", f.TextBox1001.Text)
         Assert.Equal("主事2", f.dsShinseikun.Table11.Select("HousingID = 2")(0)("Director"))
         f.Close()
@@ -52,7 +52,7 @@ Public Class AppliForm04Tests
 
     <Fact>
     Public Sub ReferenceListCalendarAndPostalCodeFillTheirFields()
-        Dim f = Open(Of AppliForm04)(4)
+        Dim f = Open(Of AppliForm04)(KAKUNIN_KOSAKUBUTSU10)
         Dim r As DataRow = f.dsShinseikun.Table1.NewRow()
         r("HousingID") = 1 : r("Director") = "建築主事" : r("Applicant") = "山田　太郎"
         f.dsShinseikun.Table1.Rows.Add(r)
@@ -79,7 +79,7 @@ Public Class AppliForm04Tests
 
     <Fact>
     Public Sub ClearOnPageTwoUnchecksTheStructureBoxes()
-        Dim f = Open(Of AppliForm04)(4)
+        Dim f = Open(Of AppliForm04)(KAKUNIN_KOSAKUBUTSU10)
         Click(f, "Button002")
         Tick(f, "CheckBox2089")
         Assert.Equal({"4", "True"}, {f.Label2088.Text, CStr(f.CheckBox2089.Checked)})

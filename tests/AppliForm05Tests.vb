@@ -6,7 +6,7 @@ Public Class AppliForm05Tests
 
     <Fact>
     Public Sub EnteredPagesAreSavedOnCloseReopenedPreviewedAndPrinted()
-        Dim f = Open(Of AppliForm05)(5)
+        Dim f = Open(Of AppliForm05)(KAKUNIN_KOSAKUBUTSU11)
         Assert.Equal("", f.TextBox1001.Text)
         Type(f, "TextBox1001", "大阪市長")
         Click(f, "Button002")
@@ -17,7 +17,7 @@ Public Class AppliForm05Tests
         Type(f, "Number2087", "12.5")
         Assert.Single(CloseSaving(f))
 
-        f = Open(Of AppliForm05)(5)
+        f = Open(Of AppliForm05)(KAKUNIN_KOSAKUBUTSU11)
         Assert.Equal("大阪市長", f.TextBox1001.Text)
         Click(f, "Button002")
         Assert.Equal("山田　太郎", f.Edit2001.Text)
@@ -43,19 +43,19 @@ Public Class AppliForm05Tests
 
     <Fact>
     Public Sub DeleteEmptiesBothTablesOfTheSecondPage()
-        Dim f = Open(Of AppliForm05)(5)
+        Dim f = Open(Of AppliForm05)(KAKUNIN_KOSAKUBUTSU11)
         Click(f, "Button002")
         Type(f, "Edit2001", "山田　太郎")
         Type(f, "TextBox2100", "30")
         CloseSaving(f)
 
-        f = Open(Of AppliForm05)(5)
+        f = Open(Of AppliForm05)(KAKUNIN_KOSAKUBUTSU11)
         Click(f, "Button002")
         Assert.Single(Dialogs.Answer(Sub() Click(f, "Button1"), DialogResult.Yes))
         Assert.Equal("", f.Edit2001.Text)
         Assert.Equal("", f.TextBox2100.Text)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
-        f = Open(Of AppliForm05)(5)
+        f = Open(Of AppliForm05)(KAKUNIN_KOSAKUBUTSU11)
         Assert.Equal(0, f.dsShinseikun.Table14.Rows.Count + f.dsShinseikun._Table14_1.Rows.Count)
         f.Close()
     End Sub

@@ -7,7 +7,7 @@ Public Class AppliForm07Tests
 
     <Fact>
     Public Sub EnteredPagesSaveReopenPreviewAndPrint()
-        Dim f = Open(Of AppliForm07)(7)
+        Dim f = Open(Of AppliForm07)(CHUKAN_KENSA)
         Assert.Equal("", f.TextBox101.Text)
         f.TextBox101.Text = "建築主事"
         FormActions.Press(f.Button002)
@@ -20,7 +20,7 @@ Public Class AppliForm07Tests
         f.TextBox401.Text = "敷地" : f.TextBox424.Text = "報告" : f.TextBox455.Text = "備考"
         Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.Yes))
 
-        f = Open(Of AppliForm07)(7)
+        f = Open(Of AppliForm07)(CHUKAN_KENSA)
         Assert.Equal("建築主事", f.TextBox101.Text)
         FormActions.Press(f.Button002)
         Assert.Equal({"山田太郎", "千代田区丸の内"}, {f.Edit2001.Text, f.TextBox2005.Text})
@@ -44,14 +44,14 @@ Public Class AppliForm07Tests
 
     <Fact>
     Public Sub EachWorkTypeKeepsItsOwnPagesAndDeleteEmptiesOne()
-        Dim f = Open(Of AppliForm07)(7)
+        Dim f = Open(Of AppliForm07)(CHUKAN_KENSA)
         f.ComboBox1000.SelectedIndex = 1
         f.TextBox101.Text = "設備の主事"
         FormActions.Press(f.Button002)
         f.Edit2001.Text = "設備の建築主"
         Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.Yes)
 
-        f = Open(Of AppliForm07)(7)
+        f = Open(Of AppliForm07)(CHUKAN_KENSA)
         Assert.Equal("", f.TextBox101.Text)
         f.ComboBox1000.SelectedIndex = 1
         Assert.Equal("設備の主事", f.TextBox101.Text)
@@ -65,11 +65,11 @@ Public Class AppliForm07Tests
 
     <Fact>
     Public Sub ReferenceAndPickListCopyStoredData()
-        Dim f = Open(Of AppliForm07)(7)
+        Dim f = Open(Of AppliForm07)(CHUKAN_KENSA)
         Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.No)
         FormActions.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant, Applicant2) VALUES (1, '主事Ａ', '申請者Ａ', '申請者Ｂ')")
         FormActions.Sql("Shinseikun", "INSERT INTO [Table2-1] (HousingID, Super1Name) VALUES (1, '監理者Ａ')")
-        f = Open(Of AppliForm07)(7)
+        f = Open(Of AppliForm07)(CHUKAN_KENSA)
         Dialogs.Answer(Sub() FormActions.Press(f.Button1), DialogResult.OK)
         Assert.Equal({"主事Ａ", "申請者Ａ", "申請者Ｂ", "監理者Ａ"}, {f.TextBox101.Text, f.TextBox105.Text, f.TextBox106.Text, f.TextBox107.Text})
         ' Nothing of this application is stored yet: the PrintForm has no page and closes at once.
@@ -87,7 +87,7 @@ Public Class AppliForm07Tests
     ''' <summary>The fourth designer's name is stored in its own column, and the second inspection's second inspector is printed.</summary>
     <Fact>
     Public Sub FourthDesignerAndSecondInspectorNamesAreKept()
-        Dim f = Open(Of AppliForm07)(7)
+        Dim f = Open(Of AppliForm07)(CHUKAN_KENSA)
         FormActions.Press(f.Button002)
         f.TextBox2061.Text = "設計四郎"
         FormActions.Press(f.Button002)
@@ -95,7 +95,7 @@ Public Class AppliForm07Tests
         Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.Yes)
         Assert.Equal({"設計四郎", ""}, FormActions.Sql("Shinseikun", "SELECT Designer4Name, Designer4Quolification FROM Table32"))
 
-        f = Open(Of AppliForm07)(7)
+        f = Open(Of AppliForm07)(CHUKAN_KENSA)
         Preview(Of PrintForm07)(Sub() FormActions.Press(f.Button11))
         Assert.Equal({"検査一郎", "検査二郎"}, {Layer33.Inspec02Name1, Layer33.Inspec02Name2})
     End Sub

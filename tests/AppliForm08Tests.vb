@@ -7,7 +7,7 @@ Public Class AppliForm08Tests
 
     <Fact>
     Public Sub EnteredPagesSaveReopenPreviewAndPrint()
-        Dim f = Open(Of AppliForm08)(8)
+        Dim f = Open(Of AppliForm08)(KANRYO_KENSA)
         Assert.Equal("", f.TextBox101.Text)
         f.TextBox101.Text = "建築主事"
         FormActions.Press(f.Button002)
@@ -21,7 +21,7 @@ Public Class AppliForm08Tests
         f.TextBox401.Text = "敷地" : f.TextBox424.Text = "報告" : f.TextBox455.Text = "備考"
         Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.Yes))
 
-        f = Open(Of AppliForm08)(8)
+        f = Open(Of AppliForm08)(KANRYO_KENSA)
         Assert.Equal("建築主事", f.TextBox101.Text)
         FormActions.Press(f.Button002)
         Assert.Equal({"山田太郎", "千代田区丸の内", "12345"}, {f.Edit2001.Text, f.TextBox2005.Text, f.TextBox2038.Text})
@@ -40,13 +40,13 @@ Public Class AppliForm08Tests
 
     <Fact>
     Public Sub ReferenceCopiesTheInterimInspectionAndDeleteEmptiesAPage()
-        Dim f = Open(Of AppliForm08)(8)
+        Dim f = Open(Of AppliForm08)(KANRYO_KENSA)
         f.TextBox101.Text = "建築主事"
         Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.Yes)
         FormActions.Sql("Shinseikun", "INSERT INTO Table34 (HousingID, Item, Situation0101, Situation0306) VALUES (1, 1, '敷地', '結果')")
         FormActions.Sql("Shinseikun", "INSERT INTO [Table34-2] (HousingID, Item, Note) VALUES (1, 1, '備考')")
 
-        f = Open(Of AppliForm08)(8)
+        f = Open(Of AppliForm08)(KANRYO_KENSA)
         Assert.Equal({"削除: 第一面のデータを削除します。"}, Dialogs.Answer(Sub() FormActions.Press(f.Button3), DialogResult.Yes))
         Assert.Equal("", f.TextBox101.Text)
         Assert.Empty(FormActions.Sql("Shinseikun", "SELECT Director FROM Table41 WHERE Director IS NOT NULL"))
@@ -60,7 +60,7 @@ Public Class AppliForm08Tests
 
     <Fact>
     Public Sub TheSecondAddressListFillsTheSecondAddress()
-        Dim f = Open(Of AppliForm08)(8)
+        Dim f = Open(Of AppliForm08)(KANRYO_KENSA)
         FormActions.Press(f.Button002)
         FormActions.Press(f.Button002)
         FormActions.Press(f.Button302)
@@ -74,7 +74,7 @@ Public Class AppliForm08Tests
 
     <Fact>
     Public Sub ClearEmptiesTheNoteOnTheLastPage()
-        Dim f = Open(Of AppliForm08)(8)
+        Dim f = Open(Of AppliForm08)(KANRYO_KENSA)
         For i As Integer = 2 To 4
             FormActions.Press(f.Button002)
         Next

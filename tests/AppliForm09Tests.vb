@@ -6,7 +6,7 @@ Public Class AppliForm09Tests
 
     <Fact>
     Public Sub TakesSavesReopensPreviewsAndPrintsTheApplication()
-        Dim f = Open(Of AppliForm09)(9)
+        Dim f = Open(Of AppliForm09)(HENKO_KENCHIKUBUTSU)
         Assert.Equal("", f.TextBox101.Text)
         f.TextBox101.Text = "建築主事" : f.TextBox102.Text = "27" : f.TextBox105.Text = "山田　太郎"
         f.TextBox109.Text = "第１２３号" : f.ComboBox113.Text = "東京都知事" : f.TextBox114.Text = "階数の変更"
@@ -14,7 +14,7 @@ Public Class AppliForm09Tests
         Dim seen = Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.Yes)
         Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, seen)
 
-        f = Open(Of AppliForm09)(9)
+        f = Open(Of AppliForm09)(HENKO_KENCHIKUBUTSU)
         Assert.Equal({"建築主事", "27", "山田　太郎", "第１２３号", "東京都知事", "階数の変更"},
                      {f.TextBox101.Text, f.TextBox102.Text, f.TextBox105.Text, f.TextBox109.Text, f.ComboBox113.Text, f.TextBox114.Text})
 
@@ -30,17 +30,17 @@ Public Class AppliForm09Tests
 
     <Fact>
     Public Sub DeletePageRemovesTheStoredSheetAndNoLeavesItUnsaved()
-        Dim f = Open(Of AppliForm09)(9)
+        Dim f = Open(Of AppliForm09)(HENKO_KENCHIKUBUTSU)
         f.TextBox101.Text = "建築主事"
         Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.Yes)
 
-        f = Open(Of AppliForm09)(9)
+        f = Open(Of AppliForm09)(HENKO_KENCHIKUBUTSU)
         Dialogs.Answer(Sub() FormActions.Press(f.Button1), DialogResult.Yes)
         Assert.Equal("", f.TextBox101.Text)
         f.TextBox101.Text = "別の主事"
         Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.No)
 
-        f = Open(Of AppliForm09)(9)
+        f = Open(Of AppliForm09)(HENKO_KENCHIKUBUTSU)
         Assert.Equal("", f.TextBox101.Text)
         ' Nothing stored for this housing: the PrintForm has no page and closes at once.
         Assert.True(String.IsNullOrEmpty(Preview(Of PrintForm09)(Sub() FormActions.Press(f.Button11))))
@@ -48,12 +48,12 @@ Public Class AppliForm09Tests
 
     <Fact>
     Public Sub ReferenceCopiesTheBaseApplicationAndTheListPicksANameRow()
-        Dim f = Open(Of AppliForm09)(9)
+        Dim f = Open(Of AppliForm09)(HENKO_KENCHIKUBUTSU)
         Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.No)
         FormActions.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant, Designer2) VALUES (1, '主事Ａ', '申請者Ａ', '設計者Ｂ')")
         FormActions.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director) VALUES (2, '他の物件')")
 
-        f = Open(Of AppliForm09)(9)
+        f = Open(Of AppliForm09)(HENKO_KENCHIKUBUTSU)
         Dialogs.Answer(Sub() FormActions.Press(f.Button4), DialogResult.OK)
         Assert.Equal({"主事Ａ", "申請者Ａ", "", "", "設計者Ｂ"}, {f.TextBox101.Text, f.TextBox105.Text, f.TextBox106.Text, f.TextBox107.Text, f.TextBox108.Text})
 

@@ -12,14 +12,14 @@ Public Class AppliForm13Tests
 
     <Fact>
     Public Sub TakesSavesReopensPreviewsAndPrintsTheApplication()
-        Dim f = Open(Of AppliForm13)(13)
+        Dim f = Open(Of AppliForm13)(HENKO_KOSAKUBUTSU14)
         Assert.All(Fields(f), Sub(c) Assert.Equal("", c.Text))
         For i As Integer = 0 To Values.Length - 1
             Type(f, Fields(f)(i).Name, Values(i))
         Next
         Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.Yes))
 
-        f = Open(Of AppliForm13)(13)
+        f = Open(Of AppliForm13)(HENKO_KOSAKUBUTSU14)
         Assert.Equal(Values, Array.ConvertAll(Fields(f), Function(c) c.Text))
 
         ' The second face comes from the base application's Table14 and Table14-1: three pages.
@@ -38,11 +38,11 @@ Public Class AppliForm13Tests
 
     <Fact>
     Public Sub DeleteRemovesTheStoredPageClearEmptiesItAndNoLeavesItUnsaved()
-        Dim f = Open(Of AppliForm13)(13)
+        Dim f = Open(Of AppliForm13)(HENKO_KOSAKUBUTSU14)
         Type(f, "TextBox101", "建築主事")
         CloseSaving(f)
 
-        f = Open(Of AppliForm13)(13)
+        f = Open(Of AppliForm13)(HENKO_KOSAKUBUTSU14)
         Dialogs.Answer(Sub() FormActions.Press(f.Button1), DialogResult.Yes)
         Assert.Equal({"0"}, FormActions.Sql("Shinseikun", "SELECT COUNT(*) FROM Table18"))
         Assert.Equal("", f.TextBox101.Text)
@@ -54,7 +54,7 @@ Public Class AppliForm13Tests
         Type(f, "TextBox101", "別の主事")
         Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.No)
 
-        f = Open(Of AppliForm13)(13)
+        f = Open(Of AppliForm13)(HENKO_KOSAKUBUTSU14)
         Assert.Equal("", f.TextBox101.Text)
         ' Nothing stored for this housing: the PrintForm has no page and closes at once.
         Assert.True(String.IsNullOrEmpty(Preview(Of PrintForm13)(Sub() FormActions.Press(f.Button11))))
@@ -62,12 +62,12 @@ Public Class AppliForm13Tests
 
     <Fact>
     Public Sub ReferenceListAndCalendarFillTheirFields()
-        Dim f = Open(Of AppliForm13)(13)
+        Dim f = Open(Of AppliForm13)(HENKO_KOSAKUBUTSU14)
         Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.No)
         FormActions.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant, Applicant2) VALUES (2, '他の主事', '他', '他')")
         FormActions.Sql("Shinseikun", "INSERT INTO Table1 (HousingID, Director, Applicant) VALUES (1, '主事Ａ', '申請者Ａ')")
 
-        f = Open(Of AppliForm13)(13)
+        f = Open(Of AppliForm13)(HENKO_KOSAKUBUTSU14)
         Dialogs.Answer(Sub() FormActions.Press(f.Button4), DialogResult.OK)
         Assert.Equal({"主事Ａ", "申請者Ａ", ""}, {f.TextBox101.Text, f.TextBox105.Text, f.TextBox106.Text})
 

@@ -5,10 +5,10 @@ Public Class AppliForm14Tests
 
     <Fact>
     Public Sub EnteredPagesSaveReopenAndPrint()
-        Dim f = Open(Of AppliForm14)(14)
+        Dim f = Open(Of AppliForm14)(KYOKA_SHINSEI43)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
         FormActions.Sql("Shinseikun", "INSERT INTO Table3 (HousingID, Address0202) VALUES (1, '1-1')")
-        f = Open(Of AppliForm14)(14)
+        f = Open(Of AppliForm14)(KYOKA_SHINSEI43)
         Type(f, "TextBox101", "10")
         Type(f, "Edit112", "山田太郎")
         Type(f, "Mask114", "100-0005")
@@ -25,7 +25,7 @@ Public Class AppliForm14Tests
         Click(f, "Button003")
         Assert.Contains("閉じる: 編集結果が保存されていません。保存しますか？", CloseSaving(f))
 
-        f = Open(Of AppliForm14)(14)
+        f = Open(Of AppliForm14)(KYOKA_SHINSEI43)
         Assert.Equal("10", C(f, "TextBox101").Text)
         Assert.Equal("山田太郎", C(f, "Edit112").Text)
         Click(f, "Button002")
@@ -54,12 +54,12 @@ Public Class AppliForm14Tests
 
     <Fact>
     Public Sub ChangedAndDeletedFirstPageReachTheDatabase()
-        ChangeThenDelete(Of AppliForm14)(14, 1, "TextBox101", "10", "11")
+        ChangeThenDelete(Of AppliForm14)(KYOKA_SHINSEI43, 1, "TextBox101", "10", "11")
     End Sub
 
     <Fact>
     Public Sub FirstListFillsTheNamesAndTheFourthTitleKeepsTwelveHalfWidthCharacters()
-        Dim f = Open(Of AppliForm14)(14)
+        Dim f = Open(Of AppliForm14)(KYOKA_SHINSEI43)
         Click(f, "Button102")
         f.ListBox1111.SelectedIndex = 1
         Assert.Equal(FormActions.Sql("ShinSei", "SELECT Name, Name2 FROM ShareTBL5 ORDER BY Name LIMIT 1 OFFSET 1"), {f.TextBox110.Text, f.TextBox111.Text})
@@ -74,11 +74,11 @@ Public Class AppliForm14Tests
 
     <Fact>
     Public Sub ABuildingWithoutATable73_1RowPrintsNoAreasOfTheBuildingBefore()
-        Dim f = Open(Of AppliForm14)(14)
+        Dim f = Open(Of AppliForm14)(KYOKA_SHINSEI43)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
         FormActions.Sql("Shinseikun", "INSERT INTO Table73 (HousingID, Number) VALUES (1, 1), (1, 2)")
         FormActions.Sql("Shinseikun", "INSERT INTO [Table73-1] (HousingID, Number, FloorArea4104) VALUES (1, 1, 50)")
-        f = Open(Of AppliForm14)(14)
+        f = Open(Of AppliForm14)(KYOKA_SHINSEI43)
         Dim areas(,) As Double = Nothing
         Assert.Equal("1/2", Preview(Of PrintForm14)(Sub() Click(f, "Button11"), Sub(pf) areas = CType(GetType(PrintForm14).GetField("FloorArea25", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pf), Double(,))))
         Assert.Equal(0.0, areas(12, 0))

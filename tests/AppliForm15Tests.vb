@@ -5,10 +5,10 @@ Public Class AppliForm15Tests
 
     <Fact>
     Public Sub EnteredPagesSaveReopenAndPrint()
-        Dim f = Open(Of AppliForm15)(15)
+        Dim f = Open(Of AppliForm15)(KYOKA_SHINSEI44)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
         FormActions.Sql("Shinseikun", "INSERT INTO Table3 (HousingID, Address0202) VALUES (1, '2-2')")
-        f = Open(Of AppliForm15)(15)
+        f = Open(Of AppliForm15)(KYOKA_SHINSEI44)
         Type(f, "TextBox101", "1")
         Type(f, "Edit108", "山田花子")
         Type(f, "Mask110", "100-0005")
@@ -19,7 +19,7 @@ Public Class AppliForm15Tests
         Type(f, "TextBox228", "催事のため")
         Assert.Contains("閉じる: 編集結果が保存されていません。保存しますか？", CloseSaving(f))
 
-        f = Open(Of AppliForm15)(15)
+        f = Open(Of AppliForm15)(KYOKA_SHINSEI44)
         Assert.Equal("1", C(f, "TextBox101").Text)
         Assert.Equal("山田花子", C(f, "Edit108").Text)
         Click(f, "Button002")
@@ -39,6 +39,6 @@ Public Class AppliForm15Tests
 
     <Fact>
     Public Sub ChangedAndDeletedFirstPageReachTheDatabase()
-        ChangeThenDelete(Of AppliForm15)(15, 1, "TextBox101", "1", "2")
+        ChangeThenDelete(Of AppliForm15)(KYOKA_SHINSEI44, 1, "TextBox101", "1", "2")
     End Sub
 End Class

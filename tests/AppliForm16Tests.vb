@@ -5,10 +5,10 @@ Public Class AppliForm16Tests
 
     <Fact>
     Public Sub EnteredPagesSaveReopenAndPrint()
-        Dim f = Open(Of AppliForm16)(16)
+        Dim f = Open(Of AppliForm16)(KYOKA_SHINSEI47)
         Dialogs.Answer(Sub() Click(f, "Button15"), DialogResult.No)
         FormActions.Sql("Shinseikun", "INSERT INTO Table3 (HousingID, Address0202) VALUES (1, '3-3')")
-        f = Open(Of AppliForm16)(16)
+        f = Open(Of AppliForm16)(KYOKA_SHINSEI47)
         Type(f, "TextBox101", "88")
         Type(f, "TextBox108", "工作太郎")
         Click(f, "Button002")
@@ -19,7 +19,7 @@ Public Class AppliForm16Tests
         Type(f, "TextBox243", "広告塔")
         Assert.Contains("閉じる: 編集結果が保存されていません。保存しますか？", CloseSaving(f))
 
-        f = Open(Of AppliForm16)(16)
+        f = Open(Of AppliForm16)(KYOKA_SHINSEI47)
         Assert.Equal("88", C(f, "TextBox101").Text)
         Assert.Equal("工作太郎", C(f, "TextBox108").Text)
         Click(f, "Button002")
@@ -39,7 +39,7 @@ Public Class AppliForm16Tests
 
     <Fact>
     Public Sub ChangedAndDeletedPagesReachTheDatabase()
-        ChangeThenDelete(Of AppliForm16)(16, 1, "TextBox101", "88", "87")
-        ChangeThenDelete(Of AppliForm16)(16, 2, "TextBox243", "広告塔", "看板")
+        ChangeThenDelete(Of AppliForm16)(KYOKA_SHINSEI47, 1, "TextBox101", "88", "87")
+        ChangeThenDelete(Of AppliForm16)(KYOKA_SHINSEI47, 2, "TextBox243", "広告塔", "看板")
     End Sub
 End Class

@@ -6,7 +6,7 @@ Public Class AppliForm17Tests
 
     <Fact>
     Public Sub TakesSavesReopensPreviewsAndPrintsTheFourPages()
-        Dim f = Open(Of AppliForm17)(17)
+        Dim f = Open(Of AppliForm17)(KOJI_TODOKE)
         Assert.Equal("", f.TextBox105.Text)
         f.TextBox104.Text = "東京都" : f.TextBox105.Text = "山田　太郎"
         Tick(f, "CheckBox1201")
@@ -19,7 +19,7 @@ Public Class AppliForm17Tests
         Tick(f, "CheckBox4012")
         Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, CloseSaving(f))
 
-        f = Open(Of AppliForm17)(17)
+        f = Open(Of AppliForm17)(KOJI_TODOKE)
         Assert.Equal({"東京都", "山田　太郎", "1"}, {f.TextBox104.Text, f.TextBox105.Text, f.Label127.Text})
         FormActions.Press(f.Button002)
         Assert.Equal({"千代田区一番町１", "3"}, {f.TextBox205.Text, f.TextBox238.Text})
@@ -39,10 +39,10 @@ Public Class AppliForm17Tests
 
     <Fact>
     Public Sub ReferenceAndPostalCodeFillPageOneAndTheFilledValuesAreSaved()
-        Dim f = Open(Of AppliForm17)(17)
+        Dim f = Open(Of AppliForm17)(KOJI_TODOKE)
         Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.No)
         FormActions.Sql("Shinseikun", "INSERT INTO Table2 (HousingID, OwnerName, OwnerTel) VALUES (1, '建築主Ａ', '03-1111-2222')")
-        f = Open(Of AppliForm17)(17)
+        f = Open(Of AppliForm17)(KOJI_TODOKE)
         Dialogs.Answer(Sub() FormActions.Press(f.Button1), DialogResult.OK)
         Assert.Equal({"建築主Ａ", "03-1111-2222"}, {f.TextBox105.Text, f.TextBox109.Text})
         Type(f, "Mask118", "100-0001")
@@ -50,13 +50,13 @@ Public Class AppliForm17Tests
         Dialogs.Answer(Sub() FormActions.Press(f.Button106), DialogResult.OK)
         CloseSaving(f)
 
-        f = Open(Of AppliForm17)(17)
+        f = Open(Of AppliForm17)(KOJI_TODOKE)
         Assert.Equal({"建築主Ａ", "東京都", "千代田区千代田", "未定"}, {f.TextBox105.Text, f.ComboBox119.Text, f.TextBox120.Text, f.TextBox127.Text})
     End Sub
 
     <Fact>
     Public Sub DeletingABuildingKeepsTheOtherAndDeletingPageFourEmptiesIt()
-        Dim f = Open(Of AppliForm17)(17)
+        Dim f = Open(Of AppliForm17)(KOJI_TODOKE)
         FormActions.Press(f.Button002)
         FormActions.Press(f.Button002)
         f.TextBox307.Text = "12"
@@ -68,13 +68,13 @@ Public Class AppliForm17Tests
         Assert.Equal({"1", "12"}, FormActions.Sql("Shinseikun", "SELECT count(*), max(HouseNum1) FROM Table28"))
         CloseSaving(f)
 
-        f = Open(Of AppliForm17)(17)
+        f = Open(Of AppliForm17)(KOJI_TODOKE)
         For i As Integer = 1 To 3
             FormActions.Press(f.Button002)
         Next
         f.TextBox407.Text = "3"
         CloseSaving(f)
-        f = Open(Of AppliForm17)(17)
+        f = Open(Of AppliForm17)(KOJI_TODOKE)
         For i As Integer = 1 To 3
             FormActions.Press(f.Button002)
         Next
@@ -88,11 +88,11 @@ Public Class AppliForm17Tests
 
     <Fact>
     Public Sub ReferenceGivesPageTwoTheCityPlanOptionAndItsDatesTakeAnyText()
-        Dim f = Open(Of AppliForm17)(17)
+        Dim f = Open(Of AppliForm17)(KOJI_TODOKE)
         Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.No)
         ' Table3's 2 is 市街化区域, option (1) on page two.
         FormActions.Sql("Shinseikun", "INSERT INTO Table3 (HousingID, CityPlan) VALUES (1, 2)")
-        f = Open(Of AppliForm17)(17)
+        f = Open(Of AppliForm17)(KOJI_TODOKE)
         FormActions.Press(f.Button002)
         Dialogs.Answer(Sub() FormActions.Press(f.Button1), DialogResult.OK)
         Assert.Equal("1", f.Label206.Text)
@@ -105,7 +105,7 @@ Public Class AppliForm17Tests
 
     <Fact>
     Public Sub DeletingBuildingOneWhileBuildingTwoStaysShowsBuildingOne()
-        Dim f = Open(Of AppliForm17)(17)
+        Dim f = Open(Of AppliForm17)(KOJI_TODOKE)
         FormActions.Press(f.Button002)
         FormActions.Press(f.Button002)
         f.TextBox307.Text = "12"

@@ -6,7 +6,7 @@ Public Class AppliForm18Tests
 
     <Fact>
     Public Sub TakesSavesReopensPreviewsAndPrintsTheThreePages()
-        Dim f = Open(Of AppliForm18)(18)
+        Dim f = Open(Of AppliForm18)(KOJI_KANRYO)
         Assert.Equal("", f.TextBox1005.Text)
         f.ComboBox1001.Text = "建築主事" : f.TextBox1005.Text = "山田　太郎"
         FormActions.Press(f.Button002)
@@ -15,7 +15,7 @@ Public Class AppliForm18Tests
         f.TextBox3013.Text = "第４５号" : f.TextBox3026.Text = "備考あり"
         Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, CloseSaving(f))
 
-        f = Open(Of AppliForm18)(18)
+        f = Open(Of AppliForm18)(KOJI_KANRYO)
         Assert.Equal({"建築主事", "山田　太郎"}, {f.ComboBox1001.Text, f.TextBox1005.Text})
         FormActions.Press(f.Button002)
         Assert.Equal({"千代田区一番町１", "１２３"}, {f.TextBox2005.Text, f.TextBox2157.Text})
@@ -32,10 +32,10 @@ Public Class AppliForm18Tests
 
     <Fact>
     Public Sub ReferenceCopiesTheSiteAndDeletingPageOneEmptiesIt()
-        Dim f = Open(Of AppliForm18)(18)
+        Dim f = Open(Of AppliForm18)(KOJI_KANRYO)
         Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.No)
         FormActions.Sql("Shinseikun", "INSERT INTO Table3 (HousingID, Address0101, Address0102) VALUES (1, '東京都', '千代田区一番町１')")
-        f = Open(Of AppliForm18)(18)
+        f = Open(Of AppliForm18)(KOJI_KANRYO)
         f.TextBox1005.Text = "山田　太郎"
         FormActions.Press(f.Button002)
         FormActions.Press(f.Button002)
@@ -43,7 +43,7 @@ Public Class AppliForm18Tests
         Assert.Equal({"東京都", "千代田区一番町１"}, {f.ComboBox3001.Text, f.TextBox3002.Text})
         CloseSaving(f)
 
-        f = Open(Of AppliForm18)(18)
+        f = Open(Of AppliForm18)(KOJI_KANRYO)
         Assert.Equal("山田　太郎", f.TextBox1005.Text)
         Dialogs.Answer(Sub() FormActions.Press(f.Button3), DialogResult.Yes)
         Assert.Equal("", f.TextBox1005.Text)

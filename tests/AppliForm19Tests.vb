@@ -6,7 +6,7 @@ Public Class AppliForm19Tests
 
     <Fact>
     Public Sub TakesSavesReopensPreviewsAndPrintsBothPages()
-        Dim f = Open(Of AppliForm19)(19)
+        Dim f = Open(Of AppliForm19)(JHOKYAKU_TODOKE)
         Assert.Equal("", f.TextBox108.Text)
         f.ComboBox104.Text = "東京都" : f.TextBox108.Text = "山田　太郎" : f.TextBox109.Text = "03-1234-5678"
         FormActions.Press(f.Button002)
@@ -15,7 +15,7 @@ Public Class AppliForm19Tests
         Tick(f, "CheckBox342")
         Assert.Equal({"閉じる: 編集結果が保存されていません。保存しますか？"}, CloseSaving(f))
 
-        f = Open(Of AppliForm19)(19)
+        f = Open(Of AppliForm19)(JHOKYAKU_TODOKE)
         Assert.Equal({"東京都", "山田　太郎", "03-1234-5678"}, {f.ComboBox104.Text, f.TextBox108.Text, f.TextBox109.Text})
         FormActions.Press(f.Button002)
         Assert.Equal({"千代田区一番町１", "2", "2", "2"}, {f.TextBox202.Text, f.TextBox210.Text, f.Label208.Text, f.Label212.Text})
@@ -29,7 +29,7 @@ Public Class AppliForm19Tests
 
     <Fact>
     Public Sub ListPicksFillBothPagesAndDeletingPageTwoLeavesOnlyPageOne()
-        Dim f = Open(Of AppliForm19)(19)
+        Dim f = Open(Of AppliForm19)(JHOKYAKU_TODOKE)
         FormActions.Press(f.Button101)
         f.ListBox1001.SelectedIndex = 1
         Assert.False(f.ListBox1001.Visible)
@@ -42,7 +42,7 @@ Public Class AppliForm19Tests
         Assert.Equal({"2", "5", YotoKubun03(4, 2)}, {f.Label206.Text, f.Label2072.Text, f.TextBox302.Text})
         CloseSaving(f)
 
-        f = Open(Of AppliForm19)(19)
+        f = Open(Of AppliForm19)(JHOKYAKU_TODOKE)
         Assert.Equal(row, {f.TextBox108.Text, f.TextBox109.Text})
         FormActions.Press(f.Button002)
         Assert.Equal(YotoKubun03(4, 1), f.TextBox312.Text)

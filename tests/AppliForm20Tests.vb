@@ -6,7 +6,7 @@ Public Class AppliForm20Tests
 
     <Fact>
     Public Sub ValuesOnBothPagesAreSavedOnCloseAndReopenUnchanged()
-        Dim f = Open(Of AppliForm20)(20)
+        Dim f = Open(Of AppliForm20)(KARISHIYO_SHINSEI33)
         Assert.Equal("", C(f, "TextBox101").Text)
         Type(f, "TextBox101", "東京都")
         Type(f, "TextBox105", "山田　太郎")
@@ -16,7 +16,7 @@ Public Class AppliForm20Tests
         Type(f, "ComboBox216", "東京都")
         Assert.Contains("閉じる: 編集結果が保存されていません。保存しますか？", CloseSaving(f))
 
-        f = Open(Of AppliForm20)(20)
+        f = Open(Of AppliForm20)(KARISHIYO_SHINSEI33)
         Assert.Equal("東京都", C(f, "TextBox101").Text)
         Assert.Equal("山田　太郎", C(f, "TextBox105").Text)
         Click(f, "Button002")
@@ -27,7 +27,7 @@ Public Class AppliForm20Tests
 
     <Fact>
     Public Sub EachKindOfBuildingChosenAtTheTopKeepsItsOwnPages()
-        Dim f = Open(Of AppliForm20)(20)
+        Dim f = Open(Of AppliForm20)(KARISHIYO_SHINSEI33)
         Type(f, "TextBox101", "東京都")
         CType(C(f, "ComboBox1000"), ComboBox).SelectedIndex = 3
         Application.DoEvents()
@@ -41,7 +41,7 @@ Public Class AppliForm20Tests
 
     <Fact>
     Public Sub DeletingAPageRemovesOnlyThatPagesStoredData()
-        Dim f = Open(Of AppliForm20)(20)
+        Dim f = Open(Of AppliForm20)(KARISHIYO_SHINSEI33)
         Type(f, "TextBox101", "東京都")
         Click(f, "Button002")
         Type(f, "Edit201", "山田　太郎")
@@ -49,7 +49,7 @@ Public Class AppliForm20Tests
         Assert.Equal("", C(f, "Edit201").Text)
         CloseSaving(f)
 
-        f = Open(Of AppliForm20)(20)
+        f = Open(Of AppliForm20)(KARISHIYO_SHINSEI33)
         Assert.Equal("東京都", C(f, "TextBox101").Text)
         Click(f, "Button002")
         Assert.Equal("", C(f, "Edit201").Text)
@@ -57,7 +57,7 @@ Public Class AppliForm20Tests
 
     <Fact>
     Public Sub TheAddressListFillsTheFieldsBesideTheButtonThatOpenedIt()
-        Dim f = Open(Of AppliForm20)(20)
+        Dim f = Open(Of AppliForm20)(KARISHIYO_SHINSEI33)
         Click(f, "Button002")
         Click(f, "Button204")
         CType(C(f, "ListBox1203"), ListControl).SelectedIndex = 1
@@ -70,7 +70,7 @@ Public Class AppliForm20Tests
 
     <Fact>
     Public Sub APostalCodeFillsTheAddressOnlyWhileItIsEmpty()
-        Dim f = Open(Of AppliForm20)(20)
+        Dim f = Open(Of AppliForm20)(KARISHIYO_SHINSEI33)
         Click(f, "Button002")
         Type(f, "Mask203", "160-0023")
         Assert.Equal("東京都", C(f, "ComboBox204").Text)

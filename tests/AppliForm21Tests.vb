@@ -6,7 +6,7 @@ Public Class AppliForm21Tests
 
     <Fact>
     Public Sub ValuesOnBothPagesAreSavedOnCloseAndReopenUnchanged()
-        Dim f = Open(Of AppliForm21)(21)
+        Dim f = Open(Of AppliForm21)(KARISHIYO_SHINSEI34)
         Assert.Equal("", C(f, "TextBox105").Text)
         Type(f, "TextBox101", "東京都")
         Type(f, "TextBox105", "鈴木　花子")
@@ -15,7 +15,7 @@ Public Class AppliForm21Tests
         Type(f, "TextBox246", "備考")
         Assert.Contains("閉じる: 編集結果が保存されていません。保存しますか？", CloseSaving(f))
 
-        f = Open(Of AppliForm21)(21)
+        f = Open(Of AppliForm21)(KARISHIYO_SHINSEI34)
         Assert.Equal("東京都", C(f, "TextBox101").Text)
         Assert.Equal("鈴木　花子", C(f, "TextBox105").Text)
         Click(f, "Button002")
@@ -25,7 +25,7 @@ Public Class AppliForm21Tests
 
     <Fact>
     Public Sub ADatePickedInTheCalendarGoesIntoTheFieldsOfItsButtonInHeiseiYears()
-        Dim f = Open(Of AppliForm21)(21)
+        Dim f = Open(Of AppliForm21)(KARISHIYO_SHINSEI34)
         Click(f, "Button002")
         Click(f, "Button208")
         Dim cal = CType(C(f, "MonthCalendar4"), MonthCalendar)

@@ -6,7 +6,7 @@ Public Class AppliForm22Tests
 
     <Fact>
     Public Sub ValuesAreSavedReopenedPreviewedAndPrinted()
-        Dim f = Open(Of AppliForm22)(22)
+        Dim f = Open(Of AppliForm22)(ANZEN_KEIKAKU)
         Assert.Equal("", C(f, "TextBox105").Text)
         Type(f, "ComboBox104", "東京都")
         Type(f, "TextBox105", "山田　太郎")
@@ -16,7 +16,7 @@ Public Class AppliForm22Tests
         Type(f, "Number229", "150.5")
         Assert.Contains("閉じる: 編集結果が保存されていません。保存しますか？", CloseSaving(f))
 
-        f = Open(Of AppliForm22)(22)
+        f = Open(Of AppliForm22)(ANZEN_KEIKAKU)
         Assert.Equal("東京都", C(f, "ComboBox104").Text)
         Assert.Equal("山田　太郎", C(f, "TextBox105").Text)
         Click(f, "Button002")
@@ -36,7 +36,7 @@ Public Class AppliForm22Tests
 
     <Fact>
     Public Sub WithNothingStoredThePreviewClosesAtOnce()
-        Dim f = Open(Of AppliForm22)(22)
+        Dim f = Open(Of AppliForm22)(ANZEN_KEIKAKU)
         Assert.True(String.IsNullOrEmpty(Preview(Of PrintForm22)(Sub() Click(f, "Button11"))))
     End Sub
 End Class

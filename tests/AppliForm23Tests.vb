@@ -18,7 +18,7 @@ Public Class AppliForm23Tests
 
     <Fact>
     Public Sub ALetterIsCreatedSavedReopenedPreviewedAndPrinted()
-        Dim f = Open(Of AppliForm23)(23)
+        Dim f = Open(Of AppliForm23)(ININJHO)
         Assert.False(C(f, "Panel10").Enabled)
         Assert.Equal("0", C(f, "Label005").Text)
         NewLetter(f)
@@ -30,7 +30,7 @@ Public Class AppliForm23Tests
         Tick(f, "CheckBox1401")
         Assert.Contains("閉じる: 編集結果が保存されていません。保存しますか？", CloseSaving(f))
 
-        f = Open(Of AppliForm23)(23)
+        f = Open(Of AppliForm23)(ININJHO)
         Assert.Equal("1", C(f, "Label004").Text)
         Assert.Equal("1", C(f, "Label005").Text)
         Assert.Equal(Format(Now.Year - 1988, "00"), C(f, "Label001").Text)
@@ -54,7 +54,7 @@ Public Class AppliForm23Tests
 
     <Fact>
     Public Sub EachLetterIsAPageAndDeletingOneKeepsTheOther()
-        Dim f = Open(Of AppliForm23)(23)
+        Dim f = Open(Of AppliForm23)(ININJHO)
         NewLetter(f)
         Type(f, "TextBox101", "一通目")
         NewLetter(f)
@@ -65,20 +65,20 @@ Public Class AppliForm23Tests
         Assert.Equal("一通目", C(f, "TextBox101").Text)
         CloseSaving(f)
 
-        f = Open(Of AppliForm23)(23)
+        f = Open(Of AppliForm23)(ININJHO)
         Assert.Equal("2", C(f, "Label005").Text)
         Dialogs.Answer(Sub() Click(f, "Button2"), DialogResult.Yes)
         Assert.Equal("1", C(f, "Label005").Text)
         Assert.Equal("二通目", C(f, "TextBox101").Text)
 
-        f = Open(Of AppliForm23)(23)
+        f = Open(Of AppliForm23)(ININJHO)
         Assert.Equal("1", C(f, "Label005").Text)
         Assert.Equal("二通目", C(f, "TextBox101").Text)
     End Sub
 
     <Fact>
     Public Sub APostalCodeFillsTheAgentsEmptyAddress()
-        Dim f = Open(Of AppliForm23)(23)
+        Dim f = Open(Of AppliForm23)(ININJHO)
         NewLetter(f)
         Type(f, "Mask109", "231-0023")
         Assert.Equal("神奈川県", C(f, "ComboBox110").Text)
@@ -87,7 +87,7 @@ Public Class AppliForm23Tests
 
     <Fact>
     Public Sub UncheckingOneOwnerBoxShowsTheOtherAsItIsStored()
-        Dim f = Open(Of AppliForm23)(23)
+        Dim f = Open(Of AppliForm23)(ININJHO)
         NewLetter(f)
         Tick(f, "CheckBox1401")
         Tick(f, "CheckBox1401")
