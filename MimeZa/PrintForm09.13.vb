@@ -163,7 +163,7 @@ Partial Public Class PrintForm09
         SiteAreaTotal2 = Math.Round(SiteAreaTotal2 + 1.0# / (10 ^ 9), NumberDigits(1) + 1)
 
         '敷地容積率 => SiteAreaTotalCapacity 四捨五入後の端数処理
-        If g > 0 Then Layer3.SiteAreaCapacity = ReadDataView3dbl(0, "SiteAreaCapacity")
+        Layer3.SiteAreaCapacity = ReadDataView3dbl(0, "SiteAreaCapacity")
         ' Rounding one digit past NumberDigits(2) first strips binary noise. A stored 59.9999999 is
         ' then seen as 60, and the truncating cases below do not drop it a step.
         Layer3.SiteAreaCapacity = Math.Round(Layer3.SiteAreaCapacity, NumberDigits(2) + 1)
@@ -181,7 +181,7 @@ Partial Public Class PrintForm09
         End Select
 
         '敷地建ぺい率 => SiteAreaTotalRatio 四捨五入後の端数処理
-        If g > 0 Then Layer3.SiteAreaRatio = ReadDataView3dbl(0, "SiteAreaRatio")
+        Layer3.SiteAreaRatio = ReadDataView3dbl(0, "SiteAreaRatio")
         Layer3.SiteAreaRatio = Math.Round(Layer3.SiteAreaRatio, NumberDigits(3) + 1)
         ' Coverage uses NumericRound(1) and NumberDigits(3), the same settings as ConstAreaRatio
         ' below, so both figures come out at matching precision.

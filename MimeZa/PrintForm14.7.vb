@@ -139,7 +139,7 @@ Partial Public Class PrintForm14
         SiteAreaTotal2 = System.Math.Round(SiteAreaTotal2 + 1.0E-9, NumberDigits(1) + 1)
 
         '敷地面積のa
-        If cap > 0 Then Layer72.SiteAreaCapacity = ReadDataView72dbl(0, "SiteAreaCapacity")
+        Layer72.SiteAreaCapacity = ReadDataView72dbl(0, "SiteAreaCapacity")
         ' Pre-rounding to one digit beyond NumberDigits(2) removes floating-point residue, so the
         ' truncation in round-up or round-down below acts on the intended digits.
         Layer72.SiteAreaCapacity = System.Math.Round(Layer72.SiteAreaCapacity, NumberDigits(2) + 1)
@@ -160,7 +160,7 @@ Partial Public Class PrintForm14
         End Select
 
         '敷地面積のAに対する比率
-        If cap > 0 Then Layer72.SiteAreaRatio = ReadDataView72dbl(0, "SiteAreaRatio")
+        Layer72.SiteAreaRatio = ReadDataView72dbl(0, "SiteAreaRatio")
         Layer72.SiteAreaRatio = System.Math.Round(Layer72.SiteAreaRatio, NumberDigits(3) + 1)
         ' If NumericRound(1) matches none of the cases, SiteAreaTotalRatio keeps the value from
         ' the previous call.

@@ -34,11 +34,9 @@ Partial Public Class AppliForm06
 
             ' The path is shown only after the image loads. If the file is not a readable image,
             ' the label and the old picture both stay as they were.
-            Dim NewImage As Image = Nothing
-
-            ' Image.FromFile keeps the file open until the image is disposed. The delete button
-            ' disposes it for that reason.
-            NewImage = Image.FromFile(FilePath)
+            ' Image.FromFile keeps the file open until the image is disposed, here when it is
+            ' replaced or by the delete button.
+            Dim NewImage As Image = Image.FromFile(FilePath)
             If Not NewImage Is Nothing Then
                 If Not PictureBox4002.Image Is Nothing Then PictureBox4002.Image.Dispose()
                 PictureBox4002.Image = NewImage
