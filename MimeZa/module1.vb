@@ -3761,10 +3761,10 @@ L0:
 
 
         I_len = Len(str)
-        ' The number of lines is the length divided by dv, plus 0.9, with the fraction dropped.
-        ' For 10 characters and dv = 4 this is Int(2.5 + 0.9) = 3 lines, holding 4, 4 and 2
-        ' characters. An empty string gives Int(0.9) = 0 and draws nothing.
-        I_div = Int(I_len / dv + 0.9)
+        ' The number of lines is the length divided by dv, rounded up, for any dv.
+        ' For 10 characters and dv = 4 this is (10 + 3) \ 4 = 3 lines, holding 4, 4 and 2
+        ' characters. An empty string gives (0 + 3) \ 4 = 0 and draws nothing.
+        I_div = (I_len + dv - 1) \ dv
         For i = 0 To I_div - 1
             ' Mid starts at i * dv + 1 because it counts from 1. The last piece may be shorter
             ' than dv.
