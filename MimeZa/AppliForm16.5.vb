@@ -215,7 +215,7 @@ Partial Public Class AppliForm16
 
     Private Sub SetConstNum2301()
         '構造の強度等の増加
-        If TextBox233.Text = "" Then
+        If Not IsNumeric(TextBox233.Text) Then
             ConstNum23(0) = 0
         Else
             ' CInt rounds a fraction half to even, so "2.5" is stored as 2 and "3.5" as 4.
@@ -230,7 +230,7 @@ Partial Public Class AppliForm16
 
     Private Sub SetConstNum2302()
         '構造の強度等の減少
-        If TextBox234.Text = "" Then
+        If Not IsNumeric(TextBox234.Text) Then
             ConstNum23(1) = 0
         Else
             ConstNum23(1) = CInt(TextBox234.Text)

@@ -42,4 +42,13 @@ Public Class AppliForm16Tests
         ChangeThenDelete(Of AppliForm16)(KYOKA_SHINSEI47, 1, "TextBox101", "88", "87")
         ChangeThenDelete(Of AppliForm16)(KYOKA_SHINSEI47, 2, "TextBox243", "広告塔", "看板")
     End Sub
+
+    <Fact>
+    Public Sub NonNumberInTheIncreaseCountsAsNothing()
+        Dim f = Open(Of AppliForm16)(KYOKA_SHINSEI47)
+        Click(f, "Button002")
+        Type(f, "TextBox234", "5")
+        Type(f, "TextBox233", "ab")
+        Assert.Equal("5", C(f, "TextBox235").Text)
+    End Sub
 End Class
