@@ -508,9 +508,7 @@ Partial Public Class AppliForm14
                     bitArray(2) * 4 + _
                     bitArray(1) * 2 + _
                     bitArray(0)
-        If flag = 1 Then
-            Label236.Text = CStr(localReg)
-        End If
+        Label236.Text = CStr(localReg)
 
 
         ' The boxes are always redrawn from the newly computed value.
@@ -645,9 +643,7 @@ Partial Public Class AppliForm14
                     bitArray(2) * 4 + _
                     bitArray(1) * 2 + _
                     bitArray(0)
-        If flag = 1 Then
-            Label302.Text = CStr(localReg)
-        End If
+        Label302.Text = CStr(localReg)
 
 
         ' The boxes are always redrawn from the newly computed value.

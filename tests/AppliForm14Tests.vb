@@ -83,4 +83,21 @@ Public Class AppliForm14Tests
         Assert.Equal("1/2", Preview(Of PrintForm14)(Sub() Click(f, "Button11"), Sub(pf) areas = CType(GetType(PrintForm14).GetField("FloorArea25", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pf), Double(,))))
         Assert.Equal(0.0, areas(12, 0))
     End Sub
+
+    <Fact>
+    Public Sub TwoTickedFlagsOnPagesTwoAndThreeStayTickedAfterReopening()
+        Dim f = Open(Of AppliForm14)(KYOKA_SHINSEI43)
+        Click(f, "Button002")
+        Tick(f, "CheckBox1222")
+        Tick(f, "CheckBox1223")
+        Click(f, "Button002")
+        Tick(f, "CheckBox1312")
+        Tick(f, "CheckBox1313")
+        CloseSaving(f)
+        f = Open(Of AppliForm14)(KYOKA_SHINSEI43)
+        Click(f, "Button002")
+        Assert.Equal({True, True}, {f.CheckBox1222.Checked, f.CheckBox1223.Checked})
+        Click(f, "Button002")
+        Assert.Equal({True, True}, {f.CheckBox1312.Checked, f.CheckBox1313.Checked})
+    End Sub
 End Class
