@@ -140,12 +140,11 @@ Partial Public Class PrintForm09
             Next
             pos = pos + 4
         Next
-        ' Rows 6 to 9 are printed only when RidgeCount is positive and both their first and second
-        ' areas are non-zero. Unlike rows 0 to 5, a skipped row takes no space, so later rows move
-        ' up.
+        ' Rows 6 to 9 are printed only when RidgeCount is positive and their first or second area is
+        ' non-zero. Unlike rows 0 to 5, a skipped row takes no space, so later rows move up.
         If RidgeCount > 0 Then
             For line = 6 To 9
-                If FloorArea(line, 0) <> 0 And FloorArea(line, 1) <> 0 Then
+                If FloorArea(line, 0) <> 0 Or FloorArea(line, 1) <> 0 Then
                     If RidgeN(line) <> 0 Then
                         s = String.Format("{0:n0}", RidgeN(line))
                         p = s.PadLeft(2, pad)

@@ -65,4 +65,36 @@ Public Class AppliForm09Tests
         Assert.Equal(row, {f.TextBox107.Text, f.TextBox108.Text})
         Assert.False(f.ListBox1101.Visible)
     End Sub
+
+    <Fact>
+    Public Sub ASeventhFloorWithOnlyTheAppliedAreaPrintsItsRow()
+        Dim f = Open(Of AppliForm09)(HENKO_KENCHIKUBUTSU)
+        Dialogs.Answer(Sub() FormActions.Press(f.Button15), DialogResult.No)
+        FormActions.Sql("Shinseikun", "INSERT INTO Table4 (HousingID, Number, FloorArea0101, FloorArea0102, FloorArea0201, FloorArea0202, FloorArea0301, FloorArea0302, FloorArea0401, FloorArea0402, " &
+                        "FloorArea0501, FloorArea0502, FloorArea0601, FloorArea0602, FloorArea0701, FloorArea0702) VALUES (1, 1, 1, 100, 2, 100, 3, 100, 4, 100, 5, 100, 6, 100, 7, 55.25)")
+        f = Open(Of AppliForm09)(HENKO_KENCHIKUBUTSU)
+        ' The page is drawn once more through a preview controller, onto a 100 dpi bitmap.
+        Dim page As Drawing.Bitmap = Nothing
+        Preview(Of PrintForm09)(Sub() FormActions.Press(f.Button11), Sub(pf)
+                                                                       Dim ppc As New Drawing.Printing.PreviewPrintController
+                                                                       GetType(PrintForm09).GetField("num", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(pf, 0)
+                                                                       Dim doc = CType(C(pf, "PrintPreviewControl1"), PrintPreviewControl).Document
+                                                                       doc.PrintController = ppc : doc.Print()
+                                                                       page = CType(ppc.GetPreviewPageInfo()(0).Image, Drawing.Bitmap)
+                                                                   End Sub)
+        ' Counts the floor numbers printed between "(" and "階)" (25 to 28 mm right of posx), as runs of pixel
+        ' lines not all white, from above the area table down to the rule under 合計, which darkens the width.
+        Dim printed As Integer = 0, inked As Boolean = False
+        Dim left As Integer = CInt((20 + LeftMargin + 25) / 25.4 * 100), right As Integer = CInt((20 + LeftMargin + 28) / 25.4 * 100)
+        For y As Integer = CInt((15 + TopMargin + 140) / 25.4 * 100) To page.Height - 1
+            Dim dark As Integer = 0
+            For x As Integer = left To right
+                If page.GetPixel(x, y).GetBrightness() < 1 Then dark = dark + 1
+            Next
+            If dark > right - left Then Exit For
+            If dark > 0 And Not inked Then printed = printed + 1
+            inked = dark > 0
+        Next
+        Assert.Equal(7, printed)
+    End Sub
 End Class
