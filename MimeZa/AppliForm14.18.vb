@@ -425,14 +425,11 @@ Partial Public Class AppliForm14
     Private Sub SetCheckBox02(ByVal n As Integer)
         Dim bitArray(0 To 6) As Integer
         Dim localReg As Integer
-        Dim flag As Integer
 
         If Label236.Text = "" Then
             localReg = 0
-            flag = 1
         Else
             localReg = CInt(Label236.Text)
-            flag = 0
         End If
 
         ' Only bits 0 to 6 are read, and the rebuilt value is always 0 to 127. Any higher bit in
@@ -555,14 +552,11 @@ Partial Public Class AppliForm14
     Private Sub SetCheckBox03(ByVal n As Integer)
         Dim bitArray(0 To 7) As Integer
         Dim localReg As Integer
-        Dim flag As Integer
 
         If Label302.Text = "" Then
             localReg = 0
-            flag = 1
         Else
             localReg = CInt(Label302.Text)
-            flag = 0
         End If
 
         ' Only bits 0 to 7 are read. A higher bit in Label302 is lost when the value is rebuilt.
